@@ -1,0 +1,80 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Bon_Reglarisation_stock_Form
+    Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.DataSet_Eddition = New IxroRa.DataSet_Eddition()
+        Me.Mouvements_rapportBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Mouvements_rapportTableAdapter = New IxroRa.DataSet_EdditionTableAdapters.Mouvements_rapportTableAdapter()
+        CType(Me.DataSet_Eddition, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Mouvements_rapportBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "mvt"
+        ReportDataSource1.Value = Me.Mouvements_rapportBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "IxroRa.Bon_reglarisation_stock_Report.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(773, 437)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'DataSet_Eddition
+        '
+        Me.DataSet_Eddition.DataSetName = "DataSet_Eddition"
+        Me.DataSet_Eddition.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Mouvements_rapportBindingSource
+        '
+        Me.Mouvements_rapportBindingSource.DataMember = "Mouvements_rapport"
+        Me.Mouvements_rapportBindingSource.DataSource = Me.DataSet_Eddition
+        '
+        'Mouvements_rapportTableAdapter
+        '
+        Me.Mouvements_rapportTableAdapter.ClearBeforeFill = True
+        '
+        'Bon_Reglarisation_stock_Form
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(773, 437)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "Bon_Reglarisation_stock_Form"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Bon de Régularisation des Stocks"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.DataSet_Eddition, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Mouvements_rapportBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Mouvements_rapportBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSet_Eddition As IxroRa.DataSet_Eddition
+    Friend WithEvents Mouvements_rapportTableAdapter As IxroRa.DataSet_EdditionTableAdapters.Mouvements_rapportTableAdapter
+End Class

@@ -1,0 +1,127 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Bon_commande_fournisseur_Form
+    Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource3 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.Mouvements_rapportBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DataSet_Eddition = New IxroRa.DataSet_Eddition()
+        Me.sociteBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.Mouvements_rapportTableAdapter = New IxroRa.DataSet_EdditionTableAdapters.Mouvements_rapportTableAdapter()
+        Me.sociteTableAdapter = New IxroRa.DataSet_EdditionTableAdapters.sociteTableAdapter()
+        Me.DataSet_tiers = New IxroRa.DataSet_tiers()
+        Me.Mouvement_toatl_busBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Mouvement_toatl_busTableAdapter = New IxroRa.DataSet_tiersTableAdapters.Mouvement_toatl_busTableAdapter()
+        CType(Me.Mouvements_rapportBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet_Eddition, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.sociteBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet_tiers, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Mouvement_toatl_busBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Mouvements_rapportBindingSource
+        '
+        Me.Mouvements_rapportBindingSource.DataMember = "Mouvements_rapport"
+        Me.Mouvements_rapportBindingSource.DataSource = Me.DataSet_Eddition
+        '
+        'DataSet_Eddition
+        '
+        Me.DataSet_Eddition.DataSetName = "DataSet_Eddition"
+        Me.DataSet_Eddition.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'sociteBindingSource
+        '
+        Me.sociteBindingSource.DataMember = "socite"
+        Me.sociteBindingSource.DataSource = Me.DataSet_Eddition
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "mvt"
+        ReportDataSource1.Value = Me.Mouvements_rapportBindingSource
+        ReportDataSource2.Name = "Societe"
+        ReportDataSource2.Value = Me.sociteBindingSource
+        ReportDataSource3.Name = "mvt_bis"
+        ReportDataSource3.Value = Me.Mouvement_toatl_busBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource3)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "IxroRa.Bon_de_commande_fournisseur_Report.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(674, 387)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'Mouvements_rapportTableAdapter
+        '
+        Me.Mouvements_rapportTableAdapter.ClearBeforeFill = True
+        '
+        'sociteTableAdapter
+        '
+        Me.sociteTableAdapter.ClearBeforeFill = True
+        '
+        'DataSet_tiers
+        '
+        Me.DataSet_tiers.DataSetName = "DataSet_tiers"
+        Me.DataSet_tiers.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Mouvement_toatl_busBindingSource
+        '
+        Me.Mouvement_toatl_busBindingSource.DataMember = "Mouvement_toatl_bus"
+        Me.Mouvement_toatl_busBindingSource.DataSource = Me.DataSet_tiers
+        '
+        'Mouvement_toatl_busTableAdapter
+        '
+        Me.Mouvement_toatl_busTableAdapter.ClearBeforeFill = True
+        '
+        'Bon_commande_fournisseur_Form
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(674, 387)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "Bon_commande_fournisseur_Form"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Bon de commande"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.Mouvements_rapportBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet_Eddition, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.sociteBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet_tiers, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Mouvement_toatl_busBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents Mouvements_rapportBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSet_Eddition As IxroRa.DataSet_Eddition
+    Friend WithEvents sociteBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Mouvements_rapportTableAdapter As IxroRa.DataSet_EdditionTableAdapters.Mouvements_rapportTableAdapter
+    Friend WithEvents sociteTableAdapter As IxroRa.DataSet_EdditionTableAdapters.sociteTableAdapter
+    Friend WithEvents Mouvement_toatl_busBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSet_tiers As IxroRa.DataSet_tiers
+    Friend WithEvents Mouvement_toatl_busTableAdapter As IxroRa.DataSet_tiersTableAdapters.Mouvement_toatl_busTableAdapter
+End Class

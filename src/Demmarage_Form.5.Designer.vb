@@ -1,0 +1,65 @@
+Partial Class Demmarage_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents bt6 As ToolStripButton
+    Friend WithEvents v1 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As ToolStripSeparator
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Label3 As Label
+    Friend WithEvents DataSet_Divers As DataSet_Divers
+    Friend WithEvents Commandes_activesBindingSource As BindingSource
+    Friend WithEvents Commandes_activesTableAdapter As DataSet_DiversTableAdapters.commandes_activesTableAdapter
+    Friend WithEvents TableAdapterManager3 As DataSet_DiversTableAdapters.TableAdapterManager
+    Friend WithEvents Commandes_depasseesBindingSource As BindingSource
+    Friend WithEvents Commandes_depasseesTableAdapter As DataSet_DiversTableAdapters.commandes_depasseesTableAdapter
+
+    Friend WithEvents prod_min As Label
+    Friend WithEvents cmd_depasse_Label As Label
+    Friend WithEvents cmd_actives_Label As Label
+    Friend WithEvents Timer2 As Timer
+    Friend WithEvents prod_max As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents TableLayoutPanel5 As TableLayoutPanel
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
+    Friend WithEvents PictureBox5 As PictureBox
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents TableLayoutPanel3 As TableLayoutPanel
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents PictureBox4 As PictureBox
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents Produits_en_ruptureBindingSource As BindingSource
+    Friend WithEvents Produits_en_ruptureTableAdapter As DataSet_DiversTableAdapters.Produits_en_ruptureTableAdapter
+    Friend WithEvents T5 As ToolStripMenuItem
+    Friend WithEvents BLs_non_LivrerBindingSource As BindingSource
+    Friend WithEvents BLs_non_LivrerTableAdapter As DataSet_DiversTableAdapters.BLs_non_LivrerTableAdapter
+    Friend WithEvents ToolStripSeparator29 As ToolStripSeparator
+    Friend WithEvents f5 As ToolStripMenuItem
+    Friend WithEvents f6 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator30 As ToolStripSeparator
+    Friend WithEvents v9 As ToolStripMenuItem
+    Friend WithEvents v10 As ToolStripMenuItem
+    Friend WithEvents v11 As ToolStripMenuItem
+    Friend WithEvents v12 As ToolStripMenuItem
+    Friend WithEvents v13 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator31 As ToolStripSeparator
+    Friend WithEvents A4 As ToolStripMenuItem
+    Friend WithEvents A5 As ToolStripMenuItem
+    Friend WithEvents A6 As ToolStripMenuItem
+    Friend WithEvents T6 As ToolStripMenuItem
+    Friend WithEvents T7 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator32 As ToolStripSeparator
+    Friend WithEvents ST1 As ToolStripMenuItem
+    Friend WithEvents ST2 As ToolStripMenuItem
+    Friend WithEvents ST3 As ToolStripMenuItem
+    Friend WithEvents ST4 As ToolStripMenuItem
+    Friend WithEvents ST5 As ToolStripMenuItem
+End Class

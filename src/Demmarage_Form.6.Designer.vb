@@ -1,0 +1,61 @@
+Partial Class Demmarage_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator33 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ST6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ST7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcheterLicenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Exercice As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripSeparator35 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents A7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btn13 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator36 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator37 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ST9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ST10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents v14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents f7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents T9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents A8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Produit_inferieur_MinBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Produit_inferieur_MinTableAdapter As IxroRa.DataSet_DiversTableAdapters.produit_inferieur_MinTableAdapter
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents bl_non_livrer As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents Produits_superieur_MaxBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Produits_superieur_MaxTableAdapter As IxroRa.DataSet_DiversTableAdapters.produits_superieur_MaxTableAdapter
+    Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ST8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel8 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel9 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel10 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ST11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ETF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BAv As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents op8 As System.Windows.Forms.PictureBox
+    Friend WithEvents op7 As System.Windows.Forms.PictureBox
+    Friend WithEvents op6 As System.Windows.Forms.PictureBox
+    Friend WithEvents op5 As System.Windows.Forms.PictureBox
+    Friend WithEvents op4 As System.Windows.Forms.PictureBox
+    Friend WithEvents op3 As System.Windows.Forms.PictureBox
+    Friend WithEvents op2 As System.Windows.Forms.PictureBox
+    Friend WithEvents op1 As System.Windows.Forms.PictureBox
+    Friend WithEvents op9 As System.Windows.Forms.PictureBox
+    Friend WithEvents op10 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel6 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents dossierLabel As System.Windows.Forms.Label
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bellenix As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,344 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Etat_consomation_par_produit_Form
+    Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Etat_consomation_par_produit_Form))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.d2 = New System.Windows.Forms.MaskedTextBox()
+        Me.d1 = New System.Windows.Forms.MaskedTextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.SplitContainer2 = New System.Windows.Forms.SplitContainer()
+        Me.Etat_consomation_par_produitDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Etat_consomation_par_produitBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Statistiques_DataSet = New IxroRa.Statistiques_DataSet()
+        Me.tot_gener = New System.Windows.Forms.TextBox()
+        Me.total_general = New System.Windows.Forms.Label()
+        Me.RechTextBox = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Etat_consomation_par_produitTableAdapter = New IxroRa.Statistiques_DataSetTableAdapters.Etat_consomation_par_produitTableAdapter()
+        Me.TableAdapterManager = New IxroRa.Statistiques_DataSetTableAdapters.TableAdapterManager()
+        Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.pu_achat = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.montant = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        CType(Me.SplitContainer2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SplitContainer2.Panel1.SuspendLayout()
+        Me.SplitContainer2.Panel2.SuspendLayout()
+        Me.SplitContainer2.SuspendLayout()
+        CType(Me.Etat_consomation_par_produitDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Etat_consomation_par_produitBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Statistiques_DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        Me.SplitContainer1.Orientation = System.Windows.Forms.Orientation.Horizontal
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.BackColor = System.Drawing.Color.Khaki
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Button2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Button1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.d2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.d1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label1)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.Controls.Add(Me.SplitContainer2)
+        Me.SplitContainer1.Size = New System.Drawing.Size(892, 517)
+        Me.SplitContainer1.SplitterDistance = 40
+        Me.SplitContainer1.TabIndex = 6
+        '
+        'Button2
+        '
+        Me.Button2.Image = CType(resources.GetObject("Button2.Image"), System.Drawing.Image)
+        Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button2.Location = New System.Drawing.Point(763, 7)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(87, 23)
+        Me.Button2.TabIndex = 5
+        Me.Button2.Text = "    &Imprimer"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
+        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button1.Location = New System.Drawing.Point(488, 5)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(75, 25)
+        Me.Button1.TabIndex = 4
+        Me.Button1.Text = "&OK"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'd2
+        '
+        Me.d2.Location = New System.Drawing.Point(348, 8)
+        Me.d2.Mask = "00/00/0000"
+        Me.d2.Name = "d2"
+        Me.d2.Size = New System.Drawing.Size(100, 20)
+        Me.d2.TabIndex = 3
+        Me.d2.ValidatingType = GetType(Date)
+        '
+        'd1
+        '
+        Me.d1.Location = New System.Drawing.Point(97, 8)
+        Me.d1.Mask = "00/00/0000"
+        Me.d1.Name = "d1"
+        Me.d1.Size = New System.Drawing.Size(100, 20)
+        Me.d1.TabIndex = 2
+        Me.d1.ValidatingType = GetType(Date)
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(273, 11)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(52, 13)
+        Me.Label2.TabIndex = 1
+        Me.Label2.Text = "Au Date :"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(27, 11)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(53, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Du Date :"
+        '
+        'SplitContainer2
+        '
+        Me.SplitContainer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.SplitContainer2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer2.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer2.Name = "SplitContainer2"
+        Me.SplitContainer2.Orientation = System.Windows.Forms.Orientation.Horizontal
+        '
+        'SplitContainer2.Panel1
+        '
+        Me.SplitContainer2.Panel1.Controls.Add(Me.Etat_consomation_par_produitDataGridView)
+        '
+        'SplitContainer2.Panel2
+        '
+        Me.SplitContainer2.Panel2.Controls.Add(Me.tot_gener)
+        Me.SplitContainer2.Panel2.Controls.Add(Me.total_general)
+        Me.SplitContainer2.Panel2.Controls.Add(Me.RechTextBox)
+        Me.SplitContainer2.Panel2.Controls.Add(Me.Label3)
+        Me.SplitContainer2.Size = New System.Drawing.Size(892, 473)
+        Me.SplitContainer2.SplitterDistance = 427
+        Me.SplitContainer2.TabIndex = 0
+        '
+        'Etat_consomation_par_produitDataGridView
+        '
+        Me.Etat_consomation_par_produitDataGridView.AllowUserToAddRows = False
+        Me.Etat_consomation_par_produitDataGridView.AllowUserToDeleteRows = False
+        Me.Etat_consomation_par_produitDataGridView.AllowUserToOrderColumns = True
+        Me.Etat_consomation_par_produitDataGridView.AutoGenerateColumns = False
+        Me.Etat_consomation_par_produitDataGridView.BackgroundColor = System.Drawing.Color.White
+        Me.Etat_consomation_par_produitDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.Etat_consomation_par_produitDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn1, Me.pu_achat, Me.montant})
+        Me.Etat_consomation_par_produitDataGridView.DataSource = Me.Etat_consomation_par_produitBindingSource
+        Me.Etat_consomation_par_produitDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Etat_consomation_par_produitDataGridView.Location = New System.Drawing.Point(0, 0)
+        Me.Etat_consomation_par_produitDataGridView.Name = "Etat_consomation_par_produitDataGridView"
+        Me.Etat_consomation_par_produitDataGridView.ReadOnly = True
+        Me.Etat_consomation_par_produitDataGridView.Size = New System.Drawing.Size(888, 423)
+        Me.Etat_consomation_par_produitDataGridView.TabIndex = 0
+        '
+        'Etat_consomation_par_produitBindingSource
+        '
+        Me.Etat_consomation_par_produitBindingSource.DataMember = "Etat_consomation_par_produit"
+        Me.Etat_consomation_par_produitBindingSource.DataSource = Me.Statistiques_DataSet
+        '
+        'Statistiques_DataSet
+        '
+        Me.Statistiques_DataSet.DataSetName = "Statistiques_DataSet"
+        Me.Statistiques_DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'tot_gener
+        '
+        Me.tot_gener.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tot_gener.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.tot_gener.Location = New System.Drawing.Point(659, 9)
+        Me.tot_gener.Name = "tot_gener"
+        Me.tot_gener.Size = New System.Drawing.Size(191, 23)
+        Me.tot_gener.TabIndex = 9
+        Me.tot_gener.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'total_general
+        '
+        Me.total_general.AutoSize = True
+        Me.total_general.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.total_general.Location = New System.Drawing.Point(519, 12)
+        Me.total_general.Name = "total_general"
+        Me.total_general.Size = New System.Drawing.Size(99, 17)
+        Me.total_general.TabIndex = 8
+        Me.total_general.Text = "Total Général "
+        '
+        'RechTextBox
+        '
+        Me.RechTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RechTextBox.Location = New System.Drawing.Point(115, 9)
+        Me.RechTextBox.Name = "RechTextBox"
+        Me.RechTextBox.Size = New System.Drawing.Size(351, 23)
+        Me.RechTextBox.TabIndex = 1
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(27, 12)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(82, 17)
+        Me.Label3.TabIndex = 0
+        Me.Label3.Text = "Rechercher"
+        '
+        'Etat_consomation_par_produitTableAdapter
+        '
+        Me.Etat_consomation_par_produitTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.Connection = Nothing
+        Me.TableAdapterManager.UpdateOrder = IxroRa.Statistiques_DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'DataGridViewTextBoxColumn5
+        '
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "ref_prod"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Réf. produit"
+        Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn3
+        '
+        Me.DataGridViewTextBoxColumn3.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.DataGridViewTextBoxColumn3.DataPropertyName = "libelle_prod"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Désignation"
+        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "Qtite"
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DataGridViewTextBoxColumn1.DefaultCellStyle = DataGridViewCellStyle1
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Qtité"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.ReadOnly = True
+        '
+        'pu_achat
+        '
+        Me.pu_achat.DataPropertyName = "pu_achat"
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Red
+        DataGridViewCellStyle2.Format = "n2"
+        Me.pu_achat.DefaultCellStyle = DataGridViewCellStyle2
+        Me.pu_achat.HeaderText = "Cout  Achat"
+        Me.pu_achat.Name = "pu_achat"
+        Me.pu_achat.ReadOnly = True
+        '
+        'montant
+        '
+        Me.montant.DataPropertyName = "montant"
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.Color.Red
+        DataGridViewCellStyle3.Format = "n2"
+        Me.montant.DefaultCellStyle = DataGridViewCellStyle3
+        Me.montant.HeaderText = "Montant"
+        Me.montant.Name = "montant"
+        Me.montant.ReadOnly = True
+        '
+        'Etat_consomation_par_produit_Form
+        '
+        Me.AcceptButton = Me.Button1
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(892, 517)
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Etat_consomation_par_produit_Form"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Etat de consomation par produit"
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel1.PerformLayout()
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SplitContainer1.ResumeLayout(False)
+        Me.SplitContainer2.Panel1.ResumeLayout(False)
+        Me.SplitContainer2.Panel2.ResumeLayout(False)
+        Me.SplitContainer2.Panel2.PerformLayout()
+        CType(Me.SplitContainer2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SplitContainer2.ResumeLayout(False)
+        CType(Me.Etat_consomation_par_produitDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Etat_consomation_par_produitBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Statistiques_DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents d2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents d1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents tot_gener As System.Windows.Forms.TextBox
+    Friend WithEvents total_general As System.Windows.Forms.Label
+    Friend WithEvents RechTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Statistiques_DataSet As IxroRa.Statistiques_DataSet
+    Friend WithEvents Etat_consomation_par_produitBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Etat_consomation_par_produitTableAdapter As IxroRa.Statistiques_DataSetTableAdapters.Etat_consomation_par_produitTableAdapter
+    Friend WithEvents TableAdapterManager As IxroRa.Statistiques_DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Etat_consomation_par_produitDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pu_achat As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents montant As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

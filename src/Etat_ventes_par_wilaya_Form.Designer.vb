@@ -1,0 +1,333 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Etat_ventes_par_wilaya_Form
+    Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Etat_ventes_par_wilaya_Form))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.d2 = New System.Windows.Forms.MaskedTextBox()
+        Me.d1 = New System.Windows.Forms.MaskedTextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.SplitContainer2 = New System.Windows.Forms.SplitContainer()
+        Me.Etat_ventes_par_wilayaDataGridView = New System.Windows.Forms.DataGridView()
+        Me.Etat_ventes_par_wilayaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Statistiques_DataSet = New IxroRa.Statistiques_DataSet()
+        Me.tot_gener = New System.Windows.Forms.TextBox()
+        Me.total_general = New System.Windows.Forms.Label()
+        Me.RechTextBox = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Etat_ventes_par_wilayaTableAdapter = New IxroRa.Statistiques_DataSetTableAdapters.Etat_ventes_par_wilayaTableAdapter()
+        Me.TableAdapterManager = New IxroRa.Statistiques_DataSetTableAdapters.TableAdapterManager()
+        Me.code_wil = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        CType(Me.SplitContainer2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SplitContainer2.Panel1.SuspendLayout()
+        Me.SplitContainer2.Panel2.SuspendLayout()
+        Me.SplitContainer2.SuspendLayout()
+        CType(Me.Etat_ventes_par_wilayaDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Etat_ventes_par_wilayaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Statistiques_DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        Me.SplitContainer1.Orientation = System.Windows.Forms.Orientation.Horizontal
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.BackColor = System.Drawing.Color.Khaki
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Button2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Button1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.d2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.d1)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label2)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Label1)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.Controls.Add(Me.SplitContainer2)
+        Me.SplitContainer1.Size = New System.Drawing.Size(892, 517)
+        Me.SplitContainer1.SplitterDistance = 40
+        Me.SplitContainer1.TabIndex = 3
+        '
+        'Button2
+        '
+        Me.Button2.Image = CType(resources.GetObject("Button2.Image"), System.Drawing.Image)
+        Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button2.Location = New System.Drawing.Point(763, 7)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(87, 23)
+        Me.Button2.TabIndex = 5
+        Me.Button2.Text = "    &Imprimer"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
+        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Button1.Location = New System.Drawing.Point(488, 5)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(75, 25)
+        Me.Button1.TabIndex = 4
+        Me.Button1.Text = "&OK"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'd2
+        '
+        Me.d2.Location = New System.Drawing.Point(348, 8)
+        Me.d2.Mask = "00/00/0000"
+        Me.d2.Name = "d2"
+        Me.d2.Size = New System.Drawing.Size(100, 20)
+        Me.d2.TabIndex = 3
+        Me.d2.ValidatingType = GetType(Date)
+        '
+        'd1
+        '
+        Me.d1.Location = New System.Drawing.Point(97, 8)
+        Me.d1.Mask = "00/00/0000"
+        Me.d1.Name = "d1"
+        Me.d1.Size = New System.Drawing.Size(100, 20)
+        Me.d1.TabIndex = 2
+        Me.d1.ValidatingType = GetType(Date)
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(273, 11)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(52, 13)
+        Me.Label2.TabIndex = 1
+        Me.Label2.Text = "Au Date :"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(27, 11)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(53, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Du Date :"
+        '
+        'SplitContainer2
+        '
+        Me.SplitContainer2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.SplitContainer2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer2.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer2.Name = "SplitContainer2"
+        Me.SplitContainer2.Orientation = System.Windows.Forms.Orientation.Horizontal
+        '
+        'SplitContainer2.Panel1
+        '
+        Me.SplitContainer2.Panel1.Controls.Add(Me.Etat_ventes_par_wilayaDataGridView)
+        '
+        'SplitContainer2.Panel2
+        '
+        Me.SplitContainer2.Panel2.Controls.Add(Me.tot_gener)
+        Me.SplitContainer2.Panel2.Controls.Add(Me.total_general)
+        Me.SplitContainer2.Panel2.Controls.Add(Me.RechTextBox)
+        Me.SplitContainer2.Panel2.Controls.Add(Me.Label3)
+        Me.SplitContainer2.Size = New System.Drawing.Size(892, 473)
+        Me.SplitContainer2.SplitterDistance = 427
+        Me.SplitContainer2.TabIndex = 0
+        '
+        'Etat_ventes_par_wilayaDataGridView
+        '
+        Me.Etat_ventes_par_wilayaDataGridView.AllowUserToAddRows = False
+        Me.Etat_ventes_par_wilayaDataGridView.AllowUserToDeleteRows = False
+        Me.Etat_ventes_par_wilayaDataGridView.AllowUserToOrderColumns = True
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Etat_ventes_par_wilayaDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.Etat_ventes_par_wilayaDataGridView.AutoGenerateColumns = False
+        Me.Etat_ventes_par_wilayaDataGridView.BackgroundColor = System.Drawing.Color.White
+        Me.Etat_ventes_par_wilayaDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.Etat_ventes_par_wilayaDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.code_wil, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn1})
+        Me.Etat_ventes_par_wilayaDataGridView.DataSource = Me.Etat_ventes_par_wilayaBindingSource
+        Me.Etat_ventes_par_wilayaDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Etat_ventes_par_wilayaDataGridView.Location = New System.Drawing.Point(0, 0)
+        Me.Etat_ventes_par_wilayaDataGridView.Name = "Etat_ventes_par_wilayaDataGridView"
+        Me.Etat_ventes_par_wilayaDataGridView.ReadOnly = True
+        Me.Etat_ventes_par_wilayaDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.Etat_ventes_par_wilayaDataGridView.Size = New System.Drawing.Size(888, 423)
+        Me.Etat_ventes_par_wilayaDataGridView.TabIndex = 0
+        '
+        'Etat_ventes_par_wilayaBindingSource
+        '
+        Me.Etat_ventes_par_wilayaBindingSource.DataMember = "Etat_ventes_par_wilaya"
+        Me.Etat_ventes_par_wilayaBindingSource.DataSource = Me.Statistiques_DataSet
+        '
+        'Statistiques_DataSet
+        '
+        Me.Statistiques_DataSet.DataSetName = "Statistiques_DataSet"
+        Me.Statistiques_DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'tot_gener
+        '
+        Me.tot_gener.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tot_gener.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.tot_gener.Location = New System.Drawing.Point(659, 9)
+        Me.tot_gener.Name = "tot_gener"
+        Me.tot_gener.Size = New System.Drawing.Size(191, 23)
+        Me.tot_gener.TabIndex = 9
+        Me.tot_gener.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'total_general
+        '
+        Me.total_general.AutoSize = True
+        Me.total_general.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.total_general.Location = New System.Drawing.Point(519, 12)
+        Me.total_general.Name = "total_general"
+        Me.total_general.Size = New System.Drawing.Size(99, 17)
+        Me.total_general.TabIndex = 8
+        Me.total_general.Text = "Total Général "
+        '
+        'RechTextBox
+        '
+        Me.RechTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RechTextBox.Location = New System.Drawing.Point(115, 9)
+        Me.RechTextBox.Name = "RechTextBox"
+        Me.RechTextBox.Size = New System.Drawing.Size(345, 23)
+        Me.RechTextBox.TabIndex = 1
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(27, 12)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(82, 17)
+        Me.Label3.TabIndex = 0
+        Me.Label3.Text = "Rechercher"
+        '
+        'Etat_ventes_par_wilayaTableAdapter
+        '
+        Me.Etat_ventes_par_wilayaTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.Connection = Nothing
+        Me.TableAdapterManager.UpdateOrder = IxroRa.Statistiques_DataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'code_wil
+        '
+        Me.code_wil.DataPropertyName = "code_wil"
+        Me.code_wil.HeaderText = "Code Wilaya"
+        Me.code_wil.Name = "code_wil"
+        Me.code_wil.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn4
+        '
+        Me.DataGridViewTextBoxColumn4.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "wilaya"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Wilaya"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.DataPropertyName = "tot_qte"
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DataGridViewTextBoxColumn2.DefaultCellStyle = DataGridViewCellStyle2
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Total Qtité"
+        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.DataPropertyName = "total_vente"
+        DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle3.ForeColor = System.Drawing.Color.Red
+        DataGridViewCellStyle3.Format = "n2"
+        Me.DataGridViewTextBoxColumn1.DefaultCellStyle = DataGridViewCellStyle3
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Total Ventes"
+        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.ReadOnly = True
+        '
+        'Etat_ventes_par_wilaya_Form
+        '
+        Me.AcceptButton = Me.Button1
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(892, 517)
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Etat_ventes_par_wilaya_Form"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Etat des ventes par wilaya"
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel1.PerformLayout()
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SplitContainer1.ResumeLayout(False)
+        Me.SplitContainer2.Panel1.ResumeLayout(False)
+        Me.SplitContainer2.Panel2.ResumeLayout(False)
+        Me.SplitContainer2.Panel2.PerformLayout()
+        CType(Me.SplitContainer2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SplitContainer2.ResumeLayout(False)
+        CType(Me.Etat_ventes_par_wilayaDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Etat_ventes_par_wilayaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Statistiques_DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents d2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents d1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents RechTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Statistiques_DataSet As IxroRa.Statistiques_DataSet
+    Friend WithEvents Etat_ventes_par_wilayaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Etat_ventes_par_wilayaTableAdapter As IxroRa.Statistiques_DataSetTableAdapters.Etat_ventes_par_wilayaTableAdapter
+    Friend WithEvents TableAdapterManager As IxroRa.Statistiques_DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Etat_ventes_par_wilayaDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents tot_gener As System.Windows.Forms.TextBox
+    Friend WithEvents total_general As System.Windows.Forms.Label
+    Friend WithEvents code_wil As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

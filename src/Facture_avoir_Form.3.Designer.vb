@@ -1,0 +1,4 @@
+Partial Class Facture_avoir_Form
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Utilisateur_Form
+    Inherits System.Windows.Forms.Form
+
+End Class

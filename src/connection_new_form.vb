@@ -1,0 +1,80 @@
+Public Class connection_new_form
+    Public source_model As String
+    Public selct_item As Boolean
+    Public Is_New As Boolean
+
+    Public Sub New()
+        InitializeComponent()
+        AddHandler Choisir_Button.Click, AddressOf Choisir_Button_Click
+    End Sub
+
+    Private Sub Nouvelle_connection_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.DosseirTableAdapter.Connection = connection_form.conect
+        ' Taken before Fill so the main screen's selected entry can be reselected after the
+        ' reload.
+        Dim id_old_item As Object = connection_form.DosseirBindingSource.Current("idf_dossier")
+        Me.DosseirTableAdapter.Fill(Me.DossierDataSet.Dosseir)
+        Dim y As Integer = DosseirBindingSource.Find("idf_dossier", id_old_item)
+        DosseirBindingSource.Position = y
+        btn_add_identif.Enabled = True
+        If Is_New Then
+            With Me.DossierDataSet.Dosseir
+                ' Empty-string defaults give a new row blank fields instead of DBNull.
+                .codeColumn.DefaultValue = ""
+                .DesignationColumn.DefaultValue = ""
+                .cheminColumn.DefaultValue = ""
+            End With
+            DosseirBindingSource.AddNew()
+            ' Blocks a second new row while this one is pending.
+            btn_add_identif.Enabled = False
+        End If
+    End Sub
+    Private Sub Save_dossier_identif()
+        Try
+            ' Validate pushes the focused box's value into the row before EndEdit commits it.
+            Me.Validate()
+            Me.DosseirBindingSource.EndEdit()
+            Me.DosseirTableAdapter.Update(Me.DossierDataSet.Dosseir)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub btn_add_identif_Click(sender As Object, e As EventArgs) Handles btn_add_identif.Click
+        With Me.DossierDataSet.Dosseir
+            .codeColumn.DefaultValue = ""
+            .DesignationColumn.DefaultValue = ""
+            .cheminColumn.DefaultValue = ""
+        End With
+        DosseirBindingSource.AddNew()
+    End Sub
+    Private Sub Valider_Button_Click(sender As System.Object, e As System.EventArgs) Handles Valider_Button.Click
+        Try
+            Me.Validate()
+            Me.DosseirBindingSource.EndEdit()
+            Me.DosseirTableAdapter.Update(Me.DossierDataSet.Dosseir)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        ' ClearBeforeFill is set, so this reload also drops any change the Update above failed to
+        ' save.
+        Me.DosseirTableAdapter.Fill(Me.DossierDataSet.Dosseir)
+        Try
+            ' Refreshes the main screen's list; a failure here is ignored so the dialog still
+            ' closes.
+            connection_form.DosseirTableAdapter.Fill(connection_form.DossierDataSet.Dosseir)
+        Catch ex As Exception
+        End Try
+
+        Me.Close()
+    End Sub
+
+    Private Sub Annuler_Button_Click(sender As System.Object, e As System.EventArgs) Handles Annuler_Button.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Nouvelle_connection_Form_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+        If e.KeyValue = Keys.Enter Then
+            Valider_Button_Click(sender, e)
+        End If
+    End Sub
+End Class

@@ -1,0 +1,47 @@
+Public Class modifier_reglement_client_Form
+    Private Sub modifier_reglement_client_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Reglement_clTableAdapter.Connection = Demmarage_Form.con
+        Me.Reglement_clTableAdapter.Fill(Me.Renvora2017DataSet.reglement_cl, Demmarage_Form.ex)
+
+        Me.Caisses_entrepriseTableAdapter.Connection = Demmarage_Form.con
+        Me.Caisses_entrepriseTableAdapter.Fill(Me.Renvora2017DataSet.caisses_entreprise)
+        Me.Mode_pmtTableAdapter.Connection = Demmarage_Form.con
+        Me.Mode_pmtTableAdapter.Fill(Me.Renvora2017DataSet.mode_pmt)
+        'rch selon chq model
+        Dim rch As Integer, pos As Integer
+        ' The row to edit is looked up by the idf_reg_cl of the payment currently selected on the
+        ' customer account screen, so that screen must have a current row.
+        rch = Fiche_credir_client_Form.Reglement_clBindingSource.Current("idf_reg_cl")
+        pos = Me.Reglement_clBindingSource.Find("idf_reg_cl", rch)
+        Me.Reglement_clBindingSource.Position = pos
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub valider_Button_Click(sender As Object, e As EventArgs) Handles valider_Button.Click
+
+        'deplacer la position upres modification 
+        Dim i As Integer = Fiche_credir_client_Form.Reglement_clBindingSource.Position
+        'modif 
+        Try
+            ' Validate pushes pending control edits, including the amount bound on validation,
+            ' into the row before EndEdit and Update.
+            Me.Validate()
+            Me.Reglement_clBindingSource.EndEdit()
+            Me.Reglement_clTableAdapter.Update(Me.Renvora2017DataSet.reglement_cl)
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+
+        End Try
+        ' This refresh runs even when the update failed.
+        Fiche_credir_client_Form.Etat_des_creancesTableAdapter.Fill(Fiche_credir_client_Form.Tresorerie_DataSet.Etat_des_creances, Fiche_credir_client_Form.ClientBindingSource.Current("idf_client"))
+
+        'rechargement 
+        Fiche_credir_client_Form.Reglement_clTableAdapter.Fill(Fiche_credir_client_Form.Renvora2017DataSet.reglement_cl, Demmarage_Form.ex)
+        'Fiche client 
+        Fiche_credir_client_Form.Reglement_clBindingSource.Position = i
+        Me.Close()
+    End Sub
+End Class
