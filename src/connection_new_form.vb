@@ -68,6 +68,12 @@ Public Class connection_new_form
         Me.Close()
     End Sub
 
+    Private Sub Choisir_Button_Click(sender As System.Object, e As System.EventArgs)
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            CheminTextBox.Text = OpenFileDialog1.FileName
+        End If
+    End Sub
+
     Private Sub Annuler_Button_Click(sender As System.Object, e As System.EventArgs) Handles Annuler_Button.Click
         Me.Close()
     End Sub

@@ -1,0 +1,118 @@
+Imports System.IO
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helpers: a fresh data folder made from db/, each test run on a thread of its own (so the
+''' program's default form instances are new), and a driver that answers the program's modal
+''' dialogs and message boxes.
+''' </summary>
+Public Module Outils
+
+    Public Function Racine() As String
+        Dim d As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(d, "db", "Dossier.sql"))
+            d = Path.GetDirectoryName(d.TrimEnd("/"c))
+        Loop
+        Return d
+    End Function
+
+    Private Sub Sqlite(base As String, sql As String)
+        Dim p As New Process()
+        p.StartInfo = New ProcessStartInfo("sqlite3", """" & base & """") With {.UseShellExecute = False, .RedirectStandardInput = True}
+        p.Start()
+        p.StandardInput.Write(sql)
+        p.StandardInput.Close()
+        p.WaitForExit()
+        If p.ExitCode <> 0 Then Throw New Exception("sqlite3 " & base)
+    End Sub
+
+    ''' <summary>Makes a new data folder from db/ and makes it the current directory.</summary>
+    Public Function NouvellesDonnees() As String
+        Dim dossier As String = Path.Combine(Path.GetTempPath(), "ixrora-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dossier)
+        Dim db As String = Path.Combine(Racine(), "db")
+        Dim sql As String = File.ReadAllText(Path.Combine(db, "Renvora2017.sql"))
+        For Each f In Directory.GetFiles(db, "*.sql").OrderBy(Function(x) x)
+            If Not f.EndsWith("Renvora2017.sql") AndAlso Not f.EndsWith("Dossier.sql") Then sql &= vbLf & File.ReadAllText(f)
+        Next
+        Sqlite(Path.Combine(dossier, "Renvora2017.mdb"), sql)
+        Sqlite(Path.Combine(dossier, "Dossier.mdb"), File.ReadAllText(Path.Combine(db, "Dossier.sql")).Replace("@CHEMIN@", Path.Combine(dossier, "Renvora2017.mdb")))
+        Directory.SetCurrentDirectory(dossier)
+        Return dossier
+    End Function
+
+    ''' <summary>Runs a test body on a new thread, so default form instances are its own.</summary>
+    Public Sub SurUnFil(corps As Action)
+        Dim erreur As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    corps()
+                                Catch ex As Exception
+                                    erreur = ex
+                                Finally
+                                    For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                                        f.Dispose()
+                                    Next
+                                End Try
+                            End Sub)
+        t.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        t.CurrentUICulture = t.CurrentCulture
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
+    End Sub
+
+    ''' <summary>Executes SQL on the company database of the current data folder.</summary>
+    Public Function Requete(sql As String) As Object
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Directory.GetCurrentDirectory(), "Renvora2017.mdb"))
+            c.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+End Module
+
+''' <summary>
+''' Answers modal forms and message boxes while the program waits on them: an action registered
+''' for a form type runs once for each new instance; each message box is closed with Reponse and
+''' its text kept in Messages.
+''' </summary>
+Public Class Pilote
+    Implements IDisposable
+
+    Private WithEvents Minuterie As New System.Windows.Forms.Timer With {.Interval = 50}
+    Private ReadOnly actions As New Dictionary(Of Type, Action(Of Form))
+    Private ReadOnly vus As New HashSet(Of Form)
+    Public ReadOnly Messages As New List(Of String)
+    Public Reponse As DialogResult = DialogResult.OK
+
+    Public Sub New()
+        Minuterie.Start()
+    End Sub
+
+    Public Sub Quand(Of T As Form)(action As Action(Of T))
+        actions(GetType(T)) = Sub(f) action(CType(f, T))
+    End Sub
+
+    Private Sub Minuterie_Tick(sender As Object, e As EventArgs) Handles Minuterie.Tick
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim champ = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(If(champ IsNot Nothing, CStr(champ.GetValue(f)), f.Text))
+                f.DialogResult = Reponse
+            ElseIf f.Visible AndAlso actions.ContainsKey(f.GetType()) AndAlso vus.Add(f) Then
+                Dim a = actions(f.GetType())
+                f.BeginInvoke(Sub() a(f))
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Minuterie.Dispose()
+    End Sub
+End Class
