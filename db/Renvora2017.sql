@@ -1,5 +1,6 @@
 -- The company database (an Access .mdb under Jet; here an SQLite file): one table per real table
--- of Renvora2017DataSet, plus Transfer_Fond and Mouvements_de_caisse (Tresorerie_DataSet), and
+-- of Renvora2017DataSet, plus Transfer_Fond and Mouvements_de_caisse (Tresorerie_DataSet), code_doc
+-- (DataSet_Divers), and
 -- the rows the program needs to start. Mouvements_Total and Mouvements_Tous are DataTables over
 -- the Mouvements table, not tables of their own.
 -- Run on a fresh file: sqlite3 <file>.mdb < db/Renvora2017.sql
@@ -70,6 +71,13 @@ CREATE TABLE mode_pmt (
 
 CREATE TABLE nature_charges (
     code_doc VARCHAR(10),
+    libelle_doc VARCHAR(100),
+    PRIMARY KEY (code_doc)
+);
+
+-- Document codes (Mouvements.code_doc) with their French labels; DataSet_Divers' code_doc adapter.
+CREATE TABLE code_doc (
+    code_doc VARCHAR(2),
     libelle_doc VARCHAR(100),
     PRIMARY KEY (code_doc)
 );
@@ -507,3 +515,23 @@ INSERT INTO nature_produit (nat_prod_idf, designation) VALUES (2, 'Matières pre
 INSERT INTO magasins (mag_idf, designation, nat_prod_idf) VALUES (1, 'Magasin principal', 1);
 INSERT INTO famille_produit (idf_fam, Lib_fam) VALUES (1, 'Divers');
 INSERT INTO unite_mesure (idf_um, Lib_um) VALUES (1, 'Unité');
+
+-- Document codes: one row per pdoc value of the document forms, labelled as the forms' titles.
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('DA', 'Demande d''achat');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('CF', 'Bon de commande fournisseur');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('BR', 'Bon de réception');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('AF', 'Bon de retour fournisseur');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('CC', 'Bon de commande client');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('BL', 'Bon de livraison');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('FC', 'Facture de vente');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('FA', 'Facture d''avoir');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('AC', 'Bon de retour client');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('FP', 'Facture proforma');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('FR', 'Facture provisoire');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('BC', 'Vente au comptoir');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('VD', 'Vente détail');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('BP', 'Bon d''entrée en stock');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('BS', 'Bon de sortie');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('BT', 'Bon de transfert');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('CB', 'Bon d''avarie');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('ID', 'Inventaire initial');
