@@ -26286,7 +26286,7 @@ Namespace Renvora2017DataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_nl", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "nl", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `Mouvements_Detail` (`mvt_idf`, `code_doc`, `ex`, `nbr_carton`, `nbr_unite`, `idf_prod`, `colisage`, `libelle_prod`, `taux_remise`, `taux_tva`, `prix_achat`, `prix_vente`, `montant`, `sous_total`, `montant_ht`, `ch_libre`, `PMP`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO `Mouvements_Detail` (`mvt_idf`, `code_doc`, `ex`, `nbr_carton`, `nbr_unite`, `idf_prod`, `colisage`, `libelle_prod`, `taux_remise`, `taux_tva`, `prix_achat`, `prix_vente`, `montant`, `ch_libre`, `PMP`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("mvt_idf", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "mvt_idf", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("code_doc", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "code_doc", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -26301,13 +26301,11 @@ Namespace Renvora2017DataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("prix_achat", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "prix_achat", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("prix_vente", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "prix_vente", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("montant", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "montant", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("sous_total", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "sous_total", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("montant_ht", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "montant_ht", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ch_libre", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ch_libre", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PMP", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "PMP", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `Mouvements_Detail` SET `mvt_idf` = ?, `code_doc` = ?, `ex` = ?, `nbr_carton` = ?, `nbr_unite` = ?, `idf_prod` = ?, `colisage` = ?, `libelle_prod` = ?, `taux_remise` = ?, `taux_tva` = ?, `prix_achat` = ?, `prix_vente` = ?, `montant` = ?, `sous_total` = ?, `montant_ht` = ?, `ch_libre` = ?, `PMP` = ? WHERE ((`nl` = ?))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE `Mouvements_Detail` SET `mvt_idf` = ?, `code_doc` = ?, `ex` = ?, `nbr_carton` = ?, `nbr_unite` = ?, `idf_prod` = ?, `colisage` = ?, `libelle_prod` = ?, `taux_remise` = ?, `taux_tva` = ?, `prix_achat` = ?, `prix_vente` = ?, `montant` = ?, `ch_libre` = ?, `PMP` = ? WHERE ((`nl` = ?))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("mvt_idf", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "mvt_idf", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("code_doc", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "code_doc", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -26322,8 +26320,6 @@ Namespace Renvora2017DataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("prix_achat", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "prix_achat", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("prix_vente", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "prix_vente", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("montant", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "montant", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("sous_total", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "sous_total", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("montant_ht", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "montant_ht", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ch_libre", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ch_libre", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PMP", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "PMP", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_nl", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "nl", Global.System.Data.DataRowVersion.Original, false, Nothing))
@@ -26342,7 +26338,7 @@ Namespace Renvora2017DataSetTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT nl, mvt_idf, code_doc, ex, nbr_carton, nbr_unite, idf_prod, colisage, libelle_prod, taux_remise, taux_tva, prix_achat, prix_vente, montant, sous_total, montant_ht, ch_libre, PMP FROM Mouvements_Detail WHERE (mvt_idf = ?)"
+            Me._commandCollection(0).CommandText = "SELECT nl, mvt_idf, code_doc, ex, nbr_carton, nbr_unite, idf_prod, colisage, libelle_prod, taux_remise, taux_tva, prix_achat, prix_vente, montant, ch_libre, PMP FROM Mouvements_Detail WHERE (mvt_idf = ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("mvt_idf", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "mvt_idf", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
@@ -26426,24 +26422,7 @@ Namespace Renvora2017DataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
-        Public Overloads Overridable Function Insert( _
-                    ByVal mvt_idf As Global.System.Nullable(Of Integer),  _
-                    ByVal code_doc As String,  _
-                    ByVal ex As String,  _
-                    ByVal nbr_carton As Global.System.Nullable(Of Double),  _
-                    ByVal nbr_unite As Global.System.Nullable(Of Integer),  _
-                    ByVal idf_prod As Global.System.Nullable(Of Integer),  _
-                    ByVal colisage As Global.System.Nullable(Of Double),  _
-                    ByVal libelle_prod As String,  _
-                    ByVal taux_remise As Global.System.Nullable(Of Integer),  _
-                    ByVal taux_tva As Global.System.Nullable(Of Integer),  _
-                    ByVal prix_achat As Global.System.Nullable(Of Decimal),  _
-                    ByVal prix_vente As Global.System.Nullable(Of Decimal),  _
-                    ByVal montant As Global.System.Nullable(Of Decimal),  _
-                    ByVal sous_total As Global.System.Nullable(Of Double),  _
-                    ByVal montant_ht As Global.System.Nullable(Of Double),  _
-                    ByVal ch_libre As String,  _
-                    ByVal PMP As Global.System.Nullable(Of Decimal)) As Integer
+        Public Overloads Overridable Function Insert(ByVal mvt_idf As Global.System.Nullable(Of Integer), ByVal code_doc As String, ByVal ex As String, ByVal nbr_carton As Global.System.Nullable(Of Double), ByVal nbr_unite As Global.System.Nullable(Of Integer), ByVal idf_prod As Global.System.Nullable(Of Integer), ByVal colisage As Global.System.Nullable(Of Double), ByVal libelle_prod As String, ByVal taux_remise As Global.System.Nullable(Of Integer), ByVal taux_tva As Global.System.Nullable(Of Integer), ByVal prix_achat As Global.System.Nullable(Of Decimal), ByVal prix_vente As Global.System.Nullable(Of Decimal), ByVal montant As Global.System.Nullable(Of Decimal), ByVal ch_libre As String, ByVal PMP As Global.System.Nullable(Of Decimal)) As Integer
             If (mvt_idf.HasValue = true) Then
                 Me.Adapter.InsertCommand.Parameters(0).Value = CType(mvt_idf.Value,Integer)
             Else
@@ -26509,25 +26488,15 @@ Namespace Renvora2017DataSetTableAdapters
             Else
                 Me.Adapter.InsertCommand.Parameters(12).Value = Global.System.DBNull.Value
             End If
-            If (sous_total.HasValue = true) Then
-                Me.Adapter.InsertCommand.Parameters(13).Value = CType(sous_total.Value,Double)
-            Else
-                Me.Adapter.InsertCommand.Parameters(13).Value = Global.System.DBNull.Value
-            End If
-            If (montant_ht.HasValue = true) Then
-                Me.Adapter.InsertCommand.Parameters(14).Value = CType(montant_ht.Value,Double)
-            Else
-                Me.Adapter.InsertCommand.Parameters(14).Value = Global.System.DBNull.Value
-            End If
             If (ch_libre Is Nothing) Then
-                Me.Adapter.InsertCommand.Parameters(15).Value = Global.System.DBNull.Value
+                Me.Adapter.InsertCommand.Parameters(13).Value = Global.System.DBNull.Value
             Else
-                Me.Adapter.InsertCommand.Parameters(15).Value = CType(ch_libre,String)
+                Me.Adapter.InsertCommand.Parameters(13).Value = CType(ch_libre,String)
             End If
             If (PMP.HasValue = true) Then
-                Me.Adapter.InsertCommand.Parameters(16).Value = CType(PMP.Value,Decimal)
+                Me.Adapter.InsertCommand.Parameters(14).Value = CType(PMP.Value,Decimal)
             Else
-                Me.Adapter.InsertCommand.Parameters(16).Value = Global.System.DBNull.Value
+                Me.Adapter.InsertCommand.Parameters(14).Value = Global.System.DBNull.Value
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -26562,8 +26531,6 @@ Namespace Renvora2017DataSetTableAdapters
                     ByVal prix_achat As Global.System.Nullable(Of Decimal),  _
                     ByVal prix_vente As Global.System.Nullable(Of Decimal),  _
                     ByVal montant As Global.System.Nullable(Of Decimal),  _
-                    ByVal sous_total As Global.System.Nullable(Of Double),  _
-                    ByVal montant_ht As Global.System.Nullable(Of Double),  _
                     ByVal ch_libre As String,  _
                     ByVal PMP As Global.System.Nullable(Of Decimal),  _
                     ByVal Original_nl As Integer) As Integer
@@ -26632,27 +26599,17 @@ Namespace Renvora2017DataSetTableAdapters
             Else
                 Me.Adapter.UpdateCommand.Parameters(12).Value = Global.System.DBNull.Value
             End If
-            If (sous_total.HasValue = true) Then
-                Me.Adapter.UpdateCommand.Parameters(13).Value = CType(sous_total.Value,Double)
-            Else
+            If (ch_libre Is Nothing) Then
                 Me.Adapter.UpdateCommand.Parameters(13).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.UpdateCommand.Parameters(13).Value = CType(ch_libre,String)
             End If
-            If (montant_ht.HasValue = true) Then
-                Me.Adapter.UpdateCommand.Parameters(14).Value = CType(montant_ht.Value,Double)
+            If (PMP.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(14).Value = CType(PMP.Value,Decimal)
             Else
                 Me.Adapter.UpdateCommand.Parameters(14).Value = Global.System.DBNull.Value
             End If
-            If (ch_libre Is Nothing) Then
-                Me.Adapter.UpdateCommand.Parameters(15).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.UpdateCommand.Parameters(15).Value = CType(ch_libre,String)
-            End If
-            If (PMP.HasValue = true) Then
-                Me.Adapter.UpdateCommand.Parameters(16).Value = CType(PMP.Value,Decimal)
-            Else
-                Me.Adapter.UpdateCommand.Parameters(16).Value = Global.System.DBNull.Value
-            End If
-            Me.Adapter.UpdateCommand.Parameters(17).Value = CType(Original_nl,Integer)
+            Me.Adapter.UpdateCommand.Parameters(15).Value = CType(Original_nl,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
