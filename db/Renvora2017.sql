@@ -513,6 +513,7 @@ INSERT INTO caisses_entreprise (caisse_idf, libelle, montant) VALUES (1, 'Caisse
 INSERT INTO nature_produit (nat_prod_idf, designation) VALUES (1, 'Produits finis');
 INSERT INTO nature_produit (nat_prod_idf, designation) VALUES (2, 'Matières premières');
 INSERT INTO magasins (mag_idf, designation, nat_prod_idf) VALUES (1, 'Magasin principal', 1);
+INSERT INTO magasins (mag_idf, designation, nat_prod_idf) VALUES (2, 'Dépôt matières premières', 2);
 INSERT INTO famille_produit (idf_fam, Lib_fam) VALUES (1, 'Divers');
 INSERT INTO unite_mesure (idf_um, Lib_um) VALUES (1, 'Unité');
 
