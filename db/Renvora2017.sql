@@ -28,7 +28,9 @@ CREATE TABLE client (
     code_mf INTEGER,
     credit_max DECIMAL,
     idf_four INTEGER,
-    Nis VARCHAR(50)
+    Nis VARCHAR(50),
+    echeance_pmt DATETIME,
+    Dernier_decompte DATETIME
 );
 
 CREATE TABLE fournisseur (

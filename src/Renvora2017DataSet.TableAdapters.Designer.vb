@@ -150,6 +150,10 @@ Partial Public Class Renvora2017DataSet
         
         Private columnNis As Global.System.Data.DataColumn
         
+        Private columnecheance_pmt As Global.System.Data.DataColumn
+        
+        Private columnDernier_decompte As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -355,6 +359,22 @@ Partial Public Class Renvora2017DataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property echeance_pmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnecheance_pmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Dernier_decompteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDernier_decompte
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -412,9 +432,11 @@ Partial Public Class Renvora2017DataSet
                     ByVal code_mf As Integer,  _
                     ByVal credit_max As Decimal,  _
                     ByVal idf_four As Integer,  _
-                    ByVal Nis As String) As clientRow
+                    ByVal Nis As String,  _
+                    ByVal echeance_pmt As Date,  _
+                    ByVal Dernier_decompte As Date) As clientRow
             Dim rowclientRow As clientRow = CType(Me.NewRow,clientRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, code_client, nom_client, adresse_client, tel_client, fax_client, email_client, contact_client, activite_client, banque_client, compte_client, registre_client, mf_client, ai_client, Idf_cat, exoneration_tva, wil_idf, code_zone, code_mf, credit_max, idf_four, Nis}
+            Dim columnValuesArray() As Object = New Object() {Nothing, code_client, nom_client, adresse_client, tel_client, fax_client, email_client, contact_client, activite_client, banque_client, compte_client, registre_client, mf_client, ai_client, Idf_cat, exoneration_tva, wil_idf, code_zone, code_mf, credit_max, idf_four, Nis, echeance_pmt, Dernier_decompte}
             rowclientRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowclientRow)
             Return rowclientRow
@@ -465,6 +487,8 @@ Partial Public Class Renvora2017DataSet
             Me.columncredit_max = MyBase.Columns("credit_max")
             Me.columnidf_four = MyBase.Columns("idf_four")
             Me.columnNis = MyBase.Columns("Nis")
+            Me.columnecheance_pmt = MyBase.Columns("echeance_pmt")
+            Me.columnDernier_decompte = MyBase.Columns("Dernier_decompte")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -514,6 +538,10 @@ Partial Public Class Renvora2017DataSet
             MyBase.Columns.Add(Me.columnidf_four)
             Me.columnNis = New Global.System.Data.DataColumn("Nis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNis)
+            Me.columnecheance_pmt = New Global.System.Data.DataColumn("echeance_pmt", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnecheance_pmt)
+            Me.columnDernier_decompte = New Global.System.Data.DataColumn("Dernier_decompte", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDernier_decompte)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidf_client}, true))
             Me.columnidf_client.AutoIncrement = true
             Me.columnidf_client.AutoIncrementSeed = -1
@@ -10166,6 +10194,36 @@ Partial Public Class Renvora2017DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property echeance_pmt() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableclient.echeance_pmtColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'echeance_pmt' dans la table 'client' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableclient.echeance_pmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Dernier_decompte() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableclient.Dernier_decompteColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Dernier_decompte' dans la table 'client' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableclient.Dernier_decompteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Iscode_clientNull() As Boolean
             Return Me.IsNull(Me.tableclient.code_clientColumn)
         End Function
@@ -10414,6 +10472,30 @@ Partial Public Class Renvora2017DataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetNisNull()
             Me(Me.tableclient.NisColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isecheance_pmtNull() As Boolean
+            Return Me.IsNull(Me.tableclient.echeance_pmtColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setecheance_pmtNull()
+            Me(Me.tableclient.echeance_pmtColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDernier_decompteNull() As Boolean
+            Return Me.IsNull(Me.tableclient.Dernier_decompteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDernier_decompteNull()
+            Me(Me.tableclient.Dernier_decompteColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -14955,6 +15037,8 @@ Namespace Renvora2017DataSetTableAdapters
             tableMapping.ColumnMappings.Add("credit_max", "credit_max")
             tableMapping.ColumnMappings.Add("idf_four", "idf_four")
             tableMapping.ColumnMappings.Add("Nis", "Nis")
+            tableMapping.ColumnMappings.Add("echeance_pmt", "echeance_pmt")
+            tableMapping.ColumnMappings.Add("Dernier_decompte", "Dernier_decompte")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -14963,7 +15047,7 @@ Namespace Renvora2017DataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_idf_client", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "idf_client", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO `client` (`code_client`, `nom_client`, `adresse_client`, `tel_client`, `fax_client`, `email_client`, `contact_client`, `activite_client`, `banque_client`, `compte_client`, `registre_client`, `mf_client`, `ai_client`, `Idf_cat`, `exoneration_tva`, `wil_idf`, `code_zone`, `code_mf`, `credit_max`, `idf_four`, `Nis`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO `client` (`code_client`, `nom_client`, `adresse_client`, `tel_client`, `fax_client`, `email_client`, `contact_client`, `activite_client`, `banque_client`, `compte_client`, `registre_client`, `mf_client`, `ai_client`, `Idf_cat`, `exoneration_tva`, `wil_idf`, `code_zone`, `code_mf`, `credit_max`, `idf_four`, `Nis`, `echeance_pmt`, `Dernier_decompte`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("code_client", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "code_client", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("nom_client", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "nom_client", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -14986,9 +15070,11 @@ Namespace Renvora2017DataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("credit_max", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "credit_max", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("idf_four", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "idf_four", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Nis", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Nis", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("echeance_pmt", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "echeance_pmt", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Dernier_decompte", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Dernier_decompte", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE `client` SET `code_client` = ?, `nom_client` = ?, `adresse_client` = ?, `tel_client` = ?, `fax_client` = ?, `email_client` = ?, `contact_client` = ?, `activite_client` = ?, `banque_client` = ?, `compte_client` = ?, `registre_client` = ?, `mf_client` = ?, `ai_client` = ?, `Idf_cat` = ?, `exoneration_tva` = ?, `wil_idf` = ?, `code_zone` = ?, `code_mf` = ?, `credit_max` = ?, `idf_four` = ?, `Nis` = ? WHERE ((`idf_client` = ?))"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE `client` SET `code_client` = ?, `nom_client` = ?, `adresse_client` = ?, `tel_client` = ?, `fax_client` = ?, `email_client` = ?, `contact_client` = ?, `activite_client` = ?, `banque_client` = ?, `compte_client` = ?, `registre_client` = ?, `mf_client` = ?, `ai_client` = ?, `Idf_cat` = ?, `exoneration_tva` = ?, `wil_idf` = ?, `code_zone` = ?, `code_mf` = ?, `credit_max` = ?, `idf_four` = ?, `Nis` = ?, `echeance_pmt` = ?, `Dernier_decompte` = ? WHERE ((`idf_client` = ?))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("code_client", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "code_client", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("nom_client", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "nom_client", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -15011,6 +15097,8 @@ Namespace Renvora2017DataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("credit_max", Global.System.Data.OleDb.OleDbType.Currency, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "credit_max", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("idf_four", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "idf_four", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Nis", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Nis", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("echeance_pmt", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "echeance_pmt", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Dernier_decompte", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Dernier_decompte", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_idf_client", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "idf_client", Global.System.Data.DataRowVersion.Original, false, Nothing))
         End Sub
         
@@ -15027,7 +15115,7 @@ Namespace Renvora2017DataSetTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT idf_client, code_client, nom_client, adresse_client, tel_client, fax_client, email_client, contact_client, activite_client, banque_client, compte_client, registre_client, mf_client, ai_client, Idf_cat, exoneration_tva, wil_idf, code_zone, code_mf, credit_max, idf_four, Nis FROM client"
+            Me._commandCollection(0).CommandText = "SELECT idf_client, code_client, nom_client, adresse_client, tel_client, fax_client, email_client, contact_client, activite_client, banque_client, compte_client, registre_client, mf_client, ai_client, Idf_cat, exoneration_tva, wil_idf, code_zone, code_mf, credit_max, idf_four, Nis, echeance_pmt, Dernier_decompte FROM client"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
@@ -15129,7 +15217,9 @@ Namespace Renvora2017DataSetTableAdapters
                     ByVal code_mf As Global.System.Nullable(Of Integer),  _
                     ByVal credit_max As Global.System.Nullable(Of Decimal),  _
                     ByVal idf_four As Global.System.Nullable(Of Integer),  _
-                    ByVal Nis As String) As Integer
+                    ByVal Nis As String,  _
+                    ByVal echeance_pmt As Global.System.Nullable(Of Date),  _
+                    ByVal Dernier_decompte As Global.System.Nullable(Of Date)) As Integer
             If (code_client Is Nothing) Then
                 Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
             Else
@@ -15231,6 +15321,16 @@ Namespace Renvora2017DataSetTableAdapters
             Else
                 Me.Adapter.InsertCommand.Parameters(20).Value = CType(Nis,String)
             End If
+            If (echeance_pmt.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(21).Value = CType(echeance_pmt.Value,Date)
+            Else
+                Me.Adapter.InsertCommand.Parameters(21).Value = Global.System.DBNull.Value
+            End If
+            If (Dernier_decompte.HasValue = true) Then
+                Me.Adapter.InsertCommand.Parameters(22).Value = CType(Dernier_decompte.Value,Date)
+            Else
+                Me.Adapter.InsertCommand.Parameters(22).Value = Global.System.DBNull.Value
+            End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
@@ -15272,6 +15372,8 @@ Namespace Renvora2017DataSetTableAdapters
                     ByVal credit_max As Global.System.Nullable(Of Decimal),  _
                     ByVal idf_four As Global.System.Nullable(Of Integer),  _
                     ByVal Nis As String,  _
+                    ByVal echeance_pmt As Global.System.Nullable(Of Date),  _
+                    ByVal Dernier_decompte As Global.System.Nullable(Of Date),  _
                     ByVal Original_idf_client As Integer) As Integer
             If (code_client Is Nothing) Then
                 Me.Adapter.UpdateCommand.Parameters(0).Value = Global.System.DBNull.Value
@@ -15374,7 +15476,17 @@ Namespace Renvora2017DataSetTableAdapters
             Else
                 Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Nis,String)
             End If
-            Me.Adapter.UpdateCommand.Parameters(21).Value = CType(Original_idf_client,Integer)
+            If (echeance_pmt.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(21).Value = CType(echeance_pmt.Value,Date)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(21).Value = Global.System.DBNull.Value
+            End If
+            If (Dernier_decompte.HasValue = true) Then
+                Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Dernier_decompte.Value,Date)
+            Else
+                Me.Adapter.UpdateCommand.Parameters(22).Value = Global.System.DBNull.Value
+            End If
+            Me.Adapter.UpdateCommand.Parameters(23).Value = CType(Original_idf_client,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
