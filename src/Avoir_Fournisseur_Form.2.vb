@@ -11,6 +11,7 @@ Partial Public Class Avoir_Fournisseur_Form
         pdoc = "AF"
         test = True
         Me.ProduitTableAdapter.Connection = Demmarage_Form.con
+        Me.ProduitTableAdapter.Fill(Renvora2017DataSet.produit)
         Me.ExerciceTableAdapter.Connection = Demmarage_Form.con
         Me.ExerciceTableAdapter.Fill(Renvora2017DataSet.Exercice)
         Me.MagasinsTableAdapter.Connection = Demmarage_Form.con
@@ -22,6 +23,7 @@ Partial Public Class Avoir_Fournisseur_Form
         Me.Un_fournisseurTableAdapter.Connection = Demmarage_Form.con
         Me.Mouvement_toatl_busTableAdapter.Connection = Demmarage_Form.con
         Me.Etat_Stock_MFTableAdapter.Connection = Demmarage_Form.con
+        Me.Etat_Stock_MFTableAdapter.Fill(Me.DataSet_tiers.Etat_Stock_MF)
         Me.Dernier_bonTableAdapter.Connection = Demmarage_Form.con
         Me.Dernier_bonTableAdapter.Fill(Me.DataSet_tiers.dernier_bon, pdoc, Demmarage_Form.ex)
         Me.Un_utilisateurTableAdapter.Connection = Demmarage_Form.con
@@ -217,13 +219,15 @@ Partial Public Class Avoir_Fournisseur_Form
             End With
             Try
                 Me.Mouvements_DetailBindingSource.AddNew()
+                ' The new line is made current so that EndEdit below commits it.
+                Me.Mouvements_DetailBindingSource.MoveLast()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
             Dim i As Integer = Me.Mouvements_DetailBindingSource.Position
             Try
                 Me.Validate()
-                Me.MouvementsBindingSource.EndEdit()
+                Me.Mouvements_DetailBindingSource.EndEdit()
                 ' The new line is written to the database at once. On failure, the method returns
                 ' before the totals are refreshed.
                 Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
@@ -231,13 +235,15 @@ Partial Public Class Avoir_Fournisseur_Form
                 MsgBox(ex.Message)
                 Exit Sub
             End Try
+            ' Reloaded so the new line carries the nl the database gave it before it is edited.
+            Me.Mouvements_DetailTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements_Detail, CInt(Me.MouvementsBindingSource.Current("mvt_idf")))
             Me.Mouvements_DetailBindingSource.Position = i
             ' The totals query is refilled from the database, so it only counts lines that were
             ' saved.
             Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, CInt(Me.MouvementsBindingSource.Current("mvt_idf")))
             ' Focus moves to the cell at index 2 of the new row, so entry can start there without
             ' clicking.
-            Me.MVT_detailDataGridView.CurrentCell = Me.MVT_detailDataGridView.CurrentRow.Cells(2)
+            Me.MVT_detailDataGridView.CurrentCell = Me.MVT_detailDataGridView.Rows(Me.Mouvements_DetailBindingSource.Position).Cells(2)
             Me.MVT_detailDataGridView.Select()
         End If
     End Sub
@@ -288,8 +294,11 @@ Partial Public Class Avoir_Fournisseur_Form
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MVT_detailDataGridView.CellValueChanged
         ' The stock grid position is kept because refilling the stock list moves it.
         Dim i As Integer = Me.Etat_Stock_MFBindingSource.Position
-        Call sauv_lignes_Button_Click(sender, e)
-        Me.Etat_Stock_MFBindingSource.Position = i
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            Call sauv_lignes_Button_Click(sender, e)
+                                            Me.Etat_Stock_MFBindingSource.Position = i
+                                        End Sub))
     End Sub
     Private Sub MouvementsBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MouvementsBindingSource.PositionChanged
         ' ok_combo is True only between the end of Load's setup and closing, so position changes

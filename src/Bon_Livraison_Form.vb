@@ -366,6 +366,10 @@ Public Class Bon_Livraison_Form
         End If
 
         ' The report is refreshed last so it reads the footer as saved and refilled above.
+        ' Amount of the note in words.
+        If Me.Mouvement_toatl_busBindingSource.Count > 0 AndAlso Not IsDBNull(Me.Mouvement_toatl_busBindingSource.Current("net_vente")) Then
+            Me.ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter("p1", chiffre_Lettre(CDbl(Me.Mouvement_toatl_busBindingSource.Current("net_vente")))))
+        End If
         Me.ReportViewer1.ZoomPercent = 100
         Me.ReportViewer1.RefreshReport()
     End Sub

@@ -290,6 +290,10 @@ Public Class Bon_Livraison_avec_chauff_Form
 
             ' The report is refreshed only here, after the footer has been written and reloaded,
             ' so that the pied_bl data source shows the stored values.
+            ' Amount of the note in words.
+            If Me.Mouvement_toatl_busBindingSource.Count > 0 AndAlso Not IsDBNull(Me.Mouvement_toatl_busBindingSource.Current("net_vente")) Then
+                Me.ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter("p1", chiffre_Lettre(CDbl(Me.Mouvement_toatl_busBindingSource.Current("net_vente")))))
+            End If
             Me.ReportViewer1.ZoomPercent = 100
             Me.ReportViewer1.RefreshReport()
         End If

@@ -63,6 +63,10 @@ Public Class Bon_Livraison_sansSoldeForm
             End If
         End If
 
+        ' Amount of the note in words.
+        If Mouvement_toatl_busBindingSource.Count > 0 AndAlso Not IsDBNull(Mouvement_toatl_busBindingSource.Current("net_vente")) Then
+            ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter("p1", chiffre_Lettre(CDbl(Mouvement_toatl_busBindingSource.Current("net_vente")))))
+        End If
         ReportViewer1.ZoomPercent = 100
         ReportViewer1.RefreshReport()
         ReportViewer1.Refresh()

@@ -226,6 +226,8 @@ Partial Public Class Bon_Production_Form
         Dim pos As Integer
         Try
             Me.Mouvements_DetailBindingSource.AddNew()
+            ' Mono leaves the position where it was: the new line is made current.
+            Me.Mouvements_DetailBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -245,7 +247,7 @@ Partial Public Class Bon_Production_Form
         Me.Mouvement_toatl_busTableAdapter.Fill(DataSet_tiers.Mouvement_toatl_bus, Me.MouvementsBindingSource.Current("mvt_idf"))
         With Me
             ' Puts the cursor in the third column of the new line so typing goes straight into it.
-            Me.Mouvements_DetailDataGridView.CurrentCell = Me.Mouvements_DetailDataGridView.CurrentRow.Cells(2)
+            Me.Mouvements_DetailDataGridView.CurrentCell = Me.Mouvements_DetailDataGridView.Rows(pos).Cells(2)
             Me.Mouvements_DetailDataGridView.Select()
         End With
 

@@ -36,8 +36,8 @@ Partial Public Class Bon_Transfert_Form
         Me.Mouvements_DetailTableAdapter.Connection = Demmarage_Form.con
         Me.Mouvement_toatl_busTableAdapter.Connection = Demmarage_Form.con
         Me.Dernier_bonTableAdapter.Connection = Demmarage_Form.con
-        Me.Dernier_bonTableAdapter.Fill(Me.DataSet_tiers.dernier_bon, pdoc, Demmarage_Form.ex)
         pdoc = "BT"
+        Me.Dernier_bonTableAdapter.Fill(Me.DataSet_tiers.dernier_bon, pdoc, Demmarage_Form.ex)
         ok_combo = True
 
         Me.MouvementsTableAdapter.Connection = Demmarage_Form.con

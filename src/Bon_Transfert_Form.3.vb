@@ -70,6 +70,12 @@ Partial Public Class Bon_Transfert_Form
     End Sub
 
     Private Sub Valider_Button_Click(sender As Object, e As EventArgs) Handles Valider_Button.Click
+        Me.Validate()
+        Me.MouvementsBindingSource.EndEdit()
+        If MouvementsBindingSource.Count > 0 AndAlso IsDBNull(MouvementsBindingSource.Current("idf_depo")) Then
+            MsgBox("Choisir le Magasin de destination SVP !")
+            Exit Sub
+        End If
         ' This reverses edit mode: editing controls are locked, and New and Print are available
         ' again.
         Modifier_Button.Enabled = True
@@ -95,7 +101,34 @@ Partial Public Class Bon_Transfert_Form
             MsgBox(ex.Message)
 
         End Try
+        Articles_destination()
 
+    End Sub
+
+    ''' <summary>
+    ''' The quantities of the lines go into the articles of the same reference in the destination
+    ''' warehouse; an article that warehouse lacks is created there, copied from the line's article.
+    ''' </summary>
+    Private Sub Articles_destination()
+        If MouvementsBindingSource.Count = 0 OrElse IsDBNull(MouvementsBindingSource.Current("idf_depo")) Then Exit Sub
+        Dim mag As Integer = MouvementsBindingSource.Current("idf_depo")
+        Me.ProduitTableAdapter.Fill(Me.Renvora2017DataSet.produit)
+        For Each l As Renvora2017DataSet.Mouvements_DetailRow In Me.Renvora2017DataSet.Mouvements_Detail
+            Dim p As Renvora2017DataSet.produitRow = Me.Renvora2017DataSet.produit.FindByidf_prod(l.idf_prod)
+            If p IsNot Nothing AndAlso Me.Renvora2017DataSet.produit.Select("ref_prod = '" & p("ref_prod").ToString.Replace("'", "''") & "' AND mag_idf = " & mag).Length = 0 Then
+                Dim n As Renvora2017DataSet.produitRow = Me.Renvora2017DataSet.produit.NewproduitRow
+                For Each c As DataColumn In Me.Renvora2017DataSet.produit.Columns
+                    If Not c.AutoIncrement Then n(c) = p(c)
+                Next
+                n.mag_idf = mag
+                Me.Renvora2017DataSet.produit.AddproduitRow(n)
+            End If
+        Next
+        Try
+            Me.ProduitTableAdapter.Update(Me.Renvora2017DataSet.produit)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Button_Inserer_Click(sender As Object, e As EventArgs) Handles ProduitDataGridView.DoubleClick, Button_Inserer.Click
@@ -131,6 +164,8 @@ Partial Public Class Bon_Transfert_Form
         End With
         Try
             Mouvements_DetailBindingSource.AddNew()
+            ' Mono leaves the position where it was: the new line is made current.
+            Mouvements_DetailBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -148,7 +183,7 @@ Partial Public Class Bon_Transfert_Form
         Me.Mouvements_DetailBindingSource.Position = n
         ' Totals are reloaded for the current slip after each insert.
         Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
-        MVT_detailDataGridView.CurrentCell = MVT_detailDataGridView.CurrentRow.Cells(2)
+        MVT_detailDataGridView.CurrentCell = MVT_detailDataGridView.Rows(n).Cells(2)
         MVT_detailDataGridView.Select()
 
     End Sub
@@ -338,7 +373,9 @@ Partial Public Class Bon_Transfert_Form
     End Sub
 
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
-        Imputation_Form.Show()
+        ' New warehouse for the destination list.
+        magasins_produit_Form.ShowDialog()
+        Me.MagasinsTableAdapter.Fill(Me.Renvora2017DataSet.magasins)
     End Sub
 
     Private Sub MouvementsDataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles MouvementsDataGridView.DataError

@@ -292,16 +292,16 @@ Partial Class Bon_Transfert_Form
         'idf_four
         '
         Me.idf_four.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.idf_four.DataPropertyName = "idf_imp"
-        Me.idf_four.DataSource = Me.ImputationBindingSource
-        Me.idf_four.DisplayMember = "Lib_imp"
+        Me.idf_four.DataPropertyName = "idf_depo"
+        Me.idf_four.DataSource = Me.MagasinsBindingSource
+        Me.idf_four.DisplayMember = "designation"
         Me.idf_four.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.Nothing
-        Me.idf_four.HeaderText = "Imputation ou Service"
+        Me.idf_four.HeaderText = "Transféré vers"
         Me.idf_four.Name = "idf_four"
         Me.idf_four.ReadOnly = True
         Me.idf_four.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.idf_four.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.idf_four.ValueMember = "idf_imp"
+        Me.idf_four.ValueMember = "mag_idf"
         '
         'ImputationBindingSource
         '
@@ -740,15 +740,15 @@ Partial Class Bon_Transfert_Form
         '
         Me.ComboBox3.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.ComboBox3.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.ComboBox3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MouvementsBindingSource, "idf_imp", True))
-        Me.ComboBox3.DataSource = Me.ImputationBindingSource
-        Me.ComboBox3.DisplayMember = "Lib_imp"
+        Me.ComboBox3.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MouvementsBindingSource, "idf_depo", True))
+        Me.ComboBox3.DataSource = Me.MagasinsBindingSource
+        Me.ComboBox3.DisplayMember = "designation"
         Me.ComboBox3.FormattingEnabled = True
         Me.ComboBox3.Location = New System.Drawing.Point(12, 53)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(257, 21)
         Me.ComboBox3.TabIndex = 13
-        Me.ComboBox3.ValueMember = "idf_imp"
+        Me.ComboBox3.ValueMember = "mag_idf"
         '
         'Label9
         '

@@ -109,6 +109,8 @@ Partial Public Class Bon_casse_Form
 
             Try
                 Mouvements_DetailBindingSource.AddNew()
+                ' Mono leaves the position where it was: the new line is made current.
+                Mouvements_DetailBindingSource.MoveLast()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -130,7 +132,7 @@ Partial Public Class Bon_casse_Form
             Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
 
             ' Cell 1 of the new line gets focus so the user can type into it straight away.
-            Mouvements_DetailDataGridView.CurrentCell = Mouvements_DetailDataGridView.CurrentRow.Cells(1)
+            Mouvements_DetailDataGridView.CurrentCell = Mouvements_DetailDataGridView.Rows(i).Cells(1)
             Mouvements_DetailDataGridView.Select()
         End If
 

@@ -254,6 +254,10 @@ Partial Public Class Bon_de_Livraison_Form
             youba = False
         End If
         If Liste_des_clients_Form.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If Liste_des_clients_Form.Liste_des_clientsBindingSource.Position = -1 Then
+                MsgBox("Ajouter au moin un Client !")
+                Exit Sub
+            End If
             Dim id_client As Integer = Liste_des_clients_Form.Liste_des_clientsBindingSource.Current("idf_client")
 
             Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, id_client)

@@ -61,6 +61,8 @@ Partial Public Class Bon_de_Réception1_Form
             Try
                 ' If AddNew fails, the save below still runs.
                 .Mouvements_DetailBindingSource.AddNew()
+                ' The new line is made current so that EndEdit below commits it.
+                .Mouvements_DetailBindingSource.MoveLast()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -68,17 +70,19 @@ Partial Public Class Bon_de_Réception1_Form
             Dim position As Integer = .Mouvements_DetailBindingSource.Position
             Try
                 .Validate()
-                .MouvementsBindingSource.EndEdit()
+                .Mouvements_DetailBindingSource.EndEdit()
                 .Mouvements_DetailTableAdapter.Update(.Renvora2017DataSet.Mouvements_Detail)
             Catch ex As Exception
                 MsgBox(ex.Message)
                 Exit Sub
             End Try
+            ' Reloaded so the new line carries the nl the database gave it before it is edited.
+            .Mouvements_DetailTableAdapter.Fill(.Renvora2017DataSet.Mouvements_Detail, MouvementsBindingSource.Current("mvt_idf"))
             .Mouvements_DetailBindingSource.Position = position
             .Mouvement_toatl_busTableAdapter.Fill(.DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
         End With
         ' Focus goes to the third cell of the current line so entry can start there.
-        Me.MVT_detailDataGridView.CurrentCell = MVT_detailDataGridView.CurrentRow.Cells(2)
+        Me.MVT_detailDataGridView.CurrentCell = MVT_detailDataGridView.Rows(Mouvements_DetailBindingSource.Position).Cells(2)
         Me.MVT_detailDataGridView.Select()
     End Sub
 
@@ -127,8 +131,11 @@ Partial Public Class Bon_de_Réception1_Form
     Private Sub DataGridView1_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MVT_detailDataGridView.CellValueChanged
         ' The product selection is kept across the save and restored afterwards.
         Dim m As Integer = Produit_matiereBindingSource.Position
-        Call sauv_lignes_Button_Click(sender, e)
-        Produit_matiereBindingSource.Position = m
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            Call sauv_lignes_Button_Click(sender, e)
+                                            Produit_matiereBindingSource.Position = m
+                                        End Sub))
 
     End Sub
 

@@ -23,12 +23,14 @@ Partial Public Class Bon_de_Réception1_Form
         ' assigned before that adapter's Fill, because Fill uses whatever connection the adapter
         ' holds at that moment.
         Me.Mode_pmtTableAdapter.Connection = Demmarage_Form.con
+        Me.Mode_pmtTableAdapter.Fill(Me.Renvora2017DataSet.mode_pmt)
         Me.PreferencesTableAdapter.Connection = Demmarage_Form.con
         Me.PreferencesTableAdapter.Fill(Me.Renvora2017DataSet.preferences)
         Me.Etat_stock_produitsTableAdapter.Connection = Demmarage_Form.con
         Me.ExerciceTableAdapter.Connection = Demmarage_Form.con
         Me.ExerciceTableAdapter.Fill(Me.Renvora2017DataSet.Exercice)
         Me.ProduitTableAdapter.Connection = Demmarage_Form.con
+        Me.ProduitTableAdapter.Fill(Me.Renvora2017DataSet.produit)
 
         Me.FournisseurTableAdapter.Connection = Demmarage_Form.con
         Me.MagasinsTableAdapter.Connection = Demmarage_Form.con

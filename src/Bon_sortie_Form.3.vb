@@ -197,6 +197,8 @@ Partial Public Class Bon_sortie_Form
         End With
         Try
             Me.Mouvements_DetailBindingSource.AddNew()
+            ' Mono leaves the position where it was: the new line is made current.
+            Me.Mouvements_DetailBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -215,7 +217,7 @@ Partial Public Class Bon_sortie_Form
         ' The voucher totals are read back from the database after each insert, so they include
         ' the new line.
         Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
-        MVT_detailDataGridView.CurrentCell = MVT_detailDataGridView.CurrentRow.Cells(2)
+        MVT_detailDataGridView.CurrentCell = MVT_detailDataGridView.Rows(p).Cells(2)
         MVT_detailDataGridView.Select()
     End Sub
 

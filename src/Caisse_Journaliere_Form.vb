@@ -11,6 +11,8 @@ Public Class Caisse_Journaliere_Form
 
         d1.Text = CStr(Date.Today)
         d2.Text = CStr(Date.Today)
+        ' Under Mono the list box has no selection yet during Load: the first account is chosen.
+        If ComboBox1.SelectedIndex = -1 And ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
 
         '' Remplir le DataGrid
         Call valider_Button_Click(sender, e)

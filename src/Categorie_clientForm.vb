@@ -13,6 +13,8 @@ Public Class Categorie_clientForm
     Private Sub Nouveau_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nouveau_btn.Click
         Try
             Categorie_clientBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Categorie_clientBindingSource.Position = Categorie_clientBindingSource.Count - 1
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -28,7 +30,7 @@ Public Class Categorie_clientForm
         Dim position As Integer = Categorie_clientBindingSource.Position
         Try
             ' Validate pushes the focused text box value into the row before EndEdit commits it.
-            Validate()
+            ValidateChildren()
             Categorie_clientBindingSource.EndEdit()
             Categorie_clientTableAdapter.Update(Me.Renvora2017DataSet.categorie_client)
         Catch ex As Exception

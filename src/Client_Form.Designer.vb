@@ -937,7 +937,7 @@ Partial Class Client_Form
         '
         'Exoneration_tvaCheckBox
         '
-        Me.Exoneration_tvaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ClientBindingSource, "exoneration_tva", True))
+        Me.Exoneration_tvaCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ClientBindingSource, "exoneration_tva", True))
         Me.Exoneration_tvaCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Exoneration_tvaCheckBox.ForeColor = System.Drawing.Color.Red
         Me.Exoneration_tvaCheckBox.Location = New System.Drawing.Point(22, 406)

@@ -93,7 +93,7 @@ Public Class Client_Form
         Try
             ' Validate pushes pending control values into the row first. credit_max is bound with
             ' OnValidation, so it only reaches the row here.
-            Me.Validate()
+            Me.ValidateChildren()
             Me.ClientBindingSource.EndEdit()
             Me.ClientTableAdapter.Update(Me.Renvora2017DataSet.client)
 
@@ -132,7 +132,7 @@ Public Class Client_Form
                 MsgBox(ex.Message)
             End Try
             Try
-                Me.Validate()
+                Me.ValidateChildren()
                 Me.ClientBindingSource.EndEdit()
                 Me.ClientTableAdapter.Update(Me.Renvora2017DataSet.client)
             Catch ex As Exception
@@ -183,6 +183,8 @@ Public Class Client_Form
 
         Try
             ClientBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            ClientBindingSource.Position = ClientBindingSource.Count - 1
             If PreferencesBindingSource.Current("code_cli_auto") = True Then
                 Nom_clientTextBox.Select()
                 ' The generated code is locked. tabcontrol_SelectedIndexChanged reapplies this

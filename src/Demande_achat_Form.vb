@@ -199,6 +199,8 @@ Public Class demande_Achat_Form
         With Me
             Try
                 Mouvements_DetailBindingSource.AddNew()
+                ' The new line is made current so that EndEdit below commits it.
+                Mouvements_DetailBindingSource.MoveLast()
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -208,19 +210,21 @@ Public Class demande_Achat_Form
             pos = Mouvements_DetailBindingSource.Position
             Try
                 .Validate()
-                .MouvementsBindingSource.EndEdit()
+                .Mouvements_DetailBindingSource.EndEdit()
                 .Mouvements_DetailTableAdapter.Update(.Renvora2017DataSet.Mouvements_Detail)
             Catch ex As Exception
                 MsgBox(ex.Message)
                 Exit Sub
             End Try
+            ' Reloaded so the new line carries the nl the database gave it before it is edited.
+            .Mouvements_DetailTableAdapter.Fill(.Renvora2017DataSet.Mouvements_Detail, .MouvementsBindingSource.Current("mvt_idf"))
             Mouvements_DetailBindingSource.Position = pos
             Mouvement_toatl_busTableAdapter.Fill(DataSet_tiers.Mouvement_toatl_bus, Me.MouvementsBindingSource.Current("mvt_idf"))
         End With
 
         ' Column index 2 is the quantity column (nbr_carton), so this relies on the column order
         ' N°, Désignation, Quantité.
-        Me.MVT_detailDataGridView.CurrentCell = Me.MVT_detailDataGridView.CurrentRow.Cells(2)
+        Me.MVT_detailDataGridView.CurrentCell = Me.MVT_detailDataGridView.Rows(Mouvements_DetailBindingSource.Position).Cells(2)
         Me.MVT_detailDataGridView.Select()
 
 
@@ -272,8 +276,11 @@ Public Class demande_Achat_Form
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MVT_detailDataGridView.CellValueChanged
         Dim pos As Int32
         pos = Me.Etat_Stock_MFBindingSource.Position
-        sauv_lignes_Button_Click(sender, e)
-        Me.Etat_Stock_MFBindingSource.Position = pos
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            Me.Etat_Stock_MFBindingSource.Position = pos
+                                        End Sub))
 
     End Sub
 

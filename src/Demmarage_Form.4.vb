@@ -47,7 +47,7 @@ Partial Public Class Demmarage_Form
         Etat_consomation_par_produit_Form.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles mourad.Click
+    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles bellenix.Click
 
         ventes_detail_Form.Show()
 

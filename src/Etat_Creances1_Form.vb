@@ -6,7 +6,9 @@ Public Class Etat_Creances1_Form
         Me.Etat_des_creances_globalTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_creances_global)
         total_des_creancesTableAdapter.Connection = Demmarage_Form.con
         Me.total_des_creancesTableAdapter.Fill(Me.Tresorerie_DataSet.total_des_creances)
-        If Etat_des_creances_Form.Test_CheckBox.Checked = True Then
+        ' The balance net of debts, as the screen computes it.
+        Me.Tresorerie_DataSet.Etat_des_creances_global.libreColumn.Expression = "solde_final - dettes"
+        If Etat_des_creances1_Form.Test_CheckBox.Checked = True Then
             Me.Etat_des_creances_globalBindingSource.RemoveFilter()
         Else
             ' Zero balances are hidden unless the calling screen's checkbox asks for every

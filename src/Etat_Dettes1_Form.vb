@@ -5,9 +5,11 @@ Public Class Etat_Dettes1_Form
         Me.Etat_des_dettes_GlobalTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_dettes_Global)
         Me.Total_des_dettesTableAdapter.Connection = Demmarage_Form.con
         Me.Total_des_dettesTableAdapter.Fill(Me.Tresorerie_DataSet.Total_des_dettes)
+        ' The balance net of receivables, as the screen computes it.
+        Me.Tresorerie_DataSet.Etat_des_dettes_Global.libreColumn.Expression = "solde_final - creances"
         ' Checked on the calling form shows every debt; otherwise rows with a zero final balance
         ' are hidden.
-        If Etat_des_Dettes_Form.Test_CheckBox.Checked Then
+        If Etat_des_Dettes1_Form.Test_CheckBox.Checked Then
             Etat_des_dettes_GlobalBindingSource.RemoveFilter()
         Else
             Etat_des_dettes_GlobalBindingSource.Filter = "solde_final <>'0'"

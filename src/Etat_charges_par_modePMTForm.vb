@@ -10,6 +10,8 @@ Public Class Etat_charges_par_modePMTForm
 
         d1.Text = Date.Today
         d2.Text = Date.Today
+        ' Under Mono the list box has no selection yet during Load: the first mode is chosen.
+        If ComboBox1.SelectedIndex = -1 And ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
         Button1_Click(sender, e)
 
     End Sub

@@ -72,6 +72,8 @@ Partial Class Etat_de_Stock_Form
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.Annul_Filtre_Button = New System.Windows.Forms.Button()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Label6 = New System.Windows.Forms.Label()
         Me.FamilleProduitBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Renvora2017DataSet = New IxroRa.Renvora2017DataSet()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -364,6 +366,8 @@ Partial Class Etat_de_Stock_Form
         Me.SplitContainer2.Panel2.Controls.Add(Me.PictureBox3)
         Me.SplitContainer2.Panel2.Controls.Add(Me.Annul_Filtre_Button)
         Me.SplitContainer2.Panel2.Controls.Add(Me.ComboBox2)
+        Me.SplitContainer2.Panel2.Controls.Add(Me.ComboBox1)
+        Me.SplitContainer2.Panel2.Controls.Add(Me.Label6)
         Me.SplitContainer2.Panel2.Controls.Add(Me.Label2)
         Me.SplitContainer2.Panel2.Controls.Add(Me.RechTextBox)
         Me.SplitContainer2.Panel2.Controls.Add(Me.Label1)
@@ -607,6 +611,28 @@ Partial Class Etat_de_Stock_Form
         Me.ComboBox2.TabIndex = 3
         Me.ComboBox2.ValueMember = "idf_fam"
         '
+        'ComboBox1
+        '
+        Me.ComboBox1.DataSource = Me.MagasinsBindingSource
+        Me.ComboBox1.DisplayMember = "designation"
+        Me.ComboBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Location = New System.Drawing.Point(1020, 49)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(218, 24)
+        Me.ComboBox1.TabIndex = 18
+        Me.ComboBox1.ValueMember = "mag_idf"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(950, 52)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(64, 17)
+        Me.Label6.TabIndex = 19
+        Me.Label6.Text = "Magasin"
+        '
         'FamilleProduitBindingSource
         '
         Me.FamilleProduitBindingSource.DataMember = "Famille_Produit"
@@ -748,6 +774,8 @@ Partial Class Etat_de_Stock_Form
     Friend WithEvents RechTextBox As System.Windows.Forms.TextBox
     Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Renvora2017DataSet As IxroRa.Renvora2017DataSet

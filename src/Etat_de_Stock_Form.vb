@@ -33,6 +33,7 @@ Public Class Etat_de_Stock_Form
         ' This is cleared while ok_combo is still False, so the combo's change events during load
         ' set no filter.
         ComboBox2.SelectedIndex = -1
+        ComboBox1.SelectedIndex = -1
 
         Etat_stock_Tous_les_produitsBindingSource.Filter = ("quantite_en_stock >'0'")
 
@@ -58,42 +59,30 @@ Public Class Etat_de_Stock_Form
 
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        If ok_combo = True Then
-            If ComboBox2.Text <> "" Then
-                If CheckBox1.Checked = False Then
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged, ComboBox1.SelectedIndexChanged
+        If ok_combo = True Then Filtrer()
+    End Sub
 
-                    Etat_stock_Tous_les_produitsBindingSource.Filter = "idf_fam = '" & ComboBox2.SelectedValue.ToString & "' AND quantite_en_stock > '0'"
-                Else
-
-                    Etat_stock_Tous_les_produitsBindingSource.Filter = "idf_fam = '" & ComboBox2.SelectedValue.ToString & "'"
-                End If
-            Else
-                ' With no family chosen, the filter is removed even when zero stock is meant to be
-                ' hidden.
-                Etat_stock_Tous_les_produitsBindingSource.RemoveFilter()
-            End If
-        End If
+    ''' <summary>
+    ''' Keeps the products of the chosen warehouse (ComboBox1) and family (ComboBox2) and, unless
+    ''' "Afficher Stock &lt; = 0" is ticked, only those in stock.
+    ''' </summary>
+    Private Sub Filtrer()
+        Dim f As New List(Of String)
+        If ComboBox1.SelectedIndex <> -1 Then f.Add("mag_idf = '" & ComboBox1.SelectedValue.ToString & "'")
+        If ComboBox2.SelectedIndex <> -1 Then f.Add("idf_fam = '" & ComboBox2.SelectedValue.ToString & "'")
+        If CheckBox1.Checked = False Then f.Add("quantite_en_stock > '0'")
+        Etat_stock_Tous_les_produitsBindingSource.Filter = String.Join(" AND ", f)
     End Sub
 
     Private Sub Annul_Filtre_Button_Click(sender As System.Object, e As System.EventArgs) Handles Annul_Filtre_Button.Click
-        ' This fires ComboBox2's handler, which removes the filter, so the stock filter below must
-        ' come after it.
         ComboBox2.SelectedIndex = -1
-
-        If CheckBox1.Checked = False Then
-            Me.Etat_stock_Tous_les_produitsBindingSource.Filter = " quantite_en_stock >'0'"
-        Else
-            Me.Etat_stock_Tous_les_produitsBindingSource.RemoveFilter()
-        End If
+        ComboBox1.SelectedIndex = -1
+        Filtrer()
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        If CheckBox1.Checked = True Then
-            Me.Etat_stock_Tous_les_produitsBindingSource.RemoveFilter()
-        Else
-            Me.Etat_stock_Tous_les_produitsBindingSource.Filter = "quantite_en_stock >'0'"
-        End If
+        Filtrer()
     End Sub
 
     Private Sub Imp_stock_Button_Click(sender As System.Object, e As System.EventArgs) Handles Imp_stock_Button.Click

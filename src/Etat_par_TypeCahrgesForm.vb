@@ -13,6 +13,8 @@ Public Class Etat_par_TypeCahrgesForm
 
         d1.Text = Date.Today
         d2.Text = Date.Today
+        ' Under Mono the list box has no selection yet during Load: the first nature is chosen.
+        If ComboBox1.SelectedIndex = -1 And ComboBox1.Items.Count > 0 Then ComboBox1.SelectedIndex = 0
         ' Shows today's report on opening, so the adapters must be connected first.
         Button1_Click(sender, e)
     End Sub
@@ -32,6 +34,7 @@ Public Class Etat_par_TypeCahrgesForm
 
         ' Holds code_doc of the chosen nature, Nothing if the list is empty.
         nature = ComboBox1.SelectedValue
+        If nature Is Nothing Then nature = ""
 
 
         Me.etat_des_chargesParNatureTableAdapter.Fill(DataSet_tiers.etat_des_chargesParNature, nature, date1, date2)

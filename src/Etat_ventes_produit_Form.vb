@@ -9,6 +9,9 @@ Public Class Etat_ventes_produit_Form
         d1.Text = "01/01/20" & Demmarage_Form.ex.ToString
         d2.Text = Date.Today
         ComboBox2.SelectedIndex = -1
+        ' Filling the families selects the first one through ComboBox2_SelectedIndexChanged: the
+        ' list opens on every family.
+        Etat_ventes_par_produitBindingSource.RemoveFilter()
 
         Call Button1_Click(sender, e)
 

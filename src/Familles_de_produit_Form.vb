@@ -21,6 +21,8 @@ Public Class Familles_de_produit_Form
     Private Sub Nouveau_btn_Click(sender As Object, e As EventArgs) Handles Nouveau_btn.Click
         Try
             Famille_ProduitBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Famille_ProduitBindingSource.Position = Famille_ProduitBindingSource.Count - 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -35,7 +37,7 @@ Public Class Familles_de_produit_Form
         ' position.
         Dim indx As Integer = Famille_ProduitBindingSource.Position
         Try
-            Validate()
+            ValidateChildren()
             ' Commits a row still pending from AddNew so Update sends it.
             Famille_ProduitBindingSource.EndEdit()
             Famille_ProduitTableAdapter.Update(Me.Renvora2017DataSet.famille_produit)

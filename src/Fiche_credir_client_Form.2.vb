@@ -17,6 +17,7 @@ Partial Public Class Fiche_credir_client_Form
     Friend WithEvents Label5 As System.Windows.Forms.Label
 
     Public pos4 As Integer
+    Public cli As Integer = -1
   
     Private Sub supprimer_btn_Click(sender As System.Object, e As System.EventArgs) Handles supprimer_btn.Click
 
@@ -75,11 +76,9 @@ Partial Public Class Fiche_credir_client_Form
 
     Private Sub Actualiser_Click(sender As System.Object, e As System.EventArgs) Handles Actualiser.Click
         Dim pos_anc As Integer = ClientBindingSource.Position
-        ' MoveNext then MovePrevious nudges the position so the position events fire. On the last
-        ' row MoveNext does nothing and MovePrevious steps back one row, so the saved position is
-        ' restored afterwards.
-        ClientBindingSource.MoveNext()
-        ClientBindingSource.MovePrevious()
+        ' The sheet of the current client is reloaded directly: nudging the position with
+        ' MoveNext/MovePrevious raised no event when the list holds a single client.
+        ClientBindingSource_PositionChanged(sender, e)
 
         ' The refill replaces every payment row for fiscal year ex, which resets the selection.
         Reglement_clTableAdapter.Fill(Renvora2017DataSet.reglement_cl, Demmarage_Form.ex)
@@ -185,8 +184,7 @@ Partial Public Class Fiche_credir_client_Form
 
     Private Sub ToolStripButton13_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton13.Click
         Dim pos_anc As Integer = ClientBindingSource.Position
-        ClientBindingSource.MoveNext()
-        ClientBindingSource.MovePrevious()
+        ClientBindingSource_PositionChanged(sender, e)
 
         Reglement_clTableAdapter.Fill(Renvora2017DataSet.reglement_cl, Demmarage_Form.ex)
         ClientBindingSource.Position = pos_anc
@@ -194,8 +192,8 @@ Partial Public Class Fiche_credir_client_Form
 
     Private Sub Ventes_par_clientBindingSource_PositionChanged(sender As System.Object, e As System.EventArgs) Handles Ventes_par_clientBindingSource.PositionChanged
         ' Current is Nothing when the list is empty, so the detail lines are reloaded only when a
-        ' sales row exists.
-        If Ventes_par_clientBindingSource.Count > 0 Then
+        ' sales row exists. Under Mono the grid adds its rows before the position leaves -1.
+        If Ventes_par_clientBindingSource.Count > 0 And Ventes_par_clientBindingSource.Position <> -1 Then
             Detail_BLTableAdapter.Fill(DataSet_Divers.Detail_BL, CType(Ventes_par_clientBindingSource.Current("mvt_idf"), Integer))
         End If
     End Sub
@@ -237,8 +235,8 @@ Partial Public Class Fiche_credir_client_Form
 
     Private Sub Ventes_par_clientDataGridView_RowStateChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewRowStateChangedEventArgs) Handles Ventes_par_clientDataGridView.RowStateChanged
         ' Current is Nothing when the list is empty, so the detail lines are reloaded only when a
-        ' sales row exists.
-        If Ventes_par_clientBindingSource.Count > 0 Then
+        ' sales row exists. Under Mono the grid adds its rows before the position leaves -1.
+        If Ventes_par_clientBindingSource.Count > 0 And Ventes_par_clientBindingSource.Position <> -1 Then
             Detail_BLTableAdapter.Fill(DataSet_Divers.Detail_BL, CType(Ventes_par_clientBindingSource.Current("mvt_idf"), Integer))
         End If
     End Sub

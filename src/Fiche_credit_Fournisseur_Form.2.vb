@@ -25,8 +25,8 @@ Partial Public Class Fiche_credit_Fournisseur_Form
     Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton13.Click
         Dim P As Integer
         P = FournisseurBindingSource.Position
-        FournisseurBindingSource.MoveNext()
-        FournisseurBindingSource.MovePrevious()
+        ' Reloaded directly: a MoveNext/MovePrevious nudge raises no event with a single supplier.
+        FournisseurBindingSource_PositionChanged(sender, e)
         Reglement_frTableAdapter.Fill(Renvora2017DataSet.reglement_fr, Demmarage_Form.ex)
         FournisseurBindingSource.Position = P
     End Sub

@@ -66,4 +66,21 @@ Partial Class Fiche_credit_Fournisseur_Form
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
 End Class

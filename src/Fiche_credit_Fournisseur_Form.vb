@@ -5,6 +5,7 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class Fiche_credit_Fournisseur_Form
     Inherits System.Windows.Forms.Form
 
+    Public four_id As Integer = -1
     Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents d2 As System.Windows.Forms.TextBox
@@ -135,8 +136,8 @@ Partial Public Class Fiche_credit_Fournisseur_Form
         ' afterwards.
         Dim p As Integer
         p = FournisseurBindingSource.Position
-        FournisseurBindingSource.MoveNext()
-        FournisseurBindingSource.MovePrevious()
+        ' Reloaded directly: a MoveNext/MovePrevious nudge raises no event with a single supplier.
+        FournisseurBindingSource_PositionChanged(sender, e)
 
         Reglement_frTableAdapter.Fill(Renvora2017DataSet.reglement_fr, Demmarage_Form.ex)
         FournisseurBindingSource.Position = p

@@ -89,6 +89,8 @@ Public Class Fournisseur_Form
         End With
         Try
             Me.FournisseurBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Me.FournisseurBindingSource.Position = Me.FournisseurBindingSource.Count - 1
             If Me.PreferencesBindingSource.Current("code_four_auto") = True Then
                 Me.Nom_fourTextBox.Select()
                 ' With auto-numbering on, the code comes from new_code and must not be typed.
@@ -114,7 +116,7 @@ Public Class Fournisseur_Form
             Try
                 ' Validate pushes the focused control's text into its binding before EndEdit
                 ' commits the row.
-                Me.Validate()
+                Me.ValidateChildren()
                 Me.FournisseurBindingSource.EndEdit()
                 Me.FournisseurTableAdapter.Update(Me.Renvora2017DataSet.fournisseur)
             Catch ex As Exception
@@ -147,7 +149,7 @@ Public Class Fournisseur_Form
         End Try
         ' This runs even if RemoveCurrent failed, so it then saves any other pending edits.
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.FournisseurBindingSource.EndEdit()
             Me.FournisseurTableAdapter.Update(Me.Renvora2017DataSet.fournisseur)
         Catch ex As Exception

@@ -44,6 +44,7 @@ Public Class Identifier_Chauffeur_Form
         End Try
 
         Me.ChauffeurBindingSource.Position = Index
+        Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 

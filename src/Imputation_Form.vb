@@ -14,6 +14,8 @@ Public Class Imputation_Form
     Private Sub Nouveau_btn_Click(sender As Object, e As EventArgs) Handles Nouveau_btn.Click
         Try
             ImputationBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            ImputationBindingSource.Position = ImputationBindingSource.Count - 1
 
 
         Catch ex As Exception
@@ -31,7 +33,7 @@ Public Class Imputation_Form
 
         Try
             ' Pushes the text box value into the row before EndEdit commits it.
-            Me.Validate()
+            Me.ValidateChildren()
 
             ImputationBindingSource.EndEdit()
 

@@ -186,13 +186,16 @@ Partial Public Class Inventaire_Demarrage_Form
 
         Try
             Mouvements_DetailBindingSource.AddNew()
+            ' Mono leaves the position where it was: the new line is made current.
+            Mouvements_DetailBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
 
         Mouvements_DetailDataGridView.Select()
-        ' Move focus to the third column of the new line so entry can start there.
-        Mouvements_DetailDataGridView.CurrentCell = Mouvements_DetailDataGridView.CurrentRow.Cells(2)
+        ' Move focus to the third column of the new line so entry can start there. The row is
+        ' taken from the list position: Mono's grid has no current row before the first click.
+        Mouvements_DetailDataGridView.CurrentCell = Mouvements_DetailDataGridView.Rows(Mouvements_DetailBindingSource.Position).Cells(2)
     End Sub
 
     Private Sub Mouvements_DetailDataGridView_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)

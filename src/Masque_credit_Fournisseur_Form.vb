@@ -51,7 +51,7 @@ Public Class masque_credit_fournisseur_Form
     End Sub
 
     Private Sub PreferencesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        Me.ValidateChildren()
         Me.PreferencesBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Renvora2017DataSet)
 

@@ -74,7 +74,7 @@ Public Class Masque_credit_client_Form
     End Sub
 
     Private Sub PreferencesBindingNavigatorSaveItem_Click(sender As Object, ByVal e As EventArgs)
-        Me.Validate()
+        Me.ValidateChildren()
         Me.PreferencesBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Renvora2017DataSet)
     End Sub

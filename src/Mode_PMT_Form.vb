@@ -19,10 +19,12 @@ Public Class Mode_PMT_Form
         End With
         Try
             Me.Mode_pmtBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Me.Mode_pmtBindingSource.Position = Me.Mode_pmtBindingSource.Count - 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        Me.Mode_pmtDataGridView.CurrentCell = Me.Mode_pmtDataGridView.CurrentRow.Cells(0)
+        Me.Mode_pmtDataGridView.CurrentCell = Me.Mode_pmtDataGridView.Rows(Me.Mode_pmtBindingSource.Position).Cells(0)
     End Sub
 
     Private Sub supprimer_btn_Click(sender As Object, e As EventArgs) Handles supprimer_btn.Click
@@ -42,9 +44,9 @@ Public Class Mode_PMT_Form
 
     Private Sub enregistrer_btn_Click(sender As Object, e As EventArgs) Handles enregistrer_btn.Click
         Try
-            ' Validate and EndEdit push the cell being edited into the row; otherwise Update
+            ' Both EndEdit calls push the cell being edited into the row; otherwise Update
             ' misses it.
-            Me.Validate()
+            Me.Mode_pmtDataGridView.EndEdit()
             Me.Mode_pmtBindingSource.EndEdit()
 
             Me.Mode_pmtTableAdapter.Update(Me.Renvora2017DataSet.mode_pmt)

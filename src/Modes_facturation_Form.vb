@@ -14,6 +14,8 @@ Public Class Modes_facturation_Form
     Private Sub Nouveau_btn_Click(sender As Object, e As EventArgs) Handles Nouveau_btn.Click
         Try
             Mode_facturationBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Mode_facturationBindingSource.Position = Mode_facturationBindingSource.Count - 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -32,7 +34,7 @@ Public Class Modes_facturation_Form
         Try
             ' Validate pushes pending text box edits into the bound row, then EndEdit commits them
             ' before Update.
-            Me.Validate()
+            Me.ValidateChildren()
             Mode_facturationBindingSource.EndEdit()
 
             Mode_facturationTableAdapter.Update(Me.Renvora2017DataSet.Mode_facturation)

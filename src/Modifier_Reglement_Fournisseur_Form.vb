@@ -6,12 +6,14 @@ Public Class Modifier_Reglement_Fournisseur_Form
     Public pmov_idf As Integer = -1
 
     Private Sub Modifier_Reglement_Fournisseur_Form_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Reglement_frTableAdapter.Connection = Demmarage_Form.con
-        Me.Reglement_frTableAdapter.Fill(Me.Renvora2017DataSet.reglement_fr, Demmarage_Form.ex)
+        ' The lists come first: under Mono a combo shows the row's value only if its list was
+        ' filled before the row.
         Caisses_entrepriseTableAdapter.Connection = Demmarage_Form.con
         Me.Caisses_entrepriseTableAdapter.Fill(Me.Renvora2017DataSet.caisses_entreprise)
         Mode_pmtTableAdapter.Connection = Demmarage_Form.con
         Me.Mode_pmtTableAdapter.Fill(Me.Renvora2017DataSet.mode_pmt)
+        Reglement_frTableAdapter.Connection = Demmarage_Form.con
+        Me.Reglement_frTableAdapter.Fill(Me.Renvora2017DataSet.reglement_fr, Demmarage_Form.ex)
         ' rechercher idf_reg_fr de la position courante
         Dim pidf_reg_fr As Integer
         ' Requires the calling screen to have a current payment row; this form edits that row.
@@ -30,7 +32,7 @@ Public Class Modifier_Reglement_Fournisseur_Form
         Dim pindex As Integer = Reglement_frBindingSource.Position
         Try
 
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Reglement_frBindingSource.EndEdit()
             Me.Reglement_frTableAdapter.Update(Me.Renvora2017DataSet.reglement_fr)
 
@@ -53,7 +55,7 @@ Public Class Modifier_Reglement_Fournisseur_Form
         Try
 
             ' Needed because the amount binding only writes to the row on validation.
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Reglement_frBindingSource.EndEdit()
             Me.Reglement_frTableAdapter.Update(Me.Renvora2017DataSet.reglement_fr)
 

@@ -25,6 +25,8 @@ Public Class Nature__des_Charges_Form
     Private Sub Nouveau_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nouveau_btn.Click
         Try
             Nature_chargesBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Nature_chargesBindingSource.Position = Nature_chargesBindingSource.Count - 1
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -40,7 +42,7 @@ Public Class Nature__des_Charges_Form
         pos = Nature_chargesBindingSource.Position
 
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Nature_chargesBindingSource.EndEdit()
             Me.Nature_chargesTableAdapter.Update(Me.Renvora2017DataSet.nature_charges)
         Catch ex As Exception

@@ -32,6 +32,7 @@ Partial Class ordre_de_Fabrication_Form
         Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
         Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.qtiteTextBox = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -57,6 +58,7 @@ Partial Class ordre_de_Fabrication_Form
         Me.SplitContainer1.SuspendLayout()
         CType(Me.SplitContainer2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SplitContainer2.Panel1.SuspendLayout()
+        Me.SplitContainer2.Panel2.SuspendLayout()
         Me.SplitContainer2.SuspendLayout()
         CType(Me.Fiche_StockDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Ordre_de_fabricationBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -176,9 +178,19 @@ Partial Class ordre_de_Fabrication_Form
         'SplitContainer2.Panel2
         '
         Me.SplitContainer2.Panel2.AutoScroll = True
+        Me.SplitContainer2.Panel2.Controls.Add(Me.Button4)
         Me.SplitContainer2.Size = New System.Drawing.Size(1039, 500)
         Me.SplitContainer2.SplitterDistance = 436
         Me.SplitContainer2.TabIndex = 0
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(859, 14)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(166, 30)
+        Me.Button4.TabIndex = 0
+        Me.Button4.Text = "Lancer la Fabrication"
+        Me.Button4.UseVisualStyleBackColor = True
         '
         'Fiche_StockDataGridView
         '
@@ -307,6 +319,7 @@ Partial Class ordre_de_Fabrication_Form
         CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer1.ResumeLayout(False)
         Me.SplitContainer2.Panel1.ResumeLayout(False)
+        Me.SplitContainer2.Panel2.ResumeLayout(False)
         CType(Me.SplitContainer2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SplitContainer2.ResumeLayout(False)
         CType(Me.Fiche_StockDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
@@ -336,4 +349,5 @@ Partial Class ordre_de_Fabrication_Form
     Friend WithEvents Stock_dispo As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Equart_stock As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
 End Class

@@ -107,13 +107,15 @@ Public Class Recette_produit_Fini_Form
 
             Try
                 Me.Recette_detail_MPBindingSource.AddNew()
+                ' Mono leaves the position where it was: the new line is made current.
+                Me.Recette_detail_MPBindingSource.MoveLast()
             Catch ex As Exception
                 MsgBox(ex.Message)
 
             End Try
             ' Index 3 is the net quantity column (qte_mp). Cells uses the column index, so users
             ' reordering columns does not change which cell gets focus.
-            Recette_detail_MPDataGridView.CurrentCell = Recette_detail_MPDataGridView.CurrentRow.Cells(3)
+            Recette_detail_MPDataGridView.CurrentCell = Recette_detail_MPDataGridView.Rows(Recette_detail_MPBindingSource.Position).Cells(3)
 
             Recette_detail_MPDataGridView.Select()
         End If

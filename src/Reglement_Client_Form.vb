@@ -58,7 +58,7 @@ Public Class Reglement_Client_Form
         Dim position As Integer
         position = Me.Reglement_clBindingSource.Position
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Reglement_clBindingSource.EndEdit()
             Me.Reglement_clTableAdapter.Update(Me.Renvora2017DataSet.reglement_cl)
         Catch ex As Exception
@@ -127,7 +127,7 @@ Public Class Reglement_Client_Form
                     Else
                         Facture_de_Vente_Form.MouvementsBindingSource.Current("montant_timbre") = 0
                     End If
-                    Facture_de_Vente_Form.Validate()
+                    Facture_de_Vente_Form.ValidateChildren()
                     Facture_de_Vente_Form.MouvementsBindingSource.EndEdit()
                     Facture_de_Vente_Form.MouvementsTableAdapter.Update(Facture_de_Vente_Form.Renvora2017DataSet.Mouvements)
                 Catch ex As Exception
@@ -154,7 +154,7 @@ Public Class Reglement_Client_Form
                 If MouvementsBindingSource.Position <> -1 Then
                     MouvementsBindingSource.Current("idf_mp") = Me.Reglement_clBindingSource.Current("idf_mp")
                     MouvementsBindingSource.Current("N_cheque") = Trim(Me.Reglement_clBindingSource.Current("n_piece"))
-                    Me.Validate()
+                    Me.ValidateChildren()
                     Me.MouvementsBindingSource.EndEdit()
                     Me.MouvementsTableAdapter.Update(Me.DataSet_Divers.Mouvements)
                     Me.MouvementsTableAdapter.Fill(Me.DataSet_Divers.Mouvements, Demmarage_Form.ex, "FC")
@@ -180,7 +180,7 @@ Public Class Reglement_Client_Form
         End If
 
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Reglement_clBindingSource.EndEdit()
             Me.Reglement_clTableAdapter.Update(Me.Renvora2017DataSet.reglement_cl)
         Catch ex As Exception

@@ -55,7 +55,7 @@ Public Class Reglement_Fournisseur_Form
         Dim posit As Integer
         posit = Me.Reglement_frBindingSource.Position
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Reglement_frBindingSource.EndEdit()
             Me.Reglement_frTableAdapter.Update(Me.Renvora2017DataSet.reglement_fr)
         Catch ex As Exception
@@ -117,7 +117,7 @@ Public Class Reglement_Fournisseur_Form
             Exit Sub
         End If
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Reglement_frBindingSource.EndEdit()
             Me.Reglement_frTableAdapter.Update(Me.Renvora2017DataSet.reglement_fr)
         Catch ex As Exception

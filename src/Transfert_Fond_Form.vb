@@ -59,6 +59,8 @@ Public Class Transfert_Fond_Form
             End With
             Try
                 Transfer_FondBindingSource.AddNew()
+                ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+                Transfer_FondBindingSource.Position = Transfer_FondBindingSource.Count - 1
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -96,7 +98,7 @@ Public Class Transfert_Fond_Form
         Try
             ' Validate pushes c5's text into the row, since that binding updates only on
             ' validation. EndEdit commits a pending AddNew row before Update writes it.
-            Me.Validate()
+            Me.ValidateChildren()
             Transfer_FondBindingSource.EndEdit()
             Transfer_FondTableAdapter.Update(Tresorerie_DataSet.Transfer_Fond)
         Catch ex As Exception
@@ -124,7 +126,7 @@ Public Class Transfert_Fond_Form
                 MsgBox(ex.Message)
             End Try
             Try
-                Me.Validate()
+                Me.ValidateChildren()
                 Transfer_FondBindingSource.EndEdit()
                 Transfer_FondTableAdapter.Update(Tresorerie_DataSet.Transfer_Fond)
             Catch ex As Exception

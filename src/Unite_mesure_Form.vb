@@ -14,6 +14,8 @@ Public Class Unite_mesure_Form
     Private Sub Nouveau_btn_Click(sender As Object, e As EventArgs) Handles Nouveau_btn.Click
         Try
             Unite_mesureBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Unite_mesureBindingSource.Position = Unite_mesureBindingSource.Count - 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -31,7 +33,7 @@ Public Class Unite_mesure_Form
         pp = Unite_mesureBindingSource.Position
         Try
             ' Validate pushes a pending text box edit into the row before EndEdit commits it.
-            Validate()
+            ValidateChildren()
             Unite_mesureBindingSource.EndEdit()
             Unite_mesureTableAdapter.Update(Renvora2017DataSet.unite_mesure)
         Catch ex As Exception

@@ -8,17 +8,19 @@ Public Class Wilaya_Form
     Private Sub Nouveau_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Nouveau_btn.Click
         Try
             Me.WilayaBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Me.WilayaBindingSource.Position = Me.WilayaBindingSource.Count - 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
 
-        Me.WilayaDataGridView.CurrentCell = Me.WilayaDataGridView.CurrentRow.Cells(0)
+        Me.WilayaDataGridView.CurrentCell = Me.WilayaDataGridView.Rows(Me.WilayaBindingSource.Position).Cells(0)
     End Sub
     Private Sub enregistrer_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enregistrer_btn.Click
         Dim Position_sauv As Integer = Me.WilayaBindingSource.Position
         Try
-            ' Validate commits the grid's pending cell edit before EndEdit.
-            Me.Validate()
+            ' The grid's pending cell edit is committed before EndEdit.
+            Me.WilayaDataGridView.EndEdit()
             Me.WilayaBindingSource.EndEdit()
             Me.WilayaTableAdapter.Update(Me.Renvora2017DataSet.wilaya)
         Catch ex As Exception

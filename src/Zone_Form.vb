@@ -13,18 +13,20 @@ Public Class Zone_Form
     Private Sub Nouveau_btn_Click(sender As Object, e As EventArgs) Handles Nouveau_btn.Click
         Try
             ZoneBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            ZoneBindingSource.Position = ZoneBindingSource.Count - 1
 
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
         ' Column 1 is libelle, so typing starts on the name.
-        ZoneDataGridView.CurrentCell = ZoneDataGridView.CurrentRow.Cells(1)
+        ZoneDataGridView.CurrentCell = ZoneDataGridView.Rows(ZoneBindingSource.Position).Cells(1)
     End Sub
 
     Private Sub enregistrer_btn_Click(sender As Object, e As EventArgs) Handles enregistrer_btn.Click
         Dim poz As Integer = ZoneBindingSource.Position
         Try
-            Validate()
+            ZoneDataGridView.EndEdit()
             ZoneBindingSource.EndEdit()
             ZoneTableAdapter.Update(Renvora2017DataSet.Zone)
 

@@ -16,6 +16,8 @@ Public Class caisse_entreprise_Form
         End With
         Try
             Me.Caisses_entrepriseBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Me.Caisses_entrepriseBindingSource.Position = Me.Caisses_entrepriseBindingSource.Count - 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -28,7 +30,7 @@ Public Class caisse_entreprise_Form
         Dim position As Integer = Me.Caisses_entrepriseBindingSource.Position
         Try
             ' Validate commits the montant box, which writes back to the row only on validation.
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Caisses_entrepriseBindingSource.EndEdit()
             Me.Caisses_entrepriseTableAdapter.Update(Me.Renvora2017DataSet.caisses_entreprise)
         Catch ex As Exception

@@ -1,7 +1,3 @@
-Imports IxroRa.Common_Tasks
-Imports IxroRa.FmcomClass
-Imports IxroRa.DtcomClass
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class commande_client_Form
     Inherits System.Windows.Forms.Form

@@ -280,6 +280,8 @@ Partial Public Class commande_fournisseur_Form
         Try
 
             Mouvements_DetailBindingSource.AddNew()
+            ' The new line is made current so that EndEdit below commits it.
+            Mouvements_DetailBindingSource.MoveLast()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -290,7 +292,7 @@ Partial Public Class commande_fournisseur_Form
         Try
 
             Validate()
-            MouvementsBindingSource.EndEdit()
+            Mouvements_DetailBindingSource.EndEdit()
             ' The new line is saved at once. If the save fails, the method stops before the totals
             ' are refreshed.
             Mouvements_DetailTableAdapter.Update(Renvora2017DataSet.Mouvements_Detail)
@@ -302,6 +304,8 @@ Partial Public Class commande_fournisseur_Form
 
         End Try
 
+        ' Reloaded so the new line carries the nl the database gave it before it is edited.
+        Mouvements_DetailTableAdapter.Fill(Renvora2017DataSet.Mouvements_Detail, MouvementsBindingSource.Current("mvt_idf"))
         Mouvements_DetailBindingSource.Position = num_ligne
 
 
@@ -310,7 +314,7 @@ Partial Public Class commande_fournisseur_Form
         Mouvement_toatl_busTableAdapter.Fill(DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
 
         'Modification lignes
-        MVT_detailDataGridView.CurrentCell = MVT_detailDataGridView.CurrentRow.Cells(2)
+        MVT_detailDataGridView.CurrentCell = MVT_detailDataGridView.Rows(Mouvements_DetailBindingSource.Position).Cells(2)
         MVT_detailDataGridView.Select()
 
     End Sub
@@ -375,8 +379,11 @@ Partial Public Class commande_fournisseur_Form
         ' across that save.
         Dim num_ligne_prod As Integer = Produit_matiereBindingSource.Position
 
-        sauv_lignes_Button_Click(sender, e)
-        Produit_matiereBindingSource.Position = num_ligne_prod
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            Produit_matiereBindingSource.Position = num_ligne_prod
+                                        End Sub))
 
     End Sub
 

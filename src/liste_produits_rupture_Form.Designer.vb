@@ -38,6 +38,7 @@ Partial Class liste_produits_rupture_Form
         Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
         Me.Produits_en_ruptureTableAdapter = New IxroRa.DataSet_DiversTableAdapters.Produits_en_ruptureTableAdapter()
         Me.TableAdapterManager = New IxroRa.DataSet_DiversTableAdapters.TableAdapterManager()
         Me.Produits_en_ruptureDataGridView = New System.Windows.Forms.DataGridView()
@@ -59,7 +60,7 @@ Partial Class liste_produits_rupture_Form
         Me.Commandes_activesBindingNavigator.BindingSource = Me.Produits_en_ruptureBindingSource
         Me.Commandes_activesBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.Commandes_activesBindingNavigator.DeleteItem = Nothing
-        Me.Commandes_activesBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2})
+        Me.Commandes_activesBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.ToolStripButton1})
         Me.Commandes_activesBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.Commandes_activesBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.Commandes_activesBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -70,6 +71,12 @@ Partial Class liste_produits_rupture_Form
         Me.Commandes_activesBindingNavigator.Size = New System.Drawing.Size(778, 42)
         Me.Commandes_activesBindingNavigator.TabIndex = 1
         Me.Commandes_activesBindingNavigator.Text = "BindingNavigator1"
+        '
+        'ToolStripButton1
+        '
+        Me.ToolStripButton1.Name = "ToolStripButton1"
+        Me.ToolStripButton1.Size = New System.Drawing.Size(61, 39)
+        Me.ToolStripButton1.Text = "Imprimer"
         '
         'Produits_en_ruptureBindingSource
         '
@@ -253,6 +260,7 @@ Partial Class liste_produits_rupture_Form
     Friend WithEvents Produits_en_ruptureTableAdapter As IxroRa.DataSet_DiversTableAdapters.Produits_en_ruptureTableAdapter
     Friend WithEvents TableAdapterManager As IxroRa.DataSet_DiversTableAdapters.TableAdapterManager
     Friend WithEvents Produits_en_ruptureDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -5,6 +5,11 @@ Public Class liste_produits_rupture_Form
         ' ClearBeforeFill is True, so refilling replaces the rows instead of duplicating them.
         Produits_en_ruptureTableAdapter.Fill(DataSet_Divers.Produits_en_rupture)
     End Sub
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+        prd_rupture_Form.ShowDialog()
+        prd_rupture_Form.Close()
+    End Sub
+
     Private Sub Produits_en_ruptureDataGridView_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Produits_en_ruptureDataGridView.DataError
 
     End Sub

@@ -45,6 +45,8 @@ Public Class magasins_produit_Form
     Private Sub Nouveau_btn_Click(sender As System.Object, e As System.EventArgs) Handles Nouveau_btn.Click
         Try
             MagasinsBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            MagasinsBindingSource.Position = MagasinsBindingSource.Count - 1
         Catch ex As Exception
 
         End Try
@@ -66,7 +68,7 @@ Public Class magasins_produit_Form
         Else
             Try
 
-                Me.Validate()
+                Me.ValidateChildren()
                 Me.MagasinsBindingSource.EndEdit()
                 Me.MagasinsTableAdapter.Update(Me.Renvora2017DataSet.magasins)
 

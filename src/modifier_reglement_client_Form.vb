@@ -1,12 +1,13 @@
 Public Class modifier_reglement_client_Form
     Private Sub modifier_reglement_client_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Reglement_clTableAdapter.Connection = Demmarage_Form.con
-        Me.Reglement_clTableAdapter.Fill(Me.Renvora2017DataSet.reglement_cl, Demmarage_Form.ex)
-
+        ' The lists come first: under Mono a combo shows the row's value only if its list was
+        ' filled before the row.
         Me.Caisses_entrepriseTableAdapter.Connection = Demmarage_Form.con
         Me.Caisses_entrepriseTableAdapter.Fill(Me.Renvora2017DataSet.caisses_entreprise)
         Me.Mode_pmtTableAdapter.Connection = Demmarage_Form.con
         Me.Mode_pmtTableAdapter.Fill(Me.Renvora2017DataSet.mode_pmt)
+        Me.Reglement_clTableAdapter.Connection = Demmarage_Form.con
+        Me.Reglement_clTableAdapter.Fill(Me.Renvora2017DataSet.reglement_cl, Demmarage_Form.ex)
         'rch selon chq model
         Dim rch As Integer, pos As Integer
         ' The row to edit is looked up by the idf_reg_cl of the payment currently selected on the
@@ -27,7 +28,7 @@ Public Class modifier_reglement_client_Form
         Try
             ' Validate pushes pending control edits, including the amount bound on validation,
             ' into the row before EndEdit and Update.
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Reglement_clBindingSource.EndEdit()
             Me.Reglement_clTableAdapter.Update(Me.Renvora2017DataSet.reglement_cl)
 

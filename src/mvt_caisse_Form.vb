@@ -3,10 +3,12 @@ Public Class mvt_caisse_Form
     Private Sub mvt_caisse_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ExerciceTableAdapter.Connection = Demmarage_Form.con
         ExerciceTableAdapter.Fill(Me.Renvora2017DataSet.Exercice)
-        Mouvements_de_caisseTableAdapter.Connection = Demmarage_Form.con
-        Mouvements_de_caisseTableAdapter.Fill(Me.Tresorerie_DataSet.Mouvements_de_caisse, Demmarage_Form.ex)
+        ' The lists come first: under Mono a combo shows the row's value only if its list was
+        ' filled before the row.
         Caisses_entrepriseTableAdapter.Connection = Demmarage_Form.con
         Caisses_entrepriseTableAdapter.Fill(Me.Renvora2017DataSet.caisses_entreprise)
+        Mouvements_de_caisseTableAdapter.Connection = Demmarage_Form.con
+        Mouvements_de_caisseTableAdapter.Fill(Me.Tresorerie_DataSet.Mouvements_de_caisse, Demmarage_Form.ex)
         ' Shows the last loaded row first.
         Mouvements_de_caisseBindingSource.MoveLast()
     End Sub
@@ -61,6 +63,8 @@ Public Class mvt_caisse_Form
             End With
             Try
                 Mouvements_de_caisseBindingSource.AddNew()
+                ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+                Mouvements_de_caisseBindingSource.Position = Mouvements_de_caisseBindingSource.Count - 1
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -86,7 +90,7 @@ Public Class mvt_caisse_Form
             Try
                 ' Validate pushes the pending c3 value into the row, since that binding updates
                 ' only on validation. EndEdit then commits the row before Update sends it.
-                Me.Validate()
+                Me.ValidateChildren()
                 Me.Mouvements_de_caisseBindingSource.EndEdit()
                 Me.Mouvements_de_caisseTableAdapter.Update(Me.Tresorerie_DataSet.Mouvements_de_caisse)
             Catch ex As Exception
@@ -116,7 +120,7 @@ Public Class mvt_caisse_Form
                 MsgBox(ex.Message)
             End Try
             Try
-                Me.Validate()
+                Me.ValidateChildren()
                 Me.Mouvements_de_caisseBindingSource.EndEdit()
                 Me.Mouvements_de_caisseTableAdapter.Update(Me.Tresorerie_DataSet.Mouvements_de_caisse)
             Catch ex As Exception

@@ -37,7 +37,7 @@ Public Class solde_init_clientForm
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If CInt(Me.MontantTextBox.Text) = 0 Then Me.Credit_init_clientBindingSource.Current("montant") = "0.00"
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Credit_init_clientBindingSource.EndEdit()
             Me.Credit_init_clientTableAdapter.Update(Me.Tresorerie_DataSet.credit_init_client)
         Catch ex As Exception

@@ -38,7 +38,7 @@ Public Class solde_init_four_Form
         Try
             ' The text box writes to montant only on validation, so this must run before EndEdit
             ' or the typed amount is not saved.
-            Validate()
+            ValidateChildren()
             CreditinitfourBindingSource.EndEdit()
             Credit_init_fourTableAdapter.Update(Me.Tresorerie_DataSet.credit_init_four)
 
