@@ -75,6 +75,23 @@ Public Module Outils
         End Using
     End Function
 
+    ''' <summary>Lets the program handle its pending events for a while, as a waiting user.</summary>
+    Public Sub Pomper(Optional ms As Integer = 300)
+        Dim t = DateTime.Now
+        Do While (DateTime.Now - t).TotalMilliseconds < ms
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>As a user typing then leaving the field: the value, then its bindings write it.</summary>
+    Public Sub Saisir(c As Control, prop As String, valeur As Object)
+        CallByName(c, prop, CallType.Let, valeur)
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
 End Module
 
 ''' <summary>
