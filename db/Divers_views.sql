@@ -1,15 +1,23 @@
 -- Saved queries of the company database that the DataSet_Divers adapters select from.
 
 -- Stock rule, the one place it is written: the lines of the documents that move stock, with
--- sens +1 for entries (BR réception, AC retour client, BP entrée, ID inventaire initial) and -1
--- for exits (BL, FC, BC comptoir, VD vente détail, AF retour fournisseur, BS sortie, CB avarie);
--- quantities in nbr_carton. Other documents (DA, CF, CC, FP, FR, FA, BT) leave stock unchanged.
+-- sens +1 for entries (BR réception, AC retour client, BP entrée, ID inventaire initial, RS
+-- régularisation counted up) and -1 for exits (BL, FC, BC comptoir, VD vente détail, AF retour
+-- fournisseur, BS sortie, CB avarie, RS counted down, BT transfert from its article); a transfer also
+-- enters the article of the same reference in the destination store (Mouvements.idf_depo).
+-- Quantities in nbr_carton. Other documents (DA, CF, CC, FP, FR, FA) leave stock unchanged.
 CREATE VIEW Lignes_stock AS
-SELECT Mouvements_Detail.idf_prod, Mouvements.mvt_idf, Mouvements.code_doc, Mouvements.ex, Mouvements.date_bon,
-       CASE WHEN Mouvements.code_doc IN ('BR', 'AC', 'BP', 'ID') THEN 1 ELSE -1 END AS sens,
-       Mouvements_Detail.nbr_carton AS qte, Mouvements_Detail.prix_achat, Mouvements_Detail.prix_vente
-FROM Mouvements_Detail INNER JOIN Mouvements ON Mouvements_Detail.mvt_idf = Mouvements.mvt_idf
-WHERE Mouvements.code_doc IN ('BR', 'AC', 'BP', 'ID', 'BL', 'FC', 'BC', 'VD', 'AF', 'BS', 'CB');
+SELECT d.idf_prod, m.mvt_idf, m.code_doc, m.ex, m.date_bon,
+       CASE WHEN m.code_doc IN ('BR', 'AC', 'BP', 'ID') THEN 1 WHEN m.code_doc = 'RS' AND d.nbr_carton >= 0 THEN 1 ELSE -1 END AS sens,
+       CASE WHEN m.code_doc = 'RS' THEN ABS(d.nbr_carton) ELSE d.nbr_carton END AS qte, d.prix_achat, d.prix_vente
+FROM Mouvements_Detail d INNER JOIN Mouvements m ON d.mvt_idf = m.mvt_idf
+WHERE m.code_doc IN ('BR', 'AC', 'BP', 'ID', 'BL', 'FC', 'BC', 'VD', 'AF', 'BS', 'CB', 'RS', 'BT')
+UNION ALL
+SELECT dest.idf_prod, m.mvt_idf, m.code_doc, m.ex, m.date_bon, 1, d.nbr_carton, d.prix_achat, d.prix_vente
+FROM ((Mouvements_Detail d INNER JOIN Mouvements m ON d.mvt_idf = m.mvt_idf)
+      INNER JOIN produit src ON d.idf_prod = src.idf_prod)
+      INNER JOIN produit dest ON dest.ref_prod = src.ref_prod AND dest.mag_idf = m.idf_depo
+WHERE m.code_doc = 'BT';
 
 -- Stock of each product for the current exercice (preferences.ex).
 CREATE VIEW Etat_stock_produits AS

@@ -538,3 +538,4 @@ INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('BS', 'Bon de sortie');
 INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('BT', 'Bon de transfert');
 INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('CB', 'Bon d''avarie');
 INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('ID', 'Inventaire initial');
+INSERT INTO code_doc (code_doc, libelle_doc) VALUES ('RS', 'Bon de régularisation de stock');

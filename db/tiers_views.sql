@@ -41,7 +41,7 @@ FROM Etat_stock_produits LEFT JOIN magasins ON Etat_stock_produits.mag_idf = mag
 CREATE VIEW Etat_Stock_PF AS
 SELECT Etat_stock_produits.idf_prod, Etat_stock_produits.ref_prod, Etat_stock_produits.libelle_prod, Etat_stock_produits.UM,
        Etat_stock_produits.Quantite_en_stock, produit.pu_achat, produit.pu_ht_gros, produit.pu_ht_detail, produit.taux_tva,
-       produit.pu_achat AS cout_revient
+       produit.pu_achat AS cout_revient, produit.idf_fam, produit.mag_idf
 FROM (Etat_stock_produits INNER JOIN produit ON Etat_stock_produits.idf_prod = produit.idf_prod)
      LEFT JOIN magasins ON produit.mag_idf = magasins.mag_idf
 WHERE (produit.blocage = 0 OR produit.blocage IS NULL) AND (magasins.nat_prod_idf IS NULL OR magasins.nat_prod_idf <> 2);

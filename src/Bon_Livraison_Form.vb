@@ -26,24 +26,24 @@ Public Class Bon_Livraison_Form
         ' Payments are filtered by the current date, not by the note's date_bon.
         Me.versement_journalierTableAdapter.Fill(Me.Tresorerie_DataSet.versement_journalier, Date.Today, pmov)
         Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, pmov)
-        Me.Etat_des_creancesTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_creances, Bon_de_Livraison_Form.MouvementsBindingSource.Current("idf_client"))
+        Me.Etat_des_creancesTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_creances, Me.Mouvements_rapportBindingSource.Current("idf_client"))
 
 
         ' With no current movement in the calling form, the footer is not touched, and the zoom
         ' and RefreshReport at the end are skipped too.
-        If Bon_de_Livraison_Form.MouvementsBindingSource.Position = -1 Then
+        If Me.Mouvements_rapportBindingSource.Position = -1 Then
             Exit Sub
 
         End If
 
-        Me.Etat_des_creancesTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_creances, Bon_de_Livraison_Form.MouvementsBindingSource.Current("idf_client"))
+        Me.Etat_des_creancesTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_creances, Me.Mouvements_rapportBindingSource.Current("idf_client"))
 
 
         Dim ligne1 As Integer
         Dim ligne2 As Integer
         Dim code As Integer
 
-        code = Bon_de_Livraison_Form.MouvementsBindingSource.Current("idf_client")
+        code = Me.Mouvements_rapportBindingSource.Current("idf_client")
 
         ' Positions the client list on this sale's customer so exoneration_tva below reads that
         ' customer's row.
@@ -121,7 +121,7 @@ Public Class Bon_Livraison_Form
 
                 Me.Pied_BLBindingSource.Position = ligne2
 
-            ElseIf (Me.Pied_BLBindingSource.Count = 1) And Bon_de_Livraison_Form.MouvementsBindingSource.Current("date_bon") = Date.Today Then
+            ElseIf (Me.Pied_BLBindingSource.Count = 1) And Me.Mouvements_rapportBindingSource.Current("date_bon") = Date.Today Then
 
                 If versement_journalierBindingSource.Count = 0 Then
 
@@ -222,7 +222,7 @@ Public Class Bon_Livraison_Form
                 Me.Pied_BLTableAdapter.Fill(Me.Renvora2017DataSet.Pied_BL, pmov)
 
                 Me.Pied_BLBindingSource.Position = ligne2
-            ElseIf Me.Pied_BLBindingSource.Count = 1 And Bon_de_Livraison_Form.MouvementsBindingSource.Current("date_bon") = Date.Today Then
+            ElseIf Me.Pied_BLBindingSource.Count = 1 And Me.Mouvements_rapportBindingSource.Current("date_bon") = Date.Today Then
 
                 If versement_journalierBindingSource.Count = 0 Then
 
@@ -318,7 +318,7 @@ Public Class Bon_Livraison_Form
 
                 Me.Pied_BLBindingSource.Position = ligne2
 
-            ElseIf (Me.Pied_BLBindingSource.Count = 1) And Bon_de_Livraison_Form.MouvementsBindingSource.Current("date_bon") = Date.Today Then
+            ElseIf (Me.Pied_BLBindingSource.Count = 1) And Me.Mouvements_rapportBindingSource.Current("date_bon") = Date.Today Then
 
                 If versement_journalierBindingSource.Count = 0 Then
 

@@ -158,7 +158,7 @@ Partial Public Class Bon_de_Caisse_Form
                     .prix_venteColumn.DefaultValue = Detail_BLBindingSource.Current("prix_vente")
                 End With
                 Try
-                    Me.Mouvements_DetailBindingSource.AddNew()
+                    CType(Me.Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
                 Catch ex As Exception
 
                 End Try

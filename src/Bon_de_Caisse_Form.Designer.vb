@@ -1253,7 +1253,7 @@ Partial Class Bon_de_Caisse_Form
         Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MouvementsBindingSource, "Observation", True))
         Me.TextBox2.Location = New System.Drawing.Point(90, 65)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(300, 20)
+        Me.TextBox2.Size = New System.Drawing.Size(260, 20)
         '
         'Label16
         '

@@ -139,7 +139,7 @@ Partial Public Class Bon_de_Livraison_Form
 
                 Try
                     ' A failing AddNew is swallowed, so that line is skipped and the loop goes on.
-                    Mouvements_DetailBindingSource.AddNew()
+                    CType(Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
                 Catch ex As Exception
                 End Try
             Next

@@ -1387,12 +1387,12 @@ Partial Class Bon_de_Livraison_Form
         Me.cmd1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MouvementsBindingSource, "Num_Bon_cmd", True))
         Me.cmd1.Location = New System.Drawing.Point(90, 65)
         Me.cmd1.Name = "cmd1"
-        Me.cmd1.Size = New System.Drawing.Size(100, 20)
+        Me.cmd1.Size = New System.Drawing.Size(80, 20)
         '
         'cmd2
         '
         Me.cmd2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MouvementsBindingSource, "Date_Bon_cmd", True))
-        Me.cmd2.Location = New System.Drawing.Point(200, 65)
+        Me.cmd2.Location = New System.Drawing.Point(175, 65)
         Me.cmd2.Mask = "00/00/0000"
         Me.cmd2.Name = "cmd2"
         Me.cmd2.Size = New System.Drawing.Size(80, 20)
@@ -1400,9 +1400,9 @@ Partial Class Bon_de_Livraison_Form
         '
         'choix_cc_Button
         '
-        Me.choix_cc_Button.Location = New System.Drawing.Point(290, 63)
+        Me.choix_cc_Button.Location = New System.Drawing.Point(260, 63)
         Me.choix_cc_Button.Name = "choix_cc_Button"
-        Me.choix_cc_Button.Size = New System.Drawing.Size(100, 24)
+        Me.choix_cc_Button.Size = New System.Drawing.Size(95, 24)
         Me.choix_cc_Button.Text = "Commandes"
         Me.ToolTip1.SetToolTip(Me.choix_cc_Button, "Choisir les Commandes du Client")
         Me.choix_cc_Button.UseVisualStyleBackColor = True
@@ -1420,7 +1420,7 @@ Partial Class Bon_de_Livraison_Form
         Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MouvementsBindingSource, "Observation", True))
         Me.TextBox2.Location = New System.Drawing.Point(90, 95)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(300, 20)
+        Me.TextBox2.Size = New System.Drawing.Size(260, 20)
         '
         'Label16
         '

@@ -55,6 +55,8 @@ Partial Public Class Bon_de_Réception1_Form
         ok_combo = True 'bloquer l'evenement changement combo
 
         Me.MouvementsTableAdapter.Connection = Demmarage_Form.con
+        ' Loaded, so that a new receipt comes last and stays current when Nouveau saves and reloads.
+        Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
 
         Me.Liste_BRTableAdapter.Connection = Demmarage_Form.con
         ' Only receipts of the current fiscal year Demmarage_Form.ex are listed.

@@ -10,7 +10,7 @@ Public Class Changement_Date_Form
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.PreferencesBindingSource.EndEdit()
             Me.PreferencesTableAdapter.Update(Me.Renvora2017DataSet.preferences)
         Catch ex As Exception

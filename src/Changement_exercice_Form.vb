@@ -25,7 +25,7 @@ Public Class Changement_exercice_Form
             '========Enregistrer==========='
             Try
 
-                Me.Validate()
+                Me.ValidateChildren()
                 ' EndEdit commits the pending edit of the current row to the table; without it
                 ' Update finds no changed row to save.
                 Me.PreferencesBindingSource.EndEdit()
@@ -54,7 +54,7 @@ Public Class Changement_exercice_Form
     End Sub
 
     Private Sub PreferencesBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
-        Me.Validate()
+        Me.ValidateChildren()
         Me.PreferencesBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Renvora2017DataSet)
 

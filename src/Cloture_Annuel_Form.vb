@@ -61,7 +61,7 @@ Public Class Cloture_Annuel_Form
         MsgBox("Attention, Demandez à tous les utilisateurs de réseau de réinitialiser leurs sessions ")
         ExerciceBindingSource.Current("cloture") = True
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.ExerciceBindingSource.EndEdit()
             Me.ExerciceTableAdapter.Update(Me.Renvora2017DataSet.Exercice)
         Catch ex As Exception
@@ -79,11 +79,13 @@ Public Class Cloture_Annuel_Form
             ' AddNew makes the new row current, so every later ExerciceBindingSource.Current("Ex")
             ' reads the new year.
             ExerciceBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            ExerciceBindingSource.Position = ExerciceBindingSource.Count - 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.ExerciceBindingSource.EndEdit()
             Me.ExerciceTableAdapter.Update(Me.Renvora2017DataSet.Exercice)
         Catch ex As Exception
@@ -92,7 +94,7 @@ Public Class Cloture_Annuel_Form
 
         PreferencesBindingSource.Current("ex") = ExerciceBindingSource.Current("Ex")
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.PreferencesBindingSource.EndEdit()
             Me.PreferencesTableAdapter.Update(Me.Renvora2017DataSet.preferences)
         Catch ex As Exception
@@ -111,11 +113,13 @@ Public Class Cloture_Annuel_Form
 
         Try
             MouvementsBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            MouvementsBindingSource.Position = MouvementsBindingSource.Count - 1
         Catch ex As Exception
         End Try
 
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.MouvementsBindingSource.EndEdit()
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
@@ -154,13 +158,15 @@ Public Class Cloture_Annuel_Form
 
             Try
                 Mouvements_DetailBindingSource.AddNew()
+                ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+                Mouvements_DetailBindingSource.Position = Mouvements_DetailBindingSource.Count - 1
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
         Next
         ' All added lines are sent in a single Update after the loop.
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Mouvements_DetailBindingSource.EndEdit()
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
@@ -178,13 +184,15 @@ Public Class Cloture_Annuel_Form
             End With
             Try
                 Credit_init_clientBindingSource.AddNew()
+                ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+                Credit_init_clientBindingSource.Position = Credit_init_clientBindingSource.Count - 1
             Catch ex As Exception
 
             End Try
         Next
 
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Credit_init_clientBindingSource.EndEdit()
             Me.Credit_init_clientTableAdapter.Update(Me.Renvora2017DataSet.credit_init_client)
         Catch ex As Exception
@@ -203,13 +211,15 @@ Public Class Cloture_Annuel_Form
             End With
             Try
                 Credit_init_fourBindingSource.AddNew()
+                ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+                Credit_init_fourBindingSource.Position = Credit_init_fourBindingSource.Count - 1
             Catch ex As Exception
 
             End Try
         Next
 
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.Credit_init_fourBindingSource.EndEdit()
             Me.Credit_init_fourTableAdapter.Update(Me.Renvora2017DataSet.credit_init_four)
         Catch ex As Exception

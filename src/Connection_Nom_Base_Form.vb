@@ -6,6 +6,7 @@ Public Class Connection_Nom_Base_Form
     Private Sub Confirmer_Button_Click(sender As Object, e As EventArgs) Handles Confirmer_Button.Click
         ' The typed name is used unchanged, so an empty box gives a path ending in "\.mdb".
         connection_new_form.CheminTextBox.Text = My.Application.Info.DirectoryPath & "\" & Base_TextBox.Text & ".mdb"
+        connection_new_form.CheminTextBox.DataBindings("Text").WriteValue()
         Connection_New_Form.source_model = My.Application.Info.DirectoryPath + "\" + Connection_Modele_Base_Form.Source_ListBox.SelectedItem
         ' The template picker's selection is read above, before the picker is closed.
         Connection_Modele_Base_Form.Close()

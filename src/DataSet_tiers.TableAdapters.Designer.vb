@@ -4221,6 +4221,10 @@ Partial Public Class DataSet_tiers
         
         Private columncout_revient As Global.System.Data.DataColumn
         
+        Private columnidf_fam As Global.System.Data.DataColumn
+        
+        Private columnmag_idf As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -4330,6 +4334,22 @@ Partial Public Class DataSet_tiers
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property idf_famColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidf_fam
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property mag_idfColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmag_idf
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -4366,9 +4386,9 @@ Partial Public Class DataSet_tiers
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddEtat_Stock_PFRow(ByVal idf_prod As Integer, ByVal ref_prod As String, ByVal libelle_prod As String, ByVal UM As String, ByVal Quantite_en_stock As Decimal, ByVal pu_achat As Decimal, ByVal pu_ht_gros As Decimal, ByVal pu_ht_detail As Decimal, ByVal taux_tva As Single, ByVal cout_revient As Decimal) As Etat_Stock_PFRow
+        Public Overloads Function AddEtat_Stock_PFRow(ByVal idf_prod As Integer, ByVal ref_prod As String, ByVal libelle_prod As String, ByVal UM As String, ByVal Quantite_en_stock As Decimal, ByVal pu_achat As Decimal, ByVal pu_ht_gros As Decimal, ByVal pu_ht_detail As Decimal, ByVal taux_tva As Single, ByVal cout_revient As Decimal, ByVal idf_fam As Integer, ByVal mag_idf As Integer) As Etat_Stock_PFRow
             Dim rowEtat_Stock_PFRow As Etat_Stock_PFRow = CType(Me.NewRow,Etat_Stock_PFRow)
-            Dim columnValuesArray() As Object = New Object() {idf_prod, ref_prod, libelle_prod, UM, Quantite_en_stock, pu_achat, pu_ht_gros, pu_ht_detail, taux_tva, cout_revient}
+            Dim columnValuesArray() As Object = New Object() {idf_prod, ref_prod, libelle_prod, UM, Quantite_en_stock, pu_achat, pu_ht_gros, pu_ht_detail, taux_tva, cout_revient, idf_fam, mag_idf}
             rowEtat_Stock_PFRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowEtat_Stock_PFRow)
             Return rowEtat_Stock_PFRow
@@ -4401,6 +4421,8 @@ Partial Public Class DataSet_tiers
             Me.columnpu_ht_detail = MyBase.Columns("pu_ht_detail")
             Me.columntaux_tva = MyBase.Columns("taux_tva")
             Me.columncout_revient = MyBase.Columns("cout_revient")
+            Me.columnidf_fam = MyBase.Columns("idf_fam")
+            Me.columnmag_idf = MyBase.Columns("mag_idf")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4426,6 +4448,10 @@ Partial Public Class DataSet_tiers
             MyBase.Columns.Add(Me.columntaux_tva)
             Me.columncout_revient = New Global.System.Data.DataColumn("cout_revient", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncout_revient)
+            Me.columnidf_fam = New Global.System.Data.DataColumn("idf_fam", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidf_fam)
+            Me.columnmag_idf = New Global.System.Data.DataColumn("mag_idf", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmag_idf)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -13167,6 +13193,36 @@ Partial Public Class DataSet_tiers
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property idf_fam() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableEtat_Stock_PF.idf_famColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'idf_fam' dans la table 'Etat_Stock_PF' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEtat_Stock_PF.idf_famColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property mag_idf() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableEtat_Stock_PF.mag_idfColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'mag_idf' dans la table 'Etat_Stock_PF' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEtat_Stock_PF.mag_idfColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Isidf_prodNull() As Boolean
             Return Me.IsNull(Me.tableEtat_Stock_PF.idf_prodColumn)
         End Function
@@ -13283,6 +13339,30 @@ Partial Public Class DataSet_tiers
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub Setcout_revientNull()
             Me(Me.tableEtat_Stock_PF.cout_revientColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isidf_famNull() As Boolean
+            Return Me.IsNull(Me.tableEtat_Stock_PF.idf_famColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setidf_famNull()
+            Me(Me.tableEtat_Stock_PF.idf_famColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Ismag_idfNull() As Boolean
+            Return Me.IsNull(Me.tableEtat_Stock_PF.mag_idfColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setmag_idfNull()
+            Me(Me.tableEtat_Stock_PF.mag_idfColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -22108,6 +22188,8 @@ Namespace DataSet_tiersTableAdapters
             tableMapping.ColumnMappings.Add("pu_ht_detail", "pu_ht_detail")
             tableMapping.ColumnMappings.Add("taux_tva", "taux_tva")
             tableMapping.ColumnMappings.Add("cout_revient", "cout_revient")
+            tableMapping.ColumnMappings.Add("idf_fam", "idf_fam")
+            tableMapping.ColumnMappings.Add("mag_idf", "mag_idf")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -22124,7 +22206,7 @@ Namespace DataSet_tiersTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT idf_prod, ref_prod, libelle_prod, UM, Quantite_en_stock, pu_achat, pu_ht_gros, pu_ht_detail, taux_tva, cout_revient FROM Etat_Stock_PF ORDER BY libelle_prod"
+            Me._commandCollection(0).CommandText = "SELECT idf_prod, ref_prod, libelle_prod, UM, Quantite_en_stock, pu_achat, pu_ht_gros, pu_ht_detail, taux_tva, cout_revient, idf_fam, mag_idf FROM Etat_Stock_PF ORDER BY libelle_prod"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -18,6 +18,7 @@ Public Class Etat_Consomation_Form
         Dim tot As Decimal = 0
         i = 0
         If Etat_consomationBindingSource.Count = 0 Then
+            tot_gener.Text = FormatNumber(0, 2)
             Exit Sub
         Else
             ' Count follows the current description filter, so the total covers only the rows

@@ -14,8 +14,9 @@ Public Class Etat_achats_par_Famille_Form
         Me.Etat_achat_par_familleTableAdapter.Fill(Me.Statistiques_DataSet.Etat_achat_par_famille, du, Au, Demmarage_Form.ex)
         Dim i% = 0
         Dim tot_g As Decimal = 0
-        ' An empty result leaves tot_gener unchanged, so the previous total stays on screen.
+        ' An empty result shows a zero total.
         If Etat_achat_par_familleBindingSource.Count = 0 Then
+            tot_gener.Text = FormatNumber(0, 2)
             Exit Sub
         End If
         ' Count honours the search filter, so the total covers only the matching families.

@@ -19,7 +19,7 @@ Public Class Etat_achats_par_Fournisseur_Form
         Dim g As Decimal = 0
         Dim k As Integer = 0
         If Etat_achats_par_fourBindingSource.Count = 0 Then
-
+            tot_gener.Text = FormatNumber(0, 2)
         Else
             ' The BindingSource count and rows follow the current search filter, so the total only
             ' covers the suppliers shown.

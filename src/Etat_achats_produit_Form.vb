@@ -21,6 +21,7 @@ Public Class Etat_achats_produit_Form
         Dim i As Integer = 0
         Dim tot As Decimal = 0
         If Me.Etat_achats_par_produitBindingSource.Count = 0 Then
+            tot_gener.Text = FormatNumber(0, 2)
             Exit Sub
         Else
             ' Count and Position follow the current filter, so the total covers only the rows

@@ -27,8 +27,8 @@ Public Class Etat_consomation_par_produit_Form
         Dim i, c As Integer
         Dim mont As Decimal = 0.0
         c = 0
-        ' With no rows, the previous total stays shown.
-        If Etat_consomation_par_produitBindingSource.Count = 0 Then Exit Sub
+        ' With no rows, the total shows zero.
+        If Etat_consomation_par_produitBindingSource.Count = 0 Then tot_gener.Text = FormatNumber(0, 2) : Exit Sub
         For i = 0 To Etat_consomation_par_produitBindingSource.Count - 1
             ' Moving Position leaves the grid's current row on the last line.
             Etat_consomation_par_produitBindingSource.Position() = i

@@ -387,6 +387,7 @@ Partial Class Etat_de_Stock_Form
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ref_prod, Me.designation, Me.UM, Me.Qté_en_Stock, Me.pu_achat, Me.PuhtgrosDataGridViewTextBoxColumn, Me.PuhtdetailDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.Etat_stock_Tous_les_produitsBindingSource
+        Me.DataGridView1.RowTemplate.Height = 26
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.Location = New System.Drawing.Point(0, 0)
         Me.DataGridView1.Name = "DataGridView1"

@@ -23,6 +23,7 @@ Public Class Etat_ventes_par_Famille_Form
         Me.Etat_ventes_par_familleTableAdapter.Fill(Me.Statistiques_DataSet.Etat_ventes_par_famille, dd1, dd2, Demmarage_Form.ex)
         i = 0
         If Etat_ventes_par_familleBindingSource.Count = 0 Then
+            tot_gener.Text = FormatNumber(0, 2)
             Exit Sub
         End If
 

@@ -18,8 +18,9 @@ Public Class Etat_ventes_par_Zone_Form
         Dim i As Integer
         Dim som As Decimal = 0
         i = 0
-        ' With no rows the total box keeps its previous value.
+        ' With no rows the total box shows zero.
         If (Etat_ventes_par_zoneBindingSource.Count = 0) Then
+            tot_gener.Text = FormatNumber(0, 2)
             Exit Sub
         Else
             ' Count follows the active search filter, so the total covers only the zones currently

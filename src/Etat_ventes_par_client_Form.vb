@@ -26,6 +26,7 @@ Public Class Etat_ventes_par_client_Form
         Dim totvent_g As Decimal = 0
         i = 0
         If (Etat_ventes_par_clientBindingSource.Count = 0) Then
+            tot_gener.Text = FormatNumber(0, 2)
             Return
         End If
         ' Walking the binding source sums only the rows that pass the current name filter, and

@@ -30,6 +30,7 @@ Public Class Etat_ventes_produit_Form
 
 
         If Etat_ventes_par_produitBindingSource.Count = 0 Then
+            tot_gener.Text = FormatNumber(0, 2)
 
             Exit Sub
 

@@ -8,17 +8,17 @@ Public Class Fermer_session_Form
         PreferencesTableAdapter.Connection = Demmarage_Form.con
         Me.PreferencesTableAdapter.Fill(Me.Renvora2017DataSet.preferences)
 
-        Me.DosseirTableAdapter.Fill(Me.DossierDataSet.Dosseir)
         Me.DosseirTableAdapter.Connection = connection_form.conect
         Me.DosseirTableAdapter.Fill(Me.DossierDataSet.Dosseir)
         Timer1.Start()
     End Sub
 
     ''' <summary>
-    ''' Closes Demmarage_Form without making a copy.
+    ''' Closes Demmarage_Form without making a copy: Yes tells the caller to close it (a window
+    ''' disabled behind this dialog does not close).
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Demmarage_Form.Close()
+        Me.DialogResult = Windows.Forms.DialogResult.Yes
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -40,9 +40,9 @@ Public Class Fermer_session_Form
             MsgBox("Attention, le Dossier de Sauvegarde n'existe pas")
         Else
             chemin = BD_Connecte
-            Chem = chemin.ToString.LastIndexOf("\")
-            ' LastIndexOf keeps the leading backslash, so the name joins directly onto the backup
-            ' folder. The path must contain a backslash.
+            Chem = chemin.ToString.LastIndexOfAny("\/".ToCharArray)
+            ' LastIndexOfAny keeps the leading separator, so the name joins directly onto the backup
+            ' folder. The path must contain a backslash (or, here, a slash).
             i = chemin.ToString.Substring(Chem)
             ' Drops a four-character extension, e.g. "C:\data\base.mdb" gives "\base". The copy
             ' becomes "D:\Sauv\base-5-3-2017a14H-7Min.mdb" when the folder is "D:\Sauv".
@@ -61,8 +61,7 @@ Public Class Fermer_session_Form
             End If
             ' Reached whether or not the copy worked. Only a missing backup folder keeps the
             ' dialog open.
-            Demmarage_Form.Close()
-            Me.Close()
+            Me.DialogResult = Windows.Forms.DialogResult.Yes
         End If
 
     End Sub

@@ -28,7 +28,7 @@ Public Class Identification_Form
 
     Private Sub ok_Button_Click(sender As Object, e As EventArgs) Handles ok_Button.Click
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.EntrepriseBindingSource.EndEdit()
             Me.EntrepriseTableAdapter.Update(Me.Renvora2017DataSet.Entreprise)
         Catch ex As Exception

@@ -81,7 +81,6 @@ Public Class Journal_des_ventesForm
         ' code docu 
         Dim r As String
 
-        ' The payment filter is applied only together with a document type.
         If ComboBox.SelectedIndex <> -1 Then
             r = ComboBox.SelectedValue.ToString
             If modepmt_ComboBox.SelectedIndex <> -1 Then
@@ -89,7 +88,8 @@ Public Class Journal_des_ventesForm
             Else
                 JournaldesventesBindingSource.Filter = "code_doc ='" & r & "'"
             End If
-
+        ElseIf modepmt_ComboBox.SelectedIndex <> -1 Then
+            JournaldesventesBindingSource.Filter = "idf_mp = '" & modepmt_ComboBox.SelectedValue.ToString & "'"
         End If
 
         If JournaldesventesBindingSource.Count = 0 Then

@@ -66,6 +66,9 @@ Public Class Liste_Reglements_Clients_Form
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ' Twice, as in Load: the bound combo goes back to its first mode on the first -1, and the
+        ' printed list would keep that mode.
+        Me.ModeComboBox.SelectedIndex = -1
         Me.ModeComboBox.SelectedIndex = -1
         ' The filter is removed before Fill so the total counts every payment in the date range.
         Me.Liste_reglements_clientBindingSource.RemoveFilter()

@@ -63,8 +63,8 @@ Public Class Modifier_Reglement_Fournisseur_Form
             MsgBox(ex.Message)
         End Try
         ' Runs whether or not the save succeeded, so the calling screen always reloads from the
-        ' database.
-        Fiche_credit_Fournisseur_Form.Etat_des_dettesTableAdapter.Fill(Fiche_credit_Fournisseur_Form.Tresorerie_DataSet.Etat_des_dettes, Fiche_credit_Fournisseur_Form.FournisseurBindingSource.Current("idf_four"))
+        ' database; Actualiser also recomputes the balance shown.
+        Fiche_credit_Fournisseur_Form.Actualiser.PerformClick()
 
         Fiche_credit_Fournisseur_Form.Reglement_frTableAdapter.Fill(Fiche_credit_Fournisseur_Form.Renvora2017DataSet.reglement_fr, Demmarage_Form.ex)
 

@@ -81,7 +81,8 @@ Public Class ordre_de_Fabrication_Form
         If MsgBox("Voulez vous lancer la Fabrication de " & Qtite & " " & Article_TextBox.Text & " ?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
         produit.Fill(ds.produit)
 
-        Dim sortie As Integer = Nouveau_bon(ds, "BS", Qtite)
+        Dim num_sortie As String = "", num_entree As String = ""
+        Dim sortie As Integer = Nouveau_bon("BS", Qtite, num_sortie)
         Dim cout As Decimal = 0
         For Each mp As Renvora2017DataSet.Recette_detail_MPRow In ds.Recette_detail_MP
             Dim q As Double = Qtite * (Nombre(mp("qte_mp")) + Nombre(mp("qte_casse")))
@@ -89,7 +90,7 @@ Public Class ordre_de_Fabrication_Form
             Ligne(ds, sortie, "BS", p, q, Nombre(p("pu_achat")), 0)
             cout += q * Nombre(p("pu_achat"))
         Next
-        Dim entree As Integer = Nouveau_bon(ds, "BP", Qtite)
+        Dim entree As Integer = Nouveau_bon("BP", Qtite, num_entree)
         Dim pf As Renvora2017DataSet.produitRow = ds.produit.FindByidf_prod(code_prod)
         Ligne(ds, entree, "BP", pf, Qtite, cout / Qtite, Nombre(pf("pu_ht_gros")))
         Try
@@ -98,7 +99,7 @@ Public Class ordre_de_Fabrication_Form
             MsgBox(ex.Message)
             Exit Sub
         End Try
-        MsgBox("Fabrication lancée : Bon de Sortie N° " & ds.Mouvements.FindBymvt_idf(sortie).num_Bon & " et Bon d'Entrée N° " & ds.Mouvements.FindBymvt_idf(entree).num_Bon)
+        MsgBox("Fabrication lancée : Bon de Sortie N° " & num_sortie & " et Bon d'Entrée N° " & num_entree)
     End Sub
 
     Private Function Nombre(v As Object) As Double
@@ -110,12 +111,13 @@ Public Class ordre_de_Fabrication_Form
     ''' Saves a new voucher of the given code, numbered after the last one of the year, and returns
     ''' its mvt_idf.
     ''' </summary>
-    Private Function Nouveau_bon(ds As Renvora2017DataSet, code As String, Qtite As Double) As Integer
+    Private Function Nouveau_bon(code As String, Qtite As Double, ByRef num As String) As Integer
+        Dim ds As New Renvora2017DataSet
         Dim dernier As New DataSet_tiersTableAdapters.dernier_bonTableAdapter With {.Connection = Demmarage_Form.con}
         Dim mvt As New Renvora2017DataSetTableAdapters.MouvementsTableAdapter With {.Connection = Demmarage_Form.con}
         Dim tiers As New DataSet_tiers
         dernier.Fill(tiers.dernier_bon, code, Demmarage_Form.ex)
-        Dim num As String = "000001"
+        num = "000001"
         If tiers.dernier_bon(0).Isnum_bonNull = False Then num = Int(Val(tiers.dernier_bon(0).num_bon) + 1).ToString.PadLeft(6, "0"c)
         Dim m As Renvora2017DataSet.MouvementsRow = ds.Mouvements.NewMouvementsRow
         m.num_Bon = num

@@ -201,7 +201,7 @@ Partial Class Parametre_Form
         '
         'CheckBox4
         '
-        Me.CheckBox4.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PreferencesBindingSource, "format_un", True))
+        Me.CheckBox4.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PreferencesBindingSource, "format_un", True))
         Me.CheckBox4.Font = New System.Drawing.Font("Calibri", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox4.ForeColor = System.Drawing.Color.Red
         Me.CheckBox4.Location = New System.Drawing.Point(13, 134)
@@ -224,7 +224,7 @@ Partial Class Parametre_Form
         '
         'CheckBox3
         '
-        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PreferencesBindingSource, "format_zero", True))
+        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PreferencesBindingSource, "format_zero", True))
         Me.CheckBox3.Font = New System.Drawing.Font("Calibri", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox3.ForeColor = System.Drawing.Color.Black
         Me.CheckBox3.Location = New System.Drawing.Point(13, 279)
@@ -236,7 +236,7 @@ Partial Class Parametre_Form
         '
         'CheckBox2
         '
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PreferencesBindingSource, "format_deux", True))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PreferencesBindingSource, "format_deux", True))
         Me.CheckBox2.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox2.ForeColor = System.Drawing.Color.Green
         Me.CheckBox2.Location = New System.Drawing.Point(13, 106)
@@ -416,7 +416,7 @@ Partial Class Parametre_Form
         '
         'CheckBox1
         '
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PreferencesBindingSource, "format_trois", True))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PreferencesBindingSource, "format_trois", True))
         Me.CheckBox1.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox1.ForeColor = System.Drawing.Color.Red
         Me.CheckBox1.Location = New System.Drawing.Point(13, 78)
@@ -459,7 +459,7 @@ Partial Class Parametre_Form
         '
         'Identif_chauffCheckBox
         '
-        Me.Identif_chauffCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PreferencesBindingSource, "identif_chauff", True))
+        Me.Identif_chauffCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PreferencesBindingSource, "identif_chauff", True))
         Me.Identif_chauffCheckBox.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Identif_chauffCheckBox.ForeColor = System.Drawing.Color.Blue
         Me.Identif_chauffCheckBox.Location = New System.Drawing.Point(13, 50)

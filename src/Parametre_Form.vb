@@ -32,6 +32,8 @@ Public Class Parametre_Form
 
                 ' The path box is disabled, so this button is the only way to change it.
                 Chemin_sauvegardeTextBox.Text = FolderBrowserDialog.SelectedPath
+                ' Written to the row at once: the box is disabled, so it never validates by itself.
+                Chemin_sauvegardeTextBox.DataBindings("Text").WriteValue()
 
 
         End Select
@@ -47,8 +49,9 @@ Public Class Parametre_Form
                 Else
                     ' The image path is saved at once, not on Ok, so Cancel does not undo it.
                     chemin_Text_Box.Text = OpenFileDialog1.FileName
+                    chemin_Text_Box.DataBindings("Text").WriteValue()
                     Try
-                        Me.Validate()
+                        Me.ValidateChildren()
                         PreferencesBindingSource.EndEdit()
                         PreferencesTableAdapter.Update(Renvora2017DataSet.preferences)
                     Catch ex As Exception
@@ -67,7 +70,7 @@ Public Class Parametre_Form
 
     Private Sub ok_Button_Click(sender As Object, e As EventArgs) Handles ok_Button.Click
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             PreferencesBindingSource.EndEdit()
             PreferencesTableAdapter.Update(Renvora2017DataSet.preferences)
         Catch ex As Exception

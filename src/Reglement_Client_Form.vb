@@ -196,9 +196,9 @@ Public Class Reglement_Client_Form
         ElseIf Fiche_credir_client_Form.Ventes_par_clientBindingSource.Position <> -1 Then
             Fiche_credir_client_Form.Ventes_par_clientTableAdapter.Fill(Fiche_credir_client_Form.DataSet_Divers.ventes_par_client, Fiche_credir_client_Form.Ventes_par_clientBindingSource.Current("idf_client"))
         End If
-        ' The step forward and back re-raises the position change so the client ledger recomputes.
-        Fiche_credir_client_Form.ClientBindingSource.MoveNext()
-        Fiche_credir_client_Form.ClientBindingSource.MovePrevious()
+        ' The open client ledger recomputes its balance and keeps its client (a MoveNext/MovePrevious
+        ' nudge raised nothing with a single client and left the last one for the one before).
+        If Fiche_credir_client_Form.Visible Then Fiche_credir_client_Form.Actualiser.PerformClick()
 
         Me.Reglement_clBindingSource.Position = pos
         If Bon_de_Livraison_Form.Liste_BL_1BindingSource.Position <> -1 Then

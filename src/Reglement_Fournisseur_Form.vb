@@ -135,10 +135,9 @@ Public Class Reglement_Fournisseur_Form
         Fiche_credit_Fournisseur_Form.FournisseurBindingSource.Position() = pos
         Me.Reglement_frTableAdapter.Fill(Me.Renvora2017DataSet.reglement_fr, Demmarage_Form.ex)
 
-        ' Stepping forward and back makes the supplier list raise its position-change events
-        ' again.
-        Fiche_credit_Fournisseur_Form.FournisseurBindingSource.MoveNext()
-        Fiche_credit_Fournisseur_Form.FournisseurBindingSource.MovePrevious()
+        ' The open supplier ledger recomputes its balance and keeps its supplier (a MoveNext/
+        ' MovePrevious nudge raised nothing with a single supplier).
+        If Fiche_credit_Fournisseur_Form.Visible Then Fiche_credit_Fournisseur_Form.Actualiser.PerformClick()
         Reglement_frBindingSource.Position = i
 
         If Bon_de_Réception1_Form.Liste_BRBindingSource.Position() <> -1 Then

@@ -442,7 +442,7 @@ Partial Class Utilisateur_Form
         '
         'GerantCheckBox
         '
-        Me.GerantCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "gerant", True))
+        Me.GerantCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "gerant", True))
         Me.GerantCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GerantCheckBox.Location = New System.Drawing.Point(132, 70)
         Me.GerantCheckBox.Name = "GerantCheckBox"
@@ -516,7 +516,7 @@ Partial Class Utilisateur_Form
         '
         'CheckBox7
         '
-        Me.CheckBox7.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt13", True))
+        Me.CheckBox7.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt13", True))
         Me.CheckBox7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.CheckBox7.Location = New System.Drawing.Point(381, 69)
@@ -528,7 +528,7 @@ Partial Class Utilisateur_Form
         '
         'modifier_bonCheckBox
         '
-        Me.modifier_bonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "modifier_Bon", True))
+        Me.modifier_bonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "modifier_Bon", True))
         Me.modifier_bonCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.modifier_bonCheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.modifier_bonCheckBox.Location = New System.Drawing.Point(547, 69)
@@ -540,7 +540,7 @@ Partial Class Utilisateur_Form
         '
         'Supprimer_BonCheckBox
         '
-        Me.Supprimer_BonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "supprimer_bon", True))
+        Me.Supprimer_BonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "supprimer_bon", True))
         Me.Supprimer_BonCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Supprimer_BonCheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.Supprimer_BonCheckBox.Location = New System.Drawing.Point(547, 113)
@@ -552,7 +552,7 @@ Partial Class Utilisateur_Form
         '
         'Bt7CheckBox
         '
-        Me.Bt7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt3", True))
+        Me.Bt7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt3", True))
         Me.Bt7CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt7CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt7CheckBox.Location = New System.Drawing.Point(219, 113)
@@ -564,7 +564,7 @@ Partial Class Utilisateur_Form
         '
         'Tab_bordCheckBox
         '
-        Me.Tab_bordCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "tab_bord", True))
+        Me.Tab_bordCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "tab_bord", True))
         Me.Tab_bordCheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Tab_bordCheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Tab_bordCheckBox.Location = New System.Drawing.Point(547, 25)
@@ -576,7 +576,7 @@ Partial Class Utilisateur_Form
         '
         'Bt12CheckBox
         '
-        Me.Bt12CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt12", True))
+        Me.Bt12CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt12", True))
         Me.Bt12CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt12CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt12CheckBox.Location = New System.Drawing.Point(381, 157)
@@ -588,7 +588,7 @@ Partial Class Utilisateur_Form
         '
         'Bt9CheckBox
         '
-        Me.Bt9CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt9", True))
+        Me.Bt9CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt9", True))
         Me.Bt9CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt9CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt9CheckBox.Location = New System.Drawing.Point(381, 25)
@@ -600,7 +600,7 @@ Partial Class Utilisateur_Form
         '
         'Bt8CheckBox
         '
-        Me.Bt8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt8", True))
+        Me.Bt8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt8", True))
         Me.Bt8CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt8CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt8CheckBox.Location = New System.Drawing.Point(219, 157)
@@ -612,7 +612,7 @@ Partial Class Utilisateur_Form
         '
         'Bt6CheckBox
         '
-        Me.Bt6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt6", True))
+        Me.Bt6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt6", True))
         Me.Bt6CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt6CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt6CheckBox.Location = New System.Drawing.Point(219, 69)
@@ -624,7 +624,7 @@ Partial Class Utilisateur_Form
         '
         'Bt5CheckBox
         '
-        Me.Bt5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt5", True))
+        Me.Bt5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt5", True))
         Me.Bt5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt5CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt5CheckBox.Location = New System.Drawing.Point(219, 25)
@@ -636,7 +636,7 @@ Partial Class Utilisateur_Form
         '
         'Bt4CheckBox
         '
-        Me.Bt4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt4", True))
+        Me.Bt4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt4", True))
         Me.Bt4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt4CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt4CheckBox.Location = New System.Drawing.Point(22, 157)
@@ -648,7 +648,7 @@ Partial Class Utilisateur_Form
         '
         'Bt3CheckBox
         '
-        Me.Bt3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt7", True))
+        Me.Bt3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt7", True))
         Me.Bt3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt3CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt3CheckBox.Location = New System.Drawing.Point(22, 113)
@@ -660,7 +660,7 @@ Partial Class Utilisateur_Form
         '
         'Bt2CheckBox
         '
-        Me.Bt2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt2", True))
+        Me.Bt2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt2", True))
         Me.Bt2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt2CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt2CheckBox.Location = New System.Drawing.Point(22, 69)
@@ -672,7 +672,7 @@ Partial Class Utilisateur_Form
         '
         'Bt1CheckBox
         '
-        Me.Bt1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "bt1", True))
+        Me.Bt1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "bt1", True))
         Me.Bt1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Bt1CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Bt1CheckBox.Location = New System.Drawing.Point(22, 25)
@@ -702,7 +702,7 @@ Partial Class Utilisateur_Form
         '
         'f7CheckBox
         '
-        Me.f7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "f7", True))
+        Me.f7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "f7", True))
         Me.f7CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.f7CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.f7CheckBox.Location = New System.Drawing.Point(350, 119)
@@ -714,7 +714,7 @@ Partial Class Utilisateur_Form
         '
         'f6CheckBox
         '
-        Me.f6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "f6", True))
+        Me.f6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "f6", True))
         Me.f6CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.f6CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.f6CheckBox.Location = New System.Drawing.Point(350, 77)
@@ -726,7 +726,7 @@ Partial Class Utilisateur_Form
         '
         'f5CheckBox
         '
-        Me.f5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "f5", True))
+        Me.f5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "f5", True))
         Me.f5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.f5CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.f5CheckBox.Location = New System.Drawing.Point(350, 34)
@@ -738,7 +738,7 @@ Partial Class Utilisateur_Form
         '
         'F4CheckBox
         '
-        Me.F4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "f4", True))
+        Me.F4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "f4", True))
         Me.F4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.F4CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.F4CheckBox.Location = New System.Drawing.Point(18, 154)
@@ -750,7 +750,7 @@ Partial Class Utilisateur_Form
         '
         'F3CheckBox
         '
-        Me.F3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "f3", True))
+        Me.F3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "f3", True))
         Me.F3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.F3CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.F3CheckBox.Location = New System.Drawing.Point(18, 119)
@@ -762,7 +762,7 @@ Partial Class Utilisateur_Form
         '
         'F2CheckBox
         '
-        Me.F2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "f2", True))
+        Me.F2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "f2", True))
         Me.F2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.F2CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.F2CheckBox.Location = New System.Drawing.Point(18, 77)
@@ -774,7 +774,7 @@ Partial Class Utilisateur_Form
         '
         'F1CheckBox
         '
-        Me.F1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "f1", True))
+        Me.F1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "f1", True))
         Me.F1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.F1CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.F1CheckBox.Location = New System.Drawing.Point(18, 34)
@@ -811,7 +811,7 @@ Partial Class Utilisateur_Form
         '
         'v14
         '
-        Me.v14.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v14", True))
+        Me.v14.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v14", True))
         Me.v14.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.v14.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.v14.Location = New System.Drawing.Point(225, 156)
@@ -823,7 +823,7 @@ Partial Class Utilisateur_Form
         '
         'CheckBox3
         '
-        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v13", True))
+        Me.CheckBox3.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v13", True))
         Me.CheckBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.CheckBox3.Location = New System.Drawing.Point(656, 45)
@@ -835,7 +835,7 @@ Partial Class Utilisateur_Form
         '
         'V12CheckBox
         '
-        Me.V12CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v12", True))
+        Me.V12CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v12", True))
         Me.V12CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V12CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V12CheckBox.Location = New System.Drawing.Point(430, 156)
@@ -847,7 +847,7 @@ Partial Class Utilisateur_Form
         '
         'V11CheckBox
         '
-        Me.V11CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v11", True))
+        Me.V11CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v11", True))
         Me.V11CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V11CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V11CheckBox.Location = New System.Drawing.Point(430, 119)
@@ -859,7 +859,7 @@ Partial Class Utilisateur_Form
         '
         'V10CheckBox
         '
-        Me.V10CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v10", True))
+        Me.V10CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v10", True))
         Me.V10CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V10CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V10CheckBox.Location = New System.Drawing.Point(430, 82)
@@ -871,7 +871,7 @@ Partial Class Utilisateur_Form
         '
         'V9CheckBox
         '
-        Me.V9CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v9", True))
+        Me.V9CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v9", True))
         Me.V9CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V9CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V9CheckBox.Location = New System.Drawing.Point(430, 45)
@@ -883,7 +883,7 @@ Partial Class Utilisateur_Form
         '
         'V8CheckBox
         '
-        Me.V8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v8", True))
+        Me.V8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v8", True))
         Me.V8CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V8CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V8CheckBox.Location = New System.Drawing.Point(656, 82)
@@ -895,7 +895,7 @@ Partial Class Utilisateur_Form
         '
         'V7CheckBox
         '
-        Me.V7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v7", True))
+        Me.V7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v7", True))
         Me.V7CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V7CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V7CheckBox.Location = New System.Drawing.Point(225, 119)
@@ -907,7 +907,7 @@ Partial Class Utilisateur_Form
         '
         'V6CheckBox
         '
-        Me.V6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v6", True))
+        Me.V6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v6", True))
         Me.V6CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V6CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V6CheckBox.Location = New System.Drawing.Point(225, 82)
@@ -919,7 +919,7 @@ Partial Class Utilisateur_Form
         '
         'V5CheckBox
         '
-        Me.V5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v5", True))
+        Me.V5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v5", True))
         Me.V5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V5CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V5CheckBox.Location = New System.Drawing.Point(225, 45)
@@ -931,7 +931,7 @@ Partial Class Utilisateur_Form
         '
         'V4CheckBox
         '
-        Me.V4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v4", True))
+        Me.V4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v4", True))
         Me.V4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V4CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V4CheckBox.Location = New System.Drawing.Point(22, 156)
@@ -943,7 +943,7 @@ Partial Class Utilisateur_Form
         '
         'V3CheckBox
         '
-        Me.V3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v3", True))
+        Me.V3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v3", True))
         Me.V3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V3CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V3CheckBox.Location = New System.Drawing.Point(22, 119)
@@ -955,7 +955,7 @@ Partial Class Utilisateur_Form
         '
         'V2CheckBox
         '
-        Me.V2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v2", True))
+        Me.V2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v2", True))
         Me.V2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V2CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V2CheckBox.Location = New System.Drawing.Point(22, 82)
@@ -967,7 +967,7 @@ Partial Class Utilisateur_Form
         '
         'V1CheckBox
         '
-        Me.V1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "v1", True))
+        Me.V1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "v1", True))
         Me.V1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.V1CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.V1CheckBox.Location = New System.Drawing.Point(22, 45)
@@ -997,7 +997,7 @@ Partial Class Utilisateur_Form
         '
         'A8
         '
-        Me.A8.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "A8", True))
+        Me.A8.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "A8", True))
         Me.A8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.A8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.A8.Location = New System.Drawing.Point(573, 115)
@@ -1009,7 +1009,7 @@ Partial Class Utilisateur_Form
         '
         'A7CheckBox
         '
-        Me.A7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "A7", True))
+        Me.A7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "A7", True))
         Me.A7CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.A7CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.A7CheckBox.Location = New System.Drawing.Point(573, 49)
@@ -1021,7 +1021,7 @@ Partial Class Utilisateur_Form
         '
         'A6CheckBox
         '
-        Me.A6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "A6", True))
+        Me.A6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "A6", True))
         Me.A6CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.A6CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.A6CheckBox.Location = New System.Drawing.Point(344, 115)
@@ -1033,7 +1033,7 @@ Partial Class Utilisateur_Form
         '
         'A5CheckBox
         '
-        Me.A5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "A5", True))
+        Me.A5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "A5", True))
         Me.A5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.A5CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.A5CheckBox.Location = New System.Drawing.Point(344, 181)
@@ -1045,7 +1045,7 @@ Partial Class Utilisateur_Form
         '
         'A4CheckBox
         '
-        Me.A4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "A4", True))
+        Me.A4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "A4", True))
         Me.A4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.A4CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.A4CheckBox.Location = New System.Drawing.Point(60, 181)
@@ -1057,7 +1057,7 @@ Partial Class Utilisateur_Form
         '
         'A3CheckBox
         '
-        Me.A3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "A3", True))
+        Me.A3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "A3", True))
         Me.A3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.A3CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.A3CheckBox.Location = New System.Drawing.Point(344, 49)
@@ -1069,7 +1069,7 @@ Partial Class Utilisateur_Form
         '
         'A2CheckBox
         '
-        Me.A2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "A2", True))
+        Me.A2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "A2", True))
         Me.A2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.A2CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.A2CheckBox.Location = New System.Drawing.Point(60, 115)
@@ -1081,7 +1081,7 @@ Partial Class Utilisateur_Form
         '
         'A1CheckBox
         '
-        Me.A1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "A1", True))
+        Me.A1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "A1", True))
         Me.A1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.A1CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.A1CheckBox.Location = New System.Drawing.Point(60, 49)
@@ -1115,7 +1115,7 @@ Partial Class Utilisateur_Form
         '
         'D13CheckBox
         '
-        Me.D13CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D13", True))
+        Me.D13CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D13", True))
         Me.D13CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D13CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D13CheckBox.Location = New System.Drawing.Point(35, 86)
@@ -1127,7 +1127,7 @@ Partial Class Utilisateur_Form
         '
         'D12CheckBox
         '
-        Me.D12CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D12", True))
+        Me.D12CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D12", True))
         Me.D12CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D12CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D12CheckBox.Location = New System.Drawing.Point(509, 131)
@@ -1139,7 +1139,7 @@ Partial Class Utilisateur_Form
         '
         'D11CheckBox
         '
-        Me.D11CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D11", True))
+        Me.D11CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D11", True))
         Me.D11CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D11CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D11CheckBox.Location = New System.Drawing.Point(509, 86)
@@ -1151,7 +1151,7 @@ Partial Class Utilisateur_Form
         '
         'D9CheckBox
         '
-        Me.D9CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D9", True))
+        Me.D9CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D9", True))
         Me.D9CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D9CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D9CheckBox.Location = New System.Drawing.Point(509, 37)
@@ -1163,7 +1163,7 @@ Partial Class Utilisateur_Form
         '
         'D8CheckBox
         '
-        Me.D8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D8", True))
+        Me.D8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D8", True))
         Me.D8CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D8CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D8CheckBox.Location = New System.Drawing.Point(269, 170)
@@ -1175,7 +1175,7 @@ Partial Class Utilisateur_Form
         '
         'D7CheckBox
         '
-        Me.D7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D7", True))
+        Me.D7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D7", True))
         Me.D7CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D7CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D7CheckBox.Location = New System.Drawing.Point(269, 125)
@@ -1187,7 +1187,7 @@ Partial Class Utilisateur_Form
         '
         'D6CheckBox
         '
-        Me.D6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D6", True))
+        Me.D6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D6", True))
         Me.D6CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D6CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D6CheckBox.Location = New System.Drawing.Point(269, 86)
@@ -1199,7 +1199,7 @@ Partial Class Utilisateur_Form
         '
         'D5CheckBox
         '
-        Me.D5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D5", True))
+        Me.D5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D5", True))
         Me.D5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D5CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D5CheckBox.Location = New System.Drawing.Point(269, 37)
@@ -1211,7 +1211,7 @@ Partial Class Utilisateur_Form
         '
         'D4CheckBox
         '
-        Me.D4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D4", True))
+        Me.D4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D4", True))
         Me.D4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D4CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D4CheckBox.Location = New System.Drawing.Point(35, 169)
@@ -1223,7 +1223,7 @@ Partial Class Utilisateur_Form
         '
         'D3CheckBox
         '
-        Me.D3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D3", True))
+        Me.D3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D3", True))
         Me.D3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D3CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D3CheckBox.Location = New System.Drawing.Point(35, 125)
@@ -1235,7 +1235,7 @@ Partial Class Utilisateur_Form
         '
         'D1CheckBox
         '
-        Me.D1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "D1", True))
+        Me.D1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "D1", True))
         Me.D1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.D1CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.D1CheckBox.Location = New System.Drawing.Point(35, 37)
@@ -1266,7 +1266,7 @@ Partial Class Utilisateur_Form
         '
         'aaa
         '
-        Me.aaa.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "B_transfert", True))
+        Me.aaa.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "B_transfert", True))
         Me.aaa.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.aaa.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.aaa.Location = New System.Drawing.Point(666, 117)
@@ -1278,7 +1278,7 @@ Partial Class Utilisateur_Form
         '
         'bbb
         '
-        Me.bbb.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "B_avarie", True))
+        Me.bbb.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "B_avarie", True))
         Me.bbb.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.bbb.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.bbb.Location = New System.Drawing.Point(666, 174)
@@ -1290,7 +1290,7 @@ Partial Class Utilisateur_Form
         '
         'st8CheckBox
         '
-        Me.st8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST8", True))
+        Me.st8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST8", True))
         Me.st8CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.st8CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.st8CheckBox.Location = New System.Drawing.Point(360, 174)
@@ -1302,7 +1302,7 @@ Partial Class Utilisateur_Form
         '
         'st11checkbox
         '
-        Me.st11checkbox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST11", True))
+        Me.st11checkbox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST11", True))
         Me.st11checkbox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.st11checkbox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.st11checkbox.Location = New System.Drawing.Point(33, 174)
@@ -1314,7 +1314,7 @@ Partial Class Utilisateur_Form
         '
         'E6CheckBox
         '
-        Me.E6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "E4", True))
+        Me.E6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "E4", True))
         Me.E6CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E6CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.E6CheckBox.Location = New System.Drawing.Point(359, 117)
@@ -1326,7 +1326,7 @@ Partial Class Utilisateur_Form
         '
         'E5CheckBox
         '
-        Me.E5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "E5", True))
+        Me.E5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "E5", True))
         Me.E5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E5CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.E5CheckBox.Location = New System.Drawing.Point(666, 53)
@@ -1338,7 +1338,7 @@ Partial Class Utilisateur_Form
         '
         'E3CheckBox
         '
-        Me.E3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "E3", True))
+        Me.E3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "E3", True))
         Me.E3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E3CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.E3CheckBox.Location = New System.Drawing.Point(360, 53)
@@ -1350,7 +1350,7 @@ Partial Class Utilisateur_Form
         '
         'E2CheckBox
         '
-        Me.E2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "E2", True))
+        Me.E2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "E2", True))
         Me.E2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E2CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.E2CheckBox.Location = New System.Drawing.Point(33, 117)
@@ -1362,7 +1362,7 @@ Partial Class Utilisateur_Form
         '
         'E1CheckBox
         '
-        Me.E1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "E1", True))
+        Me.E1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "E1", True))
         Me.E1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.E1CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.E1CheckBox.Location = New System.Drawing.Point(33, 53)
@@ -1394,7 +1394,7 @@ Partial Class Utilisateur_Form
         '
         'CheckBox2
         '
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T9", True))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T9", True))
         Me.CheckBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.CheckBox2.Location = New System.Drawing.Point(542, 170)
@@ -1406,7 +1406,7 @@ Partial Class Utilisateur_Form
         '
         'T8CheckBox
         '
-        Me.T8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T8", True))
+        Me.T8CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T8", True))
         Me.T8CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T8CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.T8CheckBox.Location = New System.Drawing.Point(542, 104)
@@ -1418,7 +1418,7 @@ Partial Class Utilisateur_Form
         '
         'T7CheckBox
         '
-        Me.T7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T7", True))
+        Me.T7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T7", True))
         Me.T7CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T7CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.T7CheckBox.Location = New System.Drawing.Point(542, 38)
@@ -1430,7 +1430,7 @@ Partial Class Utilisateur_Form
         '
         'T6CheckBox
         '
-        Me.T6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T6", True))
+        Me.T6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T6", True))
         Me.T6CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T6CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.T6CheckBox.Location = New System.Drawing.Point(294, 170)
@@ -1442,7 +1442,7 @@ Partial Class Utilisateur_Form
         '
         'T5CheckBox
         '
-        Me.T5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T5", True))
+        Me.T5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T5", True))
         Me.T5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T5CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.T5CheckBox.Location = New System.Drawing.Point(294, 104)
@@ -1454,7 +1454,7 @@ Partial Class Utilisateur_Form
         '
         'T4CheckBox
         '
-        Me.T4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T4", True))
+        Me.T4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T4", True))
         Me.T4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T4CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.T4CheckBox.Location = New System.Drawing.Point(294, 38)
@@ -1466,7 +1466,7 @@ Partial Class Utilisateur_Form
         '
         'T3CheckBox
         '
-        Me.T3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T3", True))
+        Me.T3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T3", True))
         Me.T3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T3CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.T3CheckBox.Location = New System.Drawing.Point(33, 170)
@@ -1478,7 +1478,7 @@ Partial Class Utilisateur_Form
         '
         'T2CheckBox
         '
-        Me.T2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T2", True))
+        Me.T2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T2", True))
         Me.T2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T2CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.T2CheckBox.Location = New System.Drawing.Point(33, 104)
@@ -1490,7 +1490,7 @@ Partial Class Utilisateur_Form
         '
         'T1CheckBox
         '
-        Me.T1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "T1", True))
+        Me.T1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "T1", True))
         Me.T1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.T1CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.T1CheckBox.Location = New System.Drawing.Point(33, 38)
@@ -1522,7 +1522,7 @@ Partial Class Utilisateur_Form
         '
         'ccc
         '
-        Me.ccc.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "Etat_timbre_Timbre", True))
+        Me.ccc.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "Etat_timbre_Timbre", True))
         Me.ccc.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ccc.ForeColor = System.Drawing.Color.Red
         Me.ccc.Location = New System.Drawing.Point(560, 119)
@@ -1534,7 +1534,7 @@ Partial Class Utilisateur_Form
         '
         'st10checkbox
         '
-        Me.st10checkbox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST10", True))
+        Me.st10checkbox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST10", True))
         Me.st10checkbox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.st10checkbox.ForeColor = System.Drawing.Color.Red
         Me.st10checkbox.Location = New System.Drawing.Point(560, 73)
@@ -1546,7 +1546,7 @@ Partial Class Utilisateur_Form
         '
         'st9checkbox
         '
-        Me.st9checkbox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST9", True))
+        Me.st9checkbox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST9", True))
         Me.st9checkbox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.st9checkbox.ForeColor = System.Drawing.Color.Red
         Me.st9checkbox.Location = New System.Drawing.Point(560, 27)
@@ -1558,7 +1558,7 @@ Partial Class Utilisateur_Form
         '
         'ST7CheckBox
         '
-        Me.ST7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST7", True))
+        Me.ST7CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST7", True))
         Me.ST7CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ST7CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ST7CheckBox.Location = New System.Drawing.Point(35, 166)
@@ -1570,7 +1570,7 @@ Partial Class Utilisateur_Form
         '
         'ST6CheckBox
         '
-        Me.ST6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST6", True))
+        Me.ST6CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST6", True))
         Me.ST6CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ST6CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ST6CheckBox.Location = New System.Drawing.Point(234, 119)
@@ -1582,7 +1582,7 @@ Partial Class Utilisateur_Form
         '
         'ST5CheckBox
         '
-        Me.ST5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST5", True))
+        Me.ST5CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST5", True))
         Me.ST5CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ST5CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ST5CheckBox.Location = New System.Drawing.Point(234, 73)
@@ -1594,7 +1594,7 @@ Partial Class Utilisateur_Form
         '
         'ST4CheckBox
         '
-        Me.ST4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST4", True))
+        Me.ST4CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST4", True))
         Me.ST4CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ST4CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ST4CheckBox.Location = New System.Drawing.Point(234, 27)
@@ -1606,7 +1606,7 @@ Partial Class Utilisateur_Form
         '
         'ST3CheckBox
         '
-        Me.ST3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST3", True))
+        Me.ST3CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST3", True))
         Me.ST3CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ST3CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ST3CheckBox.Location = New System.Drawing.Point(35, 119)
@@ -1618,7 +1618,7 @@ Partial Class Utilisateur_Form
         '
         'ST2CheckBox
         '
-        Me.ST2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST2", True))
+        Me.ST2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST2", True))
         Me.ST2CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ST2CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ST2CheckBox.Location = New System.Drawing.Point(35, 73)
@@ -1630,7 +1630,7 @@ Partial Class Utilisateur_Form
         '
         'ST1CheckBox
         '
-        Me.ST1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.UtilisateurBindingSource, "ST1", True))
+        Me.ST1CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UtilisateurBindingSource, "ST1", True))
         Me.ST1CheckBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ST1CheckBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ST1CheckBox.Location = New System.Drawing.Point(35, 27)

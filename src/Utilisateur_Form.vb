@@ -121,6 +121,8 @@ Partial Public Class Utilisateur_Form
         Try
             ' If adding fails, the message is shown and focus still moves to the name box.
             Me.UtilisateurBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the old row: the new row is the last one.
+            Me.UtilisateurBindingSource.Position = Me.UtilisateurBindingSource.Count - 1
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -142,7 +144,7 @@ Partial Public Class Utilisateur_Form
         Try
             ' Validate pushes the value still being typed in a control into the row, and EndEdit
             ' commits it; both must happen before Update, or that value is not saved.
-            Me.Validate()
+            Me.ValidateChildren()
             Me.UtilisateurBindingSource.EndEdit()
             Me.UtilisateurTableAdapter.Update(Me.Renvora2017DataSet.utilisateur)
         Catch ex As Exception

@@ -71,6 +71,9 @@ Public Class liste_reglements_fournisseur_Form
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' Twice, as in Load: the bound combo goes back to its first mode on the first -1, and the
+        ' printed list would keep that mode.
+        Me.ModeComboBox.SelectedIndex = -1
         Me.ModeComboBox.SelectedIndex = -1
 
         ' The filter is cleared before the refill so the total counts every payment between the

@@ -36,8 +36,8 @@ Public Class modifier_reglement_client_Form
             MsgBox(ex.Message)
 
         End Try
-        ' This refresh runs even when the update failed.
-        Fiche_credir_client_Form.Etat_des_creancesTableAdapter.Fill(Fiche_credir_client_Form.Tresorerie_DataSet.Etat_des_creances, Fiche_credir_client_Form.ClientBindingSource.Current("idf_client"))
+        ' This refresh runs even when the update failed; Actualiser also recomputes the balance shown.
+        Fiche_credir_client_Form.Actualiser.PerformClick()
 
         'rechargement 
         Fiche_credir_client_Form.Reglement_clTableAdapter.Fill(Fiche_credir_client_Form.Renvora2017DataSet.reglement_cl, Demmarage_Form.ex)

@@ -136,7 +136,7 @@ Partial Public Class ventes_detail_Form
                 End With
 
                 Try
-                    Me.Mouvements_DetailBindingSource.AddNew()
+                    CType(Me.Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
 
                 Catch ex As Exception
 

@@ -3,6 +3,14 @@ Partial Public Class ventes_detail_Form
 
     Private Sub sauv_ligne()
         Dim pos As Integer = MouvementsBindingSource.Position
+        ' A note just added (AddNew) is committed and kept as the current one, even if the list's
+        ' grid has moved the current row meanwhile.
+        For i As Integer = 0 To MouvementsBindingSource.Count - 1
+            If CType(MouvementsBindingSource(i), DataRowView).IsNew Then
+                CType(MouvementsBindingSource(i), DataRowView).EndEdit()
+                pos = i
+            End If
+        Next
         Try
             Me.Validate()
             Me.MouvementsBindingSource.EndEdit()

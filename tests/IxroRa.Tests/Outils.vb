@@ -96,7 +96,7 @@ End Module
 
 ''' <summary>
 ''' Answers modal forms and message boxes while the program waits on them: an action registered
-''' for a form type runs once for each new instance; each message box is closed with Reponse and
+''' for a form type runs once each time a form of that type is shown; each message box is closed with Reponse and
 ''' its text kept in Messages.
 ''' </summary>
 Public Class Pilote
@@ -116,6 +116,10 @@ Public Class Pilote
         actions(GetType(T)) = Sub(f) action(CType(f, T))
     End Sub
 
+    Public Sub Quand(t As Type, action As Action(Of Form))
+        actions(t) = action
+    End Sub
+
     Private Sub Minuterie_Tick(sender As Object, e As EventArgs) Handles Minuterie.Tick
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" Then
@@ -124,6 +128,8 @@ Public Class Pilote
                 f.DialogResult = Reponse
             ElseIf f.Visible AndAlso actions.ContainsKey(f.GetType()) AndAlso vus.Add(f) Then
                 Dim a = actions(f.GetType())
+                Dim vu = f
+                AddHandler f.VisibleChanged, Sub() If Not vu.Visible Then vus.Remove(vu)
                 f.BeginInvoke(Sub() a(f))
             End If
         Next
