@@ -110,6 +110,8 @@ Partial Public Class Avoir_Fournisseur_Form
             End With
             Try
                 MouvementsBindingSource.AddNew()
+                ' The new bon is made current so that EndEdit below commits it.
+                MouvementsBindingSource.MoveLast()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

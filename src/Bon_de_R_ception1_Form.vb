@@ -79,6 +79,8 @@ Partial Public Class Bon_de_Réception1_Form
             End With
             Try
                 Me.MouvementsBindingSource.AddNew()
+                ' The new bon is made current so that EndEdit below commits it.
+                Me.MouvementsBindingSource.MoveLast()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

@@ -19,14 +19,18 @@ Public Class Connection_Modele_Base_Form
         End If
         connection_new_form.source_model = ""
         Connection_Nom_Base_Form.ShowDialog()
+        If connection_new_form.source_model = "" Then Exit Sub
         ' The new base is a copy of the model, at the path the name gave.
-        If connection_new_form.source_model <> "" AndAlso Not My.Computer.FileSystem.FileExists(connection_new_form.CheminTextBox.Text) Then
+        If Not My.Computer.FileSystem.FileExists(connection_new_form.CheminTextBox.Text) Then
             Try
                 IO.File.Copy(connection_new_form.source_model, connection_new_form.CheminTextBox.Text)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
         End If
+        ' The name dialog closes this one too, except under Mono, where a window disabled behind a
+        ' dialog does not close.
+        Me.Close()
     End Sub
 
     Private Sub Annuler_Button_Click(sender As Object, e As EventArgs) Handles Annuler_Button.Click

@@ -123,6 +123,8 @@ Public Class demande_Achat_Form
         End With
         Try
             MouvementsBindingSource.AddNew()
+            ' The new bon is made current so that EndEdit below commits it.
+            MouvementsBindingSource.MoveLast()
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -157,6 +157,8 @@ Partial Public Class commande_fournisseur_Form
             Try
 
                 MouvementsBindingSource.AddNew()
+                ' The new bon is made current so that EndEdit below commits it.
+                MouvementsBindingSource.MoveLast()
 
             Catch ex As Exception
 
