@@ -274,19 +274,21 @@ lab:   End Sub
         Try
 
             Me.Validate()
-            MouvementsBindingSource.EndEdit()
+            Mouvements_DetailBindingSource.EndEdit()
             Mouvements_DetailTableAdapter.Update(Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
 
             MsgBox(ex.Message)
             Exit Sub
         End Try
+        ' The saved line is read back with the number the database gave it, so later edits update it.
+        Mouvements_DetailTableAdapter.Fill(Renvora2017DataSet.Mouvements_Detail, MouvementsBindingSource.Current("mvt_idf"))
         Mouvements_DetailBindingSource.Position = pos
         ' The totals are reloaded so they include the line just saved.
         Mouvement_toatl_busTableAdapter.Fill(DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
 
         ' Moves focus to the third cell of the new line so typing starts there.
-        Mouvements_DetailDataGridView.CurrentCell = Mouvements_DetailDataGridView.CurrentRow.Cells(2)
+        If Mouvements_DetailDataGridView.CurrentRow IsNot Nothing Then Mouvements_DetailDataGridView.CurrentCell = Mouvements_DetailDataGridView.CurrentRow.Cells(2)
         Mouvements_DetailDataGridView.Select()
 
     End Sub

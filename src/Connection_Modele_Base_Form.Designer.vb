@@ -32,7 +32,7 @@ Partial Class Connection_Modele_Base_Form
         Me.Label1.ForeColor = System.Drawing.Color.Red
         Me.Label1.Location = New System.Drawing.Point(10, 12)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(300, 19)
+        Me.Label1.Size = New System.Drawing.Size(360, 19)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Choisir le modèle de la nouvelle base de données"
         '
@@ -40,12 +40,12 @@ Partial Class Connection_Modele_Base_Form
         '
         Me.Source_ListBox.Location = New System.Drawing.Point(14, 42)
         Me.Source_ListBox.Name = "Source_ListBox"
-        Me.Source_ListBox.Size = New System.Drawing.Size(356, 121)
+        Me.Source_ListBox.Size = New System.Drawing.Size(412, 121)
         Me.Source_ListBox.TabIndex = 1
         '
         'Suivant_Button
         '
-        Me.Suivant_Button.Location = New System.Drawing.Point(188, 176)
+        Me.Suivant_Button.Location = New System.Drawing.Point(244, 176)
         Me.Suivant_Button.Name = "Suivant_Button"
         Me.Suivant_Button.Size = New System.Drawing.Size(88, 30)
         Me.Suivant_Button.TabIndex = 2
@@ -55,7 +55,7 @@ Partial Class Connection_Modele_Base_Form
         'Annuler_Button
         '
         Me.Annuler_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Annuler_Button.Location = New System.Drawing.Point(282, 176)
+        Me.Annuler_Button.Location = New System.Drawing.Point(338, 176)
         Me.Annuler_Button.Name = "Annuler_Button"
         Me.Annuler_Button.Size = New System.Drawing.Size(88, 30)
         Me.Annuler_Button.TabIndex = 3
@@ -69,7 +69,7 @@ Partial Class Connection_Modele_Base_Form
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.AliceBlue
         Me.CancelButton = Me.Annuler_Button
-        Me.ClientSize = New System.Drawing.Size(384, 218)
+        Me.ClientSize = New System.Drawing.Size(440, 218)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Source_ListBox)
         Me.Controls.Add(Me.Suivant_Button)

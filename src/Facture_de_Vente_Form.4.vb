@@ -232,6 +232,8 @@ Partial Public Class Facture_de_Vente_Form
             MsgBox(ex.Message)
             Exit Sub
         End Try
+        ' The saved line is read back with the number the database gave it, so later edits update it.
+        Mouvements_DetailTableAdapter.Fill(Renvora2017DataSet.Mouvements_Detail, MouvementsBindingSource.Current("mvt_idf"))
         Mouvements_DetailBindingSource.Position = pos
         Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
         If Mouvements_DetailDataGridView.CurrentRow IsNot Nothing Then

@@ -180,6 +180,10 @@ Public Class Produit_Form
             End If
         Next
         ProduitBindingSource.ResetCurrentItem()
+        ' Mono's ResetCurrentItem does not repaint the bound price boxes.
+        For Each c As Control In {Pu_ht_grosTextBox, Pu_ht_detailTextBox, Pu_ht_dmgrosTextBox, Pu_ht_rvdTextBox}
+            c.DataBindings(0).ReadValue()
+        Next
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged

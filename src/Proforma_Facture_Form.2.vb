@@ -308,7 +308,7 @@ Partial Public Class Proforma_Facture_Form
         position = Me.Mouvements_DetailBindingSource.Position
         Try
             Me.Validate()
-            Me.MouvementsBindingSource.EndEdit()
+            Me.Mouvements_DetailBindingSource.EndEdit()
             ' Each inserted line is saved at once with zero cartons; the quantity is entered
             ' afterwards in the detail grid.
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
@@ -319,10 +319,12 @@ Partial Public Class Proforma_Facture_Form
             Exit Sub
         End Try
 
+        ' The saved line is read back with the number the database gave it, so later edits update it.
+        Me.Mouvements_DetailTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements_Detail, Me.MouvementsBindingSource.Current("mvt_idf"))
         Me.Mouvements_DetailBindingSource.Position = position
         ' The totals are refreshed so the summary includes the new line.
         Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, Me.MouvementsBindingSource.Current("mvt_idf"))
-        Mouvements_DetailDataGridView.CurrentCell = Mouvements_DetailDataGridView.CurrentRow.Cells(2)
+        If Mouvements_DetailDataGridView.CurrentRow IsNot Nothing Then Mouvements_DetailDataGridView.CurrentCell = Mouvements_DetailDataGridView.CurrentRow.Cells(2)
 
         Mouvements_DetailDataGridView.Select()
     End Sub

@@ -3,7 +3,7 @@ Public Class DemarrageTests
 
     <Fact>
     Public Sub La_liste_des_dossiers_vient_de_Dossier_mdb()
-        SurUnFil(Sub()
+        SurUnFilNeuf(Sub()
                      Dim dossier = NouvellesDonnees()
                      Dim f = IxroRa.My.MyProject.Forms.connection_form
                      Using p As New Pilote()
@@ -18,6 +18,9 @@ Public Class DemarrageTests
 
     ''' <summary>Opens the main window as the program does: dossier, then login with this password.</summary>
     Public Shared Function Demarrer(p As Pilote, mp As String) As Demmarage_Form
+        Dim formes = IxroRa.My.MyProject.Forms
+        Dim ouverte = CType(formes.GetType().GetField("m_Demmarage_Form", Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(formes), Demmarage_Form)
+        If ouverte IsNot Nothing AndAlso Not ouverte.IsDisposed AndAlso ouverte.pidf_user <> 0 Then Return ouverte
         p.Quand(Of connection_form)(Sub(c) c.Confirmer_Button.PerformClick())
         p.Quand(Of Mot_Passe_Form)(Sub(m)
                                        m.Mot_Passe_TextBox.Text = mp
@@ -31,7 +34,7 @@ Public Class DemarrageTests
 
     <Fact>
     Public Sub Admin_1990_ouvre_la_fenetre_principale()
-        SurUnFil(Sub()
+        SurUnFilNeuf(Sub()
                      NouvellesDonnees()
                      Using p As New Pilote()
                          Dim f = Demarrer(p, "1990")
@@ -46,7 +49,7 @@ Public Class DemarrageTests
 
     <Fact>
     Public Sub Un_mauvais_mot_de_passe_est_refuse()
-        SurUnFil(Sub()
+        SurUnFilNeuf(Sub()
                      NouvellesDonnees()
                      Using p As New Pilote()
                          Assert.Throws(Of ObjectDisposedException)(Sub() Demarrer(p, "0000"))
@@ -58,7 +61,7 @@ Public Class DemarrageTests
 
     <Fact>
     Public Sub Les_droits_de_l_utilisateur_reglent_les_entrees()
-        SurUnFil(Sub()
+        SurUnFilNeuf(Sub()
                      NouvellesDonnees()
                      Requete("UPDATE utilisateur SET f4 = 0, bt13 = 0, B_transfert = 0 WHERE nom_user = 'Admin'")
                      Using p As New Pilote()
@@ -73,7 +76,7 @@ Public Class DemarrageTests
 
     <Fact>
     Public Sub Le_tableau_de_bord_compte_ce_que_disent_ses_requetes()
-        SurUnFil(Sub()
+        SurUnFilNeuf(Sub()
                      NouvellesDonnees()
                      Requete("INSERT INTO produit (idf_prod, ref_prod, libelle_prod, stock_min, stock_max) VALUES (1, 'A', 'Sous le min', 10, 0), (2, 'B', 'Sur le max', 0, 5);" &
                              "INSERT INTO Mouvements (mvt_idf, num_Bon, code_doc, ex, livrer, date_bon, date_liv_cmd) VALUES (1, '1', 'CC', '26', 0, '2026-01-02 00:00:00', '2026-01-10 00:00:00'), (2, '1', 'BL', '26', 0, '2026-01-02 00:00:00', NULL), (3, '1', 'ID', '26', 1, '2026-01-01 00:00:00', NULL);" &

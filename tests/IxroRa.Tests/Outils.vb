@@ -28,40 +28,95 @@ Public Module Outils
         If p.ExitCode <> 0 Then Throw New Exception("sqlite3 " & base)
     End Sub
 
-    ''' <summary>Makes a new data folder from db/ and makes it the current directory.</summary>
+    Private ReadOnly Dossier As String = Path.Combine(Path.GetTempPath(), "ixrora-" & Process.GetCurrentProcess().Id)
+
+    ''' <summary>
+    ''' Makes the data folder of the test run anew from db/ and makes it the current directory. The
+    ''' folder stays the same, so a main window already open keeps working on the fresh databases.
+    ''' </summary>
     Public Function NouvellesDonnees() As String
-        Dim dossier As String = Path.Combine(Path.GetTempPath(), "ixrora-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dossier)
+        Directory.CreateDirectory(Dossier)
+        For Each f In Directory.GetFiles(Dossier, "*.mdb")
+            File.Delete(f)
+        Next
         Dim db As String = Path.Combine(Racine(), "db")
         Dim sql As String = File.ReadAllText(Path.Combine(db, "Renvora2017.sql"))
         For Each f In Directory.GetFiles(db, "*.sql").OrderBy(Function(x) x)
             If Not f.EndsWith("Renvora2017.sql") AndAlso Not f.EndsWith("Dossier.sql") Then sql &= vbLf & File.ReadAllText(f)
         Next
-        Sqlite(Path.Combine(dossier, "Renvora2017.mdb"), sql)
-        Sqlite(Path.Combine(dossier, "Dossier.mdb"), File.ReadAllText(Path.Combine(db, "Dossier.sql")).Replace("@CHEMIN@", Path.Combine(dossier, "Renvora2017.mdb")))
-        Directory.SetCurrentDirectory(dossier)
-        Return dossier
+        Sqlite(Path.Combine(Dossier, "Renvora2017.mdb"), sql)
+        Sqlite(Path.Combine(Dossier, "Dossier.mdb"), File.ReadAllText(Path.Combine(db, "Dossier.sql")).Replace("@CHEMIN@", Path.Combine(Dossier, "Renvora2017.mdb")))
+        Directory.SetCurrentDirectory(Dossier)
+        Return Dossier
     End Function
 
-    ''' <summary>Runs a test body on a new thread, so default form instances are its own.</summary>
-    Public Sub SurUnFil(corps As Action)
-        Dim erreur As Exception = Nothing
-        Dim t As New Thread(Sub()
-                                Try
-                                    corps()
-                                Catch ex As Exception
-                                    erreur = ex
-                                Finally
-                                    For Each f In Application.OpenForms.Cast(Of Form).ToList()
-                                        f.Dispose()
-                                    Next
-                                End Try
-                            End Sub)
+    Private Session As Thread
+    Private ReadOnly Travaux As New Concurrent.BlockingCollection(Of Action)
+
+    Private Function NouveauFil(corps As ThreadStart) As Thread
+        Dim t As New Thread(corps) With {.IsBackground = True}
         t.CurrentCulture = New Globalization.CultureInfo("fr-FR")
         t.CurrentUICulture = t.CurrentCulture
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        t.Join()
+        Return t
+    End Function
+
+    ''' <summary>
+    ''' Runs a test body on the one session thread of the test run, as a user goes from job to job:
+    ''' the main window, once logged in, stays open (every login counts against the trial); after the
+    ''' body the other forms are closed and their default instances dropped.
+    ''' </summary>
+    Public Sub SurUnFil(corps As Action)
+        If Session Is Nothing Then Session = NouveauFil(Sub()
+                                                            For Each travail In Travaux.GetConsumingEnumerable()
+                                                                travail()
+                                                            Next
+                                                        End Sub)
+        Dim erreur As Exception = Nothing
+        Using fini As New ManualResetEventSlim()
+            Travaux.Add(Sub()
+                            Try
+                                corps()
+                            Catch ex As Exception
+                                erreur = ex
+                            Finally
+                                Ranger()
+                                fini.Set()
+                            End Try
+                        End Sub)
+            fini.Wait()
+        End Using
+        If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
+    End Sub
+
+    Private Sub Ranger()
+        Dim formes = IxroRa.My.MyProject.Forms
+        For Each p In formes.GetType().GetProperties()
+            Dim champ = formes.GetType().GetField("m_" & p.Name, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If champ Is Nothing OrElse champ.GetValue(formes) Is Nothing Then Continue For
+            If p.Name = "Demmarage_Form" OrElse p.Name = "connection_form" OrElse p.Name = "Mot_Passe_Form" Then Continue For
+            p.SetValue(formes, Nothing, Nothing)
+        Next
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name <> "Demmarage_Form").ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>Runs a test body on a new thread of its own: new default form instances, its own login.</summary>
+    Public Sub SurUnFilNeuf(corps As Action)
+        Dim erreur As Exception = Nothing
+        NouveauFil(Sub()
+                       Try
+                           corps()
+                       Catch ex As Exception
+                           erreur = ex
+                       Finally
+                           For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                               f.Dispose()
+                           Next
+                       End Try
+                   End Sub).Join()
         If erreur IsNot Nothing Then Throw New Exception(erreur.Message, erreur)
     End Sub
 
