@@ -377,7 +377,7 @@ Public Class EtatsTests
                          For Each entree In {f.v10, f.v11, f.v12, f.v13, f.A4, f.A6}
                              entree.PerformClick()
                          Next
-                         For Each x In Application.OpenForms.Cast(Of Form).Where(Function(o) o IsNot f).ToList()
+                         For Each x In Application.OpenForms.Cast(Of Form).Where(Function(o) Not TypeOf o Is Demmarage_Form).ToList()
                              inverser(x)
                          Next
                          p.Quand(Of Masque_ventes_Form)(Sub(m) m.Button1.PerformClick())

@@ -50,8 +50,7 @@ Public Module Outils
         Return Dossier
     End Function
 
-    Private Session As Thread
-    Private ReadOnly Travaux As New Concurrent.BlockingCollection(Of Action)
+    Private ReadOnly Sessions As New Dictionary(Of String, Concurrent.BlockingCollection(Of Action))
 
     Private Function NouveauFil(corps As ThreadStart) As Thread
         Dim t As New Thread(corps) With {.IsBackground = True}
@@ -63,16 +62,22 @@ Public Module Outils
     End Function
 
     ''' <summary>
-    ''' Runs a test body on the one session thread of the test run, as a user goes from job to job:
-    ''' the main window, once logged in, stays open (every login counts against the trial); after the
-    ''' body the other forms are closed and their default instances dropped.
+    ''' Runs a test body on the session thread of its test file, as a user goes from job to job:
+    ''' the main window, once logged in, stays open for the file's tests (every login counts
+    ''' against the trial); after the body the other forms are closed and their default instances
+    ''' dropped.
     ''' </summary>
-    Public Sub SurUnFil(corps As Action)
-        If Session Is Nothing Then Session = NouveauFil(Sub()
-                                                            For Each travail In Travaux.GetConsumingEnumerable()
-                                                                travail()
-                                                            Next
-                                                        End Sub)
+    Public Sub SurUnFil(corps As Action, <Runtime.CompilerServices.CallerFilePath> Optional fichier As String = "")
+        If Not Sessions.ContainsKey(fichier) Then
+            Dim attente As New Concurrent.BlockingCollection(Of Action)
+            Sessions(fichier) = attente
+            NouveauFil(Sub()
+                           For Each travail In attente.GetConsumingEnumerable()
+                               travail()
+                           Next
+                       End Sub)
+        End If
+        Dim Travaux = Sessions(fichier)
         Dim erreur As Exception = Nothing
         Using fini As New ManualResetEventSlim()
             Travaux.Add(Sub()
