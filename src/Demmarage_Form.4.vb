@@ -21,7 +21,7 @@ Partial Public Class Demmarage_Form
         If Not My.Computer.FileSystem.DirectoryExists(chemin) Then Exit Sub
 
         file = BD_Connecte
-        pos = file.ToString().LastIndexOf("\")
+        pos = file.ToString().LastIndexOfAny("\/".ToCharArray())
         Dim str As String = file.ToString().Substring(pos)
         ' Keeps the leading backslash so the name joins directly onto the folder path, and drops
         ' the last four characters, the ".mdb" extension. For example, C:\Data\Base.mdb becomes

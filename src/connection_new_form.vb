@@ -25,6 +25,7 @@ Public Class connection_new_form
                 .cheminColumn.DefaultValue = ""
             End With
             DosseirBindingSource.AddNew()
+            DosseirBindingSource.Position = DosseirBindingSource.Count - 1
             ' Blocks a second new row while this one is pending.
             btn_add_identif.Enabled = False
         End If
@@ -32,7 +33,7 @@ Public Class connection_new_form
     Private Sub Save_dossier_identif()
         Try
             ' Validate pushes the focused box's value into the row before EndEdit commits it.
-            Me.Validate()
+            Me.ValidateChildren()
             Me.DosseirBindingSource.EndEdit()
             Me.DosseirTableAdapter.Update(Me.DossierDataSet.Dosseir)
         Catch ex As Exception
@@ -46,10 +47,11 @@ Public Class connection_new_form
             .cheminColumn.DefaultValue = ""
         End With
         DosseirBindingSource.AddNew()
+            DosseirBindingSource.Position = DosseirBindingSource.Count - 1
     End Sub
     Private Sub Valider_Button_Click(sender As System.Object, e As System.EventArgs) Handles Valider_Button.Click
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             Me.DosseirBindingSource.EndEdit()
             Me.DosseirTableAdapter.Update(Me.DossierDataSet.Dosseir)
         Catch ex As Exception
@@ -71,6 +73,7 @@ Public Class connection_new_form
     Private Sub Choisir_Button_Click(sender As System.Object, e As System.EventArgs)
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             CheminTextBox.Text = OpenFileDialog1.FileName
+            CheminTextBox.DataBindings("Text").WriteValue()
         End If
     End Sub
 
