@@ -74,6 +74,9 @@ Public Class connection_new_form
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             CheminTextBox.Text = OpenFileDialog1.FileName
             CheminTextBox.DataBindings("Text").WriteValue()
+        ElseIf MsgBox("Créer une nouvelle base à partir d'un modèle ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Connection_Modele_Base_Form.ShowDialog()
+            CheminTextBox.DataBindings("Text").WriteValue()
         End If
     End Sub
 
