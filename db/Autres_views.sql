@@ -18,11 +18,11 @@ SELECT Mouvements.idf_client, Mouvements.num_Bon, Mouvements.date_bon,
        0 AS recette, Mouvements.N_cheque AS n_piece, Mouvements_Detail.libelle_prod, Mouvements_Detail.nbr_carton AS qtite,
        Mouvements_Detail.prix_vente AS pu
 FROM Mouvements_Detail INNER JOIN Mouvements ON Mouvements_Detail.mvt_idf = Mouvements.mvt_idf
-WHERE Mouvements.code_doc IN ('BL', 'FC', 'BC', 'VD') AND Mouvements.ex = (SELECT ex FROM preferences)
+WHERE (Mouvements.code_doc = 'BL' AND IFNULL(Mouvements.Num_Fact_Achat, '') = '' OR Mouvements.code_doc IN ('FC', 'BC', 'VD')) AND Mouvements.ex = (SELECT ex FROM preferences)
 UNION ALL
 SELECT idf_client, num_Bon, date_bon, montant_timbre, 0, N_cheque, 'Droit de timbre', NULL, NULL
 FROM Mouvements
-WHERE code_doc IN ('BL', 'FC', 'BC', 'VD') AND IFNULL(montant_timbre, 0) <> 0 AND ex = (SELECT ex FROM preferences)
+WHERE (code_doc = 'BL' AND IFNULL(Num_Fact_Achat, '') = '' OR code_doc IN ('FC', 'BC', 'VD')) AND IFNULL(montant_timbre, 0) <> 0 AND ex = (SELECT ex FROM preferences)
 UNION ALL
 SELECT Mouvements.idf_client, Mouvements.num_Bon, Mouvements.date_bon, 0,
        IFNULL((SELECT SUM(d.nbr_carton * d.prix_vente * (1 + d.taux_tva / 100.0) * (1 - d.taux_remise / 100.0))

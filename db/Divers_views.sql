@@ -6,12 +6,15 @@
 -- fournisseur, BS sortie, CB avarie, RS counted down, BT transfert from its article); a transfer also
 -- enters the article of the same reference in the destination store (Mouvements.idf_depo).
 -- Quantities in nbr_carton. Other documents (DA, CF, CC, FP, FR, FA) leave stock unchanged.
+-- A BL once invoiced (Facture de vente "Choisir des BL" writes the invoice's number in its
+-- Num_Fact_Achat) counts no more, here nor in the sales and client-debt views: its invoice does.
 CREATE VIEW Lignes_stock AS
 SELECT d.idf_prod, m.mvt_idf, m.code_doc, m.ex, m.date_bon,
        CASE WHEN m.code_doc IN ('BR', 'AC', 'BP', 'ID') THEN 1 WHEN m.code_doc = 'RS' AND d.nbr_carton >= 0 THEN 1 ELSE -1 END AS sens,
        CASE WHEN m.code_doc = 'RS' THEN ABS(d.nbr_carton) ELSE d.nbr_carton END AS qte, d.prix_achat, d.prix_vente
 FROM Mouvements_Detail d INNER JOIN Mouvements m ON d.mvt_idf = m.mvt_idf
-WHERE m.code_doc IN ('BR', 'AC', 'BP', 'ID', 'BL', 'FC', 'BC', 'VD', 'AF', 'BS', 'CB', 'RS', 'BT')
+WHERE m.code_doc IN ('BR', 'AC', 'BP', 'ID', 'FC', 'BC', 'VD', 'AF', 'BS', 'CB', 'RS', 'BT')
+   OR m.code_doc = 'BL' AND IFNULL(m.Num_Fact_Achat, '') = ''
 UNION ALL
 SELECT dest.idf_prod, m.mvt_idf, m.code_doc, m.ex, m.date_bon, 1, d.nbr_carton, d.prix_achat, d.prix_vente
 FROM ((Mouvements_Detail d INNER JOIN Mouvements m ON d.mvt_idf = m.mvt_idf)
@@ -65,7 +68,7 @@ FROM Mouvements_Detail GROUP BY mvt_idf;
 -- (reglement_cl.mvt_idf), total_Retour = TTC - discount (returns and credit notes).
 CREATE VIEW Ventes_bons AS
 SELECT Mouvements.mvt_idf, Mouvements.num_Bon, Mouvements.date_bon, Mouvements.code_doc, Mouvements.ex, Mouvements.idf_client,
-       client.code_client, client.nom_client, client.adresse_client, Mouvements.idf_mp, Mouvements.montant_timbre, Mouvements.N_cheque,
+       client.code_client, client.nom_client, client.adresse_client, Mouvements.idf_mp, Mouvements.Num_Fact_Achat, Mouvements.montant_timbre, Mouvements.N_cheque,
        ROUND(IFNULL(Montants_bons.HT_vente, 0), 2) AS HT, ROUND(IFNULL(Montants_bons.TVA_vente, 0), 2) AS TVA,
        ROUND(IFNULL(Montants_bons.HT_vente + Montants_bons.TVA_vente, 0) - IFNULL(Mouvements.montant_remise, 0) + IFNULL(Mouvements.montant_timbre, 0), 2) AS total_vente,
        ROUND(IFNULL(Montants_bons.HT_vente + Montants_bons.TVA_vente, 0) - IFNULL(Mouvements.montant_remise, 0), 2) AS total_Retour,
@@ -93,7 +96,7 @@ SELECT Ventes_bons.mvt_idf, Ventes_bons.num_Bon, Ventes_bons.date_bon, Ventes_bo
        Ventes_bons.total_vente - Ventes_bons.tot_reg AS reste_a_regler, Ventes_bons.ex, Ventes_bons.code_doc,
        mode_pmt.libelle_mp AS mode_pmt
 FROM Ventes_bons LEFT JOIN mode_pmt ON Ventes_bons.idf_mp = mode_pmt.idf_mp
-WHERE Ventes_bons.code_doc IN ('BL', 'FC', 'BC', 'VD');
+WHERE Ventes_bons.code_doc = 'BL' AND IFNULL(Ventes_bons.Num_Fact_Achat, '') = '' OR Ventes_bons.code_doc IN ('FC', 'BC', 'VD');
 
 -- Client returns (AC) and credit notes (FA).
 CREATE VIEW Liste_AC AS

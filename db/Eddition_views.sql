@@ -11,7 +11,7 @@ SELECT m.idf_client, m.num_Bon, m.date_bon,
        (SELECT SUM(d.nbr_carton * d.prix_vente * (1 + d.taux_tva / 100.0) * (1 - d.taux_remise / 100.0))
         FROM Mouvements_Detail d WHERE d.mvt_idf = m.mvt_idf) - IFNULL(m.montant_remise, 0) + IFNULL(m.montant_timbre, 0),
        0, m.N_cheque
-FROM Mouvements m WHERE m.code_doc IN ('BL', 'FC', 'BC', 'VD') AND m.ex = (SELECT ex FROM preferences)
+FROM Mouvements m WHERE (m.code_doc = 'BL' AND IFNULL(m.Num_Fact_Achat, '') = '' OR m.code_doc IN ('FC', 'BC', 'VD')) AND m.ex = (SELECT ex FROM preferences)
 UNION ALL
 SELECT m.idf_client, m.num_Bon, m.date_bon, 0,
        (SELECT SUM(d.nbr_carton * d.prix_vente * (1 + d.taux_tva / 100.0) * (1 - d.taux_remise / 100.0))

@@ -8,7 +8,7 @@ SELECT Mouvements.mvt_idf, Mouvements.code_doc, Mouvements.ex, Mouvements.date_b
        Mouvements_Detail.idf_prod, Mouvements_Detail.nbr_carton AS qte,
        Mouvements_Detail.nbr_carton * Mouvements_Detail.prix_vente * (1 - Mouvements_Detail.taux_remise / 100.0) AS montant_ht
 FROM Mouvements_Detail INNER JOIN Mouvements ON Mouvements_Detail.mvt_idf = Mouvements.mvt_idf
-WHERE Mouvements.code_doc IN ('BL', 'FC', 'BC', 'VD');
+WHERE Mouvements.code_doc = 'BL' AND IFNULL(Mouvements.Num_Fact_Achat, '') = '' OR Mouvements.code_doc IN ('FC', 'BC', 'VD');
 
 CREATE VIEW Lignes_achats AS
 SELECT Mouvements.mvt_idf, Mouvements.code_doc, Mouvements.ex, Mouvements.date_bon, Mouvements.idf_four,

@@ -75,7 +75,7 @@ SELECT client.idf_client, client.code_client, client.nom_client, client.tel_clie
        IFNULL((SELECT SUM(montant) FROM credit_init_client c WHERE c.idf_client = client.idf_client
                AND c.ex = (SELECT ex FROM preferences)), 0) AS solde_initial,
        IFNULL((SELECT SUM(total_vente) FROM Ventes_bons v WHERE v.idf_client = client.idf_client
-               AND v.code_doc IN ('BL', 'FC', 'BC', 'VD') AND v.ex = (SELECT ex FROM preferences)), 0) AS tot_ventes,
+               AND (v.code_doc = 'BL' AND IFNULL(v.Num_Fact_Achat, '') = '' OR v.code_doc IN ('FC', 'BC', 'VD')) AND v.ex = (SELECT ex FROM preferences)), 0) AS tot_ventes,
        IFNULL((SELECT SUM(montant) FROM reglement_cl r WHERE r.idf_client = client.idf_client
                AND r.ex = (SELECT ex FROM preferences)), 0) AS total_reg,
        IFNULL((SELECT SUM(total_Retour) FROM Ventes_bons v WHERE v.idf_client = client.idf_client

@@ -75,6 +75,7 @@ Partial Public Class Bon_de_Réception1_Form
                 .code_docColumn.DefaultValue = pdoc
                 .montant_remiseColumn.DefaultValue = 0
                 .Total_BonColumn.DefaultValue = 0
+                .validerColumn.DefaultValue = False
 
             End With
             Try

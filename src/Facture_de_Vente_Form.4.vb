@@ -357,6 +357,12 @@ Partial Public Class Facture_de_Vente_Form
             Exit Sub
         End If
         If MsgBox("voulez vous supprimer cette Facture ! ATTENTION", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
+        ' Its delivery notes count again.
+        Dim bls = MouvementsTableAdapter.GetData(Demmarage_Form.ex, "BL")
+        For Each bl In bls.Where(Function(x) x("Num_Fact_Achat").ToString = MouvementsBindingSource.Current("num_Bon").ToString)
+            bl("Num_Fact_Achat") = DBNull.Value
+        Next
+        MouvementsTableAdapter.Update(bls)
         Try
             MouvementsBindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -533,6 +539,12 @@ Partial Public Class Facture_de_Vente_Form
                 Next
             Next
             sauv_lignes_Button_Click(sender, e)
+            ' The invoiced notes carry its number: from now on the invoice counts in their place.
+            Dim bls = MouvementsTableAdapter.GetData(Demmarage_Form.ex, "BL")
+            For Each bl In bls.Where(Function(x) choisis.Contains(x.mvt_idf))
+                bl("Num_Fact_Achat") = MouvementsBindingSource.Current("num_Bon")
+            Next
+            MouvementsTableAdapter.Update(bls)
         End If
         Liste_Bl_Form.Dispose()
     End Sub
