@@ -138,7 +138,7 @@ Partial Public Class Avoir_client_Form
                 .Total_TVAColumn.DefaultValue = 0
             End With
             Try
-                MouvementsBindingSource.AddNew()
+                CType(MouvementsBindingSource.AddNew(), DataRowView).EndEdit()
 
             Catch ex As Exception
 
@@ -264,13 +264,13 @@ lab:   End Sub
         End With
 
         Try
-            Mouvements_DetailBindingSource.AddNew()
+            CType(Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
         Catch ex As Exception
             MsgBox(ex.Message)
 
         End Try
         ' The position is restored after the save so the new line stays selected.
-        pos = Mouvements_DetailBindingSource.Position
+        pos = Mouvements_DetailBindingSource.Count - 1
         Try
 
             Me.Validate()

@@ -124,7 +124,7 @@ Partial Public Class Proforma_Facture_Form
                 .idf_mpColumn.DefaultValue = 3
             End With
             Try
-                Me.MouvementsBindingSource.AddNew()
+                CType(Me.MouvementsBindingSource.AddNew(), DataRowView).EndEdit()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -298,14 +298,14 @@ Partial Public Class Proforma_Facture_Form
         End With
 
         Try
-            Me.Mouvements_DetailBindingSource.AddNew()
+            CType(Me.Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
         Catch ex As Exception
             MsgBox(ex.Message)
 
         End Try
         ' Saving can move the binding position, so the new line's position is restored after the
         ' update.
-        position = Me.Mouvements_DetailBindingSource.Position
+        position = Me.Mouvements_DetailBindingSource.Count - 1
         Try
             Me.Validate()
             Me.Mouvements_DetailBindingSource.EndEdit()

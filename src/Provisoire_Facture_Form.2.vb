@@ -133,7 +133,7 @@ Partial Public Class Provisoire_Facture_Form
 
                 End With
                 Try
-                    Mouvements_DetailBindingSource.AddNew()
+                    CType(Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
                 Catch ex As Exception
                 End Try
 
@@ -268,7 +268,7 @@ Partial Public Class Provisoire_Facture_Form
 
                 End With
                 Try
-                    MouvementsBindingSource.AddNew()
+                    CType(MouvementsBindingSource.AddNew(), DataRowView).EndEdit()
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
