@@ -154,7 +154,7 @@ Partial Public Class Facture_avoir_Form
             End With
 
             Try
-                MouvementsBindingSource.AddNew()
+                CType(MouvementsBindingSource.AddNew(), DataRowView).EndEdit()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

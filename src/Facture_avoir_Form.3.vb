@@ -99,11 +99,11 @@ Partial Public Class Facture_avoir_Form
             End If
         End With
         Try
-            Me.Mouvements_DetailBindingSource.AddNew()
+            CType(Me.Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        Dim pos As Integer = Mouvements_DetailBindingSource.Position
+        Dim pos As Integer = Mouvements_DetailBindingSource.Count - 1
         Try
             Me.Validate()
             Me.Mouvements_DetailBindingSource.EndEdit()

@@ -89,7 +89,7 @@ Partial Public Class Facture_de_Vente_Form
                 .idf_mpColumn.DefaultValue = 3
             End With
             Try
-                MouvementsBindingSource.AddNew()
+                CType(MouvementsBindingSource.AddNew(), DataRowView).EndEdit()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -142,7 +142,7 @@ Partial Public Class Facture_de_Vente_Form
 
                     ' A line that cannot be added is skipped with no message, and the loop goes on
                     ' to the next one.
-                    Me.Mouvements_DetailBindingSource.AddNew()
+                    CType(Me.Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
 
                 Catch ex As Exception
 
@@ -271,7 +271,7 @@ Partial Public Class Facture_de_Vente_Form
                 .idf_mpColumn.DefaultValue = 3
             End With
             Try
-                MouvementsBindingSource.AddNew()
+                CType(MouvementsBindingSource.AddNew(), DataRowView).EndEdit()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

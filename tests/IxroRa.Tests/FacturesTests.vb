@@ -81,6 +81,30 @@ Public Class FacturesTests
     End Sub
 
     <Fact>
+    Public Sub Une_facture_saisie_apres_une_autre_garde_ses_lignes()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Dim f = Ouvrir(p, UneFacture)
+                         f.v4.PerformClick()
+                         Dim fv = MyProject.Forms.Facture_de_Vente_Form
+                         fv.TabControl1.SelectedIndex = 1
+                         Application.DoEvents()
+                         fv.Nouveau_Button.PerformClick()
+                         For Each l In {({1, 2}), ({2, 3})}
+                             fv.Etat_Stock_PFBindingSource.Position = fv.Etat_Stock_PFBindingSource.Find("idf_prod", l(0))
+                             fv.Button_Inserer.PerformClick()
+                             fv.Mouvements_DetailBindingSource.Current("nbr_carton") = l(1)
+                             fv.Mouvements_DetailBindingSource.EndEdit()
+                         Next
+                         fv.sauv_lignes_Button.PerformClick()
+                         fv.Valider_Button.PerformClick()
+                         Assert.Equal("000002|1|2|2|3", Requete("SELECT m.num_Bon || '|' || group_concat(d.idf_prod || '|' || CAST(d.nbr_carton AS INTEGER), '|') FROM Mouvements m JOIN Mouvements_Detail d ON d.mvt_idf = m.mvt_idf WHERE m.code_doc = 'FC' AND m.mvt_idf > 5 GROUP BY m.mvt_idf"))
+                         Assert.Equal(416.5D, CDec(Requete("SELECT Total_Bon FROM Mouvements WHERE code_doc = 'FC' AND num_Bon = '000002'")))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub La_facture_s_imprime_en_francais_en_modele_2_et_en_arabe_avec_le_montant_en_lettres()
         SurUnFil(Sub()
                      Using p As New Pilote()
