@@ -73,6 +73,8 @@ Public Class Categorie_clientForm
         ' lib_cat like'%l''atelier%'.
         filter = RechTextBox.Text.Replace("'", "''")
         filter = "%" & filter & "%"
+        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        Categorie_clientBindingSource.Position = 0
         Categorie_clientBindingSource.Filter = "lib_cat like'" & filter & "'"
     End Sub
 End Class

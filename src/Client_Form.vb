@@ -205,6 +205,8 @@ Public Class Client_Form
         ' nom_client like'%D''OR%'. Empty text gives '%%', which matches every name.
         Dim str As String = RechTextBox.Text.Replace("'", "''")
         str = "%" & str & "%"
+        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ClientBindingSource.Position = 0
         ClientBindingSource.Filter = "nom_client like'" & str & "'"
     End Sub
 
@@ -214,6 +216,7 @@ Public Class Client_Form
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         Dim str As String = TextBox1.Text.Replace("'", "''")
         str = "%" & str & "%"
+        ClientBindingSource.Position = 0
         ClientBindingSource.Filter = "nom_client like'" & str & "'"
     End Sub
 

@@ -16,6 +16,8 @@ Public Class Familles_de_produit_Form
         ' Doubling single quotes keeps a typed quote from ending the filter literal; an empty box
         ' gives '%%', which matches every non-null lib_fam.
         ch = "%" + ch.Replace("'", "''") + "%"
+        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        Famille_ProduitBindingSource.Position = 0
         Famille_ProduitBindingSource.Filter = "lib_fam like'" & ch & "'"
     End Sub
     Private Sub Nouveau_btn_Click(sender As Object, e As EventArgs) Handles Nouveau_btn.Click

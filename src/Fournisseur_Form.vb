@@ -169,6 +169,8 @@ Public Class Fournisseur_Form
         ' The text is wrapped for a contains match. For example, "BO" becomes nom_four like
         ' '%BO%'.
         s = "%" & s & "%"
+        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        FournisseurBindingSource.Position = 0
         FournisseurBindingSource.Filter = "nom_four like'" & s & "'"
     End Sub
 

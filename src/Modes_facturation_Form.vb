@@ -67,6 +67,8 @@ Public Class Modes_facturation_Form
         ' Quotes are doubled so an apostrophe stays inside the filter literal, e.g. "l'eau"
         ' becomes "%l''eau%". Empty text gives "%%".
         i = "%" & i.Replace("'", "''") & "%"
+        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        Mode_facturationBindingSource.Position = 0
         Mode_facturationBindingSource.Filter = "lib_mf like'" & i & "'"
     End Sub
 End Class

@@ -38,6 +38,8 @@ Public Class magasins_produit_Form
             End Select
         Next
         var = "%" + sb.ToString() + "%"
+        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        MagasinsBindingSource.Position = 0
         MagasinsBindingSource.Filter = "designation like'" & var & "'"
 
     End Sub
