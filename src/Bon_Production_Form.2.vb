@@ -138,6 +138,8 @@ Partial Public Class Bon_Production_Form
         Try
 
             Me.MouvementsBindingSource.AddNew()
+            ' The new voucher is made current so that sauv_ligne commits it.
+            Me.MouvementsBindingSource.MoveLast()
         Catch ex1 As Exception
             MsgBox(ex1.Message)
         End Try

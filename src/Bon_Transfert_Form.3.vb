@@ -46,6 +46,8 @@ Partial Public Class Bon_Transfert_Form
             End With
             Try
                 MouvementsBindingSource.AddNew()
+                ' The new slip is made current so that sauv_ligne commits it.
+                MouvementsBindingSource.MoveLast()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

@@ -34,6 +34,8 @@ Partial Public Class Bon_casse_Form
         End With ' REMPLISSAGE PAR DEFAUT DES CHAMPS DES DATAGRID
         Try
             MouvementsBindingSource.AddNew()
+            ' The new voucher is made current so that sauv_ligne commits it.
+            MouvementsBindingSource.MoveLast()
         Catch ex As Exception
 
             MsgBox(ex.Message)

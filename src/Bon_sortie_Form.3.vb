@@ -122,6 +122,8 @@ Partial Public Class Bon_sortie_Form
         End With
         Try
             Me.MouvementsBindingSource.AddNew()
+            ' The new voucher is made current so that sauv_ligne commits it.
+            Me.MouvementsBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

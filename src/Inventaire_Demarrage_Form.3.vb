@@ -255,7 +255,7 @@ Partial Public Class Inventaire_Demarrage_Form
             End With
 
             Try
-                Mouvements_DetailBindingSource.AddNew()
+                CType(Mouvements_DetailBindingSource.AddNew(), DataRowView).EndEdit()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

@@ -44,6 +44,8 @@ Public Class Recette_produit_Fini_Form
 
             Try
                 Me.Recette_produitBindingSource.AddNew()
+                ' The new recipe is made current so that the save below commits it.
+                Me.Recette_produitBindingSource.MoveLast()
             Catch ex As Exception
                 MsgBox(ex.Message)
 

@@ -126,6 +126,34 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub Un_second_bon_d_entree_de_sortie_ou_d_avarie_garde_ses_propres_lignes()
+        SurUnFil(Sub()
+                     Donnees()
+                     Bon_SQL(1, "ID", Nothing, {1, 10}, {2, 100}, {3, 60})
+                     Bon_SQL(2, "BP", Nothing, {1, 5})
+                     Bon_SQL(3, "BS", Nothing, {2, 10})
+                     Bon_SQL(4, "CB", Nothing, {1, 1})
+                     Using p As New Pilote()
+                         Dim d = DemarrageTests.Demarrer(p, "1990")
+                         d.E4.PerformClick()
+                         Dim bp = Ouvert(Of Bon_Production_Form)()
+                         Bon(bp, bp.ProduitBindingSource, {1, 3}, {1, 4})
+                         bp.Close()
+                         d.E5.PerformClick()
+                         Dim so = Ouvert(Of Bon_sortie_Form)()
+                         Bon(so, so.Etat_Stock_MFBindingSource, {2, 3}, {3, 4})
+                         so.Close()
+                         d.BAv.PerformClick()
+                         Dim cb = Ouvert(Of Bon_casse_Form)()
+                         Bon(cb, cb.Etat_Stock_PFBindingSource, {1, 2}, {1, 1})
+                         cb.Close()
+                         Assert.Equal("2 BP:1x5 / 3 BS:2x10 / 4 CB:1x1 / 5 BP:1x3 1x4 / 6 BS:2x3 3x4 / 7 CB:1x2 1x1",
+                                      Requete("SELECT group_concat(v, ' / ') FROM (SELECT m.mvt_idf || ' ' || m.code_doc || ':' || (SELECT group_concat(idf_prod || 'x' || CAST(nbr_carton AS INT), ' ') FROM Mouvements_Detail l WHERE l.mvt_idf = m.mvt_idf) AS v FROM Mouvements m WHERE m.mvt_idf > 1 ORDER BY m.mvt_idf)"))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Le_transfert_passe_le_stock_a_l_article_du_magasin_cible()
         SurUnFil(Sub()
                      Donnees()
