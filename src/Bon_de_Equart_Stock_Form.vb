@@ -83,7 +83,7 @@ Partial Public Class Bon_de_Equart_Stock_Form
             .Total_TVAColumn.DefaultValue = 0
         End With
         Try
-            Me.MouvementsBindingSource.AddNew()
+            CType(Me.MouvementsBindingSource.AddNew(), DataRowView).EndEdit()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -337,4 +337,25 @@ Public Class AchatsTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Une_seconde_regularisation_garde_ses_lignes_et_laisse_la_premiere()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Ouvrir(p, "INSERT INTO Mouvements (mvt_idf, num_Bon, date_bon, code_doc, ex) VALUES (1, '000001', '2026-01-01 00:00:00', 'RS', '26');" &
+                                "INSERT INTO Mouvements_Detail (mvt_idf, code_doc, ex, idf_prod, libelle_prod, nbr_carton, prix_achat, taux_tva, taux_remise, colisage) VALUES (1, 'RS', '26', 1, 'Farine 50kg', 4, 100, 0, 0, 1);").ST8.PerformClick()
+                         Dim rs = IxroRa.My.MyProject.Forms.Bon_de_Equart_Stock_Form
+                         rs.TabControl1.SelectedIndex = 1
+                         rs.Nouveau_Button.PerformClick()
+                         For Each l In {({1, 2}), ({2, -3})}
+                             rs.Produit_matiereBindingSource.Position = rs.Produit_matiereBindingSource.Find("idf_prod", l(0))
+                             rs.Button_Inserer.PerformClick()
+                             rs.MVT_detailDataGridView.CurrentRow.Cells(2).Value = l(1)
+                         Next
+                         rs.Valider_Button.PerformClick()
+                         Assert.Equal("000001:1x4 000002:1x2 000002:2x-3", Requete("SELECT group_concat(num_Bon || ':' || idf_prod || 'x' || CAST(nbr_carton AS INTEGER), ' ') FROM " &
+                                      "(SELECT m.num_Bon, d.idf_prod, d.nbr_carton FROM Mouvements m JOIN Mouvements_Detail d ON d.mvt_idf = m.mvt_idf WHERE m.code_doc = 'RS' ORDER BY d.nl)"))
+                     End Using
+                 End Sub)
+    End Sub
+
 End Class
