@@ -282,8 +282,11 @@ Partial Public Class Bon_de_Equart_Stock_Form
     ''' </summary>
     Private Sub MVT_detailDataGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles MVT_detailDataGridView.CellValueChanged
         Dim pos As Integer = Produit_matiereBindingSource.Position
-        sauv_lignes_Button_Click(sender, e)
-        Produit_matiereBindingSource.Position = pos
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            Produit_matiereBindingSource.Position = pos
+                                        End Sub))
     End Sub
 
     Private Sub MVT_detailDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles MVT_detailDataGridView.KeyUp

@@ -349,7 +349,7 @@ Public Class AchatsTests
                          For Each l In {({1, 2}), ({2, -3})}
                              rs.Produit_matiereBindingSource.Position = rs.Produit_matiereBindingSource.Find("idf_prod", l(0))
                              rs.Button_Inserer.PerformClick()
-                             rs.MVT_detailDataGridView.CurrentRow.Cells(2).Value = l(1)
+                             Taper(rs.MVT_detailDataGridView, "nbr_carton", l(1).ToString)
                          Next
                          rs.Valider_Button.PerformClick()
                          Assert.Equal("000001:1x4 000002:1x2 000002:2x-3", Requete("SELECT group_concat(num_Bon || ':' || idf_prod || 'x' || CAST(nbr_carton AS INTEGER), ' ') FROM " &

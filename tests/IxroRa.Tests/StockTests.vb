@@ -53,6 +53,7 @@ Public Class StockTests
             articles.Position = articles.Find("idf_prod", CInt(l(0)))
             CallByName(Membre(f, "Button_Inserer"), "PerformClick", CallType.Method)
             g.Rows(bs.Position).Cells(col.Index).Value = l(1)
+            Pomper()
         Next
     End Sub
 
