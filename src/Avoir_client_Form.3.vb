@@ -103,8 +103,11 @@ Partial Public Class Avoir_client_Form
     Private Sub Mouvements_DetailDataGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles Mouvements_DetailDataGridView.CellValueChanged
         If ok_combo = False Or Valider_Button.Enabled = False Then Exit Sub
         Dim pos As Integer = Etat_Stock_PFBindingSource.Position
-        sauv_lignes_Button_Click(sender, e)
-        Etat_Stock_PFBindingSource.Position = pos
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            Etat_Stock_PFBindingSource.Position = pos
+                                        End Sub))
     End Sub
 
     Private Sub Modifier_Button_Click(sender As Object, e As EventArgs) Handles Modifier_Button.Click

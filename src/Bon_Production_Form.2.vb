@@ -305,8 +305,11 @@ Partial Public Class Bon_Production_Form
     Private Sub Mouvements_DetailDataGridView_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Mouvements_DetailDataGridView.CellValueChanged
         Dim pos As Integer
         pos = Me.ProduitBindingSource.Position
-        sauv_lignes_Button_Click(sender, e)
-        Me.ProduitBindingSource.Position = pos
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            Me.ProduitBindingSource.Position = pos
+                                        End Sub))
     End Sub
 
     Private Sub RechTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RechTextBox.KeyUp

@@ -231,8 +231,11 @@ Partial Public Class Bon_Transfert_Form
         ' the product they were on.
         Dim n = EtatstockTousproduitssansParamBindingSource.Position
         ' Every cell edit in the lines grid is saved at once and refreshes totals and stock.
-        sauv_lignes_Button_Click(sender, e)
-        EtatstockTousproduitssansParamBindingSource.Position = n
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            EtatstockTousproduitssansParamBindingSource.Position = n
+                                        End Sub))
     End Sub
 
     Private Sub MouvementsBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles MouvementsBindingSource.PositionChanged

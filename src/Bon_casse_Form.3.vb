@@ -187,8 +187,11 @@ Partial Public Class Bon_casse_Form
         ' Every cell edit saves and refills the stock list, which moves its position, so the
         ' selected product is put back afterwards.
         Dim i As Integer = Etat_Stock_PFBindingSource.Position
-        sauv_lignes_Button_Click(sender, e)
-        Etat_Stock_PFBindingSource.Position = i
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            Etat_Stock_PFBindingSource.Position = i
+                                        End Sub))
 
     End Sub
 

@@ -267,8 +267,11 @@ Partial Public Class Bon_sortie_Form
     Private Sub DataGridView1_CellValueChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MVT_detailDataGridView.CellValueChanged
         Dim P As Integer
         P = Etat_Stock_MFBindingSource.Position
-        sauv_lignes_Button_Click(sender, e)
-        Etat_Stock_MFBindingSource.Position = P
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            Etat_Stock_MFBindingSource.Position = P
+                                        End Sub))
     End Sub
 
     Private Sub MouvementsBindingSource_PositionChanged(sender As System.Object, e As System.EventArgs) Handles MouvementsBindingSource.PositionChanged

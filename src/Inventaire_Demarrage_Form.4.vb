@@ -57,9 +57,12 @@ Partial Class Inventaire_Demarrage_Form
         pos = ProduitBindingSource.Position
         ' Every cell change saves at once, so each edit reaches the database without pressing the
         ' save button.
-        sauv_lignes_Button_Click_1(sender, e)
-        'magique revient a ligne en cours
-        ProduitBindingSource.Position = pos
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click_1(sender, e)
+                                            'magique revient a ligne en cours
+                                            ProduitBindingSource.Position = pos
+                                        End Sub))
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

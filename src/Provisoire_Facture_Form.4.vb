@@ -148,8 +148,11 @@ Partial Public Class Provisoire_Facture_Form
     Private Sub Mouvements_DetailDataGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles Mouvements_DetailDataGridView.CellValueChanged
         If ok_combo = False Or Valider_Button.Enabled = False Then Exit Sub
         Dim pos As Integer = Etat_Stock_PFBindingSource.Position
-        sauv_lignes_Button_Click(sender, e)
-        Etat_Stock_PFBindingSource.Position = pos
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_lignes_Button_Click(sender, e)
+                                            Etat_Stock_PFBindingSource.Position = pos
+                                        End Sub))
     End Sub
 
     Private Sub Mouvements_DetailDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles Mouvements_DetailDataGridView.KeyUp

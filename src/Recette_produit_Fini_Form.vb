@@ -158,7 +158,10 @@ Public Class Recette_produit_Fini_Form
     Private Sub Recette_detail_MPDataGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles Recette_detail_MPDataGridView.CellValueChanged
         ' Every cell edit is saved and the lines reloaded immediately, with no separate confirm
         ' step.
-        sauv_ligne_Click(sender, e)
+        ' Posted, so that the grid ends its edit before the lines are saved and reloaded.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                            sauv_ligne_Click(sender, e)
+                                        End Sub))
     End Sub
 
     Private Sub Recette_produitBindingSource_PositionChanged(sender As Object, e As EventArgs) Handles Recette_produitBindingSource.PositionChanged

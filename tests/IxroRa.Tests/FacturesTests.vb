@@ -93,8 +93,12 @@ Public Class FacturesTests
                          For Each l In {({1, 2}), ({2, 3})}
                              fv.Etat_Stock_PFBindingSource.Position = fv.Etat_Stock_PFBindingSource.Find("idf_prod", l(0))
                              fv.Button_Inserer.PerformClick()
-                             fv.Mouvements_DetailBindingSource.Current("nbr_carton") = l(1)
-                             fv.Mouvements_DetailBindingSource.EndEdit()
+                             Dim g = fv.Mouvements_DetailDataGridView
+                             g.CurrentCell = g.Rows(fv.Mouvements_DetailBindingSource.Position).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "nbr_carton").Index)
+                             g.BeginEdit(True)
+                             g.EditingControl.Text = l(1).ToString()
+                             g.EndEdit()
+                             Pomper()
                          Next
                          fv.sauv_lignes_Button.PerformClick()
                          fv.Valider_Button.PerformClick()
