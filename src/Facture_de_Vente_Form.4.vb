@@ -528,7 +528,8 @@ Partial Public Class Facture_de_Vente_Form
                         .prix_achatColumn.DefaultValue = Detail_BLBindingSource.Current("prix_achat")
                         .idf_prodColumn.DefaultValue = Detail_BLBindingSource.Current("idf_prod")
                         .libelle_prodColumn.DefaultValue = Detail_BLBindingSource.Current("libelle_prod")
-                        .taux_tvaColumn.DefaultValue = Detail_BLBindingSource.Current("taux_tva")
+                        ' The notes go out without VAT: the invoice takes the article's rate, as Insérer does.
+                        .taux_tvaColumn.DefaultValue = Renvora2017DataSet.produit.FindByidf_prod(Detail_BLBindingSource.Current("idf_prod"))("taux_tva")
                         .taux_remiseColumn.DefaultValue = Detail_BLBindingSource.Current("taux_remise")
                         .nbr_cartonColumn.DefaultValue = Detail_BLBindingSource.Current("Qtite")
                         .nbr_uniteColumn.DefaultValue = 0

@@ -4,7 +4,7 @@ Imports IxroRa.My
 Public Class FacturesTests
 
     ''' <summary>
-    ''' A client, two articles at 19 % in stock (50 and 30) and two delivered notes of 595 each, dated today:
+    ''' A client, two articles at 19 % in stock (50 and 30) and two delivered notes of 500 each (the notes carry no VAT), dated today:
     ''' 5 × 100 of the first, 10 × 50 of the second.
     ''' </summary>
     Private Const Donnees As String =
@@ -12,8 +12,8 @@ Public Class FacturesTests
         "INSERT INTO produit (idf_prod, ref_prod, libelle_prod, idf_um, colisage, taux_tva, pu_achat, pu_ht_gros, pu_ht_detail, blocage) VALUES (1, 'P001', 'Article Un', 1, 1, 19, 80, 100, 120, 0), (2, 'P002', 'Article Deux', 1, 1, 19, 40, 50, 60, 0);" &
         "INSERT INTO Mouvements (mvt_idf, num_Bon, date_bon, code_doc, ex, valider) VALUES (1, '000001', '2026-01-01 00:00:00', 'ID', '26', 1);" &
         "INSERT INTO Mouvements_Detail (mvt_idf, code_doc, ex, nbr_carton, nbr_unite, idf_prod, colisage, libelle_prod, taux_remise, taux_tva, prix_achat, prix_vente) VALUES (1, 'ID', '26', 50, 0, 1, 1, 'Article Un', 0, 0, 80, 0), (1, 'ID', '26', 30, 0, 2, 1, 'Article Deux', 0, 0, 40, 0);" &
-        "INSERT INTO Mouvements (mvt_idf, num_Bon, date_bon, code_doc, ex, idf_client, valider, livrer, Total_Bon, idf_user) VALUES (2, '000001', datetime(date('now', 'localtime')), 'BL', '26', 1, 1, 1, 595, 1), (3, '000002', datetime(date('now', 'localtime')), 'BL', '26', 1, 1, 1, 595, 1);" &
-        "INSERT INTO Mouvements_Detail (mvt_idf, code_doc, ex, nbr_carton, nbr_unite, idf_prod, colisage, libelle_prod, taux_remise, taux_tva, prix_achat, prix_vente) VALUES (2, 'BL', '26', 5, 0, 1, 1, 'Article Un', 0, 19, 80, 100), (3, 'BL', '26', 10, 0, 2, 1, 'Article Deux', 0, 19, 40, 50);"
+        "INSERT INTO Mouvements (mvt_idf, num_Bon, date_bon, code_doc, ex, idf_client, valider, livrer, Total_Bon, idf_user) VALUES (2, '000001', datetime(date('now', 'localtime')), 'BL', '26', 1, 1, 1, 500, 1), (3, '000002', datetime(date('now', 'localtime')), 'BL', '26', 1, 1, 1, 500, 1);" &
+        "INSERT INTO Mouvements_Detail (mvt_idf, code_doc, ex, nbr_carton, nbr_unite, idf_prod, colisage, libelle_prod, taux_remise, taux_tva, prix_achat, prix_vente) VALUES (2, 'BL', '26', 5, 0, 1, 1, 'Article Un', 0, 0, 80, 100), (3, 'BL', '26', 10, 0, 2, 1, 'Article Deux', 0, 0, 40, 50);"
 
     ''' <summary>The same notes invoiced as invoice 000001 (HT 1000, TVA 190, paid by cheque: no stamp duty), plus an older invoice of 119.</summary>
     Private Const UneFacture As String = Donnees &
@@ -42,7 +42,7 @@ Public Class FacturesTests
         SurUnFil(Sub()
                      Using p As New Pilote()
                          Dim f = Ouvrir(p, Donnees)
-                         Assert.Equal(("45/20", 1190D), (Stock(), Dette()))
+                         Assert.Equal(("45/20", 1000D), (Stock(), Dette()))
                          Dim offerts As Integer = -1
                          p.Quand(Of Liste_Bl_Form)(Sub(l)
                                                        offerts = l.Liste_BLBindingSource.Count
@@ -75,7 +75,7 @@ Public Class FacturesTests
                          p.Reponse = DialogResult.Yes
                          fv.Button2.PerformClick()
                          Assert.Equal(0L, Requete("SELECT COUNT(*) FROM Mouvements WHERE code_doc = 'FC'"))
-                         Assert.Equal(("45/20", 1190D), (Stock(), Dette()))
+                         Assert.Equal(("45/20", 1000D), (Stock(), Dette()))
                      End Using
                  End Sub)
     End Sub
