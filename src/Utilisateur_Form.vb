@@ -225,6 +225,8 @@ Partial Public Class Utilisateur_Form
         x = "%" & x.Replace("'", "''") & "%"
 
         'recherche du nom_user
+        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        UtilisateurBindingSource.Position = 0
         UtilisateurBindingSource.Filter = "nom_user like'" & x & "'"
 
     End Sub

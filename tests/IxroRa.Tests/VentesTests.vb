@@ -147,6 +147,26 @@ Public Class VentesTests
     End Sub
 
     <Fact>
+    Public Sub Un_ticket_cherche_par_numero_s_affiche_et_la_fenetre_se_ferme()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Dim f = Ouvrir(p, Donnees & "INSERT INTO Mouvements (mvt_idf, num_Bon, date_bon, code_doc, ex, valider, Total_Bon, idf_user) VALUES " &
+                                        "(2, '000001', datetime(date('now', 'localtime')), 'BC', '26', 1, 120, 1), (3, '000002', datetime(date('now', 'localtime')), 'BC', '26', 1, 60, 1);")
+                         f.v3.PerformClick()
+                         Dim bc = MyProject.Forms.Bon_de_Caisse_Form
+                         ' From the last ticket of the list, the search leaves only the first one.
+                         bc.MouvementsBindingSource.Position = 1
+                         bc.RechNBonTextBox.Text = "000001"
+                         Assert.Equal(1, bc.MouvementsBindingSource.Count)
+                         Assert.Equal("000001", bc.Num_BonTextBox.Text)
+                         bc.Close()
+                         Pomper()
+                         Assert.False(bc.Visible)
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub La_vente_au_detail_en_especes_imprime_sa_facture()
         SurUnFil(Sub()
                      Using p As New Pilote()
