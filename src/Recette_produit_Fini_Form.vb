@@ -59,8 +59,8 @@ Public Class Recette_produit_Fini_Form
     Private Sub enregistrer_btn_Click(sender As Object, e As EventArgs) Handles enregistrer_btn.Click
         Dim pos As Integer = Me.Recette_produitBindingSource.Position
         Try
-            ' Validate pushes pending control edits into the bound row before EndEdit commits it.
-            Me.Validate()
+            ' ValidateChildren pushes pending control edits into the bound row before EndEdit commits it.
+            Me.ValidateChildren()
             Me.Recette_produitBindingSource.EndEdit()
 
             Me.Recette_produitTableAdapter.Update(Me.Renvora2017DataSet.recette_produit)

@@ -209,6 +209,9 @@ Public Class StockTests
                          d.F_Recette.PerformClick()
                          Dim rc = Ouvert(Of Recette_produit_Fini_Form)()
                          rc.Nouveau_btn.PerformClick()
+                         rc.Recette_refTextBox.Focus()
+                         rc.Recette_refTextBox.Text = "R-1"
+                         rc.enregistrer_btn.PerformClick()
                          For Each m In {New Double() {2, 2, 0.5}, New Double() {3, 1, 0}}
                              Dim mp = m
                              p.Quand(Of Liste_MF_Form)(Sub(l)
@@ -221,7 +224,7 @@ Public Class StockTests
                              rc.sauv_ligne.PerformClick()
                          Next
                          rc.Close()
-                         Assert.Equal(2L, Requete("SELECT COUNT(*) FROM Recette_detail_MP d JOIN recette_produit r ON r.Recette_idf = d.recette_idf WHERE r.idf_prod = 1"))
+                         Assert.Equal(2L, Requete("SELECT COUNT(*) FROM Recette_detail_MP d JOIN recette_produit r ON r.Recette_idf = d.recette_idf WHERE r.idf_prod = 1 AND r.recette_ref = 'R-1'"))
 
                          d.F_Ordre_Fab.PerformClick()
                          Dim ofab = Ouvert(Of ordre_de_Fabrication_Form)()
