@@ -7,15 +7,6 @@ Public Class AchatsTests
         "INSERT INTO produit (idf_prod, ref_prod, libelle_prod, mag_idf, taux_tva, pu_achat, marge_g, marge_d, marge_dmgros, marge_rvd) VALUES " &
         "(1, 'P001', 'Farine 50kg', 2, 19, 100, 25, 50, 30, 40), (2, 'P002', 'Sucre 25kg', 2, 9, 200, 25, 50, 30, 40);"
 
-    ''' <summary>As a user editing a cell of the current line of a grid, then leaving it.</summary>
-    Private Shared Sub Taper(g As DataGridView, colonne As String, valeur As String)
-        g.CurrentCell = g.CurrentRow.Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = colonne).Index)
-        g.BeginEdit(True)
-        g.EditingControl.Text = valeur
-        g.EndEdit()
-        Pomper()
-    End Sub
-
     ''' <summary>A fresh dossier with the articles and this data, the supplier picker answered, the main window open.</summary>
     Private Shared Function Ouvrir(p As Pilote, Optional sql As String = "") As Demmarage_Form
         NouvellesDonnees()

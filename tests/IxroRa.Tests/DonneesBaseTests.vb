@@ -154,15 +154,6 @@ Public Class DonneesBaseTests
                  End Sub)
     End Sub
 
-    ''' <summary>As a user editing a cell of the current line of a grid, then leaving it.</summary>
-    Private Shared Sub Taper(g As DataGridView, colonne As String, valeur As String)
-        g.CurrentCell = g.CurrentRow.Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = colonne).Index)
-        g.BeginEdit(True)
-        g.EditingControl.Text = valeur
-        g.EndEdit()
-        Pomper()
-    End Sub
-
     <Fact>
     Public Sub Un_mode_de_paiement_et_une_categorie_se_creent_se_modifient_et_se_suppriment()
         SurUnFil(Sub()

@@ -53,9 +53,7 @@ Public Class FacturesTests
                                                    End Sub)
                          f.v4.PerformClick()
                          Dim fv = MyProject.Forms.Facture_de_Vente_Form
-                         fv.TabControl1.SelectedIndex = 1
-                         Application.DoEvents()
-                         fv.Nouveau_Button.PerformClick()
+                         Nouveau(fv.TabControl1, fv.Nouveau_Button)
                          fv.choix_BL.PerformClick()
                          Assert.Equal(2, offerts)
                          fv.mp_ComboBox.SelectedValue = 1
@@ -87,18 +85,11 @@ Public Class FacturesTests
                          Dim f = Ouvrir(p, UneFacture)
                          f.v4.PerformClick()
                          Dim fv = MyProject.Forms.Facture_de_Vente_Form
-                         fv.TabControl1.SelectedIndex = 1
-                         Application.DoEvents()
-                         fv.Nouveau_Button.PerformClick()
+                         Nouveau(fv.TabControl1, fv.Nouveau_Button)
                          For Each l In {({1, 2}), ({2, 3})}
                              fv.Etat_Stock_PFBindingSource.Position = fv.Etat_Stock_PFBindingSource.Find("idf_prod", l(0))
                              fv.Button_Inserer.PerformClick()
-                             Dim g = fv.Mouvements_DetailDataGridView
-                             g.CurrentCell = g.Rows(fv.Mouvements_DetailBindingSource.Position).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "nbr_carton").Index)
-                             g.BeginEdit(True)
-                             g.EditingControl.Text = l(1).ToString()
-                             g.EndEdit()
-                             Pomper()
+                             Taper(fv.Mouvements_DetailDataGridView, "nbr_carton", l(1).ToString())
                          Next
                          fv.sauv_lignes_Button.PerformClick()
                          fv.Valider_Button.PerformClick()
@@ -169,9 +160,7 @@ Public Class FacturesTests
                                                          End Sub)
                          f.v14.PerformClick()
                          Dim fa = MyProject.Forms.Facture_avoir_Form
-                         fa.TabControl1.SelectedIndex = 1
-                         Application.DoEvents()
-                         fa.Nouveau_Button.PerformClick()
+                         Nouveau(fa.TabControl1, fa.Nouveau_Button)
                          fa.choix_BL.PerformClick()
                          Assert.Equal(2, fa.Mouvements_DetailBindingSource.Count)
                          fa.mp_ComboBox.SelectedValue = 3

@@ -152,6 +152,27 @@ Public Module Outils
         Next
     End Sub
 
+    ''' <summary>Runs a form's event handler, for controls a user clicks but PerformClick cannot reach.</summary>
+    Public Sub Clic(f As Object, nom As String)
+        f.GetType().GetMethod(nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Opens the new-document tab of a form and starts a new document, as a user does.</summary>
+    Public Sub Nouveau(onglets As TabControl, bouton As Button)
+        onglets.SelectedIndex = 1
+        Application.DoEvents()
+        bouton.PerformClick()
+    End Sub
+
+    ''' <summary>As a user editing a cell of the current line of a grid, then leaving it.</summary>
+    Public Sub Taper(g As DataGridView, colonne As String, valeur As String)
+        g.CurrentCell = g.CurrentRow.Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = colonne).Index)
+        g.BeginEdit(True)
+        g.EditingControl.Text = valeur
+        g.EndEdit()
+        Pomper()
+    End Sub
+
 End Module
 
 ''' <summary>

@@ -33,18 +33,6 @@ Public Class RetoursProformaTests
         Return CDec(Requete("SELECT solde_initial + tot_ventes - total_reg - tot_montant_retour FROM Soldes_clients WHERE idf_client = 1"))
     End Function
 
-    ''' <summary>Runs a form's event handler, for controls a user clicks but PerformClick cannot reach.</summary>
-    Private Shared Sub Clic(f As Object, nom As String)
-        f.GetType().GetMethod(nom, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Lines tab, Nouveau (the pickers answer), as a user starts a document.</summary>
-    Private Shared Sub Nouveau(onglets As TabControl, bouton As Button)
-        onglets.SelectedIndex = 1
-        Application.DoEvents()
-        bouton.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub Le_retour_client_rentre_le_stock_baisse_le_solde_et_s_imprime()
         SurUnFil(Sub()

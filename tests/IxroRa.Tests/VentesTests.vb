@@ -19,28 +19,11 @@ Public Class VentesTests
         Return DemarrageTests.Demarrer(p, "1990")
     End Function
 
-    ''' <summary>Runs a form's event handler, for controls a user clicks but PerformClick cannot reach.</summary>
-    Private Shared Sub Clic(f As Object, nom As String)
-        f.GetType().GetMethod(nom, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
-    End Sub
-
     ''' <summary>Picks an article in the stock list of a sales form, inserts it and types its quantity in the lines grid.</summary>
     Private Shared Sub Inserer(f As Form, stock As BindingSource, lignes As BindingSource, idf_prod As Integer, qte As Double)
         stock.Position = stock.Find("idf_prod", idf_prod)
         Clic(f, "Button_Inserer_Click")
-        Dim g = f.Controls.Find("Mouvements_DetailDataGridView", True).Cast(Of DataGridView).First(Function(x) x.DataSource Is lignes)
-        g.CurrentCell = g.Rows(lignes.Position).Cells(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "nbr_carton").Index)
-        g.BeginEdit(True)
-        g.EditingControl.Text = qte.ToString()
-        g.EndEdit()
-        Pomper()
-    End Sub
-
-    ''' <summary>Opens the new-note tab of a sales form and starts a new note.</summary>
-    Private Shared Sub Nouveau(onglets As TabControl, bouton As Button)
-        onglets.SelectedIndex = 1
-        Application.DoEvents()
-        bouton.PerformClick()
+        Taper(f.Controls.Find("Mouvements_DetailDataGridView", True).Cast(Of DataGridView).First(Function(x) x.DataSource Is lignes), "nbr_carton", qte.ToString())
     End Sub
 
     <Fact>
