@@ -34,7 +34,7 @@ Partial Public Class Bon_de_Caisse_Form
             If f <> "" Then f &= " and "
             f &= "date_bon = #" & Demmarage_Form.dj.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
         End If
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         MouvementsBindingSource.Position = 0
         MouvementsBindingSource.Filter = f
     End Sub

@@ -73,7 +73,7 @@ Public Class Categorie_clientForm
         ' lib_cat like'%l''atelier%'.
         filter = RechTextBox.Text.Replace("'", "''")
         filter = "%" & filter & "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Categorie_clientBindingSource.Position = 0
         Categorie_clientBindingSource.Filter = "lib_cat like'" & filter & "'"
     End Sub

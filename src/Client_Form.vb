@@ -205,7 +205,7 @@ Public Class Client_Form
         ' nom_client like'%D''OR%'. Empty text gives '%%', which matches every name.
         Dim str As String = RechTextBox.Text.Replace("'", "''")
         str = "%" & str & "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         ClientBindingSource.Position = 0
         ClientBindingSource.Filter = "nom_client like'" & str & "'"
     End Sub

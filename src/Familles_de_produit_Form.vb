@@ -16,7 +16,7 @@ Public Class Familles_de_produit_Form
         ' Doubling single quotes keeps a typed quote from ending the filter literal; an empty box
         ' gives '%%', which matches every non-null lib_fam.
         ch = "%" + ch.Replace("'", "''") + "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Famille_ProduitBindingSource.Position = 0
         Famille_ProduitBindingSource.Filter = "lib_fam like'" & ch & "'"
     End Sub

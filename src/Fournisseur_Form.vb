@@ -169,7 +169,7 @@ Public Class Fournisseur_Form
         ' The text is wrapped for a contains match. For example, "BO" becomes nom_four like
         ' '%BO%'.
         s = "%" & s & "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         FournisseurBindingSource.Position = 0
         FournisseurBindingSource.Filter = "nom_four like'" & s & "'"
     End Sub

@@ -94,7 +94,7 @@ Public Class Imputation_Form
         ' which matches it anywhere in the name.
         Dim filtre As String = RechTextBox.Text.Replace("'", "''")
         filtre = "%" + filtre + "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         ImputationBindingSource.Position = 0
         ImputationBindingSource.Filter = "lib_imp like'" & filtre & "'"
     End Sub

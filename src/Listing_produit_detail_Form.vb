@@ -5,7 +5,7 @@ Public Class Listing_produit_detail_Form
     Private Sub Listing_produit_Form_detail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Famille_produitTableAdapter.Connection = Demmarage_Form.con
         Me.Famille_produitTableAdapter.Fill(Me.Renvora2017DataSet.famille_produit)
-        ' Mono's combo drops its choice when the families are loaded: the first one is chosen again.
+        ' Once the families are loaded, the first one is chosen.
         ComboBox1.SelectedIndex = FamilleProduitBindingSource.Position
         sociteTableAdapter.Connection = Demmarage_Form.con
         Me.sociteTableAdapter.Fill(Me.DataSet_Eddition.socite)

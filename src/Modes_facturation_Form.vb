@@ -67,7 +67,7 @@ Public Class Modes_facturation_Form
         ' Quotes are doubled so an apostrophe stays inside the filter literal, e.g. "l'eau"
         ' becomes "%l''eau%". Empty text gives "%%".
         i = "%" & i.Replace("'", "''") & "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Mode_facturationBindingSource.Position = 0
         Mode_facturationBindingSource.Filter = "lib_mf like'" & i & "'"
     End Sub

@@ -1,7 +1,7 @@
 Public Class Mot_Passe_Form
 
     Private Sub Mot_Passe_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono keeps the answer of the previous login: a new one starts without any.
+        ' Each showing starts unanswered.
         Me.DialogResult = Windows.Forms.DialogResult.None
         Me.PreferencesTableAdapter.Connection = Demmarage_Form.con
         Me.PreferencesTableAdapter.Fill(Me.Renvora2017DataSet.preferences)

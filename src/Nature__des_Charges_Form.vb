@@ -19,7 +19,7 @@ Public Class Nature__des_Charges_Form
         ' '%l''eau%'. Empty text gives '%%', which matches every designation.
         chaine = chaine.Replace("'", "''")
         chaine = "%" + chaine + "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Me.Nature_chargesBindingSource.Position = 0
         Me.Nature_chargesBindingSource.Filter = "libelle_doc" & " like'" & chaine & "'"
     End Sub

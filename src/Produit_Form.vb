@@ -56,7 +56,7 @@ Public Class Produit_Form
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         ' Searches the designation or the reference; quotes are doubled to stay inside the literal.
         Dim str As String = "%" & RechTextBox.Text.Replace("'", "''") & "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         ProduitBindingSource.Position = 0
         ProduitBindingSource.Filter = "libelle_prod like'" & str & "' or ref_prod like'" & str & "'"
     End Sub

@@ -197,7 +197,7 @@ Public Class Recette_produit_Fini_Form
         ' Quotes are doubled to stay inside the filter literal and % matches any text around it,
         ' e.g. l'eau becomes %l''eau%.
         ss = "%" & ss.Replace("'", "''") & "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Recette_produitBindingSource.Position = 0
         Recette_produitBindingSource.Filter = "lib_prod like'" & ss & "'"
     End Sub

@@ -76,7 +76,7 @@ Public Class Unite_mesure_Form
         matricule = RechTextBox.Text.Replace("'", "''")
         ' The % on both sides makes the search match the text anywhere in the name.
         matricule = "%" & matricule & "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Unite_mesureBindingSource.Position = 0
         Unite_mesureBindingSource.Filter = "lib_um like'" & matricule & "'"
     End Sub

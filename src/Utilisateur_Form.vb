@@ -225,7 +225,7 @@ Partial Public Class Utilisateur_Form
         x = "%" & x.Replace("'", "''") & "%"
 
         'recherche du nom_user
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         UtilisateurBindingSource.Position = 0
         UtilisateurBindingSource.Filter = "nom_user like'" & x & "'"
 

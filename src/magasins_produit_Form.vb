@@ -38,7 +38,7 @@ Public Class magasins_produit_Form
             End Select
         Next
         var = "%" + sb.ToString() + "%"
-        ' Mono keeps the position past the end of a shorter list: the bindings could no longer write and the form would not close.
+        ' The first row is made current before the list shortens, so the bound fields stay on a row.
         MagasinsBindingSource.Position = 0
         MagasinsBindingSource.Filter = "designation like'" & var & "'"
 
