@@ -91,4 +91,25 @@ Public Class DemarrageTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Le_compte_d_essai_est_enregistre_a_la_fermeture_du_programme()
+        Dim reglages = IxroRa.My.MySettings.Default
+        Dim compte = reglages.nb_acces
+        reglages.Reload()
+        Dim enregistre = reglages.nb_acces
+        ' The save is joined to the shutdown of this thread's application, as the program's main thread has it.
+        GetType(IxroRa.My.MySettings).GetField("addedHandler", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, False)
+        reglages = IxroRa.My.MySettings.Default
+        reglages.nb_acces = compte + 1
+        Dim appli = IxroRa.My.MyProject.Application
+        appli.GetType().GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(appli, Nothing)
+        reglages.Reload()
+        Dim lu = reglages.nb_acces
+        ' The test host's stored count is left as it was found; this run goes on counting from where it was.
+        reglages.nb_acces = enregistre
+        reglages.Save()
+        reglages.nb_acces = compte
+        Assert.Equal(compte + 1, lu)
+    End Sub
+
 End Class
