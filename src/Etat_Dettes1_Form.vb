@@ -6,7 +6,7 @@ Public Class Etat_Dettes1_Form
         Me.Total_des_dettesTableAdapter.Connection = Demmarage_Form.con
         Me.Total_des_dettesTableAdapter.Fill(Me.Tresorerie_DataSet.Total_des_dettes)
         ' The balance net of receivables, as the screen computes it.
-        Me.Tresorerie_DataSet.Etat_des_dettes_Global.libreColumn.Expression = "solde_final - creances"
+        Me.Tresorerie_DataSet.Etat_des_dettes_Global.libreColumn.Expression = "solde_final - IsNull(creances, 0)"
         ' Checked on the calling form shows every debt; otherwise rows with a zero final balance
         ' are hidden.
         If Etat_des_Dettes1_Form.Test_CheckBox.Checked Then

@@ -9,7 +9,7 @@ Public Class Etat_des_Dettes1_Form
         Me.Total_des_dettesTableAdapter.Connection = Demmarage_Form.con
         Me.Total_des_dettesTableAdapter.Fill(Me.Tresorerie_DataSet.Total_des_dettes)
         'ajout des valeurs calculés/filtrage (choix solde different de 0) 
-        Me.Tresorerie_DataSet.Etat_des_dettes_Global.libreColumn.Expression = "solde_final - creances"
+        Me.Tresorerie_DataSet.Etat_des_dettes_Global.libreColumn.Expression = "solde_final - IsNull(creances, 0)"
         Me.Etat_des_dettes_GlobalBindingSource.Filter = "solde_final <>'0'"
     End Sub
 

@@ -36,8 +36,6 @@ Public Class Liste_Reglements_Clients_Form
         End If
         Dim tot_lignes As Decimal = 0
         Dim i As Integer = 0
-        ' With no rows, the total box keeps its previous text.
-        If Me.Liste_reglements_clientBindingSource.Count = 0 Then Exit Sub
         For i = 0 To Me.Liste_reglements_clientBindingSource.Count - 1
             ' Stepping Position walks the filtered view, so only visible rows are summed. For
             ' example, 100 and 250.5 give 350.50.
@@ -77,7 +75,6 @@ Public Class Liste_Reglements_Clients_Form
         Me.Liste_reglements_clientTableAdapter.Fill(Me.Tresorerie_DataSet.Liste_reglements_client, v1, v2)
         Dim tot_lignes As Decimal = 0
         Dim i As Integer = 0
-        If Me.Liste_reglements_clientBindingSource.Count = 0 Then Exit Sub
         For i = 0 To Me.Liste_reglements_clientBindingSource.Count - 1
             Me.Liste_reglements_clientBindingSource.Position = i
             tot_lignes += Me.Liste_reglements_clientBindingSource.Current("montant")

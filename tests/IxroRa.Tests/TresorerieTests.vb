@@ -201,6 +201,22 @@ Public Class TresorerieTests
     End Sub
 
     <Fact>
+    Public Sub Avec_l_option_client_fournisseur_un_fournisseur_qui_n_est_pas_client_garde_son_solde_net()
+        Scenario(Versement("reglement_fr", 300, 1) & "UPDATE preferences SET format_zero = 1", Sub(p, f)
+            f.Button4.PerformClick()
+            Dim ed = Fen.Forms.Etat_des_Dettes1_Form
+            Assert.Equal(176D, CDec(ed.Etat_des_dettes_GlobalBindingSource.Current("libre")))
+            ed.BouttonImprimer.PerformClick()
+            Assert.Equal(176D, CDec(CType(Fen.Forms.Etat_Dettes1_Form.ReportViewer1.LocalReport.DataSources("Etat_dettes").Value, BindingSource).Current("libre")))
+            ed.ToolStripButton1.PerformClick()
+            Dim ff = Fen.Forms.Fiche_credit_Fournisseur_Form
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ff.FournisseurDataGridView, {New DataGridViewCellEventArgs(0, 0)})
+            Assert.Equal(FormatNumber(176, 2), ff.Solde_finalTextBox.Text)
+            Assert.False(ff.d2.Visible)
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Deux_caisses_depot_retrait_et_transfert_donnent_chaque_solde()
         Scenario("", Sub(p, f)
             f.T4.PerformClick()
@@ -357,6 +373,25 @@ Public Class TresorerieTests
             Assert.Equal(FormatNumber(380, 2), lf.tot_gener.Text)
             lf.Button2.PerformClick()
             Assert.Equal(2, Fen.Forms.Reglmt_Four_Form.Liste_reglements_FournisseurBindingSource.Count)
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub La_liste_des_versements_clients_vide_totalise_zero()
+        Scenario(Versement("reglement_cl", 400, 2, 1, Jour), Sub(p, f)
+            f.Button6.PerformClick()
+            Dim lc = Fen.Forms.Liste_Reglements_Clients_Form
+            lc.Button1.PerformClick()
+            Assert.Equal(FormatNumber(400, 2), lc.tot_gener.Text)
+            lc.ModeComboBox.SelectedValue = 1
+            lc.Button1.PerformClick()
+            Assert.Equal(FormatNumber(0, 2), lc.tot_gener.Text)
+            lc.Button3.PerformClick()
+            Assert.Equal(FormatNumber(400, 2), lc.tot_gener.Text)
+            lc.d1.Text = "01/01/2026"
+            lc.d2.Text = "02/01/2026"
+            lc.Button3.PerformClick()
+            Assert.Equal(FormatNumber(0, 2), lc.tot_gener.Text)
         End Sub)
     End Sub
 
