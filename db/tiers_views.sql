@@ -37,11 +37,11 @@ SELECT Etat_stock_produits.idf_prod, Etat_stock_produits.ref_prod, Etat_stock_pr
 FROM Etat_stock_produits LEFT JOIN magasins ON Etat_stock_produits.mag_idf = magasins.mag_idf;
 
 -- Products that can be picked on sales documents: not blocked (produit.blocage), and not kept in a
--- store of nature 2 (Matières premières); cout_revient is the purchase price.
+-- store of nature 2 (Matières premières); cout_revient is the purchase price; code_barre is empty.
 CREATE VIEW Etat_Stock_PF AS
 SELECT Etat_stock_produits.idf_prod, Etat_stock_produits.ref_prod, Etat_stock_produits.libelle_prod, Etat_stock_produits.UM,
        Etat_stock_produits.Quantite_en_stock, produit.pu_achat, produit.pu_ht_gros, produit.pu_ht_detail, produit.taux_tva,
-       produit.pu_achat AS cout_revient, produit.idf_fam, produit.mag_idf
+       produit.pu_achat AS cout_revient, produit.idf_fam, produit.mag_idf, '' AS code_barre
 FROM (Etat_stock_produits INNER JOIN produit ON Etat_stock_produits.idf_prod = produit.idf_prod)
      LEFT JOIN magasins ON produit.mag_idf = magasins.mag_idf
 WHERE (produit.blocage = 0 OR produit.blocage IS NULL) AND (magasins.nat_prod_idf IS NULL OR magasins.nat_prod_idf <> 2);

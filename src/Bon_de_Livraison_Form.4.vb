@@ -432,6 +432,8 @@ Partial Public Class Bon_de_Livraison_Form
                 End Try
                 sauv_ligne()
                 sauv_lignes_Button_Click(sender, e)
+                ' The note stays open for entry and validation, as Modifier opens it.
+                Modifier_Button_Click(sender, e)
             End If
         End If
         Liste_CC_Form.Dispose()

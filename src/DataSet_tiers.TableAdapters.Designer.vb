@@ -4225,6 +4225,8 @@ Partial Public Class DataSet_tiers
         
         Private columnmag_idf As Global.System.Data.DataColumn
         
+        Private columncode_barre As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -4350,6 +4352,14 @@ Partial Public Class DataSet_tiers
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property code_barreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncode_barre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -4386,9 +4396,9 @@ Partial Public Class DataSet_tiers
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddEtat_Stock_PFRow(ByVal idf_prod As Integer, ByVal ref_prod As String, ByVal libelle_prod As String, ByVal UM As String, ByVal Quantite_en_stock As Decimal, ByVal pu_achat As Decimal, ByVal pu_ht_gros As Decimal, ByVal pu_ht_detail As Decimal, ByVal taux_tva As Single, ByVal cout_revient As Decimal, ByVal idf_fam As Integer, ByVal mag_idf As Integer) As Etat_Stock_PFRow
+        Public Overloads Function AddEtat_Stock_PFRow(ByVal idf_prod As Integer, ByVal ref_prod As String, ByVal libelle_prod As String, ByVal UM As String, ByVal Quantite_en_stock As Decimal, ByVal pu_achat As Decimal, ByVal pu_ht_gros As Decimal, ByVal pu_ht_detail As Decimal, ByVal taux_tva As Single, ByVal cout_revient As Decimal, ByVal idf_fam As Integer, ByVal mag_idf As Integer, ByVal code_barre As String) As Etat_Stock_PFRow
             Dim rowEtat_Stock_PFRow As Etat_Stock_PFRow = CType(Me.NewRow,Etat_Stock_PFRow)
-            Dim columnValuesArray() As Object = New Object() {idf_prod, ref_prod, libelle_prod, UM, Quantite_en_stock, pu_achat, pu_ht_gros, pu_ht_detail, taux_tva, cout_revient, idf_fam, mag_idf}
+            Dim columnValuesArray() As Object = New Object() {idf_prod, ref_prod, libelle_prod, UM, Quantite_en_stock, pu_achat, pu_ht_gros, pu_ht_detail, taux_tva, cout_revient, idf_fam, mag_idf, code_barre}
             rowEtat_Stock_PFRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowEtat_Stock_PFRow)
             Return rowEtat_Stock_PFRow
@@ -4423,6 +4433,7 @@ Partial Public Class DataSet_tiers
             Me.columncout_revient = MyBase.Columns("cout_revient")
             Me.columnidf_fam = MyBase.Columns("idf_fam")
             Me.columnmag_idf = MyBase.Columns("mag_idf")
+            Me.columncode_barre = MyBase.Columns("code_barre")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4452,6 +4463,8 @@ Partial Public Class DataSet_tiers
             MyBase.Columns.Add(Me.columnidf_fam)
             Me.columnmag_idf = New Global.System.Data.DataColumn("mag_idf", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmag_idf)
+            Me.columncode_barre = New Global.System.Data.DataColumn("code_barre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncode_barre)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -13223,6 +13236,21 @@ Partial Public Class DataSet_tiers
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property code_barre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableEtat_Stock_PF.code_barreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'code_barre' dans la table 'Etat_Stock_PF' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEtat_Stock_PF.code_barreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function Isidf_prodNull() As Boolean
             Return Me.IsNull(Me.tableEtat_Stock_PF.idf_prodColumn)
         End Function
@@ -13363,6 +13391,18 @@ Partial Public Class DataSet_tiers
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub Setmag_idfNull()
             Me(Me.tableEtat_Stock_PF.mag_idfColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Iscode_barreNull() As Boolean
+            Return Me.IsNull(Me.tableEtat_Stock_PF.code_barreColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setcode_barreNull()
+            Me(Me.tableEtat_Stock_PF.code_barreColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -22190,6 +22230,7 @@ Namespace DataSet_tiersTableAdapters
             tableMapping.ColumnMappings.Add("cout_revient", "cout_revient")
             tableMapping.ColumnMappings.Add("idf_fam", "idf_fam")
             tableMapping.ColumnMappings.Add("mag_idf", "mag_idf")
+            tableMapping.ColumnMappings.Add("code_barre", "code_barre")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -22206,7 +22247,7 @@ Namespace DataSet_tiersTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT idf_prod, ref_prod, libelle_prod, UM, Quantite_en_stock, pu_achat, pu_ht_gros, pu_ht_detail, taux_tva, cout_revient, idf_fam, mag_idf FROM Etat_Stock_PF ORDER BY libelle_prod"
+            Me._commandCollection(0).CommandText = "SELECT idf_prod, ref_prod, libelle_prod, UM, Quantite_en_stock, pu_achat, pu_ht_gros, pu_ht_detail, taux_tva, cout_revient, idf_fam, mag_idf, code_barre FROM Etat_Stock_PF ORDER BY libelle_prod"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -48,7 +48,7 @@ Public Class VentesTests
     End Sub
 
     <Fact>
-    Public Sub Le_bon_de_livraison_tire_de_la_commande_sort_le_stock_et_charge_le_client()
+    Public Sub Le_bon_de_livraison_tire_de_la_commande_se_valide_sort_le_stock_et_charge_le_client()
         SurUnFil(Sub()
                      Using p As New Pilote()
                          Dim f = Ouvrir(p, Donnees &
@@ -62,9 +62,32 @@ Public Class VentesTests
                          Assert.Equal(2, bl.Mouvements_DetailBindingSource.Count)
                          Assert.Equal(0L, Requete("SELECT COUNT(*) FROM commandes_actives"))
                          bl.Valider_Button.PerformClick()
+                         Assert.Equal(650D, CDec(Requete("SELECT Total_Bon FROM Mouvements WHERE code_doc = 'BL' AND valider = 1")))
+                         Assert.True(MyProject.Forms.Reglement_Client_Form.Visible)
                          Assert.Equal(45D, CDec(Requete("SELECT Quantite_en_stock FROM Etat_Stock_PF WHERE idf_prod = 1")))
                          Assert.Equal(27D, CDec(Requete("SELECT Quantite_en_stock FROM Etat_Stock_PF WHERE idf_prod = 2")))
                          Assert.Equal(650D, CDec(Requete("SELECT solde_final FROM Etat_des_creances_global WHERE idf_client = 1")))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub La_recherche_d_article_des_ventes_filtre_par_libelle_ou_reference()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Dim f = Ouvrir(p)
+                         f.bt5.PerformClick()
+                         Dim bl = MyProject.Forms.Bon_de_Livraison_Form
+                         Nouveau(bl.TabControl1, bl.Nouveau_Button)
+                         bl.RechTextBox.Text = "Deux"
+                         f.v3.PerformClick()
+                         MyProject.Forms.Bon_de_Caisse_Form.RechTextBox.Text = "P002"
+                         f.bellenix.PerformClick()
+                         MyProject.Forms.ventes_detail_Form.RechTextBox.Text = "deux"
+                         For Each b In {bl.Etat_Stock_PFBindingSource, MyProject.Forms.Bon_de_Caisse_Form.Etat_Stock_PFBindingSource, MyProject.Forms.ventes_detail_Form.Etat_Stock_PFBindingSource}
+                             Assert.Equal(1, b.Count)
+                             Assert.Equal(2, b.Current("idf_prod"))
+                         Next
                      End Using
                  End Sub)
     End Sub
