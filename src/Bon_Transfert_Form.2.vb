@@ -30,6 +30,8 @@ Partial Public Class Bon_Transfert_Form
         Me.FournisseurTableAdapter.Fill(Me.Renvora2017DataSet.fournisseur)
         Me.MagasinsTableAdapter.Connection = Demmarage_Form.con
         Me.MagasinsTableAdapter.Fill(Me.Renvora2017DataSet.magasins)
+        ' No destination is shown until the slip has one.
+        ComboBox3.Text = ""
         Me.Famille_produitTableAdapter.Connection = Demmarage_Form.con
         Me.Famille_produitTableAdapter.Fill(Me.Renvora2017DataSet.famille_produit)
         Me.MouvementsTableAdapter.Connection = Demmarage_Form.con

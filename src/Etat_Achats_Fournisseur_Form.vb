@@ -7,6 +7,8 @@ Public Class Etat_Achats_Fournisseur_Form
         EntrepriseTableAdapter.Fill(Me.Renvora2017DataSet.Entreprise)
         FournisseurTableAdapter.Connection = Demmarage_Form.con
         FournisseurTableAdapter.Fill(Me.Renvora2017DataSet.fournisseur)
+        ' Once the suppliers are loaded, the first one is chosen.
+        ComboBox1.SelectedIndex = FournisseurBindingSource.Position
 
         ' Start date is January 1 of "20" plus Demmarage_Form.ex, e.g. ex "24" gives 01-01-2024.
         d1.Text = "01-01-20" & Demmarage_Form.ex

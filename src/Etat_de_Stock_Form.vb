@@ -34,6 +34,9 @@ Public Class Etat_de_Stock_Form
         ' set no filter.
         ComboBox2.SelectedIndex = -1
         ComboBox1.SelectedIndex = -1
+        ' Neither combo shows a choice until one is picked.
+        ComboBox2.Text = ""
+        ComboBox1.Text = ""
 
         Etat_stock_Tous_les_produitsBindingSource.Filter = ("quantite_en_stock >'0'")
 
@@ -76,6 +79,8 @@ Public Class Etat_de_Stock_Form
     End Sub
 
     Private Sub Annul_Filtre_Button_Click(sender As System.Object, e As System.EventArgs) Handles Annul_Filtre_Button.Click
+        ComboBox2.SelectedIndex = -1
+        ComboBox1.SelectedIndex = -1
         ComboBox2.SelectedIndex = -1
         ComboBox1.SelectedIndex = -1
         Filtrer()

@@ -205,6 +205,7 @@ Public Class Journal_des_ventesForm
         modepmt_ComboBox.SelectedIndex = -1
         JournaldesventesBindingSource.RemoveFilter()
         ComboBox.SelectedIndex = -1
+        modepmt_ComboBox.SelectedIndex = -1
         JournaldesventesBindingSource.RemoveFilter()
 
         mdc = 0

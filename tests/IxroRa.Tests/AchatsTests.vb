@@ -83,6 +83,26 @@ Public Class AchatsTests
     End Sub
 
     <Fact>
+    Public Sub L_etat_des_achats_par_produit_porte_sur_le_fournisseur_affiche()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Dim vu = ""
+                         p.Quand(Of Masque_Achats_Form)(Sub(m)
+                                                            m.C2.Checked = True
+                                                            m.Button1.PerformClick()
+                                                        End Sub)
+                         p.Quand(Of Etat_Achats_Fournisseur_Form)(Sub(x)
+                                                                      x.Button1.PerformClick()
+                                                                      vu = x.ComboBox1.Text & " " & x.Etat_des_AchatsBindingSource.Count
+                                                                      x.Close()
+                                                                  End Sub)
+                         Ouvrir(p, Receptions & "INSERT INTO fournisseur (idf_four, code_Four, nom_four) VALUES (2, 'F0002', 'Fournisseur Beta');").A5.PerformClick()
+                         Assert.Equal("Fournisseur Alpha 2", vu)
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub La_demande_d_achat_se_saisit_et_s_imprime()
         SurUnFil(Sub()
                      Using p As New Pilote()

@@ -137,6 +137,23 @@ Public Class EtatsTests
     End Sub
 
     <Fact>
+    Public Sub Apres_Afficher_Tous_le_journal_des_ventes_imprime_les_lignes_affichees()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Dim f = Demarrer(p)
+                         f.v8.PerformClick()
+                         Dim j = Ouvert(Of Journal_des_ventesForm)()
+                         j.d1.Text = Du : j.d2.Text = Au
+                         j.modepmt_ComboBox.SelectedValue = 2 : j.OK_Button.PerformClick()
+                         Assert.Equal({"FC0002=400"}, Lignes(j.JournaldesventesBindingSource, "num_Bon", "tot_vente"))
+                         j.Button2.PerformClick()
+                         j.Imp_jour_des_ventes.PerformClick()
+                         Assert.Equal(4, NbLignes(Ouvert(Of jour_vente_Form)().ReportViewer1))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Les_ventes_par_client_se_totalisent_sur_la_periode_choisie()
         SurUnFil(Sub()
                      Using p As New Pilote()

@@ -179,6 +179,21 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub Le_magasin_de_destination_affiche_est_celui_du_bon()
+        SurUnFil(Sub()
+                     Donnees()
+                     Using p As New Pilote()
+                         DemarrageTests.Demarrer(p, "1990").BT.PerformClick()
+                         Dim bt = Ouvert(Of Bon_Transfert_Form)()
+                         bt.TabControl1.SelectedIndex = 1
+                         Application.DoEvents()
+                         bt.Nouveau_Button.PerformClick()
+                         Assert.Equal("|", bt.ComboBox3.Text & "|" & bt.MouvementsBindingSource.Current("idf_depo").ToString)
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub La_regularisation_porte_l_ecart_signe_sur_le_stock()
         SurUnFil(Sub()
                      Donnees()
@@ -323,6 +338,24 @@ Public Class StockTests
                          Assert.Equal(136.0, total())
                          es.Imp_stock_Button.PerformClick()
                          Assert.Equal(2, Ouvert(Of Etat_Stock_Form)().Etat_stock_Tous_produits_sansParamBindingSource.Count)
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub L_etat_de_stock_s_ouvre_et_revient_sans_filtre_sur_tous_les_magasins()
+        SurUnFil(Sub()
+                     Donnees()
+                     Bon_SQL(1, "ID", Nothing, {1, 10}, {2, 100}, {3, 60})
+                     Using p As New Pilote()
+                         DemarrageTests.Demarrer(p, "1990").E1.PerformClick()
+                         Dim es = Ouvert(Of Etat_de_Stock_Form)()
+                         Dim vu = Function() es.Etat_stock_Tous_les_produitsBindingSource.Count & "|" & es.ComboBox1.Text & "|" & es.ComboBox2.Text
+                         Assert.Equal("3||", vu())
+                         es.ComboBox1.SelectedValue = 2 : es.ComboBox2.SelectedValue = 2
+                         Assert.Equal("2|Dépôt matières premières|Matières", vu())
+                         es.Annul_Filtre_Button.PerformClick()
+                         Assert.Equal("3||", vu())
                      End Using
                  End Sub)
     End Sub
