@@ -41,14 +41,7 @@ Public Class Mot_Passe_Form
             Else
                 Dim fnct As Integer
 
-                fnct = UtilisateurBindingSource.Current("gerant")
-                Demmarage_Form.fnct = fnct
-                Demmarage_Form.pidf_user = UtilisateurBindingSource.Current("idf_user")
                 Me.Un_utilisateurTableAdapter.Fill(Me.DataSet_tiers.un_utilisateur, UtilisateurBindingSource.Current("idf_user"))
-                nom_user = UtilisateurBindingSource.Current("nom_user").ToString
-                Demmarage_Form.Text = ("Logiciel de Gestion Commerciale et de Facturation [MSCOM]  Version: " + Application.ProductVersion.ToString + "   Utilisateur: " + nom_user + "  /Dossier : " + Demmarage_Form.doss.ToString + "    Date : " + DateTime.Now)
-
-                Demmarage_Form.Droit_Acces()
 
                 If PreferencesBindingSource.Current("activ_version") = False Then
                     If My.Settings.Demo = True Then
@@ -81,6 +74,13 @@ Public Class Mot_Passe_Form
                     Exit Sub
 
                 End If
+                fnct = UtilisateurBindingSource.Current("gerant")
+                Demmarage_Form.fnct = fnct
+                Demmarage_Form.pidf_user = UtilisateurBindingSource.Current("idf_user")
+                nom_user = UtilisateurBindingSource.Current("nom_user").ToString
+                Demmarage_Form.Text = ("Logiciel de Gestion Commerciale et de Facturation [MSCOM]  Version: " + Application.ProductVersion.ToString + "   Utilisateur: " + nom_user + "  /Dossier : " + Demmarage_Form.doss.ToString + "    Date : " + DateTime.Now)
+
+                Demmarage_Form.Droit_Acces()
                 Demmarage_Form.dj = PreferencesBindingSource.Current("date_jour")
                 Me.DialogResult = Windows.Forms.DialogResult.Yes
                 Me.Close()

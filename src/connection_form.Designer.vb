@@ -110,6 +110,7 @@ Partial Class connection_form
         Me.DosseirDataGridView.Location = New System.Drawing.Point(0, 39)
         Me.DosseirDataGridView.Name = "DosseirDataGridView"
         Me.DosseirDataGridView.ReadOnly = True
+        Me.DosseirDataGridView.RowTemplate.Height = 30
         Me.DosseirDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DosseirDataGridView.Size = New System.Drawing.Size(452, 199)
         Me.DosseirDataGridView.TabIndex = 1

@@ -16,6 +16,20 @@ Public Class DemarrageTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Les_lignes_de_la_liste_des_dossiers_sont_aussi_hautes_que_leur_police()
+        SurUnFilNeuf(Sub()
+                     NouvellesDonnees()
+                     Dim f = IxroRa.My.MyProject.Forms.connection_form
+                     Using p As New Pilote()
+                         p.Quand(Of connection_form)(Sub(c) c.Confirmer_Button.PerformClick())
+                         f.ShowDialog()
+                     End Using
+                     Dim r = f.DosseirDataGridView.Rows(0)
+                     Assert.All(r.Cells.Cast(Of DataGridViewCell), Sub(c) Assert.InRange(c.InheritedStyle.Font.Height, 1, r.Height))
+                 End Sub)
+    End Sub
+
     ''' <summary>Opens the main window as the program does: dossier, then login with this password.</summary>
     Public Shared Function Demarrer(p As Pilote, mp As String) As Demmarage_Form
         Dim formes = IxroRa.My.MyProject.Forms

@@ -49,6 +49,45 @@ Public Class FichierTests
     End Sub
 
     <Fact>
+    Public Sub Un_nouveau_dossier_s_ouvre_sur_une_base_tiree_du_modele()
+        SurUnFilNeuf(Sub()
+                     NouvellesDonnees()
+                     Dim modeles As Object() = Nothing
+                     Using p As New Pilote()
+                         p.Reponse = DialogResult.Yes
+                         p.Quand(Of connection_form)(Sub(c)
+                                                         c.Nouv_doss.PerformClick()
+                                                         c.DosseirBindingSource.Position = c.DosseirBindingSource.Find("code", "D03")
+                                                         c.Confirmer_Button.PerformClick()
+                                                     End Sub)
+                         p.Quand(Of connection_new_form)(Sub(n)
+                                                             Saisir(n.CodeTextBox, "Text", "D03")
+                                                             Saisir(n.DesignationTextBox, "Text", "Filiale Ouest")
+                                                             n.Choisir_Button.PerformClick()
+                                                             n.Valider_Button.PerformClick()
+                                                         End Sub)
+                         p.Quand(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic), Sub(d) d.Close())
+                         p.Quand(Of Connection_Modele_Base_Form)(Sub(m)
+                                                                     modeles = m.Source_ListBox.Items.Cast(Of Object).ToArray()
+                                                                     m.Suivant_Button.PerformClick()
+                                                                     If m.Visible Then m.Annuler_Button.PerformClick()
+                                                                 End Sub)
+                         p.Quand(Of Connection_Nom_Base_Form)(Sub(n)
+                                                                  n.Base_TextBox.Text = "Filiale_Ouest"
+                                                                  n.Confirmer_Button.PerformClick()
+                                                              End Sub)
+                         p.Quand(Of Mot_Passe_Form)(Sub(m) m.Confirmer_Button.PerformClick())
+                         Dim f = MyProject.Forms.Demmarage_Form
+                         f.Show()
+                         Assert.Equal({"Modele.mdb"}, modeles)
+                         Assert.EndsWith("Filiale_Ouest.mdb", f.BD_Connecte)
+                         Assert.Contains("Utilisateur: Admin  /Dossier : Filiale Ouest", f.Text)
+                         IO.File.Delete(f.BD_Connecte)
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Le_dossier_de_sauvegarde_parametre_recoit_la_copie_de_la_base()
         SurUnFil(Sub()
                      Dim sauv = IO.Path.Combine(NouvellesDonnees(), "sauvegardes")

@@ -55,6 +55,28 @@ Public Class SessionTests
     End Sub
 
     <Fact>
+    Public Sub Une_connexion_refusee_par_la_date_garde_l_utilisateur_en_cours()
+        SurUnFil(Sub()
+                     NouvellesDonnees()
+                     Using p As New Pilote()
+                         Dim f = DemarrageTests.Demarrer(p, "1990")
+                         Dim titre = f.Text
+                         Requete("INSERT INTO utilisateur (nom_user, mp, gerant, f4) VALUES ('Caissier', '321', 0, 0); UPDATE preferences SET date_jour = '2099-01-01 00:00:00'")
+                         p.Quand(Of Mot_Passe_Form)(Sub(m)
+                                                        m.utilisateurComboBox.SelectedValue = "Caissier"
+                                                        m.Mot_Passe_TextBox.Text = "321"
+                                                        m.Confirmer_Button.PerformClick()
+                                                        m.Annuler_Button.PerformClick()
+                                                    End Sub)
+                         f.ChangerLaSession.PerformClick()
+                         Assert.Contains("Attention , Corriger votre date systéme SVP ou contacter votre Administrateur", p.Messages)
+                         Assert.Equal({1, titre}, {f.pidf_user, f.Text})
+                         Assert.True(f.F4.Enabled)
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Quitter_demande_confirmation_et_Revenir_garde_la_fenetre_ouverte()
         SurUnFil(Sub()
                      NouvellesDonnees()
