@@ -118,10 +118,10 @@ Partial Public Class Avoir_Fournisseur_Form
             Call sauv_ligne()
 
             Me.RechTextBox.Select()
-            Me.total_ventetextbox.Text = "0.00"
-            Me.remise_bontextbox.Text = "0.00"
-            Me.remise_produitTextBox.Text = "0.00"
-            Me.TextBox7.Text = "0.00"
+            Me.total_ventetextbox.Text = FormatNumber(0, 2)
+            Me.remise_bontextbox.Text = FormatNumber(0, 2)
+            Me.remise_produitTextBox.Text = FormatNumber(0, 2)
+            Me.TextBox7.Text = FormatNumber(0, 2)
             ' Reads idf_four from the row AddNew just made current, so it must stay after AddNew.
             Me.Un_fournisseurTableAdapter.Fill(Me.DataSet_tiers.un_fournisseur, CInt(Me.MouvementsBindingSource.Current("idf_four")))
 

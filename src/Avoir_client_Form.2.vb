@@ -149,10 +149,10 @@ Partial Public Class Avoir_client_Form
             sauv_ligne()
             RechTextBox.Select()
 
-            total_ventetextbox.Text = "0.00"
-            remise_bontextbox.Text = "0.00"
-            remise_produitTextBox.Text = "0.00"
-            TextBox7.Text = "0.00"
+            total_ventetextbox.Text = FormatNumber(0, 2)
+            remise_bontextbox.Text = FormatNumber(0, 2)
+            remise_produitTextBox.Text = FormatNumber(0, 2)
+            TextBox7.Text = FormatNumber(0, 2)
 
 
             ' Loads the chosen customer, whose idf_cat sets line prices in Button_Inserer_Click.

@@ -312,10 +312,10 @@ Partial Public Class Bon_de_Caisse_Form
             sauv_ligne()
 
             RechTextBox.Select()
-            total_ventetextbox.Text = "0.00"
-            remise_bontextbox.Text = "0.00"
-            remise_produitTextBox.Text = "0.00"
-            TextBox7.Text = "0.00"
+            total_ventetextbox.Text = FormatNumber(0, 2)
+            remise_bontextbox.Text = FormatNumber(0, 2)
+            remise_produitTextBox.Text = FormatNumber(0, 2)
+            TextBox7.Text = FormatNumber(0, 2)
             Button5.Enabled = True
             Modifier_Button.Enabled = False
             Valider_Button.Enabled = True

@@ -8,6 +8,7 @@ Partial Public Class Bon_de_Livraison_Form
         pdoc = "BL"
         leger = True
         youba = True
+        AddHandler cmd2.DataBindings(0).Parse, AddressOf Date_vide_Parse
         ExerciceTableAdapter.Connection = Demmarage_Form.con
         ExerciceTableAdapter.Fill(Me.Renvora2017DataSet.Exercice)
 
@@ -306,10 +307,10 @@ Partial Public Class Bon_de_Livraison_Form
 
             sauv_ligne()
 
-            total_ventetextbox.Text = "0.00"
-            remise_bontextbox.Text = "0.00"
-            remise_produitTextBox.Text = "0.00"
-            TextBox7.Text = "0.00"
+            total_ventetextbox.Text = FormatNumber(0, 2)
+            remise_bontextbox.Text = FormatNumber(0, 2)
+            remise_produitTextBox.Text = FormatNumber(0, 2)
+            TextBox7.Text = FormatNumber(0, 2)
             ' Un_client is refilled from the new row so it matches the note's client.
             Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, MouvementsBindingSource.Current("idf_client"))
             Modifier_Button.Enabled = False

@@ -514,4 +514,9 @@ Partial Public Class Bon_de_Livraison_Form
 
     End Sub
 
+    ''' <summary>A date box left blank ("  /  /") gives no date (DBNull) to its column.</summary>
+    Private Sub Date_vide_Parse(sender As Object, e As ConvertEventArgs)
+        If CStr(e.Value).Trim(" "c, "/"c) = "" Then e.Value = DBNull.Value
+    End Sub
+
 End Class

@@ -88,10 +88,10 @@ Partial Public Class Bon_de_Réception1_Form
             Me.RechTextBox.Select()
             Me.RechTextBox.SelectAll()
             Call sauv_ligne()
-            Me.total_ventetextbox.Text = "0.00"
-            Me.remise_bontextbox.Text = "0.00"
-            Me.tva_achatTextBox.Text = "0.00"
-            TextBox7.Text = "0.00"
+            Me.total_ventetextbox.Text = FormatNumber(0, 2)
+            Me.remise_bontextbox.Text = FormatNumber(0, 2)
+            Me.tva_achatTextBox.Text = FormatNumber(0, 2)
+            TextBox7.Text = FormatNumber(0, 2)
 
             Me.Un_fournisseurTableAdapter.Fill(Me.DataSet_tiers.un_fournisseur, Me.MouvementsBindingSource.Current("idf_four"))
             Me.Modifier_Button.Enabled = False

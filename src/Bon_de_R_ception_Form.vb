@@ -91,11 +91,18 @@ Partial Public Class Bon_de_Réception1_Form
         date_fact_MaskedTextBox.Enabled = False
         n_cmd.Enabled = False
         date_cmd.Enabled = False
+        AddHandler date_fact_MaskedTextBox.DataBindings(0).Parse, AddressOf Date_vide_Parse
+        AddHandler date_cmd.DataBindings(0).Parse, AddressOf Date_vide_Parse
         ' Focus goes to the receipt-number search so the user can type a number at once. Any
         ' previous text is selected so typing replaces it.
         RechNBonTextBox.Select()
         RechNBonTextBox.SelectAll()
 
+    End Sub
+
+    ''' <summary>A date box left blank ("  /  /") gives no date (DBNull) to its column.</summary>
+    Private Sub Date_vide_Parse(sender As Object, e As ConvertEventArgs)
+        If CStr(e.Value).Trim(" "c, "/"c) = "" Then e.Value = DBNull.Value
     End Sub
 
 End Class

@@ -162,10 +162,10 @@ Partial Public Class Facture_avoir_Form
 
             sauv_ligne()
 
-            total_ventetextbox.Text = "0.00"
-            timbre_bontextbox.Text = "0.00"
-            remise_produitTextBox.Text = "0.00"
-            TextBox7.Text = "0.00"
+            total_ventetextbox.Text = FormatNumber(0, 2)
+            timbre_bontextbox.Text = FormatNumber(0, 2)
+            remise_produitTextBox.Text = FormatNumber(0, 2)
+            TextBox7.Text = FormatNumber(0, 2)
             Me.Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, MouvementsBindingSource.Current("idf_client"))
             Modifier_Button.Enabled = False
 

@@ -95,7 +95,7 @@ Partial Public Class Facture_de_Vente_Form
             End Try
             sauv_ligne()
             total_ventetextbox.Text = "0.00"
-            Timbre_bontextbox.Text = "0.00"
+            Timbre_bontextbox.Text = FormatNumber(0, 2)
             remise_produitTextBox.Text = "0.00"
             TextBox7.Text = "0.00"
             Me.Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, MouvementsBindingSource.Current("idf_client"))
@@ -279,10 +279,10 @@ Partial Public Class Facture_de_Vente_Form
             RechTextBox.SelectAll()
 
             sauv_ligne()
-            total_ventetextbox.Text = "0.00"
-            Timbre_bontextbox.Text = "0.00"
-            remise_produitTextBox.Text = "0.00"
-            TextBox7.Text = "0.00"
+            total_ventetextbox.Text = FormatNumber(0, 2)
+            Timbre_bontextbox.Text = FormatNumber(0, 2)
+            remise_produitTextBox.Text = FormatNumber(0, 2)
+            TextBox7.Text = FormatNumber(0, 2)
             Me.Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, MouvementsBindingSource.Current("idf_client"))
             ' Editing is opened for the new invoice, and printing is held until validation.
             Modifier_Button.Enabled = False

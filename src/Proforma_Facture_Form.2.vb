@@ -131,12 +131,12 @@ Partial Public Class Proforma_Facture_Form
 
             sauv_ligne()
 
-            total_ventetextbox.Text = "0.00"
+            total_ventetextbox.Text = FormatNumber(0, 2)
 
 
-            Timbre_bontextbox.Text = "0.00"
-            remise_produitTextBox.Text = "0.00"
-            TextBox7.Text = "0.00"
+            Timbre_bontextbox.Text = FormatNumber(0, 2)
+            remise_produitTextBox.Text = FormatNumber(0, 2)
+            TextBox7.Text = FormatNumber(0, 2)
             Me.Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, Me.MouvementsBindingSource.Current("idf_client"))
             RechTextBox.Select()
 

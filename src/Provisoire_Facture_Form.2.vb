@@ -275,10 +275,10 @@ Partial Public Class Provisoire_Facture_Form
 
                 ' The grid is reset to zero for the new invoice.
                 sauv_ligne()
-                total_ventetextbox.Text = "0.00"
-                Timbre_bontextbox.Text = "0.00"
-                remise_produitTextBox.Text = "0.00"
-                TextBox7.Text = "0.00"
+                total_ventetextbox.Text = FormatNumber(0, 2)
+                Timbre_bontextbox.Text = FormatNumber(0, 2)
+                remise_produitTextBox.Text = FormatNumber(0, 2)
+                TextBox7.Text = FormatNumber(0, 2)
                 Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, CInt(MouvementsBindingSource.Current("idf_client")))
                 ' Editing is on until validation, and Nouveau and printing stay off meanwhile.
                 Modifier_Button.Enabled = False

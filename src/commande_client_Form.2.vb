@@ -172,10 +172,10 @@ Partial Public Class commande_client_Form
         sauv_ligne()
         MouvementsBindingSource.MoveLast()
         Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, id_client)
-        total_ventetextbox.Text = "0.00"
-        remise_bontextbox.Text = "0.00"
-        remise_produitTextBox.Text = "0.00"
-        TextBox7.Text = "0.00"
+        total_ventetextbox.Text = FormatNumber(0, 2)
+        remise_bontextbox.Text = FormatNumber(0, 2)
+        remise_produitTextBox.Text = FormatNumber(0, 2)
+        TextBox7.Text = FormatNumber(0, 2)
         RechTextBox.Select()
         Modifier_Button.Enabled = False
         Valider_Button.Enabled = True

@@ -167,10 +167,10 @@ Partial Public Class commande_fournisseur_Form
             End Try
             sauv_ligne()
 
-            total_ventetextbox.Text = "0.00"
-            remise_bontextbox.Text = "0.00"
-            remise_produitTextBox.Text = "0.00"
-            TextBox7.Text = "0.00"
+            total_ventetextbox.Text = FormatNumber(0, 2)
+            remise_bontextbox.Text = FormatNumber(0, 2)
+            remise_produitTextBox.Text = FormatNumber(0, 2)
+            TextBox7.Text = FormatNumber(0, 2)
 
             ' Current is now the new order, so this loads the chosen supplier's details.
             Un_fournisseurTableAdapter.Fill(DataSet_tiers.un_fournisseur, MouvementsBindingSource.Current("idf_four"))

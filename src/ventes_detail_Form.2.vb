@@ -275,10 +275,10 @@ Partial Public Class ventes_detail_Form
 
         Me.sauv_ligne()
         RechTextBox.Select()
-        Me.total_ventetextbox.Text = "0.00"
-        Me.remise_bontextbox.Text = "0.00"
-        Me.remise_produitTextBox.Text = "0.00"
-        Me.TextBox7.Text = "0.00"
+        Me.total_ventetextbox.Text = FormatNumber(0, 2)
+        Me.remise_bontextbox.Text = FormatNumber(0, 2)
+        Me.remise_produitTextBox.Text = FormatNumber(0, 2)
+        Me.TextBox7.Text = FormatNumber(0, 2)
         Me.Button5.Enabled = True
         Me.Modifier_Button.Enabled = False
         Me.Valider_Button.Enabled = True

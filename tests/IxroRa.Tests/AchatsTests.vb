@@ -349,4 +349,23 @@ Public Class AchatsTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Un_bon_de_reception_sans_date_de_facture_ni_de_commande_se_ferme()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Ouvrir(p).A1.PerformClick()
+                         Dim br = IxroRa.My.MyProject.Forms.Bon_de_Réception1_Form
+                         br.TabControl1.SelectedIndex = 1
+                         br.Nouveau_Button.PerformClick()
+                         br.RechTextBox.Text = "Farine"
+                         br.Button_Inserer.PerformClick()
+                         Taper(br.MVT_detailDataGridView, "nbr_carton", "10")
+                         br.Valider_Button.PerformClick()
+                         br.Close()
+                         Pomper()
+                         Assert.False(br.Visible)
+                         Assert.Equal(1190D, CDec(Requete("SELECT Total_Bon FROM Mouvements WHERE code_doc = 'BR' AND Date_Fact_Achat IS NULL")))
+                     End Using
+                 End Sub)
+    End Sub
 End Class

@@ -205,4 +205,18 @@ Public Class VentesTests
                      End Using
                  End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Le_bon_de_livraison_se_ferme_apres_nouveau()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Ouvrir(p).bt5.PerformClick()
+                         Dim bl = MyProject.Forms.Bon_de_Livraison_Form
+                         Nouveau(bl.TabControl1, bl.Nouveau_Button)
+                         bl.Close()
+                         Pomper()
+                         Assert.False(bl.Visible)
+                     End Using
+                 End Sub)
+    End Sub
 End Class
