@@ -384,6 +384,7 @@ Partial Public Class Facture_de_Vente_Form
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
+                Timbre_bontextbox.DataBindings(0).ReadValue()
 
                 ' After saving, the totals and the invoice list are reloaded. The list refill
                 ' moves the selection, so the saved position is restored.

@@ -429,7 +429,7 @@ Partial Public Class Facture_de_Vente_Form
             .pcli_idf = MouvementsBindingSource.Current("idf_client")
             .pmov_idf = MouvementsBindingSource.Current("mvt_idf")
             .pmontant = CDec(FormatNumber(TextBox7.Text, 2))
-            .ptimbre = CDec(FormatNumber(Timbre_bontextbox.Text, 2))
+            .ptimbre = MouvementsBindingSource.Current("montant_timbre")
             .pn_piece = cheque_TextBox.Text
             .Show()
         End With

@@ -171,4 +171,27 @@ Public Class FacturesTests
                      End Using
                  End Sub)
     End Sub
+
+    <Fact>
+    Public Sub La_facture_en_especes_montre_son_timbre_et_ouvre_son_reglement()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Ouvrir(p, UneFacture).v4.PerformClick()
+                         Dim fv = MyProject.Forms.Facture_de_Vente_Form
+                         Nouveau(fv.TabControl1, fv.Nouveau_Button)
+                         For Each l In {({1, 5}), ({2, 10})}
+                             fv.Etat_Stock_PFBindingSource.Position = fv.Etat_Stock_PFBindingSource.Find("idf_prod", l(0))
+                             fv.Button_Inserer.PerformClick()
+                             Taper(fv.Mouvements_DetailDataGridView, "nbr_carton", l(1).ToString())
+                         Next
+                         fv.sauv_lignes_Button.PerformClick()
+                         fv.mp_ComboBox.SelectedValue = 1
+                         fv.Valider_Button.PerformClick()
+                         Assert.Equal(11.9D, CDec(fv.Timbre_bontextbox.Text))
+                         fv.Button3.PerformClick()
+                         Dim r = MyProject.Forms.Reglement_Client_Form.Reglement_clBindingSource.Current
+                         Assert.Equal((1201.9D, 11.9D), (CDec(r("montant")), CDec(r("mt_timbre"))))
+                     End Using
+                 End Sub)
+    End Sub
 End Class
