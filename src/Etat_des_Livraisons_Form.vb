@@ -9,6 +9,8 @@ Public Class Etat_des_Livraisons_Form
         Me.sociteTableAdapter.Fill(Me.DataSet_Eddition.socite)
         ClientTableAdapter.Connection = Demmarage_Form.con
         Me.ClientTableAdapter.Fill(Me.Renvora2017DataSet.client)
+        ' Once the clients are loaded, the first one is chosen.
+        ComboBox1.SelectedIndex = ClientBindingSource.Position
         ' Default start is January 1 of "20" & ex, e.g. ex = "17" gives 01-01-2017.
         d1.Text = "01-01-20" & Demmarage_Form.ex
         d2.Text = CStr(Date.Today)
