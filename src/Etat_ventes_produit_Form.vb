@@ -9,6 +9,7 @@ Public Class Etat_ventes_produit_Form
         d1.Text = "01/01/20" & Demmarage_Form.ex.ToString
         d2.Text = Date.Today
         ComboBox2.SelectedIndex = -1
+        ComboBox2.Text = ""
         ' Filling the families selects the first one through ComboBox2_SelectedIndexChanged: the
         ' list opens on every family.
         Etat_ventes_par_produitBindingSource.RemoveFilter()
@@ -82,6 +83,7 @@ Public Class Etat_ventes_produit_Form
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
+        ComboBox2.SelectedIndex = -1
         Etat_ventes_par_produitBindingSource.RemoveFilter()
         ComboBox2.SelectedIndex = -1
     End Sub

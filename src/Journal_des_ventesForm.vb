@@ -30,6 +30,9 @@ Public Class Journal_des_ventesForm
         ' method for today.
         Me.modepmt_ComboBox.SelectedIndex = -1
         Me.ComboBox.SelectedIndex = -1
+        ' Neither combo shows a choice until one is picked.
+        Me.modepmt_ComboBox.Text = ""
+        Me.ComboBox.Text = ""
         Me.OK_Button_Click(sender, e)
     End Sub
 

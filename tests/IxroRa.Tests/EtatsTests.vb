@@ -110,6 +110,8 @@ Public Class EtatsTests
                          Dim f = Demarrer(p)
                          f.v8.PerformClick()
                          Dim j = Ouvert(Of Journal_des_ventesForm)()
+                         ' It opens with no document type or mode shown, as it filters on none.
+                         Assert.Equal("|", j.ComboBox.Text & "|" & j.modepmt_ComboBox.Text)
                          j.d1.Text = Du : j.d2.Text = Au : j.OK_Button.PerformClick()
                          Assert.Equal({"BL0001=550", "FC0001=800", "BL0002=1100", "FC0002=400"}, Lignes(j.JournaldesventesBindingSource, "num_Bon", "tot_vente"))
                          Assert.Equal(2850D, CDec(j.Total_HT.Text))
@@ -234,6 +236,7 @@ Public Class EtatsTests
                          Dim f = Demarrer(p)
                          f.v10.PerformClick()
                          Dim x = Ouvert(Of Etat_ventes_produit_Form)()
+                         Assert.Equal("", x.ComboBox2.Text)
                          x.d1.Text = Du : x.d2.Text = Au : x.Button1.PerformClick()
                          Assert.Equal({"P1=900", "P2=750", "P3=1200"}, Lignes(x.Etat_ventes_par_produitBindingSource, "ref_prod", "total_vente"))
                          Assert.Equal(2850D, CDec(x.tot_gener.Text))
@@ -241,6 +244,9 @@ Public Class EtatsTests
                          Assert.Equal(2, x.Etat_ventes_par_produitBindingSource.Count)
                          x.Button2.PerformClick()
                          Assert.Equal(2, NbLignes(Ouvert(Of vente_par_produit_Form)().ReportViewer1))
+                         ' Tous shows every family again, and none in the combo.
+                         x.Button3.PerformClick()
+                         Assert.Equal("|3", x.ComboBox2.Text & "|" & x.Etat_ventes_par_produitBindingSource.Count)
                          f.v11.PerformClick()
                          Dim y = Ouvert(Of Etat_ventes_par_Famille_Form)()
                          y.d1.Text = Du : y.d2.Text = Au : y.Button1.PerformClick()
