@@ -417,6 +417,8 @@ Partial Public Class commande_client_Form
             MouvementsBindingSource.Current("idf_client") = Liste_des_clients_Form.Liste_des_clientsBindingSource.Current("idf_client")
             sauv_ligne()
             Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, MouvementsBindingSource.Current("idf_client"))
+            ' The order stays open for entry and validation, as Modifier opens it.
+            Modifier_Button_Click(sender, e)
         End If
     End Sub
 

@@ -72,6 +72,29 @@ Public Class VentesTests
     End Sub
 
     <Fact>
+    Public Sub Le_bon_de_livraison_change_de_client_et_se_valide_sans_modifier()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Dim f = Ouvrir(p, Donnees & "INSERT INTO client (idf_client, code_client, nom_client, Idf_cat, exoneration_tva, credit_max) VALUES (2, 'C002', 'Client Beta', 1, 0, 0);")
+                         f.bt5.PerformClick()
+                         Dim bl = MyProject.Forms.Bon_de_Livraison_Form
+                         Nouveau(bl.TabControl1, bl.Nouveau_Button)
+                         Inserer(bl, bl.Etat_Stock_PFBindingSource, bl.Mouvements_DetailBindingSource, 1, 5)
+                         bl.sauv_lignes_Button.PerformClick()
+                         p.Quand(Of Liste_des_clients_Form)(Sub(l)
+                                                                 l.Liste_des_clientsBindingSource.Position = l.Liste_des_clientsBindingSource.Find("idf_client", 2)
+                                                                 l.OK_Button.PerformClick()
+                                                             End Sub)
+                         Clic(bl, "PictureBox2_Click")
+                         bl.Valider_Button.PerformClick()
+                         Assert.Equal(2L, Requete("SELECT idf_client FROM Mouvements WHERE code_doc = 'BL'"))
+                         Assert.NotEqual(0L, CLng(Requete("SELECT valider FROM Mouvements WHERE code_doc = 'BL'")))
+                         Assert.Equal(500D, CDec(Requete("SELECT Total_Bon FROM Mouvements WHERE code_doc = 'BL'")))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub La_recherche_d_article_des_ventes_filtre_par_libelle_ou_reference()
         SurUnFil(Sub()
                      Using p As New Pilote()
