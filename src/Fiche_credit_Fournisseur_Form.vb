@@ -44,12 +44,14 @@ Partial Public Class Fiche_credit_Fournisseur_Form
         Me.Un_utilisateurTableAdapter.Fill(Me.DataSet_tiers.un_utilisateur, Demmarage_Form.pidf_user)
 
         ' The detail panels load only when at least one supplier exists. Any error while loading
-        ' is swallowed and leaves them empty.
+        ' is swallowed and leaves the panels after it empty.
         If FournisseurBindingSource.Count > 0 Then
             Try
                 Me.Liste_AFTableAdapter.Fill(Me.DataSet_Divers.Liste_AF, FournisseurBindingSource.Current("idf_four"), Demmarage_Form.ex)
                 Me.Etat_des_dettesTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_dettes, FournisseurBindingSource.Current("idf_four"))
-                If PreferencesBindingSource.Current("format_zero") = True Then
+                ' A supplier who is no client has null creances: his plain balance is shown and the
+                ' creances label and box stay hidden, as when his row is clicked.
+                If PreferencesBindingSource.Current("format_zero") = True And Not Me.Tresorerie_DataSet.Etat_des_dettes(0).IscreancesNull Then
                     Label6.Visible = True
                     d2.Visible = True
                     ' With format_zero on, the balance shown is solde_final minus creances. For
@@ -179,7 +181,7 @@ Partial Public Class Fiche_credit_Fournisseur_Form
             ' The debt state is refetched so the balance reflects the removed payment, using the
             ' same format_zero rule as on load.
             Me.Etat_des_dettesTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_dettes, FournisseurBindingSource.Current("idf_four"))
-            If PreferencesBindingSource.Current("format_zero") = True Then
+            If PreferencesBindingSource.Current("format_zero") = True And Not Me.Tresorerie_DataSet.Etat_des_dettes(0).IscreancesNull Then
                 Solde_finalTextBox.Text = FormatNumber(Etat_des_dettesBindingSource.Current("solde_final") - Etat_des_dettesBindingSource.Current("creances"), 2)
             Else
                 Solde_finalTextBox.Text = FormatNumber(Etat_des_dettesBindingSource.Current("solde_final"), 2)

@@ -217,6 +217,21 @@ Public Class TresorerieTests
     End Sub
 
     <Fact>
+    Public Sub Avec_l_option_client_fournisseur_la_fiche_ouvre_et_supprime_un_versement_d_un_fournisseur_qui_n_est_pas_client()
+        Scenario(Versement("reglement_fr", 300, 1) & "UPDATE preferences SET format_zero = 1", Sub(p, f)
+            f.bt3.PerformClick()
+            Dim ff = Fen.Forms.Fiche_credit_Fournisseur_Form
+            Assert.Equal("Fournisseur Beta", ff.fournisseur.Text)
+            Assert.Equal(FormatNumber(176, 2), ff.Solde_finalTextBox.Text)
+            Assert.Equal(1, ff.Achats_par_fournisseurBindingSource.Count)
+            Assert.Equal(1, ff.Reglement_frBindingSource.Count)
+            p.Reponse = DialogResult.Yes
+            ff.supprimer_btn.PerformClick()
+            Assert.Equal(FormatNumber(476, 2), ff.Solde_finalTextBox.Text)
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Deux_caisses_depot_retrait_et_transfert_donnent_chaque_solde()
         Scenario("", Sub(p, f)
             f.T4.PerformClick()
