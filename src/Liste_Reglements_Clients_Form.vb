@@ -14,6 +14,7 @@ Public Class Liste_Reglements_Clients_Form
         ' mode.
         Me.ModeComboBox.SelectedIndex = -1
         Me.ModeComboBox.SelectedIndex = -1
+        Me.ModeComboBox.Text = ""
         Me.d1.Text = DateTime.Today.ToString
         Me.d2.Text = DateTime.Today.ToString
     End Sub

@@ -13,6 +13,8 @@ Public Class liste_reglements_fournisseur_Form
 
         ModeComboBox.SelectedIndex = -1
         ModeComboBox.SelectedIndex = -1
+        ' The combo shows no mode until one is picked.
+        ModeComboBox.Text = ""
 
         ' Both dates start at today, so the first load lists only today's payments.
         Me.d1.Text = Date.Today.ToString

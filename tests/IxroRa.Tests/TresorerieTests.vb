@@ -371,6 +371,8 @@ Public Class TresorerieTests
                  Versement("reglement_fr", 300, 1, 1, Jour) & Versement("reglement_fr", 80, 2, 1, Jour), Sub(p, f)
             f.Button6.PerformClick()
             Dim lc = Fen.Forms.Liste_Reglements_Clients_Form
+            ' Each list opens with no mode shown, as it filters on none.
+            Assert.Equal("", lc.ModeComboBox.Text)
             lc.ModeComboBox.SelectedValue = 2
             lc.Button1.PerformClick()
             Assert.Equal(1, lc.Liste_reglements_clientBindingSource.Count)
@@ -381,6 +383,7 @@ Public Class TresorerieTests
             Assert.Equal(2, Fen.Forms.reglmt_client_Form.Liste_reglements_clientBindingSource.Count)
             f.T7.PerformClick()
             Dim lf = Fen.Forms.liste_reglements_fournisseur_Form
+            Assert.Equal("", lf.ModeComboBox.Text)
             lf.ModeComboBox.SelectedValue = 2
             lf.Button1.PerformClick()
             Assert.Equal(FormatNumber(80, 2), lf.tot_gener.Text)
