@@ -191,6 +191,10 @@ Public Class EtatsTests
                                                         End Sub)
                          Modal(Of Etat_des_Livraisons_Form)(p, Sub() f.ST1.PerformClick(),
                             Sub(x)
+                                ' Valider without touching the combo: the client shown is the one printed.
+                                x.d1.Text = Du : x.d2.Text = Au : x.Button1.PerformClick()
+                                Assert.Equal("Client Alpha", x.ComboBox1.Text)
+                                Assert.Equal({"Eau 1L=300", "Jus 1L=250", "Tomate 400g=400"}, Lignes(x.Etat_des_LivraisonsBindingSource, "libelle_prod", "montant_ht"))
                                 x.ComboBox1.SelectedValue = 2 : x.Button1.PerformClick()
                                 Assert.Equal({"Tomate 400g=800", "Eau 1L=600", "Jus 1L=500"}, Lignes(x.Etat_des_LivraisonsBindingSource, "libelle_prod", "montant_ht"))
                                 Assert.Equal(3, NbLignes(x.ReportViewer1))
@@ -203,27 +207,6 @@ Public Class EtatsTests
                             Sub(x)
                                 x.ComboBox1.SelectedValue = 1 : x.Button1.PerformClick()
                                 Assert.Equal({"Eau 1L=2000", "Tomate 400g=3000"}, Lignes(x.Etat_des_AchatsBindingSource, "libelle_prod", "montant_ht"))
-                            End Sub)
-                     End Using
-                 End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub L_etat_des_ventes_par_produit_porte_sur_le_client_affiche()
-        SurUnFil(Sub()
-                     Using p As New Pilote()
-                         Dim f = Demarrer(p)
-                         p.Quand(Of Masque_ventes_Form)(Sub(m)
-                                                            m.C2.Checked = True
-                                                            m.Button1.PerformClick()
-                                                        End Sub)
-                         ' Valider without touching the combo: the client shown is the one printed.
-                         Modal(Of Etat_des_Livraisons_Form)(p, Sub() f.ST1.PerformClick(),
-                            Sub(x)
-                                x.d1.Text = Du : x.d2.Text = Au : x.Button1.PerformClick()
-                                Assert.Equal("Client Alpha", x.ComboBox1.Text)
-                                Assert.Equal({"Eau 1L=300", "Jus 1L=250", "Tomate 400g=400"}, Lignes(x.Etat_des_LivraisonsBindingSource, "libelle_prod", "montant_ht"))
-                                Assert.Equal(3, NbLignes(x.ReportViewer1))
                             End Sub)
                      End Using
                  End Sub)
