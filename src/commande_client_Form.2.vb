@@ -414,6 +414,8 @@ Partial Public Class commande_client_Form
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         If MouvementsBindingSource.Count = 0 Or Valider_Button.Enabled = False Then Exit Sub
         If Liste_des_clients_Form.ShowDialog() = DialogResult.OK AndAlso Liste_des_clients_Form.Liste_des_clientsBindingSource.Position <> -1 Then
+            ' The lines typed are saved before the order is saved and refilled, as Valider does.
+            sauv_lignes_Button_Click(sender, e)
             MouvementsBindingSource.Current("idf_client") = Liste_des_clients_Form.Liste_des_clientsBindingSource.Current("idf_client")
             sauv_ligne()
             Un_clientTableAdapter.Fill(Me.DataSet_tiers.Un_client, MouvementsBindingSource.Current("idf_client"))
