@@ -168,4 +168,10 @@ Module Module2
         End If
         Return cnts
     End Function
+
+    ' Wildcard and bracket characters typed in a search are matched literally by a LIKE filter,
+    ' where they would otherwise make the pattern invalid.
+    Function EchapperLike(ByVal texte As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(texte, "[\[\]*%]", "[$0]")
+    End Function
 End Module
