@@ -93,7 +93,7 @@ Public Class Bon_Livraison_avec_chauff_Form
                         Pied_BLBindingSource.EndEdit()
                         Me.Pied_BLTableAdapter.Update(Renvora2017DataSet.Pied_BL)
                     Catch ex As Exception
-
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                     End Try
                     ' The table adapter clears before it fills, so the table is emptied and
                     ' reloaded for pmov. The position is saved first and put back after the
@@ -127,7 +127,7 @@ Public Class Bon_Livraison_avec_chauff_Form
                             Pied_BLBindingSource.EndEdit()
                             Pied_BLTableAdapter.Update(Renvora2017DataSet.Pied_BL)
                         Catch ex As Exception
-
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                         End Try
                         Dim pospied_bl = Pied_BLBindingSource.Position
                         Pied_BLTableAdapter.Fill(Me.Renvora2017DataSet.Pied_BL, pmov)
