@@ -52,7 +52,7 @@ Public Class Bon_Livraison_sansSoldeForm
                         Me.Pied_BLBindingSource.EndEdit()
                         Me.Pied_BLTableAdapter.Update(Me.Renvora2017DataSet.Pied_BL)
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
                     End Try
                     Dim a As Integer = Pied_BLBindingSource.Position
                     ' The saved footer is reloaded from the database, and the earlier position is
