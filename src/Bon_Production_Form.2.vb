@@ -206,6 +206,7 @@ Partial Public Class Bon_Production_Form
             MsgBox("Vouliez créer le bon avant de saisie les articles.")
             Exit Sub
         End If
+        If Me.ProduitBindingSource.Count = 0 Then Exit Sub
         With Me.Renvora2017DataSet.Mouvements_Detail
             ' Each new line takes its voucher id and its purchase and wholesale prices from the
             ' current voucher and product at insert time. Changing the product later does not
@@ -319,9 +320,7 @@ Partial Public Class Bon_Production_Form
         ' Key codes 38 and 40 are the Up and Down arrows, and 13 is Enter.
         If (e.KeyValue = 38 Or e.KeyValue = 40) Then Me.ProduitDataGridView.Select()
         If (e.KeyValue() = 13) Then
-            ' Enter inserts the product one row above the current position, not the current row
-            ' itself.
-            Me.ProduitBindingSource.Position = Me.ProduitBindingSource.Position - 1
+            ' Enter inserts the product at the current position.
             Button_Inserer_Click(sender, e)
 
         End If
@@ -419,11 +418,13 @@ Partial Public Class Bon_Production_Form
 
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles RechDateMaskedTextBox.MaskInputRejected
-        Dim res2 As String
-        res2 = RechDateMaskedTextBox.Text
-        res2 = "%" & res2 & "%"
-        Me.MouvementsBindingSource.Filter = "date_bon like'" & res2 & "'"
+    Private Sub RechDateMaskedTextBox_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+        ' A full date keeps the vouchers of that day; an incomplete one shows them all.
+        If IsDate(RechDateMaskedTextBox.Text) Then
+            Me.MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+        Else
+            Me.MouvementsBindingSource.RemoveFilter()
+        End If
 
     End Sub
 
