@@ -53,14 +53,22 @@ Partial Public Class Bon_Production_Form
             ' The stock table is refilled for the current product before the label is read, so the
             ' quantity shown follows the selected product.
             Etat_Stock_PF_par_produitTableAdapter.Fill(DataSet_Divers.Etat_Stock_PF_par_produit, ProduitBindingSource.Current("idf_prod"))
-            Qtite_Stock.Text = "Qtité en Stock :  " + Etat_Stock_PF_par_produitBindingSource.Current("quantite_en_stock").ToString
+            If Etat_Stock_PF_par_produitBindingSource.Count > 0 Then
+                Qtite_Stock.Text = "Qtité en Stock :  " + Etat_Stock_PF_par_produitBindingSource.Current("quantite_en_stock").ToString
+            Else
+                Qtite_Stock.Text = "Qtité en Stock :  "
+            End If
         End If
     End Sub
 
     Private Sub ProduitDataGridView_CellStateChanged(sender As Object, e As DataGridViewCellStateChangedEventArgs) Handles ProduitDataGridView.CellStateChanged
         If ProduitBindingSource.Count > 0 Then
             Etat_Stock_PF_par_produitTableAdapter.Fill(DataSet_Divers.Etat_Stock_PF_par_produit, ProduitBindingSource.Current("idf_prod"))
-            Qtite_Stock.Text = "Qtité en Stock :  " + Etat_Stock_PF_par_produitBindingSource.Current("quantite_en_stock").ToString
+            If Etat_Stock_PF_par_produitBindingSource.Count > 0 Then
+                Qtite_Stock.Text = "Qtité en Stock :  " + Etat_Stock_PF_par_produitBindingSource.Current("quantite_en_stock").ToString
+            Else
+                Qtite_Stock.Text = "Qtité en Stock :  "
+            End If
         End If
     End Sub
 
@@ -106,7 +114,6 @@ Partial Public Class Bon_Production_Form
             If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then
                 ProduitDataGridView.Select()
             ElseIf e.KeyValue = Keys.Enter Then
-                ProduitBindingSource.Position -= 1
                 Button_Inserer_Click(sender, e)
 
             End If
