@@ -140,6 +140,7 @@ Partial Public Class Bon_Transfert_Form
             MsgBox("Vouliez créer le bon avant de saisie les articles.")
             Exit Sub
         End If
+        If EtatstockTousproduitssansParamBindingSource.Current Is Nothing Then Exit Sub
         With Me.Renvora2017DataSet.Mouvements_Detail
             ' Zero or negative stock only asks for confirmation. The line can still be added.
             If EtatstockTousproduitssansParamBindingSource.Current("Quantite_en_stock") <= 0 Then
@@ -256,7 +257,6 @@ Partial Public Class Bon_Transfert_Form
             If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then
                 ProduitDataGridView.Select()
             ElseIf e.KeyValue = Keys.Enter Then
-                Me.EtatstockTousproduitssansParamBindingSource.Position = Me.EtatstockTousproduitssansParamBindingSource.Position - 1
                 Button_Inserer_Click(sender, e)
             End If
         End If
@@ -339,11 +339,13 @@ Partial Public Class Bon_Transfert_Form
         MouvementsBindingSource.Filter = "num_Bon like'" & chaine & "'"
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles RechDateMaskedTextBox.MaskInputRejected
-        Dim chaine As String = RechDateMaskedTextBox.Text
-        chaine = "%" & chaine.Replace("'", "''") & "%"
-
-        MouvementsBindingSource.Filter = "date_bon like'" & chaine & "'"
+    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+        ' A full date keeps the slips of that day; an incomplete one shows them all.
+        If IsDate(RechDateMaskedTextBox.Text) Then
+            MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+        Else
+            MouvementsBindingSource.RemoveFilter()
+        End If
     End Sub
 
     Private Sub sauv_ligne()
