@@ -35,6 +35,7 @@ Partial Public Class Bon_casse_Form
         Me.Etat_Stock_PFTableAdapter.Connection = Demmarage_Form.con
         Me.Etat_Stock_PFTableAdapter.Fill(Me.DataSet_tiers.Etat_Stock_PF)
         Me.Dernier_bonTableAdapter.Connection = Demmarage_Form.con
+        pdoc = "CB"
         Me.Dernier_bonTableAdapter.Fill(Me.DataSet_tiers.dernier_bon, pdoc, Demmarage_Form.ex)
         Me.Mouvements_TotalTableAdapter.Connection = Demmarage_Form.con
         ' Turned on only after the lookups are filled and the combos reset, so selection changes
@@ -91,7 +92,7 @@ Partial Public Class Bon_casse_Form
         Dim TmpCrit As String
         ' Doubling quotes keeps an apostrophe in the search text from breaking the filter
         ' expression.
-        TmpCrit = RechTextBox.Text.Replace("'", "''")
+        TmpCrit = EchapperLike(RechTextBox.Text).Replace("'", "''")
         ' Empty search text gives "%%", which matches every name.
         TmpCrit = "%" + TmpCrit + "%"
         ' Each filter replaces the last one, so name, family and store filters never combine.
