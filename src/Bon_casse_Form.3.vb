@@ -89,7 +89,7 @@ Partial Public Class Bon_casse_Form
         ' A detail line needs a current voucher, since its mvt_idf comes from that voucher.
         If MouvementsBindingSource.Count = 0 Then
             MsgBox("Vouliez créer le bon avant de saisie les articles.")
-        Else
+        ElseIf Etat_Stock_PFBindingSource.Count > 0 Then
             Dim i As Integer
             With Renvora2017DataSet.Mouvements_Detail
                 ' The line takes its voucher from the current voucher row and its product, label
@@ -207,7 +207,6 @@ Partial Public Class Bon_casse_Form
 
             ' Key 13 is Enter, which inserts the product as a line.
             If e.KeyValue = 13 Then
-                Etat_Stock_PFBindingSource.Position = Etat_Stock_PFBindingSource.Position - 1
                 Button_Inserer_Click(sender, e)
             End If
 
@@ -271,13 +270,13 @@ Partial Public Class Bon_casse_Form
         MouvementsBindingSource.Filter = "num_Bon like'" & st & "'"
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles RechDateMaskedTextBox.MaskInputRejected
-        Dim st As String
-        st = RechDateMaskedTextBox.Text
-        st = "%" & st.Replace("'", "''") & "%"
-        ' Runs only when the mask rejects a keystroke, and then filters on the date text typed so
-        ' far.
-        MouvementsBindingSource.Filter = "date_bon like'" & st & "'"
+    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+        ' A full date keeps the vouchers of that day; an incomplete one shows them all.
+        If IsDate(RechDateMaskedTextBox.Text) Then
+            MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+        Else
+            MouvementsBindingSource.RemoveFilter()
+        End If
     End Sub
 
     Private Sub MouvementsDataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles MouvementsDataGridView.DataError
@@ -330,6 +329,9 @@ Partial Public Class Bon_casse_Form
     End Sub
 
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
+        If MouvementsBindingSource.Count = 0 Then
+            Exit Sub
+        End If
         With BP_Form
             .pmov = MouvementsBindingSource.Current("mvt_idf")
             .var = "Bon d'Avarie"
