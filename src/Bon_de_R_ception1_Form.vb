@@ -26,7 +26,7 @@ Partial Public Class Bon_de_Réception1_Form
         ' Each single quote is doubled so the typed text stays inside the quoted literal of the
         ' filter expression. The % on both sides matches the text anywhere in the label, reference
         ' or supplier part reference.
-        vrech = vrech.Replace("'", "''")
+        vrech = EchapperLike(vrech).Replace("'", "''")
         vrech = "%" & vrech & "%"
         Produit_matiereBindingSource.Filter = "libelle_prod like'" & vrech & "'or ref_prod like '" & vrech & "'Or ref_piece_four like '" & vrech & "'"
     End Sub
@@ -170,6 +170,8 @@ Partial Public Class Bon_de_Réception1_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Me.Valider_Button.Enabled = True
+            Exit Sub
         End Try
 
         ' Reloading after the save brings back the values stored in the database.
@@ -208,10 +210,12 @@ Partial Public Class Bon_de_Réception1_Form
                 ProduitBindingSource.Current("pu_achat") = Mouvements_DetailBindingSource.Current("prix_achat")
                 Try
                     Validate()
-                    ' A failed product update is ignored, so the loop goes on with the next line.
+                    ' A failed product update stops the validation before the receipt is marked validated.
                     ProduitBindingSource.EndEdit()
                     ProduitTableAdapter.Update(Me.Renvora2017DataSet.produit)
                 Catch ex As Exception
+                    MsgBox(ex.Message)
+                    Exit Sub
                 End Try
             Next i
             MouvementsBindingSource.Current("valider") = True
@@ -263,7 +267,11 @@ Partial Public Class Bon_de_Réception1_Form
                     Montant_achat = Mouvements_DetailBindingSource.Current("prix_achat") * QTE_achat
                     Montant_stock = QTE_enstock_PMP * pPA
                     Montant_total_PMP = Montant_achat + Montant_stock
-                    PMP_PMP = Montant_total_PMP / QTE_enstock
+                    If QTE_enstock <> 0 Then
+                        PMP_PMP = Montant_total_PMP / QTE_enstock
+                    Else
+                        PMP_PMP = Mouvements_DetailBindingSource.Current("prix_achat")
+                    End If
                     ProduitBindingSource.Current("pu_achat") = PMP_PMP
                     pPV_achat = PMP_PMP
                     ' Each selling price is cost * (1 + margin / 100). Example: a cost of 60 with
@@ -297,6 +305,8 @@ Partial Public Class Bon_de_Réception1_Form
                     ProduitBindingSource.EndEdit()
                     ProduitTableAdapter.Update(Me.Renvora2017DataSet.produit)
                 Catch ex As Exception
+                    MsgBox(ex.Message)
+                    Exit Sub
                 End Try
 
             Next j
