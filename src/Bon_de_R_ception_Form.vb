@@ -45,6 +45,7 @@ Partial Public Class Bon_de_Réception1_Form
         Me.Etat_Stock_MFTableAdapter.Connection = Demmarage_Form.con
 
         Me.Dernier_bonTableAdapter.Connection = Demmarage_Form.con
+        pdoc = "BR"
         Me.Dernier_bonTableAdapter.Fill(Me.DataSet_tiers.dernier_bon, pdoc, Demmarage_Form.ex)
         Me.Un_utilisateurTableAdapter.Connection = Demmarage_Form.con
         Me.Un_utilisateurTableAdapter.Fill(Me.DataSet_tiers.un_utilisateur, Demmarage_Form.pidf_user)
