@@ -6,7 +6,7 @@ Partial Public Class Bon_sortie_Form
     ''' closed it; a close cancelled in FormClosing never reaches this handler.
     ''' </summary>
     Private Sub Bon_sortie_Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ComboBox3.SelectedText = -1
+        ComboBox3.SelectedIndex = -1
         ' ok_combo is set back to False on every close, so each new opening of this screen starts
         ' with the flag cleared.
         ok_combo = False
