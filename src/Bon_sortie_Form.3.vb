@@ -178,6 +178,7 @@ Partial Public Class Bon_sortie_Form
         With Renvora2017DataSet.Mouvements_Detail
             ' A quantity of zero counts as insufficient too. This is only a warning, and answering
             ' Yes still adds the line.
+            If Etat_Stock_MFBindingSource.Current Is Nothing Then Exit Sub
             If Etat_Stock_MFBindingSource.Current("Quantite_en_stock") <= 0 Then
                 If MsgBox("Stock insuffisant voulez-vous continuer Quand méme ! ATTENTION", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
             End If
@@ -294,7 +295,6 @@ Partial Public Class Bon_sortie_Form
         If e.KeyValue = 38 Or e.KeyValue = 40 Then
             ProduitDataGridView.Select()
         ElseIf e.KeyValue = 13 Then
-            Etat_Stock_MFBindingSource.Position = Etat_Stock_MFBindingSource.Position - 1
             Button_Inserer_Click(sender, e)
         End If
     End Sub
@@ -369,11 +369,13 @@ Partial Public Class Bon_sortie_Form
         Me.MouvementsBindingSource.Filter = "num_Bon like'" & str & "'"
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As System.Object, e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles RechDateMaskedTextBox.MaskInputRejected
-        Dim str As String
-        str = RechDateMaskedTextBox.Text
-        str = "%" + str.Replace("'", "''") + "%"
-        Me.MouvementsBindingSource.Filter = "date_bon like'" & str & "'"
+    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As System.Object, e As System.EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+        ' A full date keeps the vouchers of that day; an incomplete one shows them all.
+        If IsDate(RechDateMaskedTextBox.Text) Then
+            Me.MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+        Else
+            Me.MouvementsBindingSource.RemoveFilter()
+        End If
     End Sub
 
     Private Sub sauv_ligne()
