@@ -35,9 +35,10 @@ Public Class Categorie_clientForm
             Categorie_clientTableAdapter.Update(Me.Renvora2017DataSet.categorie_client)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
-        ' This reload runs even when Update threw, so unsaved changes are replaced by the database
+        ' This reload runs only after a successful Update, so the table shows the saved database
         ' rows.
         Categorie_clientTableAdapter.Fill(Me.Renvora2017DataSet.categorie_client)
         Try
@@ -71,7 +72,7 @@ Public Class Categorie_clientForm
         Dim filter As String
         ' Doubling single quotes keeps the typed text inside the filter literal: l'atelier becomes
         ' lib_cat like'%l''atelier%'.
-        filter = RechTextBox.Text.Replace("'", "''")
+        filter = EchapperLike(RechTextBox.Text).Replace("'", "''")
         filter = "%" & filter & "%"
         ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Categorie_clientBindingSource.Position = 0
