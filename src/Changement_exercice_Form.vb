@@ -33,6 +33,7 @@ Public Class Changement_exercice_Form
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return
             End Try
             'Mettre A jour le structure Exercice '
             Demmarage_Form.ex = DateMaskedTextBox.Text.ToString
