@@ -6,6 +6,7 @@ Public Class Client_Form
     ''' </summary>
     Public pclient_id As Integer = -1
     Public var As Boolean = False
+    Private enregistre_ok As Boolean = False
     Private Sub Client_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         FournisseurComboBox.Visible = False
@@ -75,6 +76,7 @@ Public Class Client_Form
 
     Private Sub enregistrer_btn_Click(sender As Object, e As EventArgs) Handles enregistrer_btn.Click
         Dim pos As Integer
+        enregistre_ok = False
         ' Fill below reloads the table and resets the position. The saved index is restored
         ' afterwards, by index rather than by client.
         pos = ClientBindingSource.Position
@@ -99,8 +101,9 @@ Public Class Client_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' This runs even if Update failed. ClearBeforeFill is set, so the table is reloaded from
+        ' This runs only if Update succeeded. ClearBeforeFill is set, so the table is reloaded from
         ' the database.
         Me.ClientTableAdapter.Fill(Me.Renvora2017DataSet.client)
 
@@ -117,6 +120,7 @@ Public Class Client_Form
         Nouveau_btn.Enabled = True
         supprimer_btn.Enabled = True
         var = False
+        enregistre_ok = True
 
     End Sub
 
@@ -229,9 +233,9 @@ Public Class Client_Form
     End Sub
 
     Private Sub ok_Button_Click(sender As Object, e As EventArgs) Handles ok_Button.Click
-        ' DialogResult is set to OK whether or not enregistrer_btn_Click passed its required-field
-        ' checks.
+        ' DialogResult is set to OK only when enregistrer_btn_Click completed the save.
         enregistrer_btn_Click(sender, e)
+        If Not enregistre_ok Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
