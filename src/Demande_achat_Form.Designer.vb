@@ -302,7 +302,7 @@ Partial Class demande_Achat_Form
         Me.idf_four.ReadOnly = True
         Me.idf_four.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.idf_four.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.idf_four.ValueMember = "Lib_imp"
+        Me.idf_four.ValueMember = "idf_imp"
         '
         'ImputationBindingSource
         '
