@@ -29,12 +29,15 @@ Partial Public Class Demmarage_Form
         str = str.Substring(0, str.Length - 4)
 
         If Dir(chemin, FileAttribute.Directory) = "" Then Exit Sub
+        ' Copy does not overwrite, so a second tick within the same minute finds an existing
+        ' name and skips the copy.
+        If IO.File.Exists(chemin + str + "-" + c + ".mdb") Then Exit Sub
         Try
-            ' Copy does not overwrite, so a second tick within the same minute hits an existing
-            ' name and throws, which the empty Catch swallows.
             IO.File.Copy(file, chemin + str + "-" + c + ".mdb")
         Catch ex As Exception
-
+            Timer4.Stop()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Timer4.Start()
         End Try
 
     End Sub
