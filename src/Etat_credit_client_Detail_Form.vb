@@ -26,8 +26,10 @@ Public Class Etat_credit_client_Detail_Form
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim d_1, d_2 As Date
 
-        d_1 = d1.Text
-        d_2 = d2.Text
+        If Not Date.TryParse(d1.Text, d_1) OrElse Not Date.TryParse(d2.Text, d_2) Then
+            MsgBox("Veuillez saisir la période (Du / Au) !")
+            Exit Sub
+        End If
         Me.credit_client_avant_dateTableAdapter.Fill(Me.DataSet_Eddition.credit_client_avant_date, d_1, pclient)
         Me.Etat_credit_client_detailTableAdapter.Fill(Me.Autres_DataSet.Etat_credit_client_detail, pclient, d_1, d_2)
 
