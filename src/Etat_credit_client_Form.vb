@@ -15,9 +15,11 @@ Public Class Etat_credit_client_Form
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim p1, p2 As Date
-        ' Date conversion of the masked text throws if the entered date is incomplete or invalid.
-        p1 = d1.Text
-        p2 = d2.Text
+        ' An incomplete or invalid date in the masked text stops the report from being produced.
+        If Not Date.TryParse(d1.Text, p1) OrElse Not Date.TryParse(d2.Text, p2) Then
+            MsgBox("Veuillez saisir la période (Du / Au) !")
+            Exit Sub
+        End If
         credit_client_avant_dateTableAdapter.Fill(DataSet_Eddition.credit_client_avant_date, p1, pclient)
         Etat_credit_clientTableAdapter.Fill(DataSet_Eddition.Etat_credit_client, CInt(pclient), p1, p2)
         Dim solde_init As Decimal = 0
