@@ -23,10 +23,14 @@ Public Class Etat_credit_fournisseur_Detail_Form
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        ' Both conversions use the current culture and throw if a date box holds an incomplete
-        ' date.
-        Dim t2 As Date = d1.Text
-        Dim t3 As Date = d2.Text
+        ' Both conversions use the current culture; an incomplete date is reported and the
+        ' statement is not run.
+        Dim t2 As Date
+        Dim t3 As Date
+        If Not Date.TryParse(d1.Text, t2) OrElse Not Date.TryParse(d2.Text, t3) Then
+            MsgBox("Veuillez saisir la période (Du / Au) !")
+            Exit Sub
+        End If
 
 
         Etat_credit_four_detailTableAdapter.Fill(Autres_DataSet.Etat_credit_four_detail, pfour_idf, t2, t3)
