@@ -16,9 +16,11 @@ Public Class Etat_credit_fournisseur_Form
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim d11, d22 As Date
-        ' The text converts using the current culture; an incomplete or invalid date throws here.
-        d11 = d1.Text
-        d22 = d2.Text
+        ' The text converts using the current culture; an incomplete or invalid date stops the refresh here.
+        If Not Date.TryParse(d1.Text, d11) OrElse Not Date.TryParse(d2.Text, d22) Then
+            MsgBox("Veuillez saisir la période (Du / Au) !")
+            Return
+        End If
 
         Eat_credit_fourTableAdapter.Fill(DataSet_Eddition.Eat_credit_four, d11, d22, pfour_idf)
         credit_four_avant_dateTableAdapter.Fill(DataSet_Eddition.credit_four_avant_date, d11, pfour_idf)
