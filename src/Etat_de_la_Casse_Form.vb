@@ -13,6 +13,10 @@ Public Class Etat_de_la_Casse_Form
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim ddd1, ddd2 As Date
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then
+            MsgBox("Veuillez saisir la période (Du / Au) !")
+            Exit Sub
+        End If
         ddd1 = CDate(d1.Text)
         ddd2 = CDate(d2.Text)
         Me.Etat_de_CasseTableAdapter.Fill(Me.DataSet_Divers.Etat_de_Casse, ddd1, ddd2)
@@ -20,9 +24,10 @@ Public Class Etat_de_la_Casse_Form
         Dim totgen As Decimal = 0
         Dim totqte As Integer = 0
         Dim i As Integer = 0
-        ' With no rows, both total boxes keep their earlier text.
+        ' With no rows, both total boxes show zero.
         If Etat_de_CasseBindingSource.Count = 0 Then
-
+            tot_gener.Text = FormatNumber(totgen, 2)
+            tot_qte.Text = FormatNumber(totqte, 0)
         Else
             ' Totals run over the binding source, so a name filter still in effect limits them to
             ' the listed rows.
@@ -42,8 +47,17 @@ Public Class Etat_de_la_Casse_Form
         Dim ch As String = RechTextBox.Text
         ' Doubling quotes keeps a typed apostrophe inside the filter literal; "l'eau" becomes
         ' "%l''eau%".
-        ch = "%" + ch.Replace("'", "''") + "%"
+        ch = "%" + EchapperLike(ch).Replace("'", "''") + "%"
         Me.Etat_de_CasseBindingSource.Filter = "libelle_prod like'" & ch & "'"
+        Dim totgen As Decimal = 0
+        Dim totqte As Integer = 0
+        For i As Integer = 0 To Etat_de_CasseBindingSource.Count - 1
+            Etat_de_CasseBindingSource.Position = i
+            totgen += Etat_de_CasseBindingSource.Current("montant")
+            totqte += Etat_de_CasseBindingSource.Current("quantite")
+        Next
+        tot_gener.Text = FormatNumber(totgen, 2)
+        tot_qte.Text = FormatNumber(totqte, 0)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
