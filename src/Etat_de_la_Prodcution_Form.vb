@@ -16,6 +16,10 @@ Public Class Etat_de_la_Prodcution_Form
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim d_1, d_2 As Date
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then
+            MsgBox("Veuillez saisir la période (Du / Au) !")
+            Exit Sub
+        End If
         d_1 = d1.Text
         d_2 = d2.Text
         Me.Etat_de_ProductionTableAdapter.Fill(Me.DataSet_Divers.Etat_de_Production, d_1, d_2)
@@ -23,7 +27,6 @@ Public Class Etat_de_la_Prodcution_Form
         Dim i, q As Integer
         Dim t As Decimal = 0
         q = 0
-        If Etat_de_ProductionBindingSource.Count = 0 Then : Exit Sub : End If
         ' Count follows the active filter, so the totals cover only the rows matching the search
         ' text.
         For i = 0 To Etat_de_ProductionBindingSource.Count - 1
@@ -40,9 +43,19 @@ Public Class Etat_de_la_Prodcution_Form
         Dim recher_text As String
         ' Single quotes are doubled so a name containing an apostrophe does not end the filter
         ' string early.
-        recher_text = RechTextBox.Text.Replace("'", "''")
+        recher_text = EchapperLike(RechTextBox.Text).Replace("'", "''")
         recher_text = "%" & recher_text & "%"
         Me.Etat_de_ProductionBindingSource.Filter = "libelle_prod like'" & recher_text & "'"
+
+        Dim t As Decimal = 0
+        Dim q As Integer = 0
+        For i As Integer = 0 To Etat_de_ProductionBindingSource.Count - 1
+            Etat_de_ProductionBindingSource.Position = i
+            t += Etat_de_ProductionBindingSource.Current("montant")
+            q += Etat_de_ProductionBindingSource.Current("quantite")
+        Next
+        tot_gener.Text = FormatNumber(t, 2)
+        tot_qte.Text = FormatNumber(q, 0)
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
