@@ -31,17 +31,21 @@ Public Class Etat_des_creances1_Form
         ' Doubling quotes keeps a name such as O'Brien from breaking the filter expression.
         rech = Replace(Me.RechTextBox.Text, "'", "''")
         rech = "%" + rech + "%"
-        ' This replaces the whole filter, so the zero-balance filter no longer applies while
-        ' searching.
-        Me.Etat_des_creances_globalBindingSource.Filter = "nom_client like'" + rech + "'"
+        ' This replaces the whole filter; the zero-balance filter is kept while the box is unchecked.
+        If Test_CheckBox.Checked = True Then
+            Me.Etat_des_creances_globalBindingSource.Filter = "nom_client like'" + rech + "'"
+        Else
+            Me.Etat_des_creances_globalBindingSource.Filter = "solde_final <>'0' AND nom_client like'" + rech + "'"
+        End If
 
     End Sub
 
     Private Sub Test_CheckBox_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Test_CheckBox.CheckedChanged
 
-        If Test_CheckBox.Checked = True Then
+        If RechTextBox.Text <> "" Then
+            RechTextBox_TextChanged(sender, e)
+        ElseIf Test_CheckBox.Checked = True Then
 
-            ' Clears any name search as well; unchecking restores only the zero-balance filter.
             Etat_des_creances_globalBindingSource.RemoveFilter()
 
         Else
@@ -59,6 +63,7 @@ Public Class Etat_des_creances1_Form
     Private Sub etat_creances_boutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles etat_creances_boutton.Click
         'Fiche client
         Dim x As Integer
+        If Etat_des_creances_globalBindingSource.Current Is Nothing Then Exit Sub
         x = Etat_des_creances_globalBindingSource.Current("idf_client")
 
         With Fiche_credir_client_Form
