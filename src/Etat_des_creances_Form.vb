@@ -23,18 +23,20 @@ Public Class Etat_des_creances_Form
         Dim recherche As String = RechTextBox.Text
         ' Wraps the text in % so LIKE matches anywhere in the value, and doubles apostrophes so
         ' they don't end the string literal: l'a becomes %l''a%.
-        recherche = "%" & recherche.Replace("'", "''") & "%"
+        recherche = "%" & EchapperLike(recherche.Replace("'", "''")) & "%"
 
-        ' Setting Filter replaces the solde_final filter, so rows with a zero balance also appear
-        ' while searching.
-        Etat_des_creances_globalBindingSource.Filter = "nom_client like'" & recherche & "'or code_client like '" & recherche & "'"
+        ' While the box is unchecked, rows with a zero balance stay hidden during a search.
+        recherche = "(nom_client like'" & recherche & "'or code_client like '" & recherche & "')"
+        If Test_CheckBox.Checked = False Then recherche = "solde_final <>'0' and " & recherche
+        Etat_des_creances_globalBindingSource.Filter = recherche
 
     End Sub
 
     Private Sub Test_CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles Test_CheckBox.CheckedChanged
-        If Test_CheckBox.Checked = True Then
+        If RechTextBox.Text <> "" Then
+            RechTextBox_TextChanged(sender, e)
+        ElseIf Test_CheckBox.Checked = True Then
 
-            ' RemoveFilter also clears any search filter.
             Etat_des_creances_globalBindingSource.RemoveFilter()
 
         Else
