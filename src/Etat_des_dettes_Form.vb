@@ -20,14 +20,18 @@ Public Class Etat_des_Dettes_Form
         ' Single quotes are doubled so a name containing an apostrophe does not end the filter
         ' string early.
         rec = RechTextBox.Text.Replace("'", "''")
-        rec = "%" & rec & "%"
-        Etat_des_dettes_GlobalBindingSource.Filter = "nom_four like '" & rec & _
-                                                     "'or code_four like'" & _
-                                                      rec & "'"
+        rec = "%" & EchapperLike(rec) & "%"
+        Dim f As String = "(nom_four like '" & rec & _
+                                                     "' or code_four like '" & _
+                                                      rec & "')"
+        If Not Test_CheckBox.Checked Then f = "solde_final <>'0' and " & f
+        Etat_des_dettes_GlobalBindingSource.Filter = f
     End Sub
 
     Private Sub Test_CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles Test_CheckBox.CheckedChanged
-        If Test_CheckBox.Checked Then
+        If RechTextBox.Text <> "" Then
+            RechTextBox_TextChanged(sender, e)
+        ElseIf Test_CheckBox.Checked Then
             Etat_des_dettes_GlobalBindingSource.RemoveFilter()
         Else
             Etat_des_dettes_GlobalBindingSource.Filter = "solde_final <>'0'"
