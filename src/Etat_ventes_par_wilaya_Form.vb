@@ -15,6 +15,10 @@ Public Class Etat_ventes_par_wilaya_Form
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim t1, t2 As Date
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then
+            MsgBox("Veuillez saisir la période (Du / Au) !")
+            Exit Sub
+        End If
         t1 = d1.Text
         t2 = d2.Text
         Etat_ventes_par_wilayaTableAdapter.Fill(Statistiques_DataSet.Etat_ventes_par_wilaya, t1, t2, Demmarage_Form.ex)
@@ -41,6 +45,12 @@ Public Class Etat_ventes_par_wilaya_Form
         ' match the typed text anywhere in the name.
         texte = "%" & texte.Replace("'", "''") & "%"
         Etat_ventes_par_wilayaBindingSource.Filter = "wilaya like'" & texte & "'"
+        Dim tot_ventes2 As Decimal = 0.0
+        For h As Integer = 0 To Etat_ventes_par_wilayaBindingSource.Count - 1 Step 1
+            Etat_ventes_par_wilayaBindingSource.Position = h
+            tot_ventes2 += Etat_ventes_par_wilayaBindingSource.Current("total_vente")
+        Next
+        tot_gener.Text = FormatNumber(tot_ventes2, 2)
 
     End Sub
     Private Sub d1_Click(sender As Object, e As EventArgs) Handles d1.Click
