@@ -25,9 +25,9 @@ Public Class Facture_Form
         Dim pp3 As Microsoft.Reporting.WinForms.ReportParameter
 
         Dim mnt_ht As Decimal = 0
-        ' Current is the first totals row. With no row for pmov it is Nothing and this line
-        ' throws, as it also does when net_vente is null.
-        mnt_ht = Mouvement_toatl_busBindingSource.Current("net_vente")
+        ' Current is the first totals row. With no row for pmov it is Nothing, and net_vente
+        ' may be null; in both cases mnt_ht stays 0.
+        If Mouvement_toatl_busBindingSource.Current IsNot Nothing AndAlso Not IsDBNull(Mouvement_toatl_busBindingSource.Current("net_vente")) Then mnt_ht = Mouvement_toatl_busBindingSource.Current("net_vente")
         pp2 = New Microsoft.Reporting.WinForms.ReportParameter
 
         pp2.Name = "p1"
