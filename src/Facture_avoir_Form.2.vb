@@ -251,7 +251,7 @@ Partial Public Class Facture_avoir_Form
         End If
         ' Total including tax is the net total plus VAT, both read from the aggregate row loaded
         ' just above.
-        ttc_bon = MouvementtoatlbusBindingSource.Current("tot_vente") + MouvementtoatlbusBindingSource.Current("total_tva_vente")
+        If MouvementtoatlbusBindingSource.Count > 0 Then ttc_bon = MouvementtoatlbusBindingSource.Current("tot_vente") + MouvementtoatlbusBindingSource.Current("total_tva_vente")
         ' Stamp duty applies only to payment mode 1. Every other mode stores zero.
         If mp_ComboBox.SelectedValue = 1 Then
             ' The duty is 1% of the total including tax, capped at 2500. Dividing by 100 compares
@@ -277,14 +277,17 @@ Partial Public Class Facture_avoir_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            ' Nothing was saved: the note is opened again for entry, as Modifier does.
+            Modifier_Button_Click(sender, e)
+            Exit Sub
 
         End Try
         MouvementsDataGridView.Refresh()
         ' The reload brings back database-assigned values, after which the saved index is
         ' restored.
         Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
-        Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
         MouvementsBindingSource.Position = idf
+        Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
     End Sub
 
 End Class
