@@ -15,7 +15,8 @@ Public Class Familles_de_produit_Form
         ch = RechTextBox.Text
         ' Doubling single quotes keeps a typed quote from ending the filter literal; an empty box
         ' gives '%%', which matches every non-null lib_fam.
-        ch = "%" + ch.Replace("'", "''") + "%"
+        ' Brackets and wildcards typed by the user are bracketed so they match literally.
+        ch = "%" + EchapperLike(ch.Replace("'", "''")) + "%"
         ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Famille_ProduitBindingSource.Position = 0
         Famille_ProduitBindingSource.Filter = "lib_fam like'" & ch & "'"
@@ -46,9 +47,9 @@ Public Class Familles_de_produit_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' This reload runs even when Update fails, so unsaved edits are replaced by the database
-        ' rows.
+        ' This reload runs only when Update succeeds, so unsaved edits are kept otherwise.
         Famille_ProduitTableAdapter.Fill(Me.Renvora2017DataSet.famille_produit)
         Try
 
