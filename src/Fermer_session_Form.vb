@@ -26,7 +26,9 @@ Public Class Fermer_session_Form
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         BD_Connecte = Demmarage_Form.Emplac_BDD
+        Dim choix_sauvegarde As Object = PreferencesBindingSource.Current("chemin_sauvegarde")
         PreferencesTableAdapter.Fill(Me.Renvora2017DataSet.preferences)
+        PreferencesBindingSource.Current("chemin_sauvegarde") = choix_sauvegarde
         Dim i, n As String
         Dim Chem As Integer
         Dim chemin As String = BD_Connecte
@@ -106,18 +108,18 @@ Public Class Fermer_session_Form
 
 
     Private Sub p5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles p5.CheckedChanged
-        If p4.Checked = True Then
+        If p5.Checked = True Then
 
-            PreferencesBindingSource.Current("chemin_sauvegarde") = "H:\"
+            PreferencesBindingSource.Current("chemin_sauvegarde") = "G:\"
         Else
             PreferencesBindingSource.Current("chemin_sauvegarde") = ""
         End If
     End Sub
 
     Private Sub p4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles p4.CheckedChanged
-        If p5.Checked = True Then
+        If p4.Checked = True Then
 
-            PreferencesBindingSource.Current("chemin_sauvegarde") = "G:\"
+            PreferencesBindingSource.Current("chemin_sauvegarde") = "H:\"
         Else
             PreferencesBindingSource.Current("chemin_sauvegarde") = ""
         End If
