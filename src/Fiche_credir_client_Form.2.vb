@@ -48,7 +48,8 @@ Partial Public Class Fiche_credir_client_Form
             Reglement_clBindingSource.EndEdit()
             Reglement_clTableAdapter.Update(Renvora2017DataSet.reglement_cl)
         Catch ex As Exception
-
+            Renvora2017DataSet.reglement_cl.RejectChanges()
+            MsgBox(ex.Message)
         End Try
 
         ' Reload the receivables for the selected client so the balance shown reflects the removed
@@ -119,7 +120,7 @@ Partial Public Class Fiche_credir_client_Form
                 Else : reg_par_bon.Enabled = True
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -129,6 +130,7 @@ Partial Public Class Fiche_credir_client_Form
     End Sub
 
     Private Sub ToolStripButton11_Click(sender As System.Object, e As System.EventArgs) Handles reg_par_bon.Click
+        If Ventes_par_clientBindingSource.Count = 0 Then Exit Sub
         Dim pos6 As Integer
         ' Every write operation is refused once the current fiscal year is marked cloture.
         pos6 = ExerciceBindingSource.Find("ex", Demmarage_Form.ex)
@@ -159,6 +161,7 @@ Partial Public Class Fiche_credir_client_Form
     End Sub
 
     Private Sub ToolStripButton12_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton12.Click
+        If ClientBindingSource.Count = 0 Then Exit Sub
         Dim pos6 As Integer
         pos6 = ExerciceBindingSource.Find("ex", Demmarage_Form.ex)
         ExerciceBindingSource.Position = pos6
@@ -219,6 +222,7 @@ Partial Public Class Fiche_credir_client_Form
     End Sub
 
     Private Sub ToolStripButton6_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton6.Click
+        If Reglement_clBindingSource.Count = 0 Then Exit Sub
         With Bon_de_Recu_Form
             .p_reg_idf = CType(Reglement_clBindingSource.Current("idf_reg_cl"), Integer)
             .Show()
@@ -283,7 +287,7 @@ Partial Public Class Fiche_credir_client_Form
 
             ClientTableAdapter.Fill(Renvora2017DataSet.client)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
