@@ -45,6 +45,11 @@ Partial Public Class Fiche_credir_client_Form
         ' Same refresh as ClientBindingSource_PositionChanged; both must stay in step when the
         ' balance rule changes.
         If ClientBindingSource.Count > 0 Then
+            ' reglement_cl holds the fiscal year's payments for every client, so the grid
+            ' shows the current client only through this filter.
+            Me.Reglement_clBindingSource.Filter = "idf_client ='" + ClientBindingSource.Current("idf_client").ToString + "'"
+            ' With no wildcard, like acts as an equality test on the fiscal year.
+            Me.Ventes_par_clientBindingSource.Filter = "ex like'" + Demmarage_Form.ex.ToString + "'"
             Try
 
                 Me.Ventes_par_clientTableAdapter.Fill(Me.DataSet_Divers.ventes_par_client, ClientBindingSource.Current("idf_client"))
@@ -66,13 +71,7 @@ Partial Public Class Fiche_credir_client_Form
                 Else
                     Solde_finalTextBox.Text = FormatNumber(Etat_des_creancesBindingSource.Current("solde_final"), 2)
                 End If
-                ' reglement_cl holds the fiscal year's payments for every client, so the grid
-                ' shows the current client only through this filter.
-                Me.Reglement_clBindingSource.Filter = "idf_client ='" + ClientBindingSource.Current("idf_client").ToString + "'"
-
                 Me.Liste_ACTableAdapter.Fill(Me.DataSet_Divers.Liste_AC, ClientBindingSource.Current("idf_client"), Demmarage_Form.ex)
-                ' With no wildcard, like acts as an equality test on the fiscal year.
-                Me.Ventes_par_clientBindingSource.Filter = "ex like'" + Demmarage_Form.ex.ToString + "'"
 
 
                 client.Text = ClientBindingSource.Current("nom_client")
@@ -104,7 +103,7 @@ Partial Public Class Fiche_credir_client_Form
         Dim val As String
         ' Single quotes are doubled so a name like O'Brien stays inside the filter literal; the %
         ' on both sides makes it a substring match on name or code.
-        val = RechTextBox.Text.Replace("'", "''")
+        val = EchapperLike(RechTextBox.Text).Replace("'", "''")
         val = ("%" + val + "%")
         Me.ClientBindingSource.Filter = "nom_client like'" + val + "'or code_client like '" + val + "'"
     End Sub
@@ -153,6 +152,9 @@ Partial Public Class Fiche_credir_client_Form
                 Else
                     Solde_finalTextBox.Text = FormatNumber(Etat_des_creancesBindingSource.Current("solde_final"), 2)
                 End If
+            Catch ex As Exception
+            End Try
+            Try
                 ' Payments are reloaded on every client change so newly recorded ones appear
                 ' before the filter is reapplied.
                 Me.Reglement_clTableAdapter.Fill(Me.Renvora2017DataSet.reglement_cl, Demmarage_Form.ex)
