@@ -2,6 +2,7 @@ Partial Public Class Fiche_credit_Fournisseur_Form
     Inherits System.Windows.Forms.Form
 
     Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reg_par_bon.Click
+        If Achats_par_fournisseurBindingSource.Count = 0 Then Exit Sub
         Dim P As Integer
         ' This positions on the current fiscal year so that Current reads its cloture flag. A
         ' closed year blocks new payments.
@@ -34,11 +35,11 @@ Partial Public Class Fiche_credit_Fournisseur_Form
     Private Sub Achats_par_fournisseurBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Achats_par_fournisseurBindingSource.PositionChanged
         If Achats_par_fournisseurBindingSource.Count > 0 Then
             Try
-                ' This reloads the lines of the selected receipt. Load errors are ignored and the
-                ' previous lines stay.
+                ' This reloads the lines of the selected receipt. On a load error the lines are
+                ' cleared.
                 Detail_BLTableAdapter.Fill(DataSet_Divers.Detail_BL, Achats_par_fournisseurBindingSource.Current("mvt_idf"))
             Catch ex As Exception
-
+                DataSet_Divers.Detail_BL.Clear()
             End Try
         End If
     End Sub
@@ -64,7 +65,7 @@ Partial Public Class Fiche_credit_Fournisseur_Form
     End Sub
 
     Private Sub avance_boutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles avance_boutton.Click
-
+        If FournisseurBindingSource.Count = 0 Then Exit Sub
         Dim P As Integer
         P = ExerciceBindingSource.Find("ex", Demmarage_Form.ex)
         ExerciceBindingSource.Position = P
@@ -98,7 +99,7 @@ Partial Public Class Fiche_credit_Fournisseur_Form
                 ' such as selection.
                 Detail_BLTableAdapter.Fill(DataSet_Divers.Detail_BL, Achats_par_fournisseurBindingSource.Current("mvt_idf"))
             Catch ex As Exception
-
+                DataSet_Divers.Detail_BL.Clear()
             End Try
         End If
     End Sub
@@ -116,7 +117,7 @@ Partial Public Class Fiche_credit_Fournisseur_Form
             Me.FournisseurTableAdapter.Fill(Me.Renvora2017DataSet.fournisseur)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -157,8 +158,7 @@ Partial Public Class Fiche_credit_Fournisseur_Form
                 ' solde_final is shown as is.
                 If PreferencesBindingSource.Current("format_zero") = True Then
                     ' Only the first Etat_des_dettes row is read. An exception at any step ends
-                    ' this refresh silently, and the later tables keep the previous supplier's
-                    ' rows.
+                    ' this refresh, and the displayed supplier data is cleared.
                     If Tresorerie_DataSet.Etat_des_dettes(0).IscreancesNull Then
                         Label6.Visible = False
                         d2.Visible = False
@@ -192,7 +192,13 @@ Partial Public Class Fiche_credit_Fournisseur_Form
 
                 End If
             Catch ex As Exception
-
+                DataSet_Divers.Achats_par_fournisseur.Clear()
+                DataSet_Divers.Detail_BL.Clear()
+                Renvora2017DataSet.reglement_fr.Clear()
+                DataSet_Divers.Liste_AF.Clear()
+                fournisseur.Text = ""
+                Solde_finalTextBox.Text = ""
+                reg_par_bon.Enabled = False
             End Try
         End If
 
