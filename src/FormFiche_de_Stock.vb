@@ -52,6 +52,7 @@ Public Class FormFiche_de_Stock
                     Me.Qtite_restant_prodTextBox.Text = FormatNumber(Me.Tot_Entree_ProdBindingSource.Current("total_entree_par_prod") - Me.Tot_Sortie_ProdBindingSource.Current("total_sortie_par_prod"), 0)
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
 
             End Try
         End If
