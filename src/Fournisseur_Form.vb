@@ -5,6 +5,7 @@ Public Class Fournisseur_Form
     ''' </summary>
     Public pfour_id As Integer = -1
     Public var As Integer = 0
+    Private enregistre_ok As Boolean = False
 
     Private Sub Fournisseur_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PreferencesTableAdapter.Connection = Demmarage_Form.con
@@ -23,9 +24,10 @@ Public Class Fournisseur_Form
         If pfour_id <> -1 Then
             'on selectionne le fournisseur passer en paramettre!
             FournisseurBindingSource.Position = FournisseurBindingSource.Find("idf_four", pfour_id)
+        Else
+            FournisseurBindingSource.MoveLast()
         End If
         tabcontrol.SelectedIndex = 0
-        FournisseurBindingSource.MoveLast()
 
         ClientDataGridView.Select()
         ' A caller sets var to -1 to open the form directly in add mode.
@@ -109,6 +111,7 @@ Public Class Fournisseur_Form
         ' Fill below clears and reloads the table, which moves the position. The index is kept so
         ' the same place can be selected afterwards.
         Dim pos As Integer = FournisseurBindingSource.Position
+        enregistre_ok = False
         If Me.Nom_fourTextBox.Text = "" Then
             MsgBox(" Attention ! Veuillez renseigner le champ <Raison Social>")
             Me.Nom_fourTextBox.Select()
@@ -119,11 +122,12 @@ Public Class Fournisseur_Form
                 Me.ValidateChildren()
                 Me.FournisseurBindingSource.EndEdit()
                 Me.FournisseurTableAdapter.Update(Me.Renvora2017DataSet.fournisseur)
+                enregistre_ok = True
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
-            ' The reload runs whether Update succeeded or not. ClearBeforeFill drops any rows
-            ' still pending.
+            ' The reload runs only when Update succeeds, so unsaved edits are kept otherwise.
             Me.FournisseurTableAdapter.Fill(Me.Renvora2017DataSet.fournisseur)
             Try
                 ' This refreshes the list on the other form. A failure there is ignored, so it
@@ -165,7 +169,7 @@ Public Class Fournisseur_Form
         Dim s As String
         s = TextBox1.Text
         ' Quotes are doubled so the text stays inside the filter's string literal.
-        s = s.Replace("'", "''")
+        s = EchapperLike(s).Replace("'", "''")
         ' The text is wrapped for a contains match. For example, "BO" becomes nom_four like
         ' '%BO%'.
         s = "%" & s & "%"
@@ -180,6 +184,7 @@ Public Class Fournisseur_Form
 
     Private Sub ok_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok_Button.Click
         enregistrer_btn_Click(sender, e)
+        If Not enregistre_ok Then Exit Sub
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
