@@ -41,6 +41,7 @@ Public Class Identifier_Chauffeur_Form
             Me.ChauffeurTableAdapter.Update(Me.Renvora2017DataSet.chauffeur)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Me.ChauffeurBindingSource.Position = Index
