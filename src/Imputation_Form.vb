@@ -42,10 +42,10 @@ Public Class Imputation_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
-        ' This runs even when the update failed, and since ClearBeforeFill is set, any rows not
-        ' written are replaced by what the database holds.
+        ' Since ClearBeforeFill is set, the table is replaced by what the database holds.
         ImputationTableAdapter.Fill(Me.Renvora2017DataSet.Imputation)
 
 
@@ -92,7 +92,7 @@ Public Class Imputation_Form
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         ' Doubling quotes keeps the filter valid: l'atelier becomes lib_imp like'%l''atelier%',
         ' which matches it anywhere in the name.
-        Dim filtre As String = RechTextBox.Text.Replace("'", "''")
+        Dim filtre As String = EchapperLike(RechTextBox.Text).Replace("'", "''")
         filtre = "%" + filtre + "%"
         ' The first row is made current before the list shortens, so the bound fields stay on a row.
         ImputationBindingSource.Position = 0
