@@ -119,6 +119,8 @@ Partial Public Class Inventaire_Demarrage_Form
 
             Catch EX As Exception
                 MsgBox(EX.Message)
+                Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
+                Exit Sub
             End Try
             ' Reload this year's headers so the list shows the row as stored in the database.
             Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
