@@ -39,6 +39,7 @@ Partial Public Class Inventaire_Demarrage_Form
         ' Reload the headers for the current fiscal year and document code, then the totals of the
         ' current header. Both calls read Current, so at least one header must remain.
         Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, My.Forms.Demmarage_Form.ex, pdoc)
+        MouvementsBindingSource.Position = i
         Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
 
         ' pv_pmp is tested first, so when both preferences are set only this branch runs.
@@ -53,10 +54,14 @@ Partial Public Class Inventaire_Demarrage_Form
             Dim ligne As Integer
             For ligne = 0 To Mouvements_DetailBindingSource.Count - 1
                 Mouvements_DetailBindingSource.Position = ligne
-                idf_Produit = Renvora2017DataSet.Mouvements_Detail(ligne).idf_prod
+                idf_Produit = Mouvements_DetailBindingSource.Current("idf_prod")
                 ' Each detail line is matched to its product by idf_prod before the prices are
                 ' rewritten.
                 rowI = ProduitBindingSource.Find("idf_prod", idf_Produit)
+                If rowI = -1 Then
+                    ProduitBindingSource.RemoveFilter()
+                    rowI = ProduitBindingSource.Find("idf_prod", idf_Produit)
+                End If
                 ProduitBindingSource.Position = rowI
 
                 ProduitBindingSource.Current("pu_achat") = Mouvements_DetailBindingSource.Current("prix_achat")
@@ -75,6 +80,8 @@ Partial Public Class Inventaire_Demarrage_Form
                 ProduitBindingSource.EndEdit()
                 ProduitTableAdapter.Update(Renvora2017DataSet.produit)
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             MsgBox("Opération terminée avec succès")
@@ -90,8 +97,12 @@ Partial Public Class Inventaire_Demarrage_Form
             Dim ligne As Integer
             For ligne = 0 To Mouvements_DetailBindingSource.Count - 1
                 Mouvements_DetailBindingSource.Position = ligne
-                idf_Produit = Renvora2017DataSet.Mouvements_Detail(ligne).idf_prod
+                idf_Produit = Mouvements_DetailBindingSource.Current("idf_prod")
                 rowI = ProduitBindingSource.Find("idf_prod", idf_Produit)
+                If rowI = -1 Then
+                    ProduitBindingSource.RemoveFilter()
+                    rowI = ProduitBindingSource.Find("idf_prod", idf_Produit)
+                End If
                 ProduitBindingSource.Position = rowI
 
                 ProduitBindingSource.Current("pu_achat") = Mouvements_DetailBindingSource.Current("prix_achat")
@@ -108,6 +119,8 @@ Partial Public Class Inventaire_Demarrage_Form
                 ProduitBindingSource.EndEdit()
                 ProduitTableAdapter.Update(Renvora2017DataSet.produit)
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
 
             MsgBox("Opération terminée avec succès")
@@ -129,9 +142,10 @@ Partial Public Class Inventaire_Demarrage_Form
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
 
         Dim filtre As String
-        ' Single quotes are doubled so the text cannot break the filter expression. The % signs
+        ' Single quotes are doubled and wildcard or bracket characters are enclosed in brackets so
+        ' the text cannot break the filter expression. The % signs
         ' match the text anywhere in the name: typing l'arbre gives libelle_prod like'%l''arbre%'.
-        filtre = RechTextBox.Text.Replace("'", "''")
+        filtre = EchapperLike(RechTextBox.Text.Replace("'", "''"))
         filtre = "%" & filtre & "%"
         ProduitBindingSource.Filter = "libelle_prod like'" & filtre & "'"
 
@@ -209,7 +223,6 @@ Partial Public Class Inventaire_Demarrage_Form
         If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then
             ProduitDataGridView.Select()
         ElseIf e.KeyValue = Keys.Enter Then
-            ProduitBindingSource.Position = ProduitBindingSource.Position - 1
             Button_Inserer_Click(sender, e)
         End If
     End Sub
