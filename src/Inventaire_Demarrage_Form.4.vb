@@ -12,6 +12,7 @@ Partial Class Inventaire_Demarrage_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         'magique ds st changement id detail pour reafichage ligne en cours
         pos = Mouvements_DetailBindingSource.Position
@@ -25,7 +26,7 @@ Partial Class Inventaire_Demarrage_Form
             Mouvement_toatl_busTableAdapter.Fill(DataSet_tiers.Mouvement_toatl_bus, MouvementsBindingSource.Current("mvt_idf"))
             Mouvements_DetailTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements_Detail, MouvementsBindingSource.Current("mvt_idf"))
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
         ' This restores by index, so if saving reorders the rows it may land on a different line.
@@ -84,7 +85,7 @@ Partial Class Inventaire_Demarrage_Form
         Dim chaine As String
         'le %devant designe ‘cherche a la fin du txt
         'le % en arrier designe cherche a la debut au txt
-        chaine = Rech.Text.Replace("'", "''")
+        chaine = EchapperLike(Rech.Text).Replace("'", "''")
         chaine = "%" & chaine & "%"
         Mouvements_DetailBindingSource.Filter = "libelle_prod like'" & chaine & "'"
     End Sub
@@ -125,7 +126,7 @@ Partial Class Inventaire_Demarrage_Form
         Dim chaine As String
         'le %devant designe ‘cherche a la fin du txt
         'le % en arrier designe cherche a la debut au txt
-        chaine = RechTextBox2.Text.Replace("'", "''")
+        chaine = EchapperLike(RechTextBox2.Text).Replace("'", "''")
         chaine = "%" & chaine & "%"
         ProduitBindingSource.Filter = "ref_prod like'" & chaine & "'"
     End Sub
