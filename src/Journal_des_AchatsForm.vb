@@ -20,6 +20,7 @@ Public Class Journal_des_AchatsForm
         Dim d1, d2 As Date
         Dim HT, TTC, TVA As Decimal
         HT = 0 : TVA = 0 : TTC = 0
+        If Not IsDate(Me.d1.Text) OrElse Not IsDate(Me.d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         d1 = CDate(Me.d1.Text)
         d2 = CDate(Me.d2.Text)
         ' The adapter clears the table before filling, so totals cover only this date range.
@@ -71,6 +72,7 @@ Public Class Journal_des_AchatsForm
     End Sub
 
     Private Sub detailBonButton_Click(sender As Object, e As EventArgs) Handles detailBonButton.Click
+        If Journal_des_achatsBindingSource.Current Is Nothing Then Exit Sub
         With Bon_detail_Form
             .pmov = CInt(Journal_des_achatsBindingSource.Current("mvt_idf"))
             .Show()
@@ -78,6 +80,7 @@ Public Class Journal_des_AchatsForm
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As System.Object, e As System.EventArgs) Handles BR_Boutton.Click
+        If Journal_des_achatsBindingSource.Current Is Nothing Then Exit Sub
         With Bon_reception_Form
             .pmov = CInt(Journal_des_achatsBindingSource.Current("mvt_idf"))
             .Show()
