@@ -76,6 +76,7 @@ Public Class Journal_des_ventesForm
         timbre = 0
         ' Both boxes must hold a complete date under the mask, since the text is converted to Date
         ' with the current culture.
+        If Not IsDate(d1.Text) OrElse Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         d = d1.Text
         e1 = d2.Text
         Journal_des_ventesTableAdapter1.Fill(Me.DataSet_Eddition.journal_des_ventes, d, e1, Demmarage_Form.ex)
@@ -165,7 +166,8 @@ Public Class Journal_des_ventesForm
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BL_Boutton.Click
-        ' Relies on a current row, which the button's enabled state tied to Count > 0 provides.
+        ' Needs a current row; the search filter can leave none while the button stays enabled.
+        If JournaldesventesBindingSource.Current Is Nothing Then Exit Sub
         Bon_Livraison_Form.pmov = JournaldesventesBindingSource.Current("mvt_idf")
         Bon_Livraison_Form.ShowDialog()
 
@@ -173,6 +175,7 @@ Public Class Journal_des_ventesForm
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        If JournaldesventesBindingSource.Current Is Nothing Then Exit Sub
         Bon_detail_Form.pmov = JournaldesventesBindingSource.Current("mvt_idf")
         ' Opened modeless, unlike the delivery note, so it can stay open beside the journal.
         Bon_detail_Form.Show()
@@ -217,6 +220,7 @@ Public Class Journal_des_ventesForm
         tot_vente = 0
         benefice = 0
         timbre = 0
+        If Not IsDate(d1.Text) OrElse Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         d = d1.Text
         e1 = d2.Text
         Journal_des_ventesTableAdapter1.Fill(Me.DataSet_Eddition.journal_des_ventes, d, e1, Demmarage_Form.ex)
