@@ -11,7 +11,7 @@ Public Class Liste_MF_Form
         Dim txt As String = Rech_TextBox.Text
         ' Apostrophes are doubled so a typed quote cannot end the filter's string literal; empty
         ' text gives %%, which shows every row.
-        txt = "%" + txt.Replace("'", "''") + "%"
+        txt = "%" + EchapperLike(txt).Replace("'", "''") + "%"
         Etat_Stock_MFBindingSource.Filter = "libelle_prod like'" + txt + "'"
     End Sub
 
