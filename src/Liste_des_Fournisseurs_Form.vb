@@ -16,7 +16,7 @@ Public Class Liste_des_Fournisseurs_Form
         ' Doubling quotes keeps a name with an apostrophe from breaking the filter expression. The
         ' % on both sides matches the text anywhere in the name, and empty text keeps every row
         ' with a name.
-        Rech = "%" & Rech.Replace("'", "''") & "%"
+        Rech = "%" & EchapperLike(Rech).Replace("'", "''") & "%"
         Me.Liste_fournisseursBindingSource.Filter = "nom_four like'" & Rech & "'"
     End Sub
 
