@@ -28,7 +28,7 @@ Public Class Liste_produits_fini_Form
         Dim Expression As String = Rech_TextBox.Text
         ' Doubling quotes keeps the typed text inside the filter literal, so "d'or" becomes
         ' "%d''or%". Empty text gives "%%", which shows every row.
-        Expression = "%" & Expression.Replace("'", "''") & "%"
+        Expression = "%" & EchapperLike(Expression).Replace("'", "''") & "%"
         Etat_Stock_PFBindingSource.Filter = "libelle_prod like'" & Expression & "'"
     End Sub
 
