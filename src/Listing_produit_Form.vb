@@ -18,7 +18,11 @@ Public Class Listing_produit_Form
         Me.Listnig_produitsTableAdapter.Fill(Me.DataSet_Eddition.Listnig_produits)
         ' The report reads this binding source, so the filter limits printed rows to the chosen
         ' family.
-        Me.Listnig_produitsBindingSource.Filter = "idf_fam ='" + Me.ComboBox1.SelectedValue.ToString + "'"
+        If Me.ComboBox1.SelectedValue Is Nothing Then
+            Me.Listnig_produitsBindingSource.RemoveFilter()
+        Else
+            Me.Listnig_produitsBindingSource.Filter = "idf_fam ='" + Me.ComboBox1.SelectedValue.ToString + "'"
+        End If
         Me.ReportViewer1.ZoomPercent = 100
         Me.ReportViewer1.RefreshReport()
         Me.ReportViewer1.Refresh()
