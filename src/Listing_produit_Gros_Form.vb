@@ -17,7 +17,11 @@ Public Class Listing_produit_Gros_Form
         '------------------ Report----------------
         Me.Listnig_produitsTableAdapter.Fill(Me.DataSet_Eddition.Listnig_produits)
         ' Matches idf_fam as quoted text; for example, family 3 gives idf_fam ='3'.
-        Me.Listnig_produitsBindingSource.Filter = "idf_fam ='" & Me.ComboBox1.SelectedValue.ToString & "'"
+        If Me.ComboBox1.SelectedValue Is Nothing Then
+            Me.Listnig_produitsBindingSource.RemoveFilter()
+        Else
+            Me.Listnig_produitsBindingSource.Filter = "idf_fam ='" & Me.ComboBox1.SelectedValue.ToString & "'"
+        End If
         Me.ReportViewer1.ZoomPercent = 100
         Me.ReportViewer1.RefreshReport()
         ReportViewer1.Refresh()
