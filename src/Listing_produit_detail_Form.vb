@@ -21,7 +21,11 @@ Public Class Listing_produit_detail_Form
 
         ' Quotes are doubled so an id containing an apostrophe still forms a valid filter
         ' expression.
-        Listnig_produitsBindingSource.Filter = "idf_fam ='" + ComboBox1.SelectedValue.ToString.Replace("'", "''") + "'"
+        If ComboBox1.SelectedValue Is Nothing Then
+            Listnig_produitsBindingSource.RemoveFilter()
+        Else
+            Listnig_produitsBindingSource.Filter = "idf_fam ='" + ComboBox1.SelectedValue.ToString.Replace("'", "''") + "'"
+        End If
 
         ReportViewer1.ZoomPercent = 100
         ReportViewer1.RefreshReport()
