@@ -40,8 +40,9 @@ Public Class Modes_facturation_Form
             Mode_facturationTableAdapter.Update(Me.Renvora2017DataSet.Mode_facturation)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' Reloads even if the save failed; ClearBeforeFill is set, so unsaved edits are discarded.
+        ' Reloads only after a successful save; ClearBeforeFill is set, so the table is replaced from the database.
         Mode_facturationTableAdapter.Fill(Me.Renvora2017DataSet.Mode_facturation)
         ' Position is restored by index, not by row, so it can land on another row after the
         ' reload.
@@ -66,7 +67,7 @@ Public Class Modes_facturation_Form
 
         ' Quotes are doubled so an apostrophe stays inside the filter literal, e.g. "l'eau"
         ' becomes "%l''eau%". Empty text gives "%%".
-        i = "%" & i.Replace("'", "''") & "%"
+        i = "%" & EchapperLike(i).Replace("'", "''") & "%"
         ' The first row is made current before the list shortens, so the bound fields stay on a row.
         Mode_facturationBindingSource.Position = 0
         Mode_facturationBindingSource.Filter = "lib_mf like'" & i & "'"
