@@ -178,7 +178,7 @@ Module Module1
                     Case Int(ch) = 94
                         chaine = chaine.ToString + " أربعة وتسعون"
                     Case Int(ch) = 95
-                        chaine = chaine.ToString + " خمسة وسعون"
+                        chaine = chaine.ToString + " خمسة وتسعون"
                     Case Int(ch) = 96
                         chaine = chaine.ToString + " ستة وتسعون"
 
