@@ -49,8 +49,9 @@ Public Class Nature__des_Charges_Form
             Me.Nature_chargesTableAdapter.Update(Me.Renvora2017DataSet.nature_charges)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' This reload runs even when Update failed. ClearBeforeFill is True, so the table is
+        ' This reload runs only when Update succeeded. ClearBeforeFill is True, so the table is
         ' rebuilt from the database.
         Me.Nature_chargesTableAdapter.Fill(Me.Renvora2017DataSet.nature_charges)
         Try
