@@ -1,7 +1,7 @@
 Public Class ordre_de_Fabrication_Form
 
     ''' <summary>
-    ''' Stays -1 until a product is picked, so Tester run first fills with product id -1.
+    ''' Stays -1 until a product is picked; Tester asks for a product while it is -1.
     ''' </summary>
     Dim code_prod As Integer = -1
 
@@ -26,6 +26,10 @@ Public Class ordre_de_Fabrication_Form
         Dim cpt As Integer = 0
         If qtiteTextBox.Text = "" Then
             MsgBox("Renseigner le champ Quantité SVP !")
+        ElseIf Not IsNumeric(qtiteTextBox.Text) Then
+            MsgBox("La Quantité doit être un nombre SVP !")
+        ElseIf code_prod = -1 Then
+            MsgBox("Choisir un article SVP !")
         Else
             Qtite = CInt(qtiteTextBox.Text)
             ' The quantity goes once for each of the query's four quantity parameters, followed by
