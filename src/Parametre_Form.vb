@@ -61,7 +61,11 @@ Public Class Parametre_Form
                     End Try
 
                     ' The picture is loaded even when the save above failed.
-                    Demmarage_Form.PictureBox.Image = Image.FromFile(chemin_Text_Box.Text)
+                    Dim ancienneImage As Image = Demmarage_Form.PictureBox.Image
+                    Using img As Image = Image.FromFile(chemin_Text_Box.Text)
+                        Demmarage_Form.PictureBox.Image = New Bitmap(img)
+                    End Using
+                    If ancienneImage IsNot Nothing Then ancienneImage.Dispose()
                     Demmarage_Form.Refresh()
                 End If
             End If
@@ -77,10 +81,10 @@ Public Class Parametre_Form
             'pour voir on va afficher tous les
             'erreurs trouvées pendant l opération
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
-        ' ClearBeforeFill reloads from the database, so edits that failed to save are dropped. The
-        ' form closes either way.
+        ' Runs only after a successful save; ClearBeforeFill reloads the row from the database.
         PreferencesTableAdapter.Fill(Renvora2017DataSet.preferences)
         Me.Close()
     End Sub
