@@ -92,6 +92,7 @@ Public Class Recette_produit_Fini_Form
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
         ' The recipe header is saved first so the recette_idf used below belongs to a stored row.
         enregistrer_btn_Click(sender, e)
+        If Recette_produitBindingSource.Current Is Nothing Then Exit Sub
         If Liste_MF_Form.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim IDFN As Integer
             IDFN = Liste_MF_Form.Etat_Stock_MFBindingSource.Current("idf_prod")
@@ -175,12 +176,12 @@ Public Class Recette_produit_Fini_Form
                 ' DBNull converts to an empty string, so a missing photo clears the picture
                 ' instead of reaching Image.FromFile.
                 If String.IsNullOrEmpty(Recette_produitBindingSource.Current("photo").ToString) Then
-                    Produit_PictureBox.Image = Nothing
+                    SetPhoto(Nothing)
                 Else
                     Try
                         ' The photo column holds a file path, not image data, so the picture
                         ' depends on that file still existing.
-                        Produit_PictureBox.Image = Image.FromFile(Recette_produitBindingSource.Current("photo"))
+                        SetPhoto(LoadPhoto(Recette_produitBindingSource.Current("photo")))
                     Catch ex As Exception
                         MsgBox(ex.Message)
                         Exit Sub
@@ -189,8 +190,25 @@ Public Class Recette_produit_Fini_Form
             End If
 
         Catch ex As Exception
+            If Recette_produitBindingSource.Current Is Nothing Then
+                Me.Renvora2017DataSet.Recette_detail_MP.Clear()
+                Me.ArticleTextBox.Text = ""
+                SetPhoto(Nothing)
+            End If
         End Try
     End Sub
+
+    Private Sub SetPhoto(img As Image)
+        Dim old As Image = Produit_PictureBox.Image
+        Produit_PictureBox.Image = img
+        If old IsNot Nothing Then old.Dispose()
+    End Sub
+
+    Private Function LoadPhoto(path As String) As Image
+        Using img As Image = Image.FromFile(path)
+            Return New Bitmap(img)
+        End Using
+    End Function
 
     Private Sub Recherche_TextChanged(sender As Object, e As EventArgs) Handles Recherche.TextChanged
         Dim ss As String = Recherche.Text
@@ -213,7 +231,7 @@ Public Class Recette_produit_Fini_Form
             s = Recette_produitBindingSource.Current("photo")
 
             If Not s = "" Then
-                Produit_PictureBox.Image = Image.FromFile(OpenFileDialog1.FileName)
+                SetPhoto(LoadPhoto(OpenFileDialog1.FileName))
 
             End If
             Try
