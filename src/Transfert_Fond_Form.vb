@@ -15,9 +15,15 @@ Public Class Transfert_Fond_Form
     End Sub
 
     ''' <summary>
-    ''' Unlike add and delete, editing does not check whether the exercice is closed.
+    ''' Like add and delete, editing checks whether the exercice is closed.
     ''' </summary>
     Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles modifier.Click
+        Dim c As Integer = ExerciceBindingSource.Find("ex", Demmarage_Form.ex)
+        ExerciceBindingSource.Position = c
+        If ExerciceBindingSource.Current("cloture") = True Then
+            MsgBox("Opération n’est pas Autorisée ! Exercice Cloturer")
+            Exit Sub
+        End If
         c1.Enabled = True
         c2.Enabled = True
         c3.Enabled = True
@@ -103,8 +109,9 @@ Public Class Transfert_Fond_Form
             Transfer_FondTableAdapter.Update(Tresorerie_DataSet.Transfer_Fond)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' This reload runs even if Update failed, so changes that were not saved are discarded.
+        ' This reload runs only if Update succeeded, so changes that were not saved are kept.
         Transfer_FondTableAdapter.Fill(Tresorerie_DataSet.Transfer_Fond, Demmarage_Form.ex)
         Transfer_FondBindingSource.Position = positionPrecedente
     End Sub
