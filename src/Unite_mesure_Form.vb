@@ -38,6 +38,7 @@ Public Class Unite_mesure_Form
             Unite_mesureTableAdapter.Update(Renvora2017DataSet.unite_mesure)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Unite_mesureTableAdapter.Fill(Renvora2017DataSet.unite_mesure)
@@ -73,7 +74,7 @@ Public Class Unite_mesure_Form
         Dim matricule As String
         ' Doubling each apostrophe keeps a typed quote from ending the filter literal, so "d'eau"
         ' becomes "d''eau".
-        matricule = RechTextBox.Text.Replace("'", "''")
+        matricule = EchapperLike(RechTextBox.Text).Replace("'", "''")
         ' The % on both sides makes the search match the text anywhere in the name.
         matricule = "%" & matricule & "%"
         ' The first row is made current before the list shortens, so the bound fields stay on a row.
