@@ -1,6 +1,8 @@
 Partial Public Class Utilisateur_Form
     Inherits System.Windows.Forms.Form
 
+    Private enregistrementEchoue As Boolean
+
     Private Sub Utilisateur_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The adapter is pointed at the start form's shared connection before filling, so the user
@@ -141,6 +143,7 @@ Partial Public Class Utilisateur_Form
         ' The position is kept before reloading so the same entry is shown again afterwards.
         Dim x As Integer
         x = UtilisateurBindingSource.Position
+        enregistrementEchoue = False
         Try
             ' Validate pushes the value still being typed in a control into the row, and EndEdit
             ' commits it; both must happen before Update, or that value is not saved.
@@ -149,9 +152,11 @@ Partial Public Class Utilisateur_Form
             Me.UtilisateurTableAdapter.Update(Me.Renvora2017DataSet.utilisateur)
         Catch ex As Exception
             MsgBox(ex.Message)
+            enregistrementEchoue = True
+            Exit Sub
         End Try
 
-        ' The reload runs even when Update failed, whose error has only been shown.
+        ' The reload runs only when Update succeeded, so pending edits are kept after an error.
         Me.UtilisateurTableAdapter.Fill(Me.Renvora2017DataSet.utilisateur)
         Me.UtilisateurBindingSource.Position = x
 
@@ -165,7 +170,9 @@ Partial Public Class Utilisateur_Form
         ' unchanged.
         If ppp <> "" Then 'verifier si la ligne est vide
             If My.Computer.FileSystem.FileExists(ppp) Then 'vérifie si le fichier photo existe et alors effectuer l'action qui suit
+                Dim ancienneImage As Image = Demmarage_Form.PictureBox.Image
                 Demmarage_Form.PictureBox.Image = Image.FromFile(ppp)
+                If ancienneImage IsNot Nothing Then ancienneImage.Dispose()
             Else
                 Exit Sub
             End If
@@ -202,11 +209,12 @@ Partial Public Class Utilisateur_Form
     End Sub
 
     ''' <summary>
-    ''' Saves, then closes. The form closes even if the save failed, since that error is only shown.
+    ''' Saves, then closes. The form stays open if the save failed.
     ''' </summary>
     Private Sub ok_Button_Click(sender As Object, e As EventArgs) Handles ok_Button.Click
 
         enregistrer_btn_Click(sender, e)
+        If enregistrementEchoue Then Exit Sub
 
         Me.Close()
 
