@@ -25,9 +25,10 @@ Public Class Wilaya_Form
             Me.WilayaTableAdapter.Update(Me.Renvora2017DataSet.wilaya)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
-        ' This runs even when the update failed, so unsaved edits are replaced by the database
+        ' This runs only when the update succeeded, so unsaved edits are not replaced by the database
         ' contents.
         Me.WilayaTableAdapter.Fill(Me.Renvora2017DataSet.wilaya)
         ' la mise a jour du cadre client est obligatoire car geré par un autre formulaire
