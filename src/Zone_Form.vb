@@ -32,9 +32,10 @@ Public Class Zone_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' Runs even when the update failed; with ClearBeforeFill set, unsaved changes are then
-        ' dropped.
+        ' Runs only after a successful update; with ClearBeforeFill set, the table is then
+        ' reloaded from the database.
         Me.ZoneTableAdapter.Fill(Me.Renvora2017DataSet.Zone)
 
         Try
