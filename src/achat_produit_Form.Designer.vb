@@ -65,7 +65,7 @@ Partial Class achat_produit_Form
         Me.ClientSize = New System.Drawing.Size(723, 450)
         Me.Controls.Add(Me.ReportViewer1)
         Me.Name = "achat_produit_Form"
-        Me.Text = "Etat des achats par Fournisseur"
+        Me.Text = "Etat des achats par Produit"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.Statistiques_DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Etat_achats_par_produitBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
