@@ -35,6 +35,7 @@ Public Class caisse_entreprise_Form
             Me.Caisses_entrepriseTableAdapter.Update(Me.Renvora2017DataSet.caisses_entreprise)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.Caisses_entrepriseTableAdapter.Fill(Me.Renvora2017DataSet.caisses_entreprise)
         ' Fill reloads the table, so the position saved before the update is restored.
@@ -55,7 +56,7 @@ Public Class caisse_entreprise_Form
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
         ' Doubling single quotes keeps a typed quote from ending the filter's string literal; the
         ' % on each side match the text anywhere in libelle.
-        Dim filtre As String = Me.RechTextBox.Text.Replace("'", "''")
+        Dim filtre As String = EchapperLike(Me.RechTextBox.Text).Replace("'", "''")
 
         filtre = "%" & filtre & "%"
         Caisses_entrepriseBindingSource.Filter = "libelle like'" & filtre & "'"
