@@ -17,6 +17,7 @@ Public Class connection_form
         Catch ex As Exception
             MsgBox("Echec de connexion")
             Me.Close()
+            Exit Sub
         End Try
         conect.Close()
         DosseirTableAdapter.Connection = conect
@@ -84,7 +85,7 @@ Public Class connection_form
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
         ' Doubling each single quote keeps typed text inside the filter's quoted literal. The % on
         ' both sides makes it a substring match, so empty text gives "%%" and shows every row.
-        Dim res As String = RechTextBox.Text.Replace("'", "''")
+        Dim res As String = EchapperLike(RechTextBox.Text).Replace("'", "''")
         res = "%" + res + "%"
         DosseirBindingSource.Filter = "Designation like'" & res & "'"
 
