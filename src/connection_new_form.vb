@@ -12,10 +12,15 @@ Public Class connection_new_form
         Me.DosseirTableAdapter.Connection = connection_form.conect
         ' Taken before Fill so the main screen's selected entry can be reselected after the
         ' reload.
-        Dim id_old_item As Object = connection_form.DosseirBindingSource.Current("idf_dossier")
+        Dim id_old_item As Object = Nothing
+        If connection_form.DosseirBindingSource.Current IsNot Nothing Then
+            id_old_item = connection_form.DosseirBindingSource.Current("idf_dossier")
+        End If
         Me.DosseirTableAdapter.Fill(Me.DossierDataSet.Dosseir)
-        Dim y As Integer = DosseirBindingSource.Find("idf_dossier", id_old_item)
-        DosseirBindingSource.Position = y
+        If id_old_item IsNot Nothing Then
+            Dim y As Integer = DosseirBindingSource.Find("idf_dossier", id_old_item)
+            DosseirBindingSource.Position = y
+        End If
         btn_add_identif.Enabled = True
         If Is_New Then
             With Me.DossierDataSet.Dosseir
@@ -56,9 +61,10 @@ Public Class connection_new_form
             Me.DosseirTableAdapter.Update(Me.DossierDataSet.Dosseir)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' ClearBeforeFill is set, so this reload also drops any change the Update above failed to
-        ' save.
+        ' ClearBeforeFill is set, so this reload replaces the rows with what the database now
+        ' holds.
         Me.DosseirTableAdapter.Fill(Me.DossierDataSet.Dosseir)
         Try
             ' Refreshes the main screen's list; a failure here is ignored so the dialog still
