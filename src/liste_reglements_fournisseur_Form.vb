@@ -57,13 +57,13 @@ Public Class liste_reglements_fournisseur_Form
             rech = RechTextBox.Text
             ' Doubled quotes keep a name like d'Or from breaking the filter expression; the %
             ' wildcards match the text anywhere in the name.
-            rech = ("%" + rech.Replace("'", "''") + "%")
+            rech = ("%" + EchapperLike(rech).Replace("'", "''") + "%")
             ' Setting Filter replaces the mode filter, so the mode condition is repeated here.
-            Me.Liste_reglements_FournisseurBindingSource.Filter = "nom_four like'" & rech & "' AND idf_mp = '" & code.ToString & "'"
+            Me.Liste_reglements_FournisseurBindingSource.Filter = "nom_four like'" & rech & "' AND idf_mp = '" & ModeComboBox.SelectedValue.ToString & "'"
         Else
             Dim rech As String
             rech = RechTextBox.Text
-            rech = ("%" + rech.Replace("'", "''") + "%")
+            rech = ("%" + EchapperLike(rech).Replace("'", "''") + "%")
             Me.Liste_reglements_FournisseurBindingSource.Filter = "nom_four like'" & rech & "'"
         End If
     End Sub
