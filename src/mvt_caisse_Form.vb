@@ -21,6 +21,12 @@ Public Class mvt_caisse_Form
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles modifier.Click
+        Dim n = ExerciceBindingSource.Find("ex", Demmarage_Form.ex)
+        ExerciceBindingSource.Position = n
+        If ExerciceBindingSource.Current("cloture") = True Then
+            MsgBox("Opération n’est pas Autorisée ! Exercice Cloturer")
+            Exit Sub
+        End If
         c1.Enabled = True
         c2.Enabled = True
         c3.Enabled = True
@@ -93,13 +99,13 @@ Public Class mvt_caisse_Form
                 Me.ValidateChildren()
                 Me.Mouvements_de_caisseBindingSource.EndEdit()
                 Me.Mouvements_de_caisseTableAdapter.Update(Me.Tresorerie_DataSet.Mouvements_de_caisse)
+                ' Runs only when Update succeeds. ClearBeforeFill empties the table first, and position n
+                ' is restored by index, not by row key.
+                Me.Mouvements_de_caisseTableAdapter.Fill(Me.Tresorerie_DataSet.Mouvements_de_caisse, Demmarage_Form.ex)
+                Mouvements_de_caisseBindingSource.Position = n
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-            ' Runs even when Update fails. ClearBeforeFill empties the table first, and position n
-            ' is restored by index, not by row key.
-            Me.Mouvements_de_caisseTableAdapter.Fill(Me.Tresorerie_DataSet.Mouvements_de_caisse, Demmarage_Form.ex)
-            Mouvements_de_caisseBindingSource.Position = n
         End If
     End Sub
 
