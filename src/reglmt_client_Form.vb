@@ -20,7 +20,7 @@ Public Class reglmt_client_Form
                 Dim r As String
                 ' Doubling quotes keeps typed quotes inside the filter literal; the % signs match
                 ' the text anywhere in the name.
-                r = Liste_Reglements_Clients_Form.RechTextBox.Text.Replace("'", "''")
+                r = EchapperLike(Liste_Reglements_Clients_Form.RechTextBox.Text).Replace("'", "''")
                 r = "%" & r & "%"
                 Liste_reglements_clientBindingSource.Filter = "idf_mp ='" & code & "' AND nom_client like'" & r & "'"
             Else
@@ -29,7 +29,7 @@ Public Class reglmt_client_Form
         Else
             If Liste_Reglements_Clients_Form.RechTextBox.Text <> "" Then
                 Dim r As String
-                r = Liste_Reglements_Clients_Form.RechTextBox.Text.Replace("'", "''")
+                r = EchapperLike(Liste_Reglements_Clients_Form.RechTextBox.Text).Replace("'", "''")
                 r = "%" & r & "%"
                 Liste_reglements_clientBindingSource.Filter = "nom_client like'" & r & "'"
             Else
