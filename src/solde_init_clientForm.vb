@@ -35,13 +35,15 @@ Public Class solde_init_clientForm
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If CInt(Me.MontantTextBox.Text) = 0 Then Me.Credit_init_clientBindingSource.Current("montant") = "0.00"
+        Dim montant As Decimal
+        If String.IsNullOrWhiteSpace(Me.MontantTextBox.Text) OrElse (Decimal.TryParse(Me.MontantTextBox.Text, montant) AndAlso montant = 0) Then Me.Credit_init_clientBindingSource.Current("montant") = 0
         Try
             Me.ValidateChildren()
             Me.Credit_init_clientBindingSource.EndEdit()
             Me.Credit_init_clientTableAdapter.Update(Me.Tresorerie_DataSet.credit_init_client)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' Moving away from the selected customer and back makes the customer list re-read its
