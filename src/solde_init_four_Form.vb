@@ -32,8 +32,9 @@ Public Class solde_init_four_Form
   
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim i As Integer = CreditinitfourBindingSource.Position
-        If CInt(MontantTextBox.Text) = 0 Then
-            CreditinitfourBindingSource.Current("montant") = "0.00"
+        Dim montant As Decimal
+        If MontantTextBox.Text.Trim() = "" OrElse (Decimal.TryParse(MontantTextBox.Text, montant) AndAlso montant = 0) Then
+            CreditinitfourBindingSource.Current("montant") = 0
         End If
         Try
             ' The text box writes to montant only on validation, so this must run before EndEdit
@@ -44,6 +45,7 @@ Public Class solde_init_four_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Dim tmp_pos As Integer = Fiche_credit_Fournisseur_Form.FournisseurBindingSource.Position
         ' Moving away and back raises position-change events on the supplier list, so views tied
