@@ -71,7 +71,7 @@ Partial Class ventes_detail_Form
     ''' KeyUp fires.
     ''' </summary>
     Private Sub ProduitDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ProduitDataGridView.KeyDown
-        If e.KeyValue = Keys.Enter Then
+        If e.KeyValue = Keys.Enter AndAlso ProduitDataGridView.CurrentRow IsNot Nothing Then
             pos_produit = ProduitDataGridView.CurrentRow.Index
         End If
     End Sub
