@@ -199,6 +199,26 @@ Public Class DonneesBaseTests
     End Sub
 
     <Fact>
+    Public Sub Une_nature_de_charge_refusee_reste_a_l_ecran_pour_etre_corrigee()
+        SurUnFil(Sub()
+                     NouvellesDonnees()
+                     Requete("INSERT INTO nature_charges (code_doc, libelle_doc) VALUES ('LO', 'Loyer')")
+                     Using p As New Pilote()
+                         DemarrageTests.Demarrer(p, "1990").D9.PerformClick()
+                         Dim n = IxroRa.My.MyProject.Forms.Nature__des_Charges_Form
+                         n.Nouveau_btn.PerformClick()
+                         Saisir(n.Code_docTextBox, "Text", "LO")
+                         Saisir(n.Libelle_docTextBox, "Text", "Location du dépôt")
+                         n.enregistrer_btn.PerformClick()
+                         Assert.Equal("Location du dépôt", n.Libelle_docTextBox.Text)
+                         Saisir(n.Code_docTextBox, "Text", "LD")
+                         n.enregistrer_btn.PerformClick()
+                         Assert.Equal("LD|Location du dépôt LO|Loyer", Requete("SELECT group_concat(code_doc||'|'||libelle_doc, ' ') FROM (SELECT * FROM nature_charges ORDER BY code_doc)"))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Le_listing_des_produits_s_imprime_par_famille_avec_les_articles_saisis()
         SurUnFil(Sub()
                      NouvellesDonnees()
