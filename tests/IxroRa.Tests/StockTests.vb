@@ -155,6 +155,42 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub Entree_dans_la_recherche_insere_l_article_choisi()
+        SurUnFil(Sub()
+                     Donnees()
+                     Using p As New Pilote()
+                         DemarrageTests.Demarrer(p, "1990").E4.PerformClick()
+                         Dim bp = Ouvert(Of Bon_Production_Form)()
+                         bp.TabControl1.SelectedIndex = 1
+                         Application.DoEvents()
+                         bp.Nouveau_Button.PerformClick()
+                         bp.ProduitBindingSource.Position = 1
+                         Dim choisi = bp.ProduitBindingSource.Current("idf_prod").ToString
+                         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bp.RechTextBox, {New KeyEventArgs(Keys.Enter)})
+                         Pomper()
+                         Taper(bp.Mouvements_DetailDataGridView, "nbr_carton", "2")
+                         Assert.Equal(choisi & "x2", Requete("SELECT group_concat(idf_prod || 'x' || CAST(nbr_carton AS INT)) FROM Mouvements_Detail"))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub La_date_cherchee_filtre_les_bons_d_entree()
+        SurUnFil(Sub()
+                     Donnees()
+                     Bon_SQL(1, "BP", Nothing, {1, 5})
+                     Bon_SQL(2, "BP", Nothing, {1, 3})
+                     Using p As New Pilote()
+                         DemarrageTests.Demarrer(p, "1990").E4.PerformClick()
+                         Dim bp = Ouvert(Of Bon_Production_Form)()
+                         bp.RechDateMaskedTextBox.Text = "02/01/2026"
+                         Assert.Equal(1, bp.MouvementsBindingSource.Count)
+                         Assert.Equal("000002", bp.MouvementsBindingSource.Current("num_Bon"))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Le_transfert_passe_le_stock_a_l_article_du_magasin_cible()
         SurUnFil(Sub()
                      Donnees()
