@@ -409,6 +409,8 @@ Public Class StockTests
                          ep.d2.Text = "31/12/2026"
                          ep.Button1.PerformClick()
                          Assert.Equal("7", ep.tot_qte.Text)
+                         ep.RechTextBox.Text = "Matière"
+                         Assert.Equal("0", ep.tot_qte.Text)
                          d.F_Etat_Casse.PerformClick()
                          Dim ec = Ouvert(Of Etat_de_la_Casse_Form)()
                          ec.d1.Text = "01/01/2026"
