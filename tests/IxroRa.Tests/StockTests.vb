@@ -417,6 +417,8 @@ Public Class StockTests
                          ec.d2.Text = "31/12/2026"
                          ec.Button1.PerformClick()
                          Assert.Equal("1", ec.tot_qte.Text)
+                         ec.d1.Text = "01/01/2025" : ec.d2.Text = "31/12/2025" : ec.Button1.PerformClick()
+                         Assert.Equal("0", ec.tot_qte.Text)
                      End Using
                  End Sub)
     End Sub
