@@ -250,6 +250,8 @@ Public Class EtatsTests
                          x.d1.Text = Du : x.d2.Text = Au : x.Button1.PerformClick()
                          Assert.Equal({"Alger=950", "Oran=1900"}, Lignes(x.Etat_ventes_par_wilayaBindingSource, "wilaya", "total_vente"))
                          Assert.Equal(2850D, CDec(x.tot_gener.Text))
+                         x.RechTextBox.Text = "Oran"
+                         Assert.Equal(1900D, CDec(x.tot_gener.Text))
                          x.Button2.PerformClick()
                          Assert.Equal(2, NbLignes(Ouvert(Of vente_par_wilaya_Form)().ReportViewer1))
                          f.v13.PerformClick()
