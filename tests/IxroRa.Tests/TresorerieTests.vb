@@ -143,10 +143,13 @@ Public Class TresorerieTests
             f.bt7.PerformClick()
             Dim fc = Fen.Forms.Fiche_credir_client_Form.ToolStripButton1
             Assert.Equal({FormatNumber(1190, 2), 1, 400D}, Imprimer(Of Etat_credit_client_Form)(p, fc, False, Function(r)
+                r.d1.Text = ""
+                r.Button1.PerformClick()
                 r.d1.Text = "15/02/2026"
                 r.Button1.PerformClick()
                 Return {r.ReportViewer1.LocalReport.GetParameters()("p3").Values(0), r.Etat_credit_clientBindingSource.Count, r.Etat_credit_clientBindingSource.Current("recette")}
             End Function))
+            Assert.Contains("Veuillez saisir la période (Du / Au) !", p.Messages)
             Assert.Equal({FormatNumber(0, 2), 2}, Imprimer(Of Etat_credit_client_Detail_Form)(p, fc, True, Function(r) {r.ReportViewer1.LocalReport.GetParameters()("p3").Values(0), r.Etat_credit_client_detailBindingSource.Count}))
             f.bt3.PerformClick()
             Dim ff = Fen.Forms.Fiche_credit_Fournisseur_Form.ToolStripButton1
