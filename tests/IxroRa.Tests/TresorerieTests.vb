@@ -175,6 +175,12 @@ Public Class TresorerieTests
             ec.BouttonImprimer.PerformClick()
             Assert.Equal(2, Fen.Forms.Etat_Creances_Form.Etat_des_creances_globalBindingSource.Count)
             ec.Test_CheckBox.Checked = False
+            ec.RechTextBox.Text = "sans"
+            Assert.Equal(0, ec.Etat_des_creances_globalBindingSource.Count)
+            ec.Test_CheckBox.Checked = True
+            Assert.Equal(1, ec.Etat_des_creances_globalBindingSource.Count)
+            ec.Test_CheckBox.Checked = False
+            ec.RechTextBox.Text = ""
             ec.etat_creances_boutton.PerformClick()
             Assert.Equal("Client Alpha", Fen.Forms.Fiche_credir_client_Form.client.Text)
             f.T2.PerformClick()
