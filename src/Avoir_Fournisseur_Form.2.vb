@@ -61,7 +61,7 @@ Partial Public Class Avoir_Fournisseur_Form
         Dim texttofind As String
         ' Doubling single quotes keeps a quote typed by the user from ending the filter's string
         ' literal and breaking the expression.
-        texttofind = RechTextBox.Text.Replace("'", "''")
+        texttofind = EchapperLike(RechTextBox.Text).Replace("'", "''")
         ' Wildcards on both sides make this a contains-match on either the label or the reference.
         texttofind = "%" & texttofind & "%"
         Me.Etat_Stock_MFBindingSource.Filter = "libelle_prod like'" & texttofind & "'Or ref_prod like'" & texttofind & "'"

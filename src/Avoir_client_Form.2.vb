@@ -86,7 +86,7 @@ Partial Public Class Avoir_client_Form
         Dim ch As String
         ' Single quotes are doubled so the text stays one literal in the filter expression. The %
         ' signs make the search match anywhere in the label or reference.
-        ch = RechTextBox.Text().Replace("'", "''")
+        ch = EchapperLike(RechTextBox.Text()).Replace("'", "''")
         ch = "%" & ch & "%"
         Etat_Stock_PFBindingSource.Filter = "libelle_prod like'" + ch + "'" + "or ref_prod like'" + ch + "'"
 

@@ -71,7 +71,7 @@ Partial Public Class Avoir_client_Form
     End Sub
 
     Private Sub RechNBonTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechNBonTextBox.TextChanged
-        MouvementsBindingSource.Filter = "num_Bon like '%" & RechNBonTextBox.Text.Replace("'", "''") & "%'"
+        MouvementsBindingSource.Filter = "num_Bon like '%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%'"
     End Sub
 
     Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles RechDateMaskedTextBox.MaskInputRejected

@@ -87,7 +87,7 @@ Partial Public Class Bon_Production_Form
 
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
         Dim res2 As String
-        res2 = RechTextBox.Text
+        res2 = EchapperLike(RechTextBox.Text)
         ' Quotes are doubled so the search text stays inside the filter literal. The % on both
         ' sides makes it a "contains" match, and empty text shows every product.
         res2 = "%" & res2.Replace("'", "''") & "%"
@@ -410,7 +410,7 @@ Partial Public Class Bon_Production_Form
     Private Sub RechNBonTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechNBonTextBox.TextChanged
 
         Dim res2 As String
-        res2 = RechNBonTextBox.Text
+        res2 = EchapperLike(RechNBonTextBox.Text)
         ' Same quote doubling and "contains" match as the product search, applied to voucher
         ' numbers.
         res2 = "%" & res2.Replace("'", "''") & "%"

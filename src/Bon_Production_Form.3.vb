@@ -80,7 +80,7 @@ Partial Public Class Bon_Production_Form
 
         ' Single quotes are doubled so a quote typed in the search box stays inside the filter's
         ' string literal; wrapping in % matches anywhere, e.g. O'k becomes %O''k%.
-        Dim rech = RechTextBox2.Text.Replace("'", "''")
+        Dim rech = EchapperLike(RechTextBox2.Text).Replace("'", "''")
 
         rech = "%" & rech & "%"
         ProduitBindingSource.Filter = "ref_prod like'" & rech & "'"
@@ -122,7 +122,7 @@ Partial Public Class Bon_Production_Form
     End Sub
 
     Private Sub rech_1_TextChanged(sender As Object, e As EventArgs) Handles rech_1.TextChanged
-        Dim rech = rech_1.Text.Replace("'", "''")
+        Dim rech = EchapperLike(rech_1.Text).Replace("'", "''")
 
         rech = "%" & rech & "%"
         ' Same quote escaping and contains match as the product search, applied to voucher lines.

@@ -2,7 +2,7 @@ Partial Public Class Bon_Transfert_Form
     Inherits System.Windows.Forms.Form
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
-        Dim chaine As String = RechTextBox.Text
+        Dim chaine As String = EchapperLike(RechTextBox.Text)
         ' Doubling single quotes keeps typed quotes from ending the filter string. The % on both
         ' sides makes it a contains match, and empty text gives "%%".
         chaine = "%" & chaine.Replace("'", "''") & "%"
@@ -332,7 +332,7 @@ Partial Public Class Bon_Transfert_Form
     End Sub
 
     Private Sub RechNBonTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechNBonTextBox.TextChanged
-        Dim chaine As String = RechNBonTextBox.Text
+        Dim chaine As String = EchapperLike(RechNBonTextBox.Text)
         ' Same quoting and contains match as the product search, here on the slip number.
         chaine = "%" & chaine.Replace("'", "''") & "%"
 

@@ -263,7 +263,7 @@ Partial Public Class Bon_casse_Form
 
     Private Sub RechNBonTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechNBonTextBox.TextChanged
         Dim st As String
-        st = RechNBonTextBox.Text
+        st = EchapperLike(RechNBonTextBox.Text)
         ' Quotes are doubled so that a ' typed by the user stays inside the filter literal. The %
         ' on both sides matches anywhere in the number, e.g. "12" matches "000123".
         st = "%" & st.Replace("'", "''") & "%"

@@ -257,7 +257,7 @@ Partial Public Class Bon_de_Caisse_Form
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         Dim rech As String
-        rech = RechTextBox.Text.Replace("'", "''")
+        rech = EchapperLike(RechTextBox.Text).Replace("'", "''")
         rech = "%" & rech & "%"
         ' Doubling each quote keeps the search text inside the filter literal. The % on each side
         ' matches the text anywhere in the label, reference or barcode, and an empty box matches

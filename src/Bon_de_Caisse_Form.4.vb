@@ -24,7 +24,7 @@ Partial Public Class Bon_de_Caisse_Form
 
     Private Sub filtre()
         Dim f As String = ""
-        If RechNBonTextBox.Text <> "" Then f = "num_Bon like '%" & RechNBonTextBox.Text.Replace("'", "''") & "%'"
+        If RechNBonTextBox.Text <> "" Then f = "num_Bon like '%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%'"
         Dim d As Date
         If RechDateMaskedTextBox.MaskCompleted AndAlso Date.TryParse(RechDateMaskedTextBox.Text, d) Then
             If f <> "" Then f &= " and "

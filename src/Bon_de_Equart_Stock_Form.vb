@@ -337,7 +337,7 @@ Partial Public Class Bon_de_Equart_Stock_Form
     End Sub
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
-        Dim rech As String = "%" & RechTextBox.Text.Replace("'", "''") & "%"
+        Dim rech As String = "%" & EchapperLike(RechTextBox.Text).Replace("'", "''") & "%"
         Produit_matiereBindingSource.Filter = "libelle_prod like'" & rech & "' or ref_prod like '" & rech & "'"
     End Sub
 
@@ -352,12 +352,12 @@ Partial Public Class Bon_de_Equart_Stock_Form
     End Sub
 
     Private Sub RechNBonTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechNBonTextBox.TextChanged
-        Dim rech As String = "%" & RechNBonTextBox.Text.Replace("'", "''") & "%"
+        Dim rech As String = "%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%"
         MouvementsBindingSource.Filter = "Observation like'" & rech & "'"
     End Sub
 
     Private Sub TextBox6_TextChanged(sender As Object, e As EventArgs) Handles TextBox6.TextChanged
-        Dim rech As String = "%" & TextBox6.Text.Replace("'", "''") & "%"
+        Dim rech As String = "%" & EchapperLike(TextBox6.Text).Replace("'", "''") & "%"
         MouvementsBindingSource.Filter = "num_Bon like'" & rech & "'"
     End Sub
 

@@ -230,7 +230,7 @@ Partial Public Class Bon_de_Livraison_Form
 
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
-        Dim filter As String = RechTextBox.Text
+        Dim filter As String = EchapperLike(RechTextBox.Text)
         ' Quotes are doubled so typed text cannot end the filter's string literal. The % on both
         ' sides gives a contains-match on name, reference or barcode.
         filter = "%" & filter.Replace("'", "''") & "%"

@@ -46,10 +46,10 @@ Partial Public Class Bon_de_Livraison_Form
 
     Private Sub filtre_liste()
         Dim f As String = ""
-        If RechNBonTextBox.Text <> "" Then f = "num_Bon like '%" & RechNBonTextBox.Text.Replace("'", "''") & "%'"
+        If RechNBonTextBox.Text <> "" Then f = "num_Bon like '%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%'"
         If Rech_textBox2.Text <> "" Then
             If f <> "" Then f &= " and "
-            f &= "nom_client like '%" & Rech_textBox2.Text.Replace("'", "''") & "%'"
+            f &= "nom_client like '%" & EchapperLike(Rech_textBox2.Text).Replace("'", "''") & "%'"
         End If
         ' Without "Afficher Tous les Bons" only the notes of the day are listed.
         If testCheckBox.Checked = False Then
@@ -482,7 +482,7 @@ Partial Public Class Bon_de_Livraison_Form
     End Sub
 
     Private Sub Rech_1_TextChanged(sender As Object, e As EventArgs) Handles Rech_1.TextChanged
-        Mouvements_DetailBindingSource.Filter = "libelle_prod like '%" & Rech_1.Text.Replace("'", "''") & "%'"
+        Mouvements_DetailBindingSource.Filter = "libelle_prod like '%" & EchapperLike(Rech_1.Text).Replace("'", "''") & "%'"
     End Sub
 
     Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click

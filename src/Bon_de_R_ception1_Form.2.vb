@@ -318,7 +318,7 @@ Partial Public Class Bon_de_Réception1_Form
         ' Single quotes are doubled so the typed text stays inside the quoted filter literal, and
         ' % on both sides matches it anywhere in any of the three columns. For example, O'B
         ' becomes %O''B%.
-        recherche = RechNBonTextBox.Text.Replace("'", "''")
+        recherche = EchapperLike(RechNBonTextBox.Text).Replace("'", "''")
         recherche = ("%") & recherche & ("%")
         Liste_BRBindingSource.Filter = "nom_Four like'" & recherche & _
                                                     "'or Num_Fact_Achat like'" & recherche & _

@@ -101,12 +101,12 @@ Partial Public Class Bon_de_Réception1_Form
     End Sub
 
     Private Sub TextBox8_TextChanged(sender As Object, e As EventArgs) Handles TextBox8.TextChanged
-        Dim rech As String = "%" & TextBox8.Text.Replace("'", "''") & "%"
+        Dim rech As String = "%" & EchapperLike(TextBox8.Text).Replace("'", "''") & "%"
         Produit_matiereBindingSource.Filter = "ref_prod like'" & rech & "'"
     End Sub
 
     Private Sub rech_1_TextChanged(sender As Object, e As EventArgs) Handles rech_1.TextChanged
-        Dim rech As String = "%" & rech_1.Text.Replace("'", "''") & "%"
+        Dim rech As String = "%" & EchapperLike(rech_1.Text).Replace("'", "''") & "%"
         Mouvements_DetailBindingSource.Filter = "libelle_prod like'" & rech & "'"
     End Sub
 

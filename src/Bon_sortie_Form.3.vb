@@ -77,7 +77,7 @@ Partial Public Class Bon_sortie_Form
 
     Private Sub RechTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles RechTextBox.TextChanged
         Dim str As String
-        str = RechTextBox.Text
+        str = EchapperLike(RechTextBox.Text)
         ' Quotes are doubled so that typed text cannot end the filter literal. The % on both sides
         ' makes the filter a "contains" match.
         str = "%" + str.Replace("'", "''") + "%"
@@ -364,7 +364,7 @@ Partial Public Class Bon_sortie_Form
     ''' </summary>
     Private Sub RechNBonTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles RechNBonTextBox.TextChanged
         Dim str As String
-        str = RechNBonTextBox.Text
+        str = EchapperLike(RechNBonTextBox.Text)
         str = "%" + str.Replace("'", "''") + "%"
         Me.MouvementsBindingSource.Filter = "num_Bon like'" & str & "'"
     End Sub
@@ -438,7 +438,7 @@ Partial Public Class Bon_sortie_Form
     ''' </summary>
     Private Sub rech_1_TextChanged(sender As System.Object, e As System.EventArgs) Handles rech_1.TextChanged
         Dim str As String
-        str = rech_1.Text
+        str = EchapperLike(rech_1.Text)
         str = "%" + str.Replace("'", "''") + "%"
         Me.Mouvements_DetailBindingSource.Filter = "libelle_prod like'" & str & "'"
     End Sub

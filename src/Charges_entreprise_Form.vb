@@ -103,7 +103,7 @@ Public Class Charges_entreprise_Form
     End Sub
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
-        Dim rech As String = "%" & RechTextBox.Text.Replace("'", "''") & "%"
+        Dim rech As String = "%" & EchapperLike(RechTextBox.Text).Replace("'", "''") & "%"
         ChargesBindingSource.Filter = "ex = '" & Demmarage_Form.ex & "' and (benificiere like '" & rech & "' or observation like '" & rech & "')"
     End Sub
 

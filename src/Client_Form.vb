@@ -207,7 +207,7 @@ Public Class Client_Form
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         ' Single quotes are doubled so a name like D'OR stays inside the filter literal:
         ' nom_client like'%D''OR%'. Empty text gives '%%', which matches every name.
-        Dim str As String = RechTextBox.Text.Replace("'", "''")
+        Dim str As String = EchapperLike(RechTextBox.Text).Replace("'", "''")
         str = "%" & str & "%"
         ' The first row is made current before the list shortens, so the bound fields stay on a row.
         ClientBindingSource.Position = 0
@@ -218,7 +218,7 @@ Public Class Client_Form
     ''' Shares the same Filter as RechTextBox, so whichever box changed last decides the filter.
     ''' </summary>
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
-        Dim str As String = TextBox1.Text.Replace("'", "''")
+        Dim str As String = EchapperLike(TextBox1.Text).Replace("'", "''")
         str = "%" & str & "%"
         ClientBindingSource.Position = 0
         ClientBindingSource.Filter = "nom_client like'" & str & "'"

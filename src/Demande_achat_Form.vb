@@ -91,7 +91,7 @@ Public Class demande_Achat_Form
 
         ' Quotes are doubled so the text stays inside the filter literal. The % on both sides
         ' gives a contains match, e.g. "bois" becomes libelle_prod like'%bois%'.
-        sr = Me.RechTextBox.Text.Replace("'", "''")
+        sr = EchapperLike(Me.RechTextBox.Text).Replace("'", "''")
         sr = "%" + sr + "%"
         Me.Etat_Stock_MFBindingSource.Filter = "libelle_prod like'" + sr + "'"
 
@@ -358,7 +358,7 @@ Public Class demande_Achat_Form
     Private Sub RechNBonTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechNBonTextBox.TextChanged
         Dim sr As String
 
-        sr = Me.RechNBonTextBox.Text.Replace("'", "''")
+        sr = EchapperLike(Me.RechNBonTextBox.Text).Replace("'", "''")
         sr = "%" + sr + "%"
         Me.MouvementsBindingSource.Filter = "num_Bon like'" + sr + "'"
     End Sub

@@ -39,7 +39,7 @@ Public Class Etat_Consomation_Form
         Dim rech As String
         ' Doubled quotes stop an apostrophe ending the filter string; % on both sides matches
         ' anywhere in the description.
-        rech = RechTextBox.Text.Replace("'", "''")
+        rech = EchapperLike(RechTextBox.Text).Replace("'", "''")
         rech = "%" & rech & "%"
         Etat_consomationBindingSource.Filter = "libelle_prod like'" & rech & "'"
     End Sub

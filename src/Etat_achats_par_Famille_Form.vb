@@ -30,7 +30,7 @@ Public Class Etat_achats_par_Famille_Form
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         ' Doubled quotes keep a typed apostrophe from closing the filter literal.
-        Dim deb_b$ = RechTextBox.Text.Replace("'", "''")
+        Dim deb_b$ = EchapperLike(RechTextBox.Text).Replace("'", "''")
         deb_b$ = "%" & deb_b$ & "%"
         Etat_achat_par_familleBindingSource.Filter = "famille like'" & deb_b$ & "'"
     End Sub

@@ -39,7 +39,7 @@ Public Class Etat_achats_par_Fournisseur_Form
 
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
         'filtre la liste selon le texte entré dans la zone recherche 
-        Dim k As String = RechTextBox.Text
+        Dim k As String = EchapperLike(RechTextBox.Text)
         ' Doubles apostrophes so names containing them keep the filter expression valid.
         k = k.Replace("'", "''")
         k = "%" + k + "%" ' % remplace n'importe quelle suite de caractères

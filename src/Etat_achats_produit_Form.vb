@@ -37,7 +37,7 @@ Public Class Etat_achats_produit_Form
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         ' Doubling quotes keeps names like l'huile from breaking the filter, and the % signs make
         ' it a contains match.
-        Dim chaine As String = RechTextBox.Text.Replace("'", "''")
+        Dim chaine As String = EchapperLike(RechTextBox.Text).Replace("'", "''")
         chaine = "%" + chaine + "%"
         Me.Etat_achats_par_produitBindingSource.Filter = "libelle_prod like'" & chaine & "'"
     End Sub

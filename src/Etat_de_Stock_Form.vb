@@ -51,7 +51,7 @@ Public Class Etat_de_Stock_Form
     End Sub
     Private Sub RechTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
         Dim recharg As String
-        recharg = RechTextBox.Text
+        recharg = EchapperLike(RechTextBox.Text)
         ' Doubling apostrophes keeps the typed text inside the filter literal, so "l'eau" becomes
         ' "%l''eau%".
         recharg = "%" & recharg.Replace("'", "''") & "%"

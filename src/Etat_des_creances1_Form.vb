@@ -29,7 +29,7 @@ Public Class Etat_des_creances1_Form
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
         Dim rech As String
         ' Doubling quotes keeps a name such as O'Brien from breaking the filter expression.
-        rech = Replace(Me.RechTextBox.Text, "'", "''")
+        rech = Replace(EchapperLike(Me.RechTextBox.Text), "'", "''")
         rech = "%" + rech + "%"
         ' This replaces the whole filter; the zero-balance filter is kept while the box is unchecked.
         If Test_CheckBox.Checked = True Then

@@ -39,7 +39,7 @@ Public Class Etat_ventes_par_Famille_Form
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         Dim a As String
-        a = RechTextBox.Text
+        a = EchapperLike(RechTextBox.Text)
         ' Doubling quotes keeps a family name such as O'Neil inside the filter's string literal.
         a = a.Replace("'", "''")
         a = "%" & a & "%"

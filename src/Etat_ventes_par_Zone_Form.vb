@@ -43,7 +43,7 @@ Public Class Etat_ventes_par_Zone_Form
         Dim ch As String
         ' Doubling apostrophes keeps a zone name containing one from breaking the filter
         ' expression.
-        ch = RechTextBox.Text.Replace("'", "''")
+        ch = EchapperLike(RechTextBox.Text).Replace("'", "''")
         ch = "%" & ch & "%"
         Etat_ventes_par_zoneBindingSource.Filter = "zone like'" & ch & "'"
     End Sub

@@ -42,7 +42,7 @@ Public Class Etat_ventes_par_client_Form
         Dim fil As String
         ' Quotes are doubled so names with an apostrophe don't break the filter; the % wildcards
         ' make it a contains match.
-        fil = RechTextBox.Text.Replace("'", "''")
+        fil = EchapperLike(RechTextBox.Text).Replace("'", "''")
 
         fil = "%" & fil & "%"
         Etat_ventes_par_clientBindingSource.Filter = "nom_client like'" & fil & "'"

@@ -40,7 +40,7 @@ Public Class Etat_ventes_par_wilaya_Form
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         Dim texte As String
-        texte = RechTextBox.Text
+        texte = EchapperLike(RechTextBox.Text)
         ' Quotes are doubled so a name containing ' keeps the filter expression valid. The % signs
         ' match the typed text anywhere in the name.
         texte = "%" & texte.Replace("'", "''") & "%"

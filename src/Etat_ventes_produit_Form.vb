@@ -57,7 +57,7 @@ Public Class Etat_ventes_produit_Form
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         Dim filtre As String
         ' Doubled quotes keep apostrophes in names from breaking the filter expression.
-        filtre = RechTextBox.Text.Replace("'", "''")
+        filtre = EchapperLike(RechTextBox.Text).Replace("'", "''")
         filtre = "%" & filtre & "%"
 
         ' This replaces any family filter, since only one Filter string applies at a time.

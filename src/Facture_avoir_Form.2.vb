@@ -87,7 +87,7 @@ Partial Public Class Facture_avoir_Form
 
     End Sub
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
-        Dim rech As String = RechTextBox.Text
+        Dim rech As String = EchapperLike(RechTextBox.Text)
 
         ' Single quotes are doubled so a typed quote cannot end the filter literal. The % on both
         ' sides makes this a contains match. Empty text gives "%%", which matches every non-null

@@ -60,7 +60,7 @@ Partial Public Class Facture_avoir_Form
     End Sub
 
     Private Sub RechNBonTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechNBonTextBox.TextChanged
-        MouvementsBindingSource.Filter = "num_Bon like '%" & RechNBonTextBox.Text.Replace("'", "''") & "%'"
+        MouvementsBindingSource.Filter = "num_Bon like '%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%'"
     End Sub
 
     Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles RechDateMaskedTextBox.MaskInputRejected

@@ -217,9 +217,9 @@ Partial Public Class Facture_de_Vente_Form
     Private Sub Mouvements_DetailDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Mouvements_DetailDataGridView.DataError
     End Sub
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
-        ' Doubling single quotes keeps the filter expression valid. The % on both sides matches
+        ' Doubling quotes and bracketing * % [ ] keep the filter valid. The % on both sides matches
         ' the text anywhere in the label or reference.
-        Dim cher As String = RechTextBox.Text.Replace("'", "''")
+        Dim cher As String = EchapperLike(RechTextBox.Text).Replace("'", "''")
         cher = "%" & cher & "%"
         Etat_Stock_PFBindingSource.Filter = "libelle_prod like'" & cher & "'or ref_prod like'" & cher & "'"
     End Sub

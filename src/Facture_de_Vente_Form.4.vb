@@ -63,10 +63,10 @@ Partial Public Class Facture_de_Vente_Form
     ''' </summary>
     Private Sub filtre_liste()
         Dim f As String = ""
-        If RechNBonTextBox.Text <> "" Then f = "num_Bon like '%" & RechNBonTextBox.Text.Replace("'", "''") & "%'"
+        If RechNBonTextBox.Text <> "" Then f = "num_Bon like '%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%'"
         If TextBox6.Text <> "" Then
             If f <> "" Then f &= " and "
-            f &= "nom_client like '%" & TextBox6.Text.Replace("'", "''") & "%'"
+            f &= "nom_client like '%" & EchapperLike(TextBox6.Text).Replace("'", "''") & "%'"
         End If
         If testCheckBox.Checked And IsDate(d1.Text) And IsDate(d2.Text) Then
             If f <> "" Then f &= " and "
@@ -189,7 +189,7 @@ Partial Public Class Facture_de_Vente_Form
     End Sub
 
     Private Sub rech_1_TextChanged(sender As Object, e As EventArgs) Handles rech_1.TextChanged
-        Mouvements_DetailBindingSource.Filter = "libelle_prod like '%" & rech_1.Text.Replace("'", "''") & "%'"
+        Mouvements_DetailBindingSource.Filter = "libelle_prod like '%" & EchapperLike(rech_1.Text).Replace("'", "''") & "%'"
     End Sub
 
     Private Sub Button_Inserer_Click(sender As Object, e As EventArgs) Handles Button_Inserer.Click, ProduitDataGridView.DoubleClick

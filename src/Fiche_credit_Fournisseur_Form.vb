@@ -99,7 +99,7 @@ Partial Public Class Fiche_credit_Fournisseur_Form
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         Dim rech As String
-        rech = RechTextBox.Text
+        rech = EchapperLike(RechTextBox.Text)
         ' Doubling apostrophes keeps a name containing one from breaking the filter expression.
         ' The % on both sides matches the typed text anywhere in the name or the code.
         rech = rech.Replace("'", "''")

@@ -61,7 +61,7 @@ Public Class Journal_des_AchatsForm
         Dim recherche As String
         ' Doubling quotes keeps a name like O'B a valid filter literal; the % wildcards make it a
         ' substring match, e.g. "O'B" becomes "%O''B%".
-        recherche = Me.RechTextBox.Text.Replace("'", "''")
+        recherche = EchapperLike(Me.RechTextBox.Text).Replace("'", "''")
         recherche = "%" & recherche & "%"
 
         Journal_des_achatsBindingSource.Filter = "nom_four like'" & recherche & "'"

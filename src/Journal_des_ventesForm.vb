@@ -143,9 +143,9 @@ Public Class Journal_des_ventesForm
     Private Sub RechTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
         Dim p As String
         If ComboBox.SelectedIndex <> -1 Then
-            ' Doubling quotes keeps the filter expression valid, e.g. O'Neil becomes O''Neil; the
+            ' Doubled quotes and bracketed * % [ ] keep the filter valid, e.g. O'Neil gives O''Neil; the
             ' % wrapping matches the text anywhere in the client name.
-            p = RechTextBox.Text.Replace("'", "''")
+            p = EchapperLike(RechTextBox.Text).Replace("'", "''")
             p = "%" & p & "%"
             If modepmt_ComboBox.SelectedIndex <> -1 Then
                 JournaldesventesBindingSource.Filter = "client like'" & p & "' AND code_doc ='" & ComboBox.SelectedValue.ToString & "' AND idf_mp = '" & modepmt_ComboBox.SelectedValue.ToString & "'"
@@ -154,7 +154,7 @@ Public Class Journal_des_ventesForm
             End If
         Else
             Dim j As String
-            j = RechTextBox.Text.Replace("'", "''")
+            j = EchapperLike(RechTextBox.Text).Replace("'", "''")
             j = "%" & j & "%"
             If modepmt_ComboBox.SelectedIndex <> -1 Then
                 JournaldesventesBindingSource.Filter = "client like'" & j & "' AND idf_mp = '" & modepmt_ComboBox.SelectedValue.ToString & "'"

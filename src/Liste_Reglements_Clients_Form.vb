@@ -48,13 +48,13 @@ Public Class Liste_Reglements_Clients_Form
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         ' This uses the mode stored at the last Filtrer click, not the combo's current selection.
         If Me.ModeComboBox.SelectedIndex <> -1 Then
-            Dim str1 As String = Me.RechTextBox.Text
+            Dim str1 As String = EchapperLike(Me.RechTextBox.Text)
             ' Doubling quotes keeps a name like d'or inside the filter literal ("%d''or%"). The
             ' percent signs match the text anywhere in the name.
             str1 = "%" & str1.Replace("'", "''") & "%"
             Me.Liste_reglements_clientBindingSource.Filter = "nom_client like'" & str1 & "'AND idf_mp = '" & Me.code_mp.ToString & "'"
         Else
-            Dim str As String = Me.RechTextBox.Text
+            Dim str As String = EchapperLike(Me.RechTextBox.Text)
             str = "%" & str.Replace("'", "''") & "%"
             Me.Liste_reglements_clientBindingSource.Filter = "nom_client like'" & str & "'"
         End If

@@ -34,7 +34,7 @@ Public Class Liste_Tous_Article_Form
     Private Sub Rech_TextBox_TextChanged(sender As Object, e As EventArgs) Handles Rech_TextBox.TextChanged
         ' A single quote would end the filter's string literal, so it is doubled; "l'arbre"
         ' becomes "l''arbre".
-        Dim txt As String = Rech_TextBox.Text.Replace("'", "''")
+        Dim txt As String = EchapperLike(Rech_TextBox.Text).Replace("'", "''")
         txt = "%" & txt & "%"
         ' Each Filter assignment replaces the previous one, so the text search and the family
         ' choice never combine.

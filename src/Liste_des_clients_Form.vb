@@ -16,7 +16,7 @@ Public Class Liste_des_clients_Form
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         ' Doubling quotes stops an apostrophe in the typed text from ending the filter literal;
         ' empty text gives "%%", listing every customer.
-        Dim search As String = RechTextBox.Text.Replace("'", "''")
+        Dim search As String = EchapperLike(RechTextBox.Text).Replace("'", "''")
         search = "%" & search & "%"
         Liste_des_clientsBindingSource.Filter = "nom_client like'" & search & "'"
     End Sub

@@ -19,11 +19,11 @@ Public Class Mouvements_de_Stock_Form
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         ' Setting Filter replaces the description filter, so only one search box applies at a
         ' time; doubling quotes stops a typed apostrophe from breaking the expression.
-        Me.Etat_mvt_stockBindingSource.Filter = "ref_prod like'%" & Me.TextBox1.Text.Replace("'", "''") & "%'"
+        Me.Etat_mvt_stockBindingSource.Filter = "ref_prod like'%" & EchapperLike(Me.TextBox1.Text).Replace("'", "''") & "%'"
     End Sub
 
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
-        Me.Etat_mvt_stockBindingSource.Filter = "libelle_prod like'%" & Me.TextBox2.Text.Replace("'", "''") & "%'"
+        Me.Etat_mvt_stockBindingSource.Filter = "libelle_prod like'%" & EchapperLike(Me.TextBox2.Text).Replace("'", "''") & "%'"
     End Sub
 
     Private Sub Imp_jour_des_achats_Click(sender As Object, e As EventArgs) Handles Imp_jour_des_achats.Click

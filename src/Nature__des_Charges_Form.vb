@@ -14,7 +14,7 @@ Public Class Nature__des_Charges_Form
 
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
         Dim chaine As String
-        chaine = Me.RechTextBox.Text
+        chaine = EchapperLike(Me.RechTextBox.Text)
         ' Doubling single quotes keeps the filter's string literal intact, e.g. l'eau becomes
         ' '%l''eau%'. Empty text gives '%%', which matches every designation.
         chaine = chaine.Replace("'", "''")

@@ -55,7 +55,7 @@ Public Class Produit_Form
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
         ' Searches the designation or the reference; quotes are doubled to stay inside the literal.
-        Dim str As String = "%" & RechTextBox.Text.Replace("'", "''") & "%"
+        Dim str As String = "%" & EchapperLike(RechTextBox.Text).Replace("'", "''") & "%"
         ' The first row is made current before the list shortens, so the bound fields stay on a row.
         ProduitBindingSource.Position = 0
         ProduitBindingSource.Filter = "libelle_prod like'" & str & "' or ref_prod like'" & str & "'"

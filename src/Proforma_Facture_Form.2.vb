@@ -77,7 +77,7 @@ Partial Public Class Proforma_Facture_Form
 
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
 
-        Dim chaine As String = RechTextBox.Text
+        Dim chaine As String = EchapperLike(RechTextBox.Text)
         ' Doubling single quotes keeps typed text from ending the filter string, and the % on both
         ' sides matches the text anywhere in the label.
         chaine = "%" & chaine.Replace("'", "''") & "%"

@@ -49,7 +49,7 @@ Partial Public Class Proforma_Facture_Form
     End Sub
 
     Private Sub RechNBonTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechNBonTextBox.TextChanged
-        MouvementsBindingSource.Filter = "num_Bon like '%" & RechNBonTextBox.Text.Replace("'", "''") & "%'"
+        MouvementsBindingSource.Filter = "num_Bon like '%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%'"
     End Sub
 
     Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As MaskInputRejectedEventArgs) Handles RechDateMaskedTextBox.MaskInputRejected
@@ -65,7 +65,7 @@ Partial Public Class Proforma_Facture_Form
     ''' Search of the products on their reference.
     ''' </summary>
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
-        Etat_Stock_PFBindingSource.Filter = "ref_prod like '%" & TextBox2.Text.Replace("'", "''") & "%'"
+        Etat_Stock_PFBindingSource.Filter = "ref_prod like '%" & EchapperLike(TextBox2.Text).Replace("'", "''") & "%'"
     End Sub
 
     Private Sub sauv_lignes_Button_Click(sender As Object, e As EventArgs) Handles sauv_lignes_Button.Click

@@ -228,7 +228,7 @@ Partial Public Class Provisoire_Facture_Form
 
     End Sub
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
-        Dim tex As String = RechTextBox.Text
+        Dim tex As String = EchapperLike(RechTextBox.Text)
         ' Single quotes are doubled so a name containing an apostrophe does not break the filter
         ' expression. The surrounding % signs match the text anywhere in libelle_prod. An empty
         ' search gives "%%", which keeps every named product.

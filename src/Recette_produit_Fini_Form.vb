@@ -211,7 +211,7 @@ Public Class Recette_produit_Fini_Form
     End Function
 
     Private Sub Recherche_TextChanged(sender As Object, e As EventArgs) Handles Recherche.TextChanged
-        Dim ss As String = Recherche.Text
+        Dim ss As String = EchapperLike(Recherche.Text)
         ' Quotes are doubled to stay inside the filter literal and % matches any text around it,
         ' e.g. l'eau becomes %l''eau%.
         ss = "%" & ss.Replace("'", "''") & "%"

@@ -21,7 +21,7 @@ Public Class Reglmt_Four_Form
                 Dim r As String
                 ' Doubling quotes keeps typed quotes inside the filter literal; the % signs match
                 ' the text anywhere in the name.
-                r = liste_reglements_fournisseur_Form.RechTextBox.Text.Replace("'", "''")
+                r = EchapperLike(liste_reglements_fournisseur_Form.RechTextBox.Text).Replace("'", "''")
                 r = "%" & r & "%"
                 liste_reglements_FournisseurBindingSource.Filter = "idf_mp ='" & code & "' AND nom_four like '" & r & "'"
             Else
@@ -30,7 +30,7 @@ Public Class Reglmt_Four_Form
         Else
             If liste_reglements_fournisseur_Form.RechTextBox.Text <> "" Then
                 Dim r As String
-                r = liste_reglements_fournisseur_Form.RechTextBox.Text.Replace("'", "''")
+                r = EchapperLike(liste_reglements_fournisseur_Form.RechTextBox.Text).Replace("'", "''")
                 r = "%" & r & "%"
                 liste_reglements_FournisseurBindingSource.Filter = " nom_four like '" & r & "'"
             Else

@@ -226,7 +226,7 @@ Partial Public Class Utilisateur_Form
     ''' </summary>
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
 
-        Dim x As String = RechTextBox.Text
+        Dim x As String = EchapperLike(RechTextBox.Text)
 
         ' Single quotes are doubled so a name such as d'Ali becomes %d''Ali% and does not end the
         ' quoted filter string early. Empty text gives %%, which matches every name.

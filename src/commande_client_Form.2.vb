@@ -56,7 +56,7 @@ Partial Public Class commande_client_Form
     Private Sub filtre()
         Dim f As String = "code_doc = '" & pdoc & "' and ex = '" & Demmarage_Form.ex & "'"
         If testCheckBox.Checked = False Then f &= " and (livrer = false or livrer is null)"
-        If RechNBonTextBox.Text <> "" Then f &= " and num_Bon like '%" & RechNBonTextBox.Text.Replace("'", "''") & "%'"
+        If RechNBonTextBox.Text <> "" Then f &= " and num_Bon like '%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%'"
         Dim d As Date
         If RechDateMaskedTextBox.MaskCompleted AndAlso Date.TryParse(RechDateMaskedTextBox.Text, d) Then
             f &= " and date_bon = #" & d.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
@@ -425,7 +425,7 @@ Partial Public Class commande_client_Form
     End Sub
 
     Private Sub RechTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechTextBox.TextChanged
-        Dim r As String = "%" & RechTextBox.Text.Replace("'", "''") & "%"
+        Dim r As String = "%" & EchapperLike(RechTextBox.Text).Replace("'", "''") & "%"
         EtatStockPFBindingSource.Filter = "libelle_prod like '" & r & "' or ref_prod like '" & r & "'"
     End Sub
 

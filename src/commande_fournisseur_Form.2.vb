@@ -97,7 +97,7 @@ Partial Public Class commande_fournisseur_Form
         Dim rech As String
         ' Doubling single quotes keeps the filter expression valid when the search contains an
         ' apostrophe. The % wildcards match the text anywhere in libelle_prod.
-        rech = RechTextBox.Text.Replace("'", "''")
+        rech = EchapperLike(RechTextBox.Text).Replace("'", "''")
         rech = "%" & rech & "%"
         Produit_matiereBindingSource.Filter = "libelle_prod like'" & rech & "'"
     End Sub

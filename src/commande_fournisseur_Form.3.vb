@@ -32,7 +32,7 @@ Partial Public Class commande_fournisseur_Form
     End Sub
 
     Private Sub RechNBonTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechNBonTextBox.TextChanged
-        Dim rech As String = "%" & RechNBonTextBox.Text.Replace("'", "''") & "%"
+        Dim rech As String = "%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%"
         MouvementsBindingSource.Filter = "num_Bon like'" & rech & "'"
     End Sub
 

@@ -7,7 +7,7 @@ Public Class jour_achat_Form
 		Dim d2 As DateTime = Journal_des_AchatsForm.d2.Text
 		Me.journal_des_achatsTableAdapter.Fill(Me.DataSet_tiers.journal_des_achats, d1, d2, Demmarage_Form.ex)
 		If Journal_des_AchatsForm.RechTextBox.Text <> "" Then
-			Dim ch As String = Journal_des_AchatsForm.RechTextBox.Text
+			Dim ch As String = EchapperLike(Journal_des_AchatsForm.RechTextBox.Text)
 			' Doubling apostrophes keeps a name like O'Neil inside the quoted filter; with
 			' wildcards it becomes %O''Neil%.
 			ch = ch.Replace("'", "''")

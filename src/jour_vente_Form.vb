@@ -11,7 +11,7 @@ Public Class jour_vente_Form
 		Dim d2 As DateTime = Journal_des_ventesForm.d2.Text
 		code = Journal_des_ventesForm.ComboBox.SelectedValue
 
-		ch = Journal_des_ventesForm.RechTextBox.Text
+		ch = EchapperLike(Journal_des_ventesForm.RechTextBox.Text)
 		' Apostrophes are doubled so the name stays inside the quoted filter literal; wildcards
 		' are added later.
 		ch = ch.Replace("'", "''")

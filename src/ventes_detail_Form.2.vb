@@ -222,7 +222,7 @@ Partial Public Class ventes_detail_Form
 #End Region
 
     Private Sub RechTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechTextBox.TextChanged
-        Dim a As String = RechTextBox.Text
+        Dim a As String = EchapperLike(RechTextBox.Text)
         ' Single quotes are doubled so typed text cannot close the filter's string literal. The %
         ' signs match the text anywhere. Example: l'or becomes %l''or%, and empty text gives %%,
         ' which matches every non-null value.
