@@ -96,6 +96,9 @@ Public Class TresorerieTests
         Scenario("", Sub(p, f)
             f.bt7.PerformClick()
             Dim fc = Fen.Forms.Fiche_credir_client_Form
+            ' No payment yet: the receipt button has nothing to print.
+            fc.ToolStripButton6.PerformClick()
+            Assert.False(Application.OpenForms.OfType(Of Bon_de_Recu_Form).Any())
             fc.ToolStripButton12.PerformClick()
             Dim rc = Fen.Forms.Reglement_Client_Form
             rc.valider_Button.PerformClick()
