@@ -137,6 +137,10 @@ Public Class TresorerieTests
             mf.valider_Button.PerformClick()
             Assert.Equal(350L, Requete("SELECT montant FROM reglement_fr"))
             Assert.Equal(FormatNumber(126, 2), ff.Solde_finalTextBox.Text)
+            ' A year with no receipt leaves nothing to pay by receipt.
+            ff.ExMaskedTextBox.Text = "25"
+            ff.reg_par_bon.PerformClick()
+            Assert.Equal(1L, Requete("SELECT count(*) FROM reglement_fr"))
         End Sub)
     End Sub
 
