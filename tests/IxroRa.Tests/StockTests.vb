@@ -87,6 +87,32 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub L_inventaire_initial_reporte_chaque_cout_saisi_sur_son_article()
+        SurUnFil(Sub()
+                     Donnees()
+                     Requete("UPDATE preferences SET pv_pachat = 1")
+                     Using p As New Pilote()
+                         Dim d = DemarrageTests.Demarrer(p, "1990")
+                         d.E2.PerformClick()
+                         Dim inv = Ouvert(Of Inventaire_Demarrage_Form)()
+                         Dim g = inv.Mouvements_DetailDataGridView
+                         inv.Nouveau_Button.PerformClick()
+                         For Each l In {New Integer() {1, 120}, New Integer() {2, 11}, New Integer() {3, 6}}
+                             inv.ProduitBindingSource.Position = inv.ProduitBindingSource.Find("idf_prod", l(0))
+                             inv.Button_Inserer.PerformClick()
+                             Taper(g, "prix_achat", l(1).ToString())
+                         Next
+                         ' The lines sorted by name, and a search that hides the finished product.
+                         g.Sort(g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "libelle_prod"), System.ComponentModel.ListSortDirection.Ascending)
+                         inv.RechTextBox.Text = "Mati"
+                         p.Reponse = DialogResult.Yes
+                         inv.Valider_Button.PerformClick()
+                         Assert.Equal("120/180 11/13.2 6/7.2", String.Join(" ", {1, 2, 3}.Select(Function(i) Requete("SELECT CAST(pu_achat AS TEXT) || '/' || CAST(pu_ht_gros AS TEXT) FROM produit WHERE idf_prod = " & i))))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Les_bons_d_entree_de_sortie_et_d_avarie_bougent_le_stock_et_s_impriment()
         SurUnFil(Sub()
                      Donnees()
