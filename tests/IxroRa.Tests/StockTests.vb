@@ -338,6 +338,8 @@ Public Class StockTests
                          Dim ofab = Ouvert(Of ordre_de_Fabrication_Form)()
                          ofab.Button4.PerformClick()
                          Assert.Contains("Sélectionner le Produit et renseigner la Quantité SVP !", p.Messages)
+                         ofab.Button2.PerformClick()
+                         Assert.Contains("Choisir un article SVP !", p.Messages)
                          ofab.Button1.PerformClick()
                          ofab.qtiteTextBox.Text = "2"
                          ofab.Button2.PerformClick()
