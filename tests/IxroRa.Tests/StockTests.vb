@@ -300,6 +300,8 @@ Public Class StockTests
                              rc.Recette_detail_MPBindingSource.Current("qte_casse") = mp(2)
                              rc.sauv_ligne.PerformClick()
                          Next
+                         rc.Recherche.Text = "Aucune"
+                         rc.ToolStripButton5.PerformClick()
                          rc.Close()
                          Assert.Equal(2L, Requete("SELECT COUNT(*) FROM Recette_detail_MP d JOIN recette_produit r ON r.Recette_idf = d.recette_idf WHERE r.idf_prod = 1 AND r.recette_ref = 'R-1'"))
 
