@@ -363,12 +363,13 @@ Public Class demande_Achat_Form
         Me.MouvementsBindingSource.Filter = "num_Bon like'" + sr + "'"
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles RechDateMaskedTextBox.MaskInputRejected
-        Dim sr As String
-
-        sr = Me.RechDateMaskedTextBox.Text
-        sr = "%" + sr + "%"
-        Me.MouvementsBindingSource.Filter = "date_bon like'" + sr + "'"
+    Private Sub RechDateMaskedTextBox_MaskInputRejected(ByVal sender As Object, ByVal e As System.EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+        ' A full date keeps the requests of that day; an incomplete one shows them all.
+        If IsDate(RechDateMaskedTextBox.Text) Then
+            Me.MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+        Else
+            Me.MouvementsBindingSource.RemoveFilter()
+        End If
     End Sub
 
     ''' <summary>
