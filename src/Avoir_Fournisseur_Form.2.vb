@@ -321,7 +321,6 @@ Partial Public Class Avoir_Fournisseur_Form
             ' current product.
             If e.KeyValue = 38 Or e.KeyValue = 40 Then ProduitDataGridView.Select()
             If e.KeyValue = 13 Then
-                Me.Etat_Stock_MFBindingSource.Position -= 1
                 Call Button_Inserer_Click(sender, e)
             End If
         End If
