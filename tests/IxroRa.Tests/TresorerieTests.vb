@@ -92,6 +92,19 @@ Public Class TresorerieTests
     End Sub
 
     <Fact>
+    Public Sub Un_solde_initial_client_de_quelques_centimes_puis_nul_est_enregistre_tel_quel()
+        Scenario("", Sub(p, f)
+            f.bt7.PerformClick()
+            For Each m In {("0,40", 0.4D), ("0", 0D)}
+                Fen.Forms.Fiche_credir_client_Form.solde_init_Button.PerformClick()
+                Saisir(Fen.Forms.solde_init_clientForm.MontantTextBox, "Text", m.Item1)
+                Fen.Forms.solde_init_clientForm.Button1.PerformClick()
+                Assert.Equal(m.Item2, CDec(Requete("SELECT montant FROM credit_init_client WHERE idf_client = 1 AND ex = '26'")))
+            Next
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Un_versement_libre_nul_ou_par_cheque_sans_numero_est_refuse()
         Scenario("", Sub(p, f)
             f.bt7.PerformClick()
