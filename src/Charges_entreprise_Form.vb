@@ -82,6 +82,7 @@ Public Class Charges_entreprise_Form
             ChargesTableAdapter.Update(Me.Renvora2017DataSet.charges)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' The reload picks up the number the database gave to a new expense.
         ChargesTableAdapter.Fill(Me.Renvora2017DataSet.charges)

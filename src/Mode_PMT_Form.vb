@@ -52,9 +52,10 @@ Public Class Mode_PMT_Form
             Me.Mode_pmtTableAdapter.Update(Me.Renvora2017DataSet.mode_pmt)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' Reloads even when Update fails; ClearBeforeFill then drops unsaved edits and shows what
-        ' the database holds.
+        ' Reloads only after a successful Update; ClearBeforeFill then shows what the database
+        ' holds.
         Me.Mode_pmtTableAdapter.Fill(Me.Renvora2017DataSet.mode_pmt)
     End Sub
 End Class

@@ -61,9 +61,10 @@ Public Class Modifier_Reglement_Fournisseur_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' Runs whether or not the save succeeded, so the calling screen always reloads from the
-        ' database; Actualiser also recomputes the balance shown.
+        ' Runs only after a successful save, so the calling screen reloads from the database;
+        ' Actualiser also recomputes the balance shown.
         Fiche_credit_Fournisseur_Form.Actualiser.PerformClick()
 
         Fiche_credit_Fournisseur_Form.Reglement_frTableAdapter.Fill(Fiche_credit_Fournisseur_Form.Renvora2017DataSet.reglement_fr, Demmarage_Form.ex)

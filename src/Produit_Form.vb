@@ -142,6 +142,7 @@ Public Class Produit_Form
             Me.ProduitTableAdapter.Update(Me.Renvora2017DataSet.produit)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.ProduitTableAdapter.Fill(Me.Renvora2017DataSet.produit)
         ProduitBindingSource.Position = pos

@@ -185,6 +185,7 @@ Public Class Reglement_Client_Form
             Me.Reglement_clTableAdapter.Update(Me.Renvora2017DataSet.reglement_cl)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ty = Fiche_credir_client_Form.ClientBindingSource.Position
         ' Reloading after Update picks up the id the database assigned to the new payment.

@@ -122,6 +122,7 @@ Public Class Reglement_Fournisseur_Form
             Me.Reglement_frTableAdapter.Update(Me.Renvora2017DataSet.reglement_fr)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' Save the supplier position before refilling, so it can be restored afterwards.
         pos = Fiche_credit_Fournisseur_Form.FournisseurBindingSource.Position()

@@ -76,11 +76,12 @@ Public Class magasins_produit_Form
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
 
 
-            ' This reload runs even when the update failed. ClearBeforeFill empties the table
-            ' first, so unsaved rows are discarded.
+            ' This reload runs only after a successful update; ClearBeforeFill empties the table
+            ' first.
             Me.MagasinsTableAdapter.Fill(Me.Renvora2017DataSet.magasins)
 
             Produit_Form.MagasinsTableAdapter.Fill(Produit_Form.Renvora2017DataSet.magasins)

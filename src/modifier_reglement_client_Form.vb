@@ -34,9 +34,10 @@ Public Class modifier_reglement_client_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
 
         End Try
-        ' This refresh runs even when the update failed; Actualiser also recomputes the balance shown.
+        ' This refresh runs only after a successful update; Actualiser also recomputes the balance shown.
         Fiche_credir_client_Form.Actualiser.PerformClick()
 
         'rechargement 
