@@ -23,7 +23,7 @@ Public Class Caisse_Journaliere_Form
     End Sub
 
     Private Sub valider_Button_Click(sender As Object, e As EventArgs) Handles valider_Button.Click
-        ' An incomplete date makes CDate throw.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim date11 As Date = CDate(d1.Text)  ''convertir en Date 
         Dim date22 As Date = CDate(d2.Text)  ''convertir en Date 
         ' With no account selected, CInt(Nothing) gives 0.
@@ -96,6 +96,7 @@ Public Class Caisse_Journaliere_Form
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
 
         With Etat_de_la_Caisse_Form
             ' Set before Show so the statement opens on the chosen account.

@@ -17,6 +17,7 @@ Public Class Etat_Achats_Fournisseur_Form
     End Sub
  
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim f As Integer = ComboBox1.SelectedValue
         ' CDate reads the masked text using the current culture's date order.
         Etat_des_AchatsTableAdapter.Fill(Autres_DataSet.Etat_des_Achats, CDate(d1.Text), CDate(d2.Text), f)

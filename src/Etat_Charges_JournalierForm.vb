@@ -19,8 +19,7 @@ Public Class Etat_Charges_JournalierForm
 
         Dim de1, de2 As Date
 
-        ' The text converts to Date by the current culture; an incomplete mask throws here, before
-        ' any fill.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         de1 = d1.Text
         de2 = d2.Text
 

@@ -11,6 +11,7 @@ Public Class Etat_Consomation_Form
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim d_1 As Date, d_2 As Date
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         d_1 = d1.Text
         d_2 = d2.Text
         Etat_consomationTableAdapter.Fill(Statistiques_DataSet.Etat_consomation, d_1, d_2)
@@ -45,6 +46,7 @@ Public Class Etat_Consomation_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         consomation_Form.Show()
     End Sub
 End Class

@@ -12,7 +12,7 @@ Public Class Etat_Timbre_Fisc_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' CDate throws if the mask is only partly filled.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim DE As Date = CDate(d1.Text)
         Dim A As Date = CDate(d2.Text)
 

@@ -9,6 +9,7 @@ Public Class Etat_achats_par_Famille_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim du As Date = d1.Text
         Dim Au As Date = d2.Text
         Me.Etat_achat_par_familleTableAdapter.Fill(Me.Statistiques_DataSet.Etat_achat_par_famille, du, Au, Demmarage_Form.ex)
@@ -45,6 +46,7 @@ Public Class Etat_achats_par_Famille_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Achats_famille_Form.Show()
     End Sub
 End Class

@@ -12,7 +12,7 @@ Public Class Etat_achats_par_Fournisseur_Form
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim v1, v2 As Date
-        ' CDate throws if a date field is left incomplete.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         v1 = CDate(d1.Text)
         v2 = CDate(d2.Text)
         Etat_achats_par_fourTableAdapter.Fill(Statistiques_DataSet.Etat_achats_par_four, v1, v2, Demmarage_Form.ex)
@@ -52,6 +52,7 @@ Public Class Etat_achats_par_Fournisseur_Form
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         achat_four_Form.Show()
     End Sub
 End Class

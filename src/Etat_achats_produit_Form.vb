@@ -15,6 +15,7 @@ Public Class Etat_achats_produit_Form
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim dd1, dd2 As Date
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         dd1 = CType(d1.Text, Date)
         dd2 = CType(d2.Text, Date)
         Me.Etat_achats_par_produitTableAdapter.Fill(Me.Statistiques_DataSet.Etat_achats_par_produit, dd1, dd2, Demmarage_Form.ex)
@@ -48,6 +49,7 @@ Public Class Etat_achats_produit_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         achat_produit_Form.Show()
     End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class Etat_charges_par_modePMTForm
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Converted with the current culture; incomplete or invalid mask text throws here.
+        If Not IsDate(Me.d1.Text) Or Not IsDate(Me.d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim d1 As Date = Me.d1.Text
         Dim d2 As Date = Me.d2.Text
 

@@ -25,6 +25,7 @@ Public Class Etat_clients_104_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim du As Date = CDate(d1.Text)
         Dim au As Date = CDate(d2.Text)
         ClientTableAdapter.Fill(Renvora2017DataSet.client)

@@ -17,8 +17,7 @@ Public Class Etat_consomation_par_produit_Form
         '---- Remlir
         Dim d As Date
         Dim f As Date
-        ' The text is converted using the current culture, and an incomplete date makes this
-        ' assignment throw.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         d = d1.Text
         f = d2.Text
         Me.Etat_consomation_par_produitTableAdapter.Fill(Me.Statistiques_DataSet.Etat_consomation_par_produit, CDate(d), CDate(f))
@@ -39,6 +38,7 @@ Public Class Etat_consomation_par_produit_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Etat_de_la_consomation_par_produit_Form.Show()
     End Sub
 End Class

@@ -18,8 +18,7 @@ Public Class Etat_credit_client_2_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' The text is converted with the current culture; an incomplete or invalid date throws
-        ' here.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim date1 As Date = d1.Text
         Dim date2 As Date = d2.Text
 

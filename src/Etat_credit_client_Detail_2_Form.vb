@@ -24,8 +24,7 @@ Public Class Etat_credit_client_Detail_2_Form
     Public pclient As Integer = -1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Implicit String-to-Date conversion uses the current culture and throws on an incomplete
-        ' mask.
+        If Not IsDate(Me.d1.Text) Or Not IsDate(Me.d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim d1 As Date = Me.d1.Text
         Dim d2 As Date = Me.d2.Text
 

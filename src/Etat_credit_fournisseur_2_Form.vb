@@ -19,7 +19,7 @@ Public Class Etat_credit_fournisseur_2_Form
 
         Dim date_ap As Date
         Dim aux As Date
-        ' Converts by current culture; an incomplete mask throws.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         date_ap = d1.Text
         aux = d2.Text
 

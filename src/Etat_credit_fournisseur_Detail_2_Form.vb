@@ -25,7 +25,7 @@ Public Class Etat_credit_fournisseur_Detail_2_Form
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Text that does not convert to a Date throws here.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim dat0 As Date = d1.Text
         Dim dat1 As Date = d2.Text
 

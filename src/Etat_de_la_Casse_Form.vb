@@ -61,6 +61,7 @@ Public Class Etat_de_la_Casse_Form
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Etat_Casse_Form.ShowDialog()
         Etat_Casse_Form.Close()
 

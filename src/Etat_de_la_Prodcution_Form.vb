@@ -59,6 +59,7 @@ Public Class Etat_de_la_Prodcution_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Etat_ProductionForm.ShowDialog()
         Etat_ProductionForm.Close()
     End Sub

@@ -17,6 +17,7 @@ Public Class Etat_des_Livraisons_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim i As Integer
         i = ComboBox1.SelectedValue
         Me.Etat_des_LivraisonsTableAdapter.Fill(Me.Autres_DataSet.Etat_des_Livraisons, i, CDate(d1.Text), CDate(d2.Text))

@@ -27,7 +27,7 @@ Public Class Etat_par_TypeCahrgesForm
         Dim Paramiter1 As Microsoft.Reporting.WinForms.ReportParameter
         Dim Paramiter2 As Microsoft.Reporting.WinForms.ReportParameter
 
-        ' A blank or partial date makes this conversion throw.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         date1 = d1.Text
         date2 = d2.Text
         Dim nature As String

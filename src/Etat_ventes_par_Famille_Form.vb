@@ -18,6 +18,7 @@ Public Class Etat_ventes_par_Famille_Form
         Dim dd1, dd2 As Date
         Dim i As Integer
         Dim tot_ As Decimal = 0
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         dd1 = CDate(d1.Text)
         dd2 = CDate(d2.Text)
         Me.Etat_ventes_par_familleTableAdapter.Fill(Me.Statistiques_DataSet.Etat_ventes_par_famille, dd1, dd2, Demmarage_Form.ex)
@@ -54,6 +55,7 @@ Public Class Etat_ventes_par_Famille_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         vente_par_famille_Form.Show()
     End Sub
 End Class

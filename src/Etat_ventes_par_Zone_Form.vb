@@ -12,6 +12,7 @@ Public Class Etat_ventes_par_Zone_Form
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim d_1, d_2 As Date
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         d_1 = CDate(d1.Text)
         d_2 = CDate(d2.Text)
         Etat_ventes_par_zoneTableAdapter.Fill(Statistiques_DataSet.Etat_ventes_par_zone, d_1, d_2, Demmarage_Form.ex)
@@ -54,6 +55,7 @@ Public Class Etat_ventes_par_Zone_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         vente_par_zone_Form.Show()
     End Sub
 End Class

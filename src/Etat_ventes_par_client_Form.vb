@@ -17,6 +17,7 @@ Public Class Etat_ventes_par_client_Form
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim dateDeb As Date
         Dim dateFin As Date
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         dateDeb = CDate(d1.Text)
         dateFin = CDate(d2.Text)
         Etat_ventes_par_clientTableAdapter.Fill(Statistiques_DataSet.Etat_ventes_par_client, dateDeb, dateFin, Demmarage_Form.ex)
@@ -55,6 +56,7 @@ Public Class Etat_ventes_par_client_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         vente_par_client_Form.Show()
 
     End Sub

@@ -59,6 +59,7 @@ Public Class Etat_ventes_par_wilaya_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         vente_par_wilaya_Form.Show()
     End Sub
 End Class

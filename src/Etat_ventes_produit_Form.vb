@@ -20,6 +20,7 @@ Public Class Etat_ventes_produit_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim dateDeb As Date = CDate(d1.Text)
         Dim dateFin As Date = CDate(d2.Text)
 
@@ -65,6 +66,7 @@ Public Class Etat_ventes_produit_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         vente_par_produit_Form.Show()
     End Sub
 

@@ -17,8 +17,7 @@ Public Class G50_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' This conversion uses the current culture, and an incomplete or invalid date in the
-        ' masked box makes it throw.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim d_1 As Date = d1.Text
         Dim d_2 As Date = d2.Text
 

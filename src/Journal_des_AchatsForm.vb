@@ -68,6 +68,7 @@ Public Class Journal_des_AchatsForm
     End Sub
 
     Private Sub Imp_jour_des_achats_Click(sender As Object, e As EventArgs) Handles Imp_jour_des_achats.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         jour_achat_Form.Show()
     End Sub
 

@@ -184,6 +184,7 @@ Public Class Journal_des_ventesForm
     End Sub
 
     Private Sub Imp_jour_des_ventes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Imp_jour_des_ventes.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
 
         jour_vente_Form.Show()
 

@@ -28,6 +28,7 @@ Public Class Liste_Reglements_Clients_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Dim v1 As Date = Me.d1.Text
         Dim v2 As Date = Me.d2.Text
         Me.code_mp = Me.ModeComboBox.SelectedValue
@@ -61,10 +62,12 @@ Public Class Liste_Reglements_Clients_Form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         reglmt_client_Form.Show()
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         ' Twice, as in Load: the bound combo goes back to its first mode on the first -1, and the
         ' printed list would keep that mode.
         Me.ModeComboBox.SelectedIndex = -1

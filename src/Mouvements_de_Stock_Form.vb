@@ -9,7 +9,7 @@ Public Class Mouvements_de_Stock_Form
     Private Sub valider_Button_Click(sender As Object, e As EventArgs) Handles valider_Button.Click
         Dim dt1 As Date
         Dim dt2 As Date
-        ' Converts using the current culture; an incomplete or invalid date throws here.
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         dt1 = d1.Text
         dt2 = d2.Text
         Me.Etat_mvt_stockTableAdapter.Fill(Me.DataSet_Divers.Etat_mvt_stock, dt1, dt2)
@@ -27,6 +27,7 @@ Public Class Mouvements_de_Stock_Form
     End Sub
 
     Private Sub Imp_jour_des_achats_Click(sender As Object, e As EventArgs) Handles Imp_jour_des_achats.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Etat_mvt_Stock_Form.ShowDialog()
         Etat_mvt_Stock_Form.Close()
     End Sub

@@ -28,6 +28,7 @@ Public Class liste_reglements_fournisseur_Form
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim dat1, dat2 As Date
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         dat1 = CDate(d1.Text)
         dat2 = CDate(d2.Text)
         Me.Liste_reglements_FournisseurTableAdapter.Fill(Me.Tresorerie_DataSet.liste_reglements_Fournisseur, dat1, dat2)
@@ -69,10 +70,12 @@ Public Class liste_reglements_fournisseur_Form
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         Reglmt_Four_Form.Show()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If Not IsDate(d1.Text) Or Not IsDate(d2.Text) Then MsgBox("Veuillez saisir la période (Du / Au) !") : Exit Sub
         ' Twice, as in Load: the bound combo goes back to its first mode on the first -1, and the
         ' printed list would keep that mode.
         Me.ModeComboBox.SelectedIndex = -1
