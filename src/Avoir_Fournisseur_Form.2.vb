@@ -317,10 +317,10 @@ Partial Public Class Avoir_Fournisseur_Form
         If ok_combo Then
             ' When the filter leaves a single product, focus goes straight to the grid.
             If Me.Etat_Stock_MFBindingSource.Count = 1 Then ProduitDataGridView.Select()
-            ' Up and Down arrows (38, 40) hand focus to the product grid. Enter (13) inserts the
+            ' Up and Down arrows hand focus to the product grid. Enter inserts the
             ' current product.
-            If e.KeyValue = 38 Or e.KeyValue = 40 Then ProduitDataGridView.Select()
-            If e.KeyValue = 13 Then
+            If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then ProduitDataGridView.Select()
+            If e.KeyValue = Keys.Enter Then
                 Call Button_Inserer_Click(sender, e)
             End If
         End If

@@ -317,9 +317,8 @@ Partial Public Class Bon_Production_Form
         If ok_combo = False Then Exit Sub
         ' When the search leaves a single product, focus moves to the grid so Enter can insert it.
         If Me.ProduitBindingSource.Count = 1 Then Me.ProduitDataGridView.Select()
-        ' Key codes 38 and 40 are the Up and Down arrows, and 13 is Enter.
-        If (e.KeyValue = 38 Or e.KeyValue = 40) Then Me.ProduitDataGridView.Select()
-        If (e.KeyValue() = 13) Then
+        If (e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down) Then Me.ProduitDataGridView.Select()
+        If (e.KeyValue() = Keys.Enter) Then
             ' Enter inserts the product at the current position.
             Button_Inserer_Click(sender, e)
 

@@ -199,14 +199,14 @@ Partial Public Class Bon_casse_Form
         ' While ok_combo is False, keys here do nothing and a change of voucher does not reload
         ' its lines or totals.
         If ok_combo = True Then
-            ' Key 38 is Up and key 40 is Down; either one moves focus into the product grid.
-            If (e.KeyValue = 38 Or e.KeyValue = 40) Then
+            ' Up or Down moves focus into the product grid.
+            If (e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down) Then
                 ProduitDataGridView.Select()
                 Exit Sub
             End If
 
-            ' Key 13 is Enter, which inserts the product as a line.
-            If e.KeyValue = 13 Then
+            ' Enter inserts the product as a line.
+            If e.KeyValue = Keys.Enter Then
                 Button_Inserer_Click(sender, e)
             End If
 

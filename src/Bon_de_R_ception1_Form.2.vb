@@ -180,7 +180,7 @@ Partial Public Class Bon_de_Réception1_Form
                 ProduitDataGridView.Select()
             End If
             'select Data
-            If e.KeyValue = 38 Or e.KeyValue = 40 Then
+            If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then
                 ProduitDataGridView.Select()
             End If
         End If

@@ -291,10 +291,9 @@ Partial Public Class Bon_sortie_Form
         If Etat_Stock_MFBindingSource.Count = 1 Then
             ProduitDataGridView.Select()
         End If
-        ' 38 and 40 are the Up and Down arrow keys, and 13 is Enter.
-        If e.KeyValue = 38 Or e.KeyValue = 40 Then
+        If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then
             ProduitDataGridView.Select()
-        ElseIf e.KeyValue = 13 Then
+        ElseIf e.KeyValue = Keys.Enter Then
             Button_Inserer_Click(sender, e)
         End If
     End Sub

@@ -230,9 +230,9 @@ Partial Public Class Fiche_credir_client_Form
     End Sub
 
     Private Sub RechTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RechTextBox.KeyUp
-        ' Key codes 38 and 40 are the Up and Down arrows. They move focus to the client grid so
+        ' The Up and Down arrows move focus to the client grid so
         ' the arrows browse the results.
-        If ((e.KeyValue = 38) Or (e.KeyValue = 40)) Then
+        If ((e.KeyValue = Keys.Up) Or (e.KeyValue = Keys.Down)) Then
             FournisseurDataGridView.Select()
         End If
     End Sub

@@ -84,9 +84,9 @@ Partial Public Class Fiche_credit_Fournisseur_Form
     End Sub
 
     Private Sub RechTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RechTextBox.KeyUp
-        ' Key codes 38 and 40 are the Up and Down arrows. They hand focus to the grid so the
+        ' The Up and Down arrows hand focus to the grid so the
         ' supplier list can be browsed from the search box.
-        If e.KeyValue = 38 Or e.KeyValue = 40 Then
+        If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then
             FournisseurDataGridView.Select()
 
         End If

@@ -190,30 +190,30 @@ Public Class Fournisseur_Form
     End Sub
 
     Private Sub Nom_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Nom_fourTextBox.KeyUp
-        ' KeyValue 13 is Enter. The Enter chain runs code, name, address, activity, contact, bank,
+        ' The Enter chain runs code, name, address, activity, contact, bank,
         ' account, billing mode, R.C., NIF, N° Art., tel, fax, e-mail, then OK.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Adresse_fourTextBox.Select()
             Me.Adresse_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Adresse_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Adresse_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Activite_fourTextBox.Select()
             Me.Activite_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Activite_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Activite_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Contact_fourTextBox.Select()
             Me.Contact_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Contact_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Contact_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Banque_fourTextBox.Select()
             Me.Banque_fourTextBox.SelectAll()
 
@@ -221,63 +221,63 @@ Public Class Fournisseur_Form
     End Sub
 
     Private Sub Banque_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Banque_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Compte_fourTextBox.Select()
             Me.Compte_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Compte_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Compte_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.ComboBox1.Select()
             Me.ComboBox1.SelectAll()
         End If
     End Sub
 
     Private Sub ComboBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Registre_fourTextBox.Select()
             Me.Registre_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Registre_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Registre_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Mf_fourTextBox.Select()
             Me.Mf_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Mf_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Mf_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Ai_fourTextBox.Select()
             Me.Ai_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Ai_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Ai_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Tel_fourTextBox.Select()
             Tel_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Tel_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Tel_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Fax_fourTextBox.Select()
             Me.Fax_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Fax_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Fax_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Email_fourTextBox.Select()
             Me.Email_fourTextBox.SelectAll()
         End If
     End Sub
 
     Private Sub Email_fourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Email_fourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.ok_Button.Select()
         End If
     End Sub
@@ -292,7 +292,7 @@ Public Class Fournisseur_Form
     End Sub
 
     Private Sub Code_FourTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Code_FourTextBox.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             Me.Nom_fourTextBox.Select()
             Me.Nom_fourTextBox.SelectAll()
         End If

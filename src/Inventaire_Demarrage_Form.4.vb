@@ -113,7 +113,7 @@ Partial Class Inventaire_Demarrage_Form
         'sauv lignes
         Dim pos As Integer
         pos = ProduitBindingSource.Position
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             RechTextBox.Select()
             RechTextBox.SelectAll()
             sauv_lignes_Button_Click_1(sender, e)
@@ -133,13 +133,13 @@ Partial Class Inventaire_Demarrage_Form
 
     Private Sub ProduitDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles ProduitDataGridView.KeyDown
         'save pos before key enter avancement de ligne courante automqtique apres key enter
-        If e.KeyValue = 13 Then pos_produit = ProduitDataGridView.CurrentRow.Index
+        If e.KeyValue = Keys.Enter Then pos_produit = ProduitDataGridView.CurrentRow.Index
     End Sub
 
 
 
     Private Sub ProduitDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles ProduitDataGridView.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             ' The grid only advances if the row was not the last one; stepping back returns to the
             ' edited row.
             If pos_produit + 1 <> ProduitDataGridView.RowCount Then ProduitBindingSource.MovePrevious()

@@ -34,8 +34,8 @@ Public Class Liste_des_clients_Form
 
 
     Private Sub RechTextBox_KeyUp(sender As Object, e As KeyEventArgs) Handles RechTextBox.KeyUp
-        ' 38 and 40 are the Up and Down arrows; they hand focus to the grid.
-        If e.KeyValue = 38 Or e.KeyValue = 40 Then Liste_des_clientsDataGridView.Select()
+        ' The Up and Down arrows hand focus to the grid.
+        If e.KeyValue = Keys.Up Or e.KeyValue = Keys.Down Then Liste_des_clientsDataGridView.Select()
     End Sub
 
     Private Sub nouv_client_Click(sender As Object, e As EventArgs) Handles nouv_client.Click
@@ -47,7 +47,7 @@ Public Class Liste_des_clients_Form
     End Sub
 
     Private Sub Liste_des_clientsDataGridView_KeyDown(sender As Object, e As KeyEventArgs) Handles Liste_des_clientsDataGridView.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             pos_client = Liste_des_clientsDataGridView.CurrentRow.Index
         End If
     End Sub
@@ -58,7 +58,7 @@ Public Class Liste_des_clients_Form
     ''' index 3, current becomes 4, then returns to 3.
     ''' </summary>
     Private Sub Liste_des_clientsDataGridView_KeyUp(sender As Object, e As KeyEventArgs) Handles Liste_des_clientsDataGridView.KeyUp
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If Not pos_client + 1 = Liste_des_clientsDataGridView.RowCount Then Liste_des_clientsBindingSource.MovePrevious()
 
             OK_Button_Click(sender, e)

@@ -18,8 +18,8 @@ Public Class Ticket_Form
     End Sub
 
     Private Sub ReportViewer1_KeyUp(sender As Object, e As KeyEventArgs) Handles ReportViewer1.KeyUp
-        ' 27 is the Escape key; it closes the receipt only while the viewer has focus.
-        If e.KeyValue = 27 Then
+        ' Escape closes the receipt only while the viewer has focus.
+        If e.KeyValue = Keys.Escape Then
             Me.Close()
         End If
     End Sub
