@@ -1,5 +1,0 @@
-Partial Class Avoir_client_Form
-    Inherits System.Windows.Forms.Form
-
-
-End Class
