@@ -25829,7 +25829,7 @@ Namespace DataSet_tiersTableAdapters
     End Class
     
     'Written by hand (not by typed-dataset-gen): InitAdapter with the UpdateCommand in Visual Studio's
-    'optimistic-concurrency form, whose parameter layout un_utilisateurTableAdapter.2.Designer.vb fills.
+    'optimistic-concurrency form, whose parameter layout un_utilisateurTableAdapter.Update.Designer.vb fills.
     Partial Public Class un_utilisateurTableAdapter
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
