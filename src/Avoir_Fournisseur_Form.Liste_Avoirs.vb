@@ -20,7 +20,7 @@ Partial Public Class Avoir_Fournisseur_Form
         MouvementsBindingSource.Filter = "num_Bon like'" & rech & "'"
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+    Private Sub RechDateMaskedTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechDateMaskedTextBox.TextChanged
         ' A full date keeps the returns of that day; an incomplete one shows them all.
         If IsDate(RechDateMaskedTextBox.Text) Then
             MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"

@@ -417,7 +417,7 @@ Partial Public Class Bon_Production_Form
 
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+    Private Sub RechDateMaskedTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RechDateMaskedTextBox.TextChanged
         ' A full date keeps the vouchers of that day; an incomplete one shows them all.
         If IsDate(RechDateMaskedTextBox.Text) Then
             Me.MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"

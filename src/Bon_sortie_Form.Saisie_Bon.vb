@@ -368,7 +368,7 @@ Partial Public Class Bon_sortie_Form
         Me.MouvementsBindingSource.Filter = "num_Bon like'" & str & "'"
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As System.Object, e As System.EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+    Private Sub RechDateMaskedTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles RechDateMaskedTextBox.TextChanged
         ' A full date keeps the vouchers of that day; an incomplete one shows them all.
         If IsDate(RechDateMaskedTextBox.Text) Then
             Me.MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"

@@ -363,7 +363,7 @@ Public Class demande_Achat_Form
         Me.MouvementsBindingSource.Filter = "num_Bon like'" + sr + "'"
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(ByVal sender As Object, ByVal e As System.EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+    Private Sub RechDateMaskedTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RechDateMaskedTextBox.TextChanged
         ' A full date keeps the requests of that day; an incomplete one shows them all.
         If IsDate(RechDateMaskedTextBox.Text) Then
             Me.MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"

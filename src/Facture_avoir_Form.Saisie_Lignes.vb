@@ -63,7 +63,7 @@ Partial Public Class Facture_avoir_Form
         MouvementsBindingSource.Filter = "num_Bon like '%" & EchapperLike(RechNBonTextBox.Text).Replace("'", "''") & "%'"
     End Sub
 
-    Private Sub RechDateMaskedTextBox_MaskInputRejected(sender As Object, e As EventArgs) Handles RechDateMaskedTextBox.MaskInputRejected, RechDateMaskedTextBox.TextChanged
+    Private Sub RechDateMaskedTextBox_TextChanged(sender As Object, e As EventArgs) Handles RechDateMaskedTextBox.TextChanged
         ' A full date keeps the notes of that day; an incomplete one shows them all.
         If IsDate(RechDateMaskedTextBox.Text) Then
             MouvementsBindingSource.Filter = "date_bon = #" & CDate(RechDateMaskedTextBox.Text).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
