@@ -111,7 +111,7 @@ Public Class Bon_Livraison_Form
                     Me.Pied_BLBindingSource.EndEdit()
                     Me.Pied_BLTableAdapter.Update(Me.Renvora2017DataSet.Pied_BL)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
                 ' The position is kept across the refill. ClearBeforeFill replaces the rows with
                 ' what the database now holds for this movement.
@@ -157,7 +157,7 @@ Public Class Bon_Livraison_Form
                     Me.Pied_BLBindingSource.EndEdit()
                     Me.Pied_BLTableAdapter.Update(Me.Renvora2017DataSet.Pied_BL)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
                 ligne2 = Me.Pied_BLBindingSource.Position
 
@@ -215,7 +215,7 @@ Public Class Bon_Livraison_Form
                     Me.Pied_BLBindingSource.EndEdit()
                     Me.Pied_BLTableAdapter.Update(Me.Renvora2017DataSet.Pied_BL)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
                 ligne2 = Me.Pied_BLBindingSource.Position
 
@@ -257,7 +257,7 @@ Public Class Bon_Livraison_Form
                     Me.Pied_BLBindingSource.EndEdit()
                     Me.Pied_BLTableAdapter.Update(Me.Renvora2017DataSet.Pied_BL)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
                 ligne2 = Me.Pied_BLBindingSource.Position
 
@@ -310,7 +310,7 @@ Public Class Bon_Livraison_Form
                     Me.Pied_BLBindingSource.EndEdit()
                     Me.Pied_BLTableAdapter.Update(Me.Renvora2017DataSet.Pied_BL)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
                 ligne2 = Me.Pied_BLBindingSource.Position
 
@@ -352,7 +352,7 @@ Public Class Bon_Livraison_Form
                     Me.Pied_BLBindingSource.EndEdit()
                     Me.Pied_BLTableAdapter.Update(Me.Renvora2017DataSet.Pied_BL)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
                 ligne2 = Me.Pied_BLBindingSource.Position
 

@@ -172,7 +172,7 @@ Public Class Bon_Livraison_avec_chauff_Form
                             Pied_BLBindingSource.EndEdit()
                             Me.Pied_BLTableAdapter.Update(Renvora2017DataSet.Pied_BL)
                         Catch ex As Exception
-
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                         End Try
                         Dim pospied_bl = Pied_BLBindingSource.Position
                         Pied_BLTableAdapter.Fill(Me.Renvora2017DataSet.Pied_BL, pmov)
@@ -199,7 +199,7 @@ Public Class Bon_Livraison_avec_chauff_Form
                                 Pied_BLBindingSource.EndEdit()
                                 Pied_BLTableAdapter.Update(Renvora2017DataSet.Pied_BL)
                             Catch ex As Exception
-
+                                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                             End Try
                             Dim pospied_bl = Pied_BLBindingSource.Position
                             Pied_BLTableAdapter.Fill(Me.Renvora2017DataSet.Pied_BL, pmov)
@@ -244,7 +244,7 @@ Public Class Bon_Livraison_avec_chauff_Form
                                 Pied_BLBindingSource.EndEdit()
                                 Me.Pied_BLTableAdapter.Update(Renvora2017DataSet.Pied_BL)
                             Catch ex As Exception
-
+                                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                             End Try
                             Dim pospied_bl = Pied_BLBindingSource.Position
                             Pied_BLTableAdapter.Fill(Me.Renvora2017DataSet.Pied_BL, pmov)
@@ -272,7 +272,7 @@ Public Class Bon_Livraison_avec_chauff_Form
                                     Pied_BLBindingSource.EndEdit()
                                     Pied_BLTableAdapter.Update(Renvora2017DataSet.Pied_BL)
                                 Catch ex As Exception
-
+                                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                                 End Try
                                 Dim pospied_bl = Pied_BLBindingSource.Position
                                 Pied_BLTableAdapter.Fill(Me.Renvora2017DataSet.Pied_BL, pmov)
