@@ -171,7 +171,9 @@ Partial Public Class Utilisateur_Form
         If ppp <> "" Then 'verifier si la ligne est vide
             If My.Computer.FileSystem.FileExists(ppp) Then 'vérifie si le fichier photo existe et alors effectuer l'action qui suit
                 Dim ancienneImage As Image = Demmarage_Form.PictureBox.Image
-                Demmarage_Form.PictureBox.Image = Image.FromFile(ppp)
+                Using img As Image = Image.FromFile(ppp)
+                    Demmarage_Form.PictureBox.Image = New Bitmap(img)
+                End Using
                 If ancienneImage IsNot Nothing Then ancienneImage.Dispose()
             Else
                 Exit Sub
