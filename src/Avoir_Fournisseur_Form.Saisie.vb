@@ -193,6 +193,7 @@ Partial Public Class Avoir_Fournisseur_Form
             MsgBox("Vouliez créer le bon avant de saisie les articles.")
             Exit Sub
         Else
+            If Me.Etat_Stock_MFBindingSource.Current Is Nothing Then Exit Sub
             With Me.Renvora2017DataSet.Mouvements_Detail
                 ' Zero or negative stock only warns. The user may still add the line.
                 If Me.Etat_Stock_MFBindingSource.Current("Quantite_en_stock") <= 0 Then
@@ -326,6 +327,7 @@ Partial Public Class Avoir_Fournisseur_Form
         End If
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Me.Etat_Stock_MFBindingSource.Current Is Nothing Then Exit Sub
         Dim clt_idf As Integer = CInt(Me.Etat_Stock_MFBindingSource.Current("idf_prod"))
         With Produit_Form
             .pprd_idf = clt_idf

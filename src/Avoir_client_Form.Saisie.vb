@@ -240,6 +240,7 @@ lab:   End Sub
         End If
         ' Defaults come from the selected stock row and the current note, so a product must be
         ' selected before inserting.
+        If Etat_Stock_PFBindingSource.Current Is Nothing Then Exit Sub
         With Renvora2017DataSet.Mouvements_Detail
             .mvt_idfColumn.DefaultValue = MouvementsBindingSource.Current("mvt_idf")
             .prix_achatColumn.DefaultValue = Etat_Stock_PFBindingSource.Current("cout_revient")

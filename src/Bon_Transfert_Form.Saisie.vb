@@ -263,6 +263,7 @@ Partial Public Class Bon_Transfert_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If EtatstockTousproduitssansParamBindingSource.Current Is Nothing Then Exit Sub
         Dim idf As Integer = EtatstockTousproduitssansParamBindingSource.Current("idf_prod")
 
         With Produit_Form

@@ -214,6 +214,7 @@ Partial Public Class Bon_casse_Form
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Etat_Stock_PFBindingSource.Current Is Nothing Then Exit Sub
         Dim iprd As Integer
         iprd = Etat_Stock_PFBindingSource.Current("idf_prod")
 

@@ -28,6 +28,7 @@ Partial Public Class Bon_de_Réception1_Form
             MsgBox("Vouliez créer le bon avant de saisie les articles.")
             Exit Sub
         End If
+        If Produit_matiereBindingSource.Current Is Nothing Then Exit Sub
         If bis = True Then Me.ProduitTableAdapter.Fill(Me.Renvora2017DataSet.produit)
         With Renvora2017DataSet.Mouvements_Detail
             ' The default values must be set before AddNew, because the new detail row takes them
@@ -360,6 +361,7 @@ Partial Public Class Bon_de_Réception1_Form
         ' The guard checks MouvementsBindingSource, but the printed id comes from the row selected
         ' in Liste_BRBindingSource.
         If MouvementsBindingSource.Count = 0 Then Exit Sub
+        If Liste_BRBindingSource.Current Is Nothing Then Exit Sub
 
         With Bon_reception_Form
             .pmov = Liste_BRBindingSource.Current("mvt_idf")

@@ -299,6 +299,7 @@ Partial Public Class Bon_sortie_Form
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        If Etat_Stock_MFBindingSource.Current Is Nothing Then Exit Sub
         Dim P As Integer
         P = Etat_Stock_MFBindingSource.Current("idf_prod")
         With Produit_Form

@@ -180,6 +180,7 @@ Public Class demande_Achat_Form
 
         ' The new line copies price, id and label from the selected stock row. Quantity starts at
         ' 0 and colisage at 1.
+        If Me.Etat_Stock_MFBindingSource.Current Is Nothing Then Exit Sub
         With Renvora2017DataSet.Mouvements_Detail
             .mvt_idfColumn.DefaultValue = Me.MouvementsBindingSource.Current("mvt_idf")
             .prix_achatColumn.DefaultValue = Me.Etat_Stock_MFBindingSource.Current("pu_achat")
@@ -316,6 +317,7 @@ Public Class demande_Achat_Form
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim idf_prod As Integer
+        If Etat_Stock_MFBindingSource.Current Is Nothing Then Exit Sub
         idf_prod = Etat_Stock_MFBindingSource.Current("idf_prod")
         ' Opens the product form modally on its second tab for the selected product.
         With Produit_Form

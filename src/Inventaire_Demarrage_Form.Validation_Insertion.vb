@@ -165,6 +165,7 @@ Partial Public Class Inventaire_Demarrage_Form
             MsgBox("Clicker sur le Bouton Nouveau SVP")
             Exit Sub
         End If
+        If ProduitBindingSource.Current Is Nothing Then Exit Sub
         ' The header is saved before the line is added so the line gets the header's stored
         ' mvt_idf.
         Try

@@ -16,6 +16,7 @@ Public Class Liste_MF_Form
     End Sub
 
     Private Sub Confirmer_Button_Click(sender As Object, e As EventArgs) Handles Confirmer_Button.Click, Etat_Stock_MFDataGridView.DoubleClick
+        If Etat_Stock_MFBindingSource.Current Is Nothing Then Exit Sub
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

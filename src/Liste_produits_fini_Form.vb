@@ -16,6 +16,7 @@ Public Class Liste_produits_fini_Form
     ''' Double-clicking the grid also confirms with OK.
     ''' </summary>
     Private Sub Confirmer_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Confirmer_Button.Click, Etat_Stock_PFDataGridView.DoubleClick
+        If Etat_Stock_PFBindingSource.Current Is Nothing Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -262,6 +262,7 @@ Partial Public Class Proforma_Facture_Form
             Exit Sub
         End If
 
+        If Me.Etat_Stock_PFBindingSource.Current Is Nothing Then Exit Sub
         With Me.Renvora2017DataSet.Mouvements_Detail
 
             ' Every default comes from the stock row selected in the product grid, so a product

@@ -247,6 +247,7 @@ Partial Public Class commande_fournisseur_Form
         End If
 
 
+        If Produit_matiereBindingSource.Current Is Nothing Then Exit Sub
         Dim num_ligne As Integer
 
         'remplir champ du detail bon
