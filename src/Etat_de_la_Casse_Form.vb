@@ -49,15 +49,7 @@ Public Class Etat_de_la_Casse_Form
         ' "%l''eau%".
         ch = "%" + EchapperLike(ch).Replace("'", "''") + "%"
         Me.Etat_de_CasseBindingSource.Filter = "libelle_prod like'" & ch & "'"
-        Dim totgen As Decimal = 0
-        Dim totqte As Integer = 0
-        For i As Integer = 0 To Etat_de_CasseBindingSource.Count - 1
-            Etat_de_CasseBindingSource.Position = i
-            totgen += Etat_de_CasseBindingSource.Current("montant")
-            totqte += Etat_de_CasseBindingSource.Current("quantite")
-        Next
-        tot_gener.Text = FormatNumber(totgen, 2)
-        tot_qte.Text = FormatNumber(totqte, 0)
+        If IsDate(d1.Text) And IsDate(d2.Text) Then Button1_Click(sender, e)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -47,15 +47,7 @@ Public Class Etat_de_la_Prodcution_Form
         recher_text = "%" & recher_text & "%"
         Me.Etat_de_ProductionBindingSource.Filter = "libelle_prod like'" & recher_text & "'"
 
-        Dim t As Decimal = 0
-        Dim q As Integer = 0
-        For i As Integer = 0 To Etat_de_ProductionBindingSource.Count - 1
-            Etat_de_ProductionBindingSource.Position = i
-            t += Etat_de_ProductionBindingSource.Current("montant")
-            q += Etat_de_ProductionBindingSource.Current("quantite")
-        Next
-        tot_gener.Text = FormatNumber(t, 2)
-        tot_qte.Text = FormatNumber(q, 0)
+        If IsDate(d1.Text) And IsDate(d2.Text) Then Button1_Click(sender, e)
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

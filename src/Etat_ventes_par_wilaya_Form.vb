@@ -45,12 +45,7 @@ Public Class Etat_ventes_par_wilaya_Form
         ' match the typed text anywhere in the name.
         texte = "%" & texte.Replace("'", "''") & "%"
         Etat_ventes_par_wilayaBindingSource.Filter = "wilaya like'" & texte & "'"
-        Dim tot_ventes2 As Decimal = 0.0
-        For h As Integer = 0 To Etat_ventes_par_wilayaBindingSource.Count - 1 Step 1
-            Etat_ventes_par_wilayaBindingSource.Position = h
-            tot_ventes2 += Etat_ventes_par_wilayaBindingSource.Current("total_vente")
-        Next
-        tot_gener.Text = FormatNumber(tot_ventes2, 2)
+        If IsDate(d1.Text) And IsDate(d2.Text) Then Button1_Click(sender, e)
 
     End Sub
     Private Sub d1_Click(sender As Object, e As EventArgs) Handles d1.Click
