@@ -169,14 +169,15 @@ Partial Public Class Fiche_credit_Fournisseur_Form
             MsgBox("Suppression n'est pas autoriser contacter votre Gérant")
         Else
             If MsgBox("Voulez-vous supprimer ce reglement?", MsgBoxStyle.YesNo) = vbNo Then Return
-            ' This only marks the row deleted in the DataSet. The Update below sends the delete,
-            ' and any failure there is ignored silently.
+            ' This only marks the row deleted in the DataSet. The Update below sends the delete;
+            ' a refused delete brings the row back and shows why.
             Reglement_frBindingSource.RemoveCurrent()
             Try
                 Reglement_frBindingSource.EndEdit()
                 Reglement_frTableAdapter.Update(Me.Renvora2017DataSet.reglement_fr)
             Catch ex As Exception
-
+                Renvora2017DataSet.reglement_fr.RejectChanges()
+                MsgBox(ex.Message)
             End Try
             ' The debt state is refetched so the balance reflects the removed payment, using the
             ' same format_zero rule as on load.
