@@ -259,6 +259,7 @@ Partial Public Class Avoir_Fournisseur_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' The position is captured before the refills below, which rebuild the lists, and is
         ' restored afterwards.

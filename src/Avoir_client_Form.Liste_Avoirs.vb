@@ -11,6 +11,7 @@ Partial Public Class Avoir_client_Form
             MouvementsTableAdapter.Update(DataSet_Divers.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         MouvementsTableAdapter.Fill(DataSet_Divers.Mouvements, Demmarage_Form.ex, pdoc)
         MouvementsBindingSource.MoveLast()

@@ -302,6 +302,7 @@ lab:   End Sub
             Mouvements_DetailTableAdapter.Update(Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' The position is kept because the refills below reload the grid.
         ind = Mouvements_DetailBindingSource.Position

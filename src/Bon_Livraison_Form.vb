@@ -26,7 +26,7 @@ Public Class Bon_Livraison_Form
         ' Payments are filtered by the current date, not by the note's date_bon.
         Me.versement_journalierTableAdapter.Fill(Me.Tresorerie_DataSet.versement_journalier, Date.Today, pmov)
         Me.Mouvement_toatl_busTableAdapter.Fill(Me.DataSet_tiers.Mouvement_toatl_bus, pmov)
-        Me.Etat_des_creancesTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_creances, Me.Mouvements_rapportBindingSource.Current("idf_client"))
+        If Me.Mouvements_rapportBindingSource.Position <> -1 Then Me.Etat_des_creancesTableAdapter.Fill(Me.Tresorerie_DataSet.Etat_des_creances, Me.Mouvements_rapportBindingSource.Current("idf_client"))
 
 
         ' With no current movement in the calling form, the footer is not touched, and the zoom

@@ -267,6 +267,7 @@ Partial Public Class Bon_Production_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' The voucher position is kept across the reloads below so the same voucher stays
         ' selected.
@@ -442,6 +443,7 @@ Partial Public Class Bon_Production_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
         Me.MouvementsBindingSource.Position = pos

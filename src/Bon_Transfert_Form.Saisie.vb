@@ -200,6 +200,7 @@ Partial Public Class Bon_Transfert_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Dim n = MouvementsBindingSource.Position
         Try
@@ -357,6 +358,7 @@ Partial Public Class Bon_Transfert_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' Reloading by year and document code keeps only this year's slips of this type in the
         ' list.

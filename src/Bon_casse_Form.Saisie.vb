@@ -147,6 +147,7 @@ Partial Public Class Bon_casse_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
@@ -293,6 +294,7 @@ Partial Public Class Bon_casse_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
         Me.MouvementsBindingSource.Position = i

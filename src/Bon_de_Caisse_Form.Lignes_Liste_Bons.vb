@@ -17,6 +17,7 @@ Partial Public Class Bon_de_Caisse_Form
             Me.MouvementsTableAdapter.Update(Me.DataSet_Divers.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.MouvementsTableAdapter.Fill(Me.DataSet_Divers.Mouvements, Demmarage_Form.ex, pdoc)
         MouvementsBindingSource.Position = pos
@@ -123,6 +124,7 @@ Partial Public Class Bon_de_Caisse_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         If MouvementsBindingSource.Position = -1 Then Exit Sub
         Dim pos As Integer = Mouvements_DetailBindingSource.Position

@@ -256,6 +256,7 @@ Partial Public Class Bon_de_Equart_Stock_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Dim pos As Integer = Mouvements_DetailBindingSource.Position
         Try
@@ -391,6 +392,7 @@ Partial Public Class Bon_de_Equart_Stock_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
         MouvementsBindingSource.Position = pos

@@ -162,8 +162,10 @@ Partial Public Class Bon_de_Livraison_Form
             Catch ex As Exception
             End Try
             If Mouvement_toatl_busBindingSource.Count > 0 Then
-                ' total_Bon is written only when the totals view returns a row.
+                ' The totals are written only when the totals view returns a row.
                 MouvementsBindingSource.Current("total_Bon") = Mouvement_toatl_busBindingSource.Current("net_vente")
+                MouvementsBindingSource.Current("total_ht") = Mouvement_toatl_busBindingSource.Current("tot_vente")
+                MouvementsBindingSource.Current("total_tva") = Mouvement_toatl_busBindingSource.Current("total_tva_vente")
 
                 Try
                     Me.Validate()

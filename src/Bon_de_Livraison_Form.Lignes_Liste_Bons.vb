@@ -38,6 +38,7 @@ Partial Public Class Bon_de_Livraison_Form
             Me.MouvementsTableAdapter.Update(Me.DataSet_Divers.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         leger = False
         Me.MouvementsTableAdapter.Fill(Me.DataSet_Divers.Mouvements, Demmarage_Form.ex, pdoc)
@@ -155,6 +156,7 @@ Partial Public Class Bon_de_Livraison_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         If MouvementsBindingSource.Position = -1 Then Exit Sub
         Dim pos As Integer = Mouvements_DetailBindingSource.Position

@@ -95,6 +95,7 @@ Partial Public Class Bon_de_Réception1_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' The position is taken before the refills, because Fill reloads the rows. The saved index
         ' is then put back.
@@ -339,6 +340,7 @@ Partial Public Class Bon_de_Réception1_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
         Me.MouvementsBindingSource.Position = position

@@ -232,6 +232,7 @@ Partial Public Class Bon_sortie_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' The refills below reset the binding positions, so the voucher position is saved and put
         ' back afterwards.
@@ -387,6 +388,7 @@ Partial Public Class Bon_sortie_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' The reload discards the table's rows, so the position is restored by index only. It
         ' lands on the same voucher only if the reload returns rows in the same order.

@@ -65,7 +65,8 @@ Public Class Cloture_Annuel_Form
             Me.ExerciceBindingSource.EndEdit()
             Me.ExerciceTableAdapter.Update(Me.Renvora2017DataSet.Exercice)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         With Me.Renvora2017DataSet.Exercice
@@ -89,7 +90,8 @@ Public Class Cloture_Annuel_Form
             Me.ExerciceBindingSource.EndEdit()
             Me.ExerciceTableAdapter.Update(Me.Renvora2017DataSet.Exercice)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         PreferencesBindingSource.Current("ex") = ExerciceBindingSource.Current("Ex")

@@ -12,6 +12,7 @@ Partial Public Class Facture_avoir_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
         MouvementsBindingSource.MoveLast()
@@ -129,6 +130,7 @@ Partial Public Class Facture_avoir_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         If MouvementsBindingSource.Position = -1 Then Exit Sub
         Dim pos As Integer = Mouvements_DetailBindingSource.Position

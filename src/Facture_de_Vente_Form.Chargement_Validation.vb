@@ -165,9 +165,11 @@ Partial Public Class Facture_de_Vente_Form
             Catch ex As Exception
 
             End Try
-            ' total_Bon is updated only when the totals query returns a row.
+            ' The totals are updated only when the totals query returns a row.
             If Me.Mouvement_toatl_busBindingSource.Count > 0 Then
                 MouvementsBindingSource.Current("total_Bon") = Me.Mouvement_toatl_busBindingSource.Current("net_vente")
+                MouvementsBindingSource.Current("total_ht") = Me.Mouvement_toatl_busBindingSource.Current("tot_vente")
+                MouvementsBindingSource.Current("total_tva") = Me.Mouvement_toatl_busBindingSource.Current("total_tva_vente")
 
                 Try
                     Me.Validate()

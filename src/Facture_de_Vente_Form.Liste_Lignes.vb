@@ -40,6 +40,7 @@ Partial Public Class Facture_de_Vente_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         If leger Then
             charger_factures()
@@ -249,6 +250,7 @@ Partial Public Class Facture_de_Vente_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         If MouvementsBindingSource.Position = -1 Then Exit Sub
         Dim pos As Integer = Mouvements_DetailBindingSource.Position

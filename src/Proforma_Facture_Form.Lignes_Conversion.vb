@@ -12,6 +12,7 @@ Partial Public Class Proforma_Facture_Form
             Me.MouvementsTableAdapter.Update(Me.Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.MouvementsTableAdapter.Fill(Me.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
         MouvementsBindingSource.MoveLast()
@@ -75,6 +76,7 @@ Partial Public Class Proforma_Facture_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         If MouvementsBindingSource.Position = -1 Then Exit Sub
         Dim pos As Integer = Mouvements_DetailBindingSource.Position

@@ -158,6 +158,8 @@ Partial Public Class Provisoire_Facture_Form
             End Try
             If Mouvement_toatl_busBindingSource.Count > 0 Then
                 MouvementsBindingSource.Current("total_Bon") = Mouvement_toatl_busBindingSource.Current("net_vente")
+                MouvementsBindingSource.Current("total_ht") = Mouvement_toatl_busBindingSource.Current("tot_vente")
+                MouvementsBindingSource.Current("total_tva") = Mouvement_toatl_busBindingSource.Current("total_tva_vente")
                 Try
                     Me.Validate()
                     MouvementsBindingSource.EndEdit()

@@ -94,7 +94,7 @@ Public Class Reglement_Client_Form
         Dim ty As Integer
 
         ' A zero amount blocks saving before any linked document is touched.
-        If CInt(MontantTextBox.Text) = 0 Then
+        If Not IsNumeric(MontantTextBox.Text) OrElse CInt(MontantTextBox.Text) = 0 Then
             MsgBox("Opération impossible ! Montant Null !")
             MontantTextBox.Select()
             Exit Sub
@@ -151,7 +151,7 @@ Public Class Reglement_Client_Form
                 ' movement Find gives -1 and nothing is written.
                 pos2 = MouvementsBindingSource.Find("mvt_idf", pos1)
                 MouvementsBindingSource.Position = pos2
-                If MouvementsBindingSource.Position <> -1 Then
+                If pos2 <> -1 Then
                     MouvementsBindingSource.Current("idf_mp") = Me.Reglement_clBindingSource.Current("idf_mp")
                     MouvementsBindingSource.Current("N_cheque") = Trim(Me.Reglement_clBindingSource.Current("n_piece"))
                     Me.ValidateChildren()

@@ -90,7 +90,7 @@ Public Class Reglement_Fournisseur_Form
 
         ' CInt rounds first, so any amount that rounds to 0 (for example 0.40) is refused along
         ' with 0.
-        If CInt(MontantTextBox.Text) = 0 Then
+        If Not IsNumeric(MontantTextBox.Text) OrElse CInt(MontantTextBox.Text) = 0 Then
             MsgBox("Opération impossible ! Montant Null !")
             MontantTextBox.Select()
             Exit Sub

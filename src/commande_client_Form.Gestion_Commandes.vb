@@ -80,6 +80,7 @@ Partial Public Class commande_client_Form
             Me.MouvementsTableAdapter.Update(Me.DataSet_tiers.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Me.MouvementsTableAdapter.Fill(Me.DataSet_tiers.Mouvements)
         MouvementsBindingSource.Position = pos
@@ -332,6 +333,7 @@ Partial Public Class commande_client_Form
             Me.Mouvements_DetailTableAdapter.Update(Me.Renvora2017DataSet.Mouvements_Detail)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         If MouvementsBindingSource.Position = -1 Then Exit Sub
         Dim pos As Integer = Mouvements_DetailBindingSource.Position

@@ -333,6 +333,7 @@ Partial Public Class commande_fournisseur_Form
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
 
         End Try
 

@@ -105,6 +105,7 @@ Partial Public Class commande_fournisseur_Form
             MouvementsTableAdapter.Update(Renvora2017DataSet.Mouvements)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         MouvementsTableAdapter.Fill(Renvora2017DataSet.Mouvements, Demmarage_Form.ex, pdoc)
         MouvementsBindingSource.Position = i

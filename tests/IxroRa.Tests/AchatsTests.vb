@@ -29,7 +29,12 @@ Public Class AchatsTests
                          br.Nouveau_Button.PerformClick()
                          br.RechTextBox.Text = "Farine"
                          br.Button_Inserer.PerformClick()
+                         ' A quantity the base refuses to save stays typed, and the next save takes it.
+                         Requete("CREATE TRIGGER refus BEFORE UPDATE ON Mouvements_Detail BEGIN SELECT RAISE(ABORT, 'base occupée'); END")
                          Taper(br.MVT_detailDataGridView, "nbr_carton", "10")
+                         Requete("DROP TRIGGER refus")
+                         Assert.Contains("base occupée", String.Join("|", p.Messages))
+                         Assert.Equal(10D, CDec(br.Mouvements_DetailBindingSource.Current("nbr_carton")))
                          br.TextBox8.Text = "P002"
                          br.Button_Inserer.PerformClick()
                          Taper(br.MVT_detailDataGridView, "nbr_carton", "5")
@@ -231,6 +236,20 @@ Public Class AchatsTests
                          br.Valider_Button.PerformClick()
                          Assert.Equal({"Attention, Impossible de valider un Bon vide !", "voulez vous supprimer cet enregistrement ! ATTENTION"}, p.Messages.Where(Function(m) Not m.Contains("lancements")))
                          Assert.Equal(0L, Requete("SELECT COUNT(*) FROM Mouvements"))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Un_nouveau_bon_de_reception_que_la_base_refuse_reste_a_l_ecran()
+        SurUnFil(Sub()
+                     Using p As New Pilote()
+                         Ouvrir(p, "CREATE TRIGGER refus BEFORE INSERT ON Mouvements BEGIN SELECT RAISE(ABORT, 'base occupée'); END;").A1.PerformClick()
+                         Dim br = IxroRa.My.MyProject.Forms.Bon_de_Réception1_Form
+                         br.TabControl1.SelectedIndex = 1
+                         br.Nouveau_Button.PerformClick()
+                         Assert.Contains("base occupée", String.Join("|", p.Messages))
+                         Assert.Equal("000001", br.Num_BonTextBox.Text)
                      End Using
                  End Sub)
     End Sub

@@ -120,7 +120,19 @@ Public Class FichierTests
                      Using p As New Pilote()
                          Dim f = DemarrageTests.Demarrer(p, "1990")
                          p.Reponse = DialogResult.Yes
-                         p.Quand(Of Cloture_Annuel_Form)(Sub(c) c.ok_Button.PerformClick())
+                         p.Quand(Of Cloture_Annuel_Form)(Sub(c)
+                                                             c.ok_Button.PerformClick()
+                                                             If c.Visible Then c.Close()
+                                                         End Sub)
+                         ' The base refuses to close the year, then to add the next one: the closing stops there.
+                         For Each refus In {"UPDATE", "INSERT"}
+                             Requete("CREATE TRIGGER refus BEFORE " & refus & " ON Exercice BEGIN SELECT RAISE(ABORT, 'base occupée'); END")
+                             f.f5.PerformClick()
+                             Requete("DROP TRIGGER refus")
+                             Assert.Equal(If(refus = "UPDATE", 1, 2), p.Messages.Where(Function(m) m.Contains("base occupée")).Count())
+                             Assert.Equal("26;" & If(refus = "UPDATE", "0", "1"), Requete("SELECT group_concat(ex || ';' || cloture) FROM Exercice"))
+                             Assert.Equal("26", Requete("SELECT ex FROM preferences"))
+                         Next
                          f.f5.PerformClick()
                          Assert.Contains("FIN DE LA CLOTURE ...", p.Messages)
                          Assert.True(CBool(Requete("SELECT cloture FROM Exercice WHERE ex = '26'")))

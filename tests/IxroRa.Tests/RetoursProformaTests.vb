@@ -87,6 +87,10 @@ Public Class RetoursProformaTests
                          Dim imp = MyProject.Forms.Proforma_Form
                          Assert.Equal(2, imp.Mouvements_rapportBindingSource.Count)
                          Assert.StartsWith("CINQ CENT  QUATRE VINGT QUINZE DINARS", imp.ReportViewer1.LocalReport.GetParameters()("p1").Values(0))
+                         ' The delivery note and the invoice copied from it carry its totals.
+                         Clic(fp, "Button4_Click")
+                         Clic(fp, "Button3_Facture_Click")
+                         Assert.Equal("BL 500;500;0 FC 595;500;95", Requete("SELECT group_concat(code_doc || ' ' || Total_Bon || ';' || Total_HT || ';' || total_tva, ' ') FROM Mouvements WHERE code_doc IN ('BL', 'FC') AND mvt_idf > 5"))
                      End Using
                  End Sub)
     End Sub
@@ -134,7 +138,7 @@ Public Class RetoursProformaTests
                          Dim fr = MyProject.Forms.Provisoire_Facture_Form
                          Assert.Equal(2, fr.Mouvements_DetailBindingSource.Count)
                          Assert.Equal(2L, Requete("SELECT COUNT(*) FROM Mouvements_Detail d INNER JOIN Mouvements m ON d.mvt_idf = m.mvt_idf WHERE m.code_doc = 'FR' AND m.num_Bon = '000002' AND m.idf_client = 1"))
-                         Assert.Equal(773.5D, CDec(Requete("SELECT Total_Bon FROM Mouvements WHERE code_doc = 'FR' AND num_Bon = '000002'")))
+                         Assert.Equal("773.5;650;123.5", Requete("SELECT Total_Bon || ';' || Total_HT || ';' || total_tva FROM Mouvements WHERE code_doc = 'FR' AND num_Bon = '000002'"))
                      End Using
                  End Sub)
     End Sub

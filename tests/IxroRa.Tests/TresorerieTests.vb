@@ -51,7 +51,7 @@ Public Class TresorerieTests
 
     <Fact>
     Public Sub Un_versement_par_cheque_sur_le_BL_solde_la_fiche_client_et_imprime_le_recu()
-        Scenario("", Sub(p, f)
+        Scenario("INSERT INTO Mouvements (mvt_idf, num_Bon, code_doc, ex, idf_client, date_bon, idf_mp) VALUES (3, '1', 'FC', '26', 1, '2026-02-01 00:00:00', 3);", Sub(p, f)
             f.bt7.PerformClick()
             Dim fc = Fen.Forms.Fiche_credir_client_Form
             Assert.Equal(FormatNumber(1190, 2), fc.Solde_finalTextBox.Text)
@@ -64,6 +64,8 @@ Public Class TresorerieTests
             p.Reponse = DialogResult.Yes
             rc.valider_Button.PerformClick()
             Assert.Equal("500;2;CHQ123;1;BL;1", Requete("SELECT montant || ';' || idf_mp || ';' || n_piece || ';' || mvt_idf || ';' || code_doc || ';' || caisse_idf FROM reglement_cl"))
+            ' The invoice beside the BL keeps its own payment mode.
+            Assert.Equal("3;", Requete("SELECT idf_mp || ';' || IFNULL(N_cheque, '') FROM Mouvements WHERE mvt_idf = 3"))
             Assert.Equal("500,00", Fen.Forms.Bon_de_Recu_Form.ReportViewer1.LocalReport.GetParameters()("p2").Values(0))
             Assert.Equal(FormatNumber(690, 2), fc.Solde_finalTextBox.Text)
             Assert.Equal(1, fc.Reglement_clBindingSource.Count)
