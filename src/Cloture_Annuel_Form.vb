@@ -189,7 +189,7 @@ Public Class Cloture_Annuel_Form
                 ' Mono's AddNew leaves the position on the old row: the new row is the last one.
                 Credit_init_clientBindingSource.Position = Credit_init_clientBindingSource.Count - 1
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         Next
 
@@ -198,7 +198,8 @@ Public Class Cloture_Annuel_Form
             Me.Credit_init_clientBindingSource.EndEdit()
             Me.Credit_init_clientTableAdapter.Update(Me.Renvora2017DataSet.credit_init_client)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
@@ -216,7 +217,7 @@ Public Class Cloture_Annuel_Form
                 ' Mono's AddNew leaves the position on the old row: the new row is the last one.
                 Credit_init_fourBindingSource.Position = Credit_init_fourBindingSource.Count - 1
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         Next
 
@@ -225,7 +226,8 @@ Public Class Cloture_Annuel_Form
             Me.Credit_init_fourBindingSource.EndEdit()
             Me.Credit_init_fourTableAdapter.Update(Me.Renvora2017DataSet.credit_init_four)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         MsgBox("FIN DE LA CLOTURE ...")
         Me.Close()

@@ -311,7 +311,6 @@ Public Class demande_Achat_Form
 
             ProduitDataGridView.Select()
         ElseIf e.KeyValue = Keys.Enter Then
-            Me.Etat_Stock_MFBindingSource.Position -= 1
             Button_Inserer_Click(sender, e)
         End If
     End Sub

@@ -94,7 +94,7 @@ Public Class Reglement_Client_Form
         Dim ty As Integer
 
         ' A zero amount blocks saving before any linked document is touched.
-        If Not IsNumeric(MontantTextBox.Text) OrElse CInt(MontantTextBox.Text) = 0 Then
+        If Not IsNumeric(MontantTextBox.Text) OrElse CDec(MontantTextBox.Text) = 0 Then
             MsgBox("Opération impossible ! Montant Null !")
             MontantTextBox.Select()
             Exit Sub
@@ -132,11 +132,14 @@ Public Class Reglement_Client_Form
                     Facture_de_Vente_Form.MouvementsTableAdapter.Update(Facture_de_Vente_Form.Renvora2017DataSet.Mouvements)
                 Catch ex As Exception
                     ' On a failed save the invoice form's movements and totals are reloaded. The
-                    ' position is then stepped back and forth so its bound views refresh.
+                    ' position is then stepped back and forth so its bound views refresh, and the
+                    ' payment is not recorded.
                     Facture_de_Vente_Form.MouvementsTableAdapter.Fill(Facture_de_Vente_Form.Renvora2017DataSet.Mouvements, Demmarage_Form.ex, "FC")
                     Facture_de_Vente_Form.Mouvement_toatl_busTableAdapter.Fill(Facture_de_Vente_Form.DataSet_tiers.Mouvement_toatl_bus, Facture_de_Vente_Form.MouvementsBindingSource.Current("mvt_idf"))
                     Facture_de_Vente_Form.MouvementsBindingSource.MovePrevious()
                     Facture_de_Vente_Form.MouvementsBindingSource.MoveNext()
+                    MsgBox(ex.Message)
+                    Exit Sub
                 End Try
             End If
         Else

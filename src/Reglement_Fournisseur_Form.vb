@@ -88,9 +88,8 @@ Public Class Reglement_Fournisseur_Form
     Private Sub valider_Button_Click(sender As Object, e As EventArgs) Handles valider_Button.Click
         Dim i, pos, position_Rec As Integer
 
-        ' CInt rounds first, so any amount that rounds to 0 (for example 0.40) is refused along
-        ' with 0.
-        If Not IsNumeric(MontantTextBox.Text) OrElse CInt(MontantTextBox.Text) = 0 Then
+        ' An empty or zero amount is refused.
+        If Not IsNumeric(MontantTextBox.Text) OrElse CDec(MontantTextBox.Text) = 0 Then
             MsgBox("Opération impossible ! Montant Null !")
             MontantTextBox.Select()
             Exit Sub

@@ -50,7 +50,8 @@ Public Class magasins_produit_Form
             ' Mono's AddNew leaves the position on the old row: the new row is the last one.
             MagasinsBindingSource.Position = MagasinsBindingSource.Count - 1
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         TabControl1.SelectedIndex = 1

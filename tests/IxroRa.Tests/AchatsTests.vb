@@ -118,8 +118,10 @@ Public Class AchatsTests
                          da.RechTextBox.Text = "Farine"
                          da.Button_Inserer.PerformClick()
                          Taper(da.MVT_detailDataGridView, "nbr_carton", "12")
-                         da.RechTextBox.Text = "Sucre"
-                         da.Button_Inserer.PerformClick()
+                         ' Enter in the search box inserts the article chosen in the list.
+                         da.RechTextBox.Text = ""
+                         da.Etat_Stock_MFBindingSource.Position = da.Etat_Stock_MFBindingSource.Find("idf_prod", 2)
+                         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(da.RechTextBox, {New KeyEventArgs(Keys.Enter)})
                          Taper(da.MVT_detailDataGridView, "nbr_carton", "4")
                          da.Valider_Button.PerformClick()
                          Assert.Equal("000001", Requete("SELECT num_Bon FROM Mouvements WHERE code_doc = 'DA'"))

@@ -191,6 +191,12 @@ Public Class FacturesTests
                          fv.Button3.PerformClick()
                          Dim r = MyProject.Forms.Reglement_Client_Form.Reglement_clBindingSource.Current
                          Assert.Equal((1201.9D, 11.9D), (CDec(r("montant")), CDec(r("mt_timbre"))))
+                         ' The base refuses to write the payment mode on the invoice: the payment is not recorded.
+                         Requete("CREATE TRIGGER refus BEFORE UPDATE ON Mouvements BEGIN SELECT RAISE(ABORT, 'base occupée'); END")
+                         p.Reponse = DialogResult.No
+                         MyProject.Forms.Reglement_Client_Form.valider_Button.PerformClick()
+                         Assert.Contains(p.Messages, Function(m) m.Contains("base occupée"))
+                         Assert.Equal(0L, Requete("SELECT count(*) FROM reglement_cl"))
                      End Using
                  End Sub)
     End Sub

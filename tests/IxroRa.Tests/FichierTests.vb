@@ -143,6 +143,11 @@ Public Class FichierTests
                          Assert.Equal(500D, CDec(Requete("SELECT montant FROM credit_init_client WHERE idf_client = 1 AND ex = '27'")))
                          Assert.Equal(45D, CDec(Requete("SELECT Quantite_en_stock FROM Etat_Stock_PF WHERE idf_prod = 1")))
                          Assert.Equal(500D, CDec(Requete("SELECT solde_final FROM Etat_des_creances_global WHERE idf_client = 1")))
+                         ' The base refuses the clients' opening balances of the next year: the closing says so and does not end as done.
+                         Requete("CREATE TRIGGER refus BEFORE INSERT ON credit_init_client BEGIN SELECT RAISE(ABORT, 'base occupée'); END")
+                         f.f5.PerformClick()
+                         Assert.Equal(3, p.Messages.Where(Function(m) m.Contains("base occupée")).Count())
+                         Assert.Single(p.Messages.Where(Function(m) m = "FIN DE LA CLOTURE ..."))
                      End Using
                  End Sub)
     End Sub

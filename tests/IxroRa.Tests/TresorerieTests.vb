@@ -118,7 +118,8 @@ Public Class TresorerieTests
             Dim rc = Fen.Forms.Reglement_Client_Form
             rc.valider_Button.PerformClick()
             Assert.Contains("Opération impossible ! Montant Null !", p.Messages)
-            Saisir(rc.MontantTextBox, "Text", "100")
+            ' A few centimes are an amount.
+            Saisir(rc.MontantTextBox, "Text", "0,40")
             Saisir(rc.mode_pmt_ComboBox, "SelectedValue", 2)
             rc.valider_Button.PerformClick()
             Assert.Contains("le Numéro de Chéque est Obligatoire", p.Messages)
@@ -126,8 +127,8 @@ Public Class TresorerieTests
             Saisir(rc.mode_pmt_ComboBox, "SelectedValue", 1)
             p.Reponse = DialogResult.No
             rc.valider_Button.PerformClick()
-            Assert.Equal("100;1;-1", Requete("SELECT montant || ';' || idf_mp || ';' || mvt_idf FROM reglement_cl"))
-            Assert.Equal(FormatNumber(1090, 2), fc.Solde_finalTextBox.Text)
+            Assert.Equal("0.4;1;-1", Requete("SELECT montant || ';' || idf_mp || ';' || mvt_idf FROM reglement_cl"))
+            Assert.Equal(FormatNumber(1189.6, 2), fc.Solde_finalTextBox.Text)
         End Sub)
     End Sub
 
